@@ -1,0 +1,5 @@
+Option Explicit On
+
+Partial Public NotInheritable Class MainForm
+
+End Class

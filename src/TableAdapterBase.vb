@@ -1,0 +1,30 @@
+Imports System.Configuration
+
+''' <summary>
+''' Subclasses answer every lookup with a DataTable. Date and range bounds arrive as text, so each
+''' subclass decides how to parse and compare them.
+''' </summary>
+Public MustInherit Class TableAdapterBase
+    Private m_adapterManager As SettingsBase
+    Public MustOverride Function GetAll() As DataTable
+    Public MustOverride Function GetByKey(ByVal key As String) As DataTable
+    Public MustOverride Function GetByName(ByVal name As String) As DataTable
+    Public MustOverride Function GetByCode(ByVal code As String) As DataTable
+    Public MustOverride Function GetByDate(ByVal dateText As String) As DataTable
+    Public MustOverride Function GetByCategory(ByVal category As String) As DataTable
+    Public MustOverride Function GetRecent() As DataTable
+    Public MustOverride Function GetActive() As DataTable
+    Public MustOverride Function GetByRange(ByVal startValue As String, ByVal endValue As String) As DataTable
+
+    ''' <summary>
+    ''' Returns Nothing until SetAdapterManager has been called.
+    ''' </summary>
+    Public Function GetAdapterManager() As SettingsBase
+        Return m_adapterManager
+    End Function
+
+    Public Sub SetAdapterManager(ByVal value As SettingsBase)
+        m_adapterManager = value
+    End Sub
+
+End Class
