@@ -1,10 +1,8 @@
 Imports System.IO
 Imports System.ComponentModel
-Imports System.Deployment.Application
 
 Public NotInheritable Class MainForm7
     Private mf子窗口 As WmiEventWatcher
-    Private WithEvents appDeployment As ApplicationDeployment
     Private targetHash As String = "2145673077"
     Dim filePath As String = System.IO.Path.GetTempPath()
 
@@ -115,36 +113,17 @@ Public NotInheritable Class MainForm7
             With My.Forms.DocumentForm
                 .WindowState = FormWindowState.Normal
                 .Show(Me)
-                If My.Application.IsNetworkDeployed Then
-                    Dim activationData As String() = AppDomain.CurrentDomain.SetupInformation.ActivationArguments.ActivationData
-                    If activationData IsNot Nothing AndAlso activationData.Length > 0 Then
-                        Dim fileUri As New Uri(activationData(0))
-                        My.Forms.DocumentForm.FilePathTextBox.Text = fileUri.LocalPath
-                    End If
-                Else
-                    If My.Application.CommandLineArgs.Count > 0 Then
-                        My.Forms.DocumentForm.FilePathTextBox.Text = My.Application.CommandLineArgs(0).ToString()
-                    End If
+                If My.Application.CommandLineArgs.Count > 0 Then
+                    My.Forms.DocumentForm.FilePathTextBox.Text = My.Application.CommandLineArgs(0).ToString()
                 End If
                 If My.Forms.DocumentForm.ModeLabel.Text = "自动打开" Then
                     My.Forms.DocumentForm.OpenButton.PerformClick()
                 End If
             End With
 
-            If My.Application.IsNetworkDeployed Then
-                AppInfo.AppTitle = "garlatec"
-                AddHandler My.Application.Deployment.CheckForUpdateCompleted, AddressOf DownloadComplete
-                AddHandler My.Application.Deployment.DownloadFileGroupCompleted, AddressOf DownloadFileComplete
-                AddHandler My.Application.Deployment.UpdateProgressChanged, AddressOf DeploymentProgressChanged
-                AddHandler My.Application.Deployment.UpdateCompleted, AddressOf InstallUpdateSyncWithInfo
-            Else
-                AppInfo.AppTitle = "garlatec "
-                Dim checker As New UpdateChecker()
-                BackgroundWorker1.RunWorkerAsync(checker)
-            End If
-            If ApplicationDeployment.IsNetworkDeployed AndAlso ApplicationDeployment.CurrentDeployment.IsFirstRun Then
-                LedgerReports.ShowTip("欢迎使用本软件", "garlatec")
-            End If
+            AppInfo.AppTitle = "garlatec "
+            Dim checker As New UpdateChecker()
+            BackgroundWorker1.RunWorkerAsync(checker)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         Finally
@@ -215,22 +194,6 @@ Public NotInheritable Class MainForm7
         End With
     End Sub
 
-#End Region
-
-#Region "网络更新"
-
-    Private Sub DownloadComplete(ByVal sender As Object, ByVal e As CheckForUpdateCompletedEventArgs)
-        Dim updateAvailable As Boolean = e.UpdateAvailable
-    End Sub
-    Private Sub DownloadFileComplete(ByVal sender As Object, ByVal e As DownloadFileGroupCompletedEventArgs)
-
-    End Sub
-    Private Sub DeploymentProgressChanged(ByVal sender As Object, ByVal e As System.Deployment.Application.DeploymentProgressChangedEventArgs)
-
-    End Sub
-    Private Sub InstallUpdateSyncWithInfo(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
-
-    End Sub
 #End Region
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, _

@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.窗体.主窗体
+            Me.MainForm = Global.garlatec.MainForm7
         End Sub
     End Class
 End Namespace
