@@ -203,16 +203,16 @@ Public Class ItemReportForm
             Select Case e
 
                 Case 1
-                    LedgerReports.OutputReport(RecordGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Preview, pars, LedgerReports.ReportSource.Table, fss, True)
+                    LedgerReports.OutputReport(RecordGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Preview, pars, LedgerReports.ReportSource.Url, fss, True)
 
                 Case 2
-                    LedgerReports.OutputReport(RecordGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Print, pars, LedgerReports.ReportSource.Table, fss, True)
+                    LedgerReports.OutputReport(RecordGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Print, pars, LedgerReports.ReportSource.Url, fss, True)
 
                 Case 3
-                    LedgerReports.OutputReport(RecordGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Export, pars, LedgerReports.ReportSource.Table, fss, True)
+                    LedgerReports.OutputReport(RecordGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Export, pars, LedgerReports.ReportSource.Url, fss, True)
 
                 Case 4
-                    LedgerReports.ConfigureReportViewer(RecordGrid, ReportPreviewForm.ReportViewer1, "Reports/詳情查詢r.rdlc", bd, "DataTable1", pars, True, False, LedgerReports.ReportSource.Table, True)
+                    LedgerReports.ConfigureReportViewer(RecordGrid, ReportPreviewForm.ReportViewer1, "Reports/詳情查詢r.rdlc", bd, "DataTable1", pars, True, False, LedgerReports.ReportSource.Url, True)
                     ReportPreviewForm.Show(Me)
             End Select
 
@@ -236,16 +236,16 @@ Public Class ItemReportForm
 
             Select Case e
                 Case 1
-                    LedgerReports.OutputReport(DetailPanel.DataGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Preview, pars, LedgerReports.ReportSource.Table, fss, False)
+                    LedgerReports.OutputReport(DetailPanel.DataGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Preview, pars, LedgerReports.ReportSource.Url, fss, False)
 
                 Case 2
-                    LedgerReports.OutputReport(DetailPanel.DataGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Print, pars, LedgerReports.ReportSource.Table, fss, False)
+                    LedgerReports.OutputReport(DetailPanel.DataGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Print, pars, LedgerReports.ReportSource.Url, fss, False)
 
                 Case 3
-                    LedgerReports.OutputReport(DetailPanel.DataGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Export, pars, LedgerReports.ReportSource.Table, fss, False)
+                    LedgerReports.OutputReport(DetailPanel.DataGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Export, pars, LedgerReports.ReportSource.Url, fss, False)
 
                 Case 4
-                    LedgerReports.ConfigureReportViewer(DetailPanel.DataGrid, ReportPreviewForm.ReportViewer1, "Reports/詳情查詢r.rdlc", bd, "DataTable1", pars, True, False, LedgerReports.ReportSource.Table, False)
+                    LedgerReports.ConfigureReportViewer(DetailPanel.DataGrid, ReportPreviewForm.ReportViewer1, "Reports/詳情查詢r.rdlc", bd, "DataTable1", pars, True, False, LedgerReports.ReportSource.Url, False)
                     ReportPreviewForm.Show(Me)
             End Select
 
@@ -345,7 +345,7 @@ Public Class ItemReportForm
             pars.Add(New ReportParameter("tim", (Now.Date & AppInfo.AppTitle), False))
             ' The dataset name must match the one in 總帳查詢.rdlc, which differs from the DataTable1
             ' used by the other reports.
-            LedgerReports.ConfigureReportViewer(DetailPanel.DataGrid, ReportPreviewForm.ReportViewer1, "Reports/總帳查詢.rdlc", bd, "DataSet1", pars, True, False, LedgerReports.ReportSource.Summary, False)
+            LedgerReports.ConfigureReportViewer(DetailPanel.DataGrid, ReportPreviewForm.ReportViewer1, "Reports/總帳查詢.rdlc", bd, "DataSet1", pars, True, False, LedgerReports.ReportSource.Url, False)
             ProgressForm.Close()
             ReportPreviewForm.Show(Me)
         Catch ex As Exception

@@ -106,7 +106,7 @@ Partial Class ItemsForm
         Me.TableAdapterManager.SetTableAdapter29(Nothing)
         Me.TableAdapterManager.SetTableAdapter26(Nothing)
         Me.TableAdapterManager.SetTableAdapter30(Nothing)
-        Me.TableAdapterManager.SetUpdateOrder(Global.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete)
+        Me.TableAdapterManager.SetUpdateOrder(Global.garlatec.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete)
         Me.TableAdapterManager.SetTableAdapter31(Nothing)
         Me.TableAdapterManager.SetTableAdapter32(Nothing)
         Me.TableAdapterManager.SetTableAdapter34(Nothing)

@@ -1,16 +1,6 @@
 Imports System.Math
 
 Partial Module LedgerReports
-    ''' <summary>
-    ''' A handle from OpenPrinter must be released with ClosePrinter.
-    ''' </summary>
-    Declare Auto Function OpenPrinter Lib "winspool.drv" Alias "OpenPrinterW" (ByVal printerName As String, ByRef printerHandle As IntPtr, ByVal defaults As IntPtr) As Boolean
-    Declare Auto Function ClosePrinter Lib "winspool.drv" Alias "ClosePrinter" (ByVal printerHandle As IntPtr) As Boolean
-    ''' <summary>
-    ''' Called with a buffer that is too small, GetPrinter returns False and sets bytesNeeded to the
-    ''' size required.
-    ''' </summary>
-    Declare Auto Function GetPrinter Lib "winspool.drv" Alias "GetPrinterW" (ByVal printerHandle As IntPtr, ByVal level As Integer, ByVal buffer As IntPtr, ByVal bufferSize As Integer, ByRef bytesNeeded As Integer) As Boolean
 
     Function BuildAccountLedger(record As StringJoiner.DataRecord, ByVal ledgerYear As Integer, ByVal ledgerMonth As Integer, ByVal period As Integer, ByVal account As String, ByVal includeAll As Boolean) As DataTable
         Try

@@ -2,13 +2,6 @@ Imports System.Linq.Expressions
 
 Partial Module LedgerReports
 
-    Public Declare Auto Function OpenPrinter Lib "winspool.drv" Alias "OpenPrinterW" (ByVal pPrinterName As String, ByRef phPrinter As IntPtr, ByVal pDefault As IntPtr) As Boolean
-
-
-    Public Declare Auto Function ClosePrinter Lib "winspool.drv" (ByVal hPrinter As IntPtr) As Boolean
-
-    Public Declare Auto Function GetPrinter Lib "winspool.drv" Alias "GetPrinterW" (ByVal hPrinter As IntPtr, ByVal Level As Int32, ByVal pPrinter As IntPtr, ByVal cbBuf As Int32, ByRef cbNeeded As Int32) As Boolean
-
     Public Function LoadPeriodTable(ByVal reportYear As Integer, ByVal fromMonth As Integer, ByVal toMonth As Integer, ByVal includeAll As Boolean) As DataTable
 
         Dim period As New AppInfo.PreviousPeriod(reportYear)

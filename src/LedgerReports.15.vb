@@ -1,30 +1,8 @@
-Imports System.Runtime.InteropServices
 Imports System.Text
 Imports System.Xml
 Imports Microsoft.Reporting.WinForms
 
 Partial Module LedgerReports
-
-    ''' <summary>
-    ''' ExactSpelling stops the runtime from adding an A or W suffix, so the named OpenPrinterW
-    ''' entry point is bound as written. CharSet.Auto marshals strings as Unicode on Windows NT
-    ''' systems, which matches that entry point.
-    ''' </summary>
-    <DllImport("winspool.drv", EntryPoint:="OpenPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function OpenPrinter(ByVal printerName As String, ByRef printerHandle As IntPtr, ByVal printerDefaults As IntPtr) As Boolean
-    End Function
-
-    <DllImport("winspool.drv", EntryPoint:="ClosePrinter", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function ClosePrinter(ByVal printerHandle As IntPtr) As Boolean
-    End Function
-
-    ''' <summary>
-    ''' Following the usual winspool pattern, bytesNeeded receives the buffer size the requested
-    ''' level needs. A call with a buffer that is too small returns False.
-    ''' </summary>
-    <DllImport("winspool.drv", EntryPoint:="GetPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function GetPrinter(ByVal printerHandle As IntPtr, ByVal level As Integer, ByVal buffer As IntPtr, ByVal bufferSize As Integer, ByRef bytesNeeded As Integer) As Boolean
-    End Function
 
     ''' <summary>
     ''' 打印预览必须要内嵌报表，实测rdlc作为xml格式在项目中作为普通文件，内嵌其中的constant和Parameter值不正确。

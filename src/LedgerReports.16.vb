@@ -1,31 +1,11 @@
 Imports Microsoft.Reporting.WinForms
 Imports System.Reflection
-Imports System.Runtime.InteropServices
 Imports System.Xml
 Imports System.Xml.XPath
 Imports System.IO
 Imports System.Text
 
 Partial Module LedgerReports
-
-    ''' <summary>
-    ''' ExactSpelling keeps the W entry point as written, and Auto marshals strings as Unicode on
-    ''' Windows NT.
-    ''' </summary>
-    <DllImport("winspool.drv", EntryPoint:="OpenPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function OpenPrinter(ByVal printerName As String, ByRef hPrinter As IntPtr, ByVal pDefault As IntPtr) As Boolean
-    End Function
-
-    <DllImport("winspool.drv", EntryPoint:="ClosePrinter", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function ClosePrinter(ByVal hPrinter As IntPtr) As Boolean
-    End Function
-
-    ''' <summary>
-    ''' pcbNeeded receives the buffer size the requested level needs.
-    ''' </summary>
-    <DllImport("winspool.drv", EntryPoint:="GetPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function GetPrinter(ByVal hPrinter As IntPtr, ByVal level As Integer, ByVal pPrinter As IntPtr, ByVal cbBuf As Integer, ByRef pcbNeeded As Integer) As Boolean
-    End Function
 
     ''' <summary>
     ''' 产生下单单打印报表

@@ -6,18 +6,6 @@ Imports Microsoft.VisualBasic.CompilerServices
 
 Partial Module LedgerReports
 
-    <DllImport("winspool.drv", EntryPoint:="OpenPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function OpenPrinter(printerName As String, ByRef hPrinter As IntPtr, pDefault As IntPtr) As Boolean
-    End Function
-
-    <DllImport("winspool.drv", EntryPoint:="ClosePrinter", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function ClosePrinter(hPrinter As IntPtr) As Boolean
-    End Function
-
-    <DllImport("winspool.drv", EntryPoint:="GetPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function GetPrinter(hPrinter As IntPtr, level As Integer, pPrinter As IntPtr, cbBuf As Integer, ByRef pcbNeeded As Integer) As Boolean
-    End Function
-
     Public Function QuerySqlTable(e As String) As DataTable
         Try
             Using connection = New SqlClient.SqlConnection(SettingsHelper.GetSettings().sqlCnnString)

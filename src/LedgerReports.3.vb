@@ -4,9 +4,6 @@ Imports System.Drawing.Printing
 Imports System.Runtime.InteropServices
 
 Partial Module LedgerReports
-    Public Declare Auto Function OpenPrinter Lib "winspool.drv" Alias "OpenPrinterW" (ByVal pPrinterName As String, ByRef phPrinter As IntPtr, ByVal pDefault As IntPtr) As Boolean
-    Public Declare Auto Function ClosePrinter Lib "winspool.drv" Alias "ClosePrinter" (ByVal hPrinter As IntPtr) As Boolean
-    Public Declare Auto Function GetPrinter Lib "winspool.drv" Alias "GetPrinterW" (ByVal hPrinter As IntPtr, ByVal level As Integer, ByVal pPrinter As IntPtr, ByVal cbBuf As Integer, ByRef pcbNeeded As Integer) As Boolean
 
     ''' <summary>
     ''' 根据数据创建一个可用于显示在单元格的hashtable

@@ -437,58 +437,18 @@ Partial Module LedgerReports
 
 
     ''' <summary>
-    ''' Reads PRINTER_INFO_2 for one printer. Every failure shows a message box and yields Nothing,
-    ''' so callers must handle Nothing.
+    ''' Reads one printer's details through System.Drawing.Printing. A failure shows a message box
+    ''' and yields Nothing, so callers must handle Nothing.
     ''' </summary>
     Private Function ReadPrinterInfo(ByVal PrinterName As String) As PrinterInfo
-
-        Dim hPrinter As System.IntPtr = Nothing
-        Dim pi2 As System.IntPtr = IntPtr.Zero
-        Dim needed As Integer = -1
-        Dim size As Integer = -1
-
         Try
-
-            ' Acquire printer handle
-            If Not OpenPrinter(PrinterName, hPrinter, IntPtr.Zero) Then Marshal.ThrowExceptionForHR(Marshal.GetHRForLastWin32Error())
-
-            ' Entered only after OpenPrinter succeeded, so the Finally below always closes a real
-            ' handle. The sizing call passes no buffer; its failure is expected and ignored,
-            ' because it only fills needed.
-            Try
-                ' Attempt to get size needed for allocation of pi2
-                Call GetPrinter(hPrinter, 2, IntPtr.Zero, 0, needed)
-
-                ' Allocate the proper number of bytes for our pi2 structure
-                pi2 = Marshal.AllocHGlobal(needed)
-                size = needed
-
-                ' Now make the actual call
-                If Not GetPrinter(hPrinter, 2, pi2, size, needed) Then Marshal.ThrowExceptionForHR(Marshal.GetHRForLastWin32Error())
-
-                ' Convert the IntPtr to the PRINTER_INFO_2 structure
-                Dim pki As PrinterInfo = CType(Marshal.PtrToStructure(pi2, GetType(PrinterInfo)), PrinterInfo)
-
-                ' The structure is copied out of pi2 before the Finally block, which still runs on
-                ' this Return, frees the buffer.
-                Return pki
-
-            Catch ex As Exception
-                MessageBox.Show(ex.Message, ResourceStrings.GetString(2145772190), MessageBoxButtons.OK)
-            Finally
-                ' Cleanup allocated memory
-                ClosePrinter(hPrinter)
-                ' FreeHGlobal does nothing for IntPtr.Zero, which covers failures before the
-                ' allocation.
-                Marshal.FreeHGlobal(pi2)
-            End Try
-
+            Dim ps As New PrinterSettings With {.PrinterName = PrinterName}
+            If Not ps.IsValid Then Throw New InvalidPrinterException(ps)
+            Return New PrinterInfo With {.PrinterName = ps.PrinterName, .PaperSizes = ps.PaperSizes}
         Catch ex As Exception
             MessageBox.Show(ex.Message, ResourceStrings.GetString(2145772190), MessageBoxButtons.OK)
         End Try
-
         Return Nothing
-
     End Function
 
     ''' <summary>

@@ -3,25 +3,6 @@ Imports System.Runtime.InteropServices
 Partial Module LedgerReports
 
     ''' <summary>
-    ''' CharSet.Auto marshals strings as Unicode on Windows NT, which OpenPrinterW expects. The
-    ''' handle returned must be released with ClosePrinter.
-    ''' </summary>
-    <DllImport("winspool.drv", EntryPoint:="OpenPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function OpenPrinter(ByVal pPrinterName As String, ByRef phPrinter As IntPtr, ByVal pDefault As IntPtr) As Boolean
-    End Function
-
-    <DllImport("winspool.drv", EntryPoint:="ClosePrinter", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function ClosePrinter(ByVal hPrinter As IntPtr) As Boolean
-    End Function
-
-    ''' <summary>
-    ''' When cbBuf is too small, the call fails and pcbNeeded receives the required buffer size.
-    ''' </summary>
-    <DllImport("winspool.drv", EntryPoint:="GetPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function GetPrinter(ByVal hPrinter As IntPtr, ByVal level As Integer, ByVal pPrinter As IntPtr, ByVal cbBuf As Integer, ByRef pcbNeeded As Integer) As Boolean
-    End Function
-
-    ''' <summary>
     ''' Reads every row into a table keyed by Code. Returns Nothing on any error, so callers can
     ''' tell a failure from an empty table.
     ''' </summary>

@@ -1,12 +1,5 @@
 Partial Module LedgerReports
 
-    ''' <summary>
-    ''' A handle from OpenPrinter must be released with ClosePrinter.
-    ''' </summary>
-    Public Declare Auto Function OpenPrinter Lib "winspool.drv" Alias "OpenPrinterW" (ByVal pPrinterName As String, ByRef phPrinter As IntPtr, ByVal pDefault As IntPtr) As Boolean
-    Public Declare Auto Function ClosePrinter Lib "winspool.drv" (ByVal hPrinter As IntPtr) As Boolean
-    Public Declare Auto Function GetPrinter Lib "winspool.drv" Alias "GetPrinterW" (ByVal hPrinter As IntPtr, ByVal Level As Int32, ByVal pPrinter As IntPtr, ByVal cbBuf As Int32, ByRef pcbNeeded As Int32) As Boolean
-
     Function BuildStatement(ByVal nian As Integer, ByVal yue As Integer, ByVal youyi As Integer, ByVal bumen As String, ByVal qijian As Boolean) As DataTable
         Try
             Dim rs, ns4, rs1 As DataTable, rt, h, jilu As DataRow, lrp(), lrp0() As AppInfo.AmountRecord, j As Integer, s As String, jjz As AppInfo.AmountRecord, shunx2, bj, j3 As Integer, quer As AppInfo.AmountRecord

@@ -2,21 +2,6 @@ Imports System.Runtime.InteropServices
 
 Partial Module LedgerReports
 
-    <DllImport("winspool.drv", EntryPoint:="OpenPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True)> _
-    Public Function OpenPrinter(ByVal pPrinterName As String, ByRef phPrinter As IntPtr, ByVal pDefault As IntPtr) As Boolean
-
-    End Function
-
-    <DllImport("winspool.drv", EntryPoint:="ClosePrinter", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True)> _
-    Public Function ClosePrinter(ByVal hPrinter As IntPtr) As Boolean
-
-    End Function
-
-    <DllImport("winspool.drv", EntryPoint:="GetPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True)> _
-    Public Function GetPrinter(ByVal hPrinter As IntPtr, ByVal dwLevel As Integer, ByVal pPrinter As IntPtr, ByVal cbBuffer As Integer, ByRef pcbNeeded As Integer) As Boolean
-
-    End Function
-
     Public Function BuildLedgerTable(ByVal am As Integer, ByVal nm As Integer, ByVal ncurrency As Integer, ByVal strAccTyp As String, ByVal Subtotal As Boolean, ByVal overview As Boolean) As DataTable
         Try
             Dim inpAcc As StringJoiner.DataRecord = LoadPrinterRecord(strAccTyp)

@@ -3,29 +3,6 @@ Imports System.Runtime.InteropServices
 Partial Module LedgerReports
 
     ''' <summary>
-    ''' CharSet.Auto resolves to Unicode on Windows NT-based systems, which matches the
-    ''' wide-character OpenPrinterW entry point named here.
-    ''' </summary>
-    <DllImport("winspool.drv", EntryPoint:="OpenPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function OpenPrinter(ByVal printerName As String, ByRef printerHandle As IntPtr, ByVal printerDefaults As IntPtr) As Boolean
-    End Function
-
-    ''' <summary>
-    ''' Every handle returned by OpenPrinter has to be released through this call.
-    ''' </summary>
-    <DllImport("winspool.drv", EntryPoint:="ClosePrinter", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function ClosePrinter(ByVal printerHandle As IntPtr) As Boolean
-    End Function
-
-    ''' <summary>
-    ''' With a zero-size buffer the call fails and sets bytesNeeded, so callers can allocate that
-    ''' many bytes and call it again.
-    ''' </summary>
-    <DllImport("winspool.drv", EntryPoint:="GetPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function GetPrinter(ByVal printerHandle As IntPtr, ByVal level As Integer, ByVal buffer As IntPtr, ByVal bufferSize As Integer, ByRef bytesNeeded As Integer) As Boolean
-    End Function
-
-    ''' <summary>
     ''' Returns Nothing instead of throwing, since any error is reported in a message box, so
     ''' callers must check the result.
     ''' </summary>

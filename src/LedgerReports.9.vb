@@ -3,21 +3,6 @@ Imports System.Runtime.InteropServices
 Partial Friend Module LedgerReports
 
 #Region "API申明"
-    ''' <summary>
-    ''' A handle from OpenPrinter must be released with ClosePrinter.
-    ''' </summary>
-    <DllImport("winspool.drv", EntryPoint:="OpenPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function OpenPrinter(ByVal szPrinter As String, ByRef hPrinter As IntPtr, ByVal pd As IntPtr) As Boolean
-    End Function
-
-    <DllImport("winspool.drv", EntryPoint:="ClosePrinter", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function ClosePrinter(ByVal hPrinter As IntPtr) As Boolean
-    End Function
-
-    <DllImport("winspool.drv", EntryPoint:="GetPrinterW", ExactSpelling:=True, CharSet:=CharSet.Auto, SetLastError:=True, CallingConvention:=CallingConvention.StdCall)>
-    Public Function GetPrinter(ByVal hPrinter As IntPtr, ByVal dwLevel As Integer, ByVal pPrinter As IntPtr, ByVal dwBuf As Integer, ByRef dwNeeded As Integer) As Boolean
-    End Function
-
     Public Function BuildLedgerTable(ByVal gznnzjh As StringJoiner.DataRecord, ByVal gznnznd As Integer, ByVal gznnzyf As Integer, ByVal gznnzdzh As Integer, ByVal gznnzkhch As String, ByVal isgg As Boolean, ByVal ishj As Boolean) As DataTable
         Try
             Dim deacler As Decimal

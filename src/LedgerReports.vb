@@ -3,6 +3,28 @@ Imports System.Data.OleDb
 Partial Module LedgerReports
 
     ''' <summary>
+    ''' Where a report definition comes from (ShowReport, ConfigureReportViewer).
+    ''' </summary>
+    Public Enum ReportSource
+        Embedded = 0
+        Url = 1
+        新单 = 2
+        订货单加数量 = 3
+        订货单加数量2 = 4
+        physical = 5
+        embedded_new = 6
+    End Enum
+
+    ''' <summary>
+    ''' What OutputReport does with the report.
+    ''' </summary>
+    Public Enum ReportGroupKind
+        Preview = 0
+        Print = 1
+        Export = 2
+    End Enum
+
+    ''' <summary>
     ''' Brings the database from the stored level e up to 42, one level at a time. Each block checks
     ''' for exact equality and raises e by one, so a single call falls through every pending block
     ''' in order. e is ByRef, so the caller sees the last level reached, even after a failure.
@@ -393,9 +415,9 @@ Partial Module LedgerReports
                 ' there is no "|".
                 te3 = Convert.ToDateTime(HashUtilities.Execute(AppInfo.CurrentData.Region, False, True)).Date
                 AppInfo.CurrentData.Region = HashUtilities.Execute(Format(te2, ResourceStrings.ect(2145758482)) & ResourceStrings.ect(2145768363) & Format(te3, ResourceStrings.ect(2145758477)), True, True)
-                ' ContactEmail is an MD5 hex over the two dates, Theme and gaf(2). It must be
+                ' ContactEmail is an MD5 hex over the two dates, Theme and GetKeyPart(2). It must be
                 ' recomputed whenever any of them changes, and levels 31 and 35 do so.
-                AppInfo.CurrentData.ContactEmail = HashUtilities.Md5Hex(Format(te2, ResourceStrings.ect(2145758482)) & Format(te3, ResourceStrings.ect(2145758477)) & ResourceStrings.ect(2145768363) & AppInfo.CurrentData.Theme & gaf(2))
+                AppInfo.CurrentData.ContactEmail = HashUtilities.Md5Hex(Format(te2, ResourceStrings.ect(2145758482)) & Format(te3, ResourceStrings.ect(2145758477)) & ResourceStrings.ect(2145768363) & AppInfo.CurrentData.Theme & GetKeyPart(2))
 
 
                 ExecuteNonQuery(ResourceStrings.ect(2145767995) & AppInfo.CurrentData.Region & ResourceStrings.ect(2145758514) & AppInfo.CurrentData.ContactEmail & ResourceStrings.ect(2145768063))
@@ -421,7 +443,7 @@ Partial Module LedgerReports
                 ' invariant culture. This rebuilds Region and ContactEmail so that te3's text no
                 ' longer depends on the machine culture.
                 AppInfo.CurrentData.Region = HashUtilities.Execute(Format(te2, ResourceStrings.ect(2145758482)) & ResourceStrings.ect(2145768363) & te3.ToString(ResourceStrings.ect(2145758477), Globalization.CultureInfo.InvariantCulture), True, True)
-                AppInfo.CurrentData.ContactEmail = HashUtilities.Md5Hex(Format(te2, ResourceStrings.ect(2145758482)) & te3.ToString(ResourceStrings.ect(2145758477), Globalization.CultureInfo.InvariantCulture) & ResourceStrings.ect(2145768363) & AppInfo.CurrentData.Theme & gaf(2))
+                AppInfo.CurrentData.ContactEmail = HashUtilities.Md5Hex(Format(te2, ResourceStrings.ect(2145758482)) & te3.ToString(ResourceStrings.ect(2145758477), Globalization.CultureInfo.InvariantCulture) & ResourceStrings.ect(2145768363) & AppInfo.CurrentData.Theme & GetKeyPart(2))
 
 
                 ExecuteNonQuery(ResourceStrings.ect(2145767995) & AppInfo.CurrentData.Region & ResourceStrings.ect(2145758514) & AppInfo.CurrentData.ContactEmail & ResourceStrings.ect(2145768063))
@@ -495,7 +517,7 @@ Partial Module LedgerReports
                 ' te2 from krw/krr.
                 Dim te2 As String = HashUtilities.Execute(AppInfo.CurrentData.Region, False, True).Split("|"c)(0)
                 Dim te3 As Date = Convert.ToDateTime(HashUtilities.Execute(AppInfo.CurrentData.Region, False, True).Split("|"c)(1)).Date
-                AppInfo.CurrentData.ContactEmail = HashUtilities.Md5Hex(te2 & te3.ToString(ResourceStrings.ect(2145758477), Globalization.CultureInfo.InvariantCulture) & ResourceStrings.ect(2145768363) & AppInfo.CurrentData.Theme & gaf(2))
+                AppInfo.CurrentData.ContactEmail = HashUtilities.Md5Hex(te2 & te3.ToString(ResourceStrings.ect(2145758477), Globalization.CultureInfo.InvariantCulture) & ResourceStrings.ect(2145768363) & AppInfo.CurrentData.Theme & GetKeyPart(2))
                 ExecuteNonQuery(ResourceStrings.ect(2145755238) & AppInfo.CurrentData.ContactEmail & ResourceStrings.ect(2145768063))
 
                 e = 36
@@ -688,7 +710,7 @@ Partial Module LedgerReports
             ' therefore change whenever a new level is reached.
             With AppInfo.CurrentData
                 .Precision = e
-                .Language = HashUtilities.Md5Hex(AppInfo.CurrentData.krt & AppInfo.CurrentData.krw & AppInfo.CurrentData.krr & e & gaf(1))
+                .Language = HashUtilities.Md5Hex(AppInfo.CurrentData.krt & AppInfo.CurrentData.krw & AppInfo.CurrentData.krr & e & GetKeyPart(1))
             End With
 
 

@@ -698,7 +698,7 @@ Public NotInheritable Class MainForm2
         If My.Forms.kzs.__n99b4dbdcfd620bac58d9f63f.Checked Then
             LedgerReports.ShowReport(My.Forms.ReportForm4.ReportViewer, LedgerReports.ReportSource.Embedded, ResourceStrings.ect(2145649775), tart, ResourceStrings.ect(2145650048), parameters, ResourceStrings.ect(2145652420), True, False, options)
         Else
-            LedgerReports.ShowReport(My.Forms.ReportForm4.ReportViewer, LedgerReports.ReportSource.File, My.Forms.kzs.__nc32ee855446ca14e570bbbd2.Text, tart, ResourceStrings.ect(2145650048), parameters, ResourceStrings.ect(2145652420), True, False, options)
+            LedgerReports.ShowReport(My.Forms.ReportForm4.ReportViewer, LedgerReports.ReportSource.physical, My.Forms.kzs.__nc32ee855446ca14e570bbbd2.Text, tart, ResourceStrings.ect(2145650048), parameters, ResourceStrings.ect(2145652420), True, False, options)
         End If
     End Sub
 

@@ -221,12 +221,12 @@ Public NotInheritable Class MainForm3
 
 			Select Case bal
 				Case 1
-					LedgerReports.gaf(ReportGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 0, ps, 2, "", False)
+					LedgerReports.OutputReport(ReportGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 0, ps, 2, "", False)
 
 				Case 2
-					LedgerReports.gaf(ReportGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 1, ps, 2, "", False)
+					LedgerReports.OutputReport(ReportGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 1, ps, 2, "", False)
 				Case 3
-					LedgerReports.gaf(ReportGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 2, ps, 2, "", False)
+					LedgerReports.OutputReport(ReportGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 2, ps, 2, "", False)
 				Case 4
 					LedgerReports.ConfigureReportViewer(ReportGrid, AppHost.kze().lax().__ne1f1162539d7e5bf763507b5(), ResourceStrings.ect(2145865234), bds, ResourceStrings.ect(2145885884), ps, True, False, 2, True)
 					AppHost.kze().lax().Show(Me)
@@ -254,12 +254,12 @@ Public NotInheritable Class MainForm3
 
 			Select Case bal
 				Case 1
-					LedgerReports.gaf(DetailView.DataGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 0, ps, 2, "", False)
+					LedgerReports.OutputReport(DetailView.DataGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 0, ps, 2, "", False)
 
 				Case 2
-					LedgerReports.gaf(DetailView.DataGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 1, ps, 2, "", False)
+					LedgerReports.OutputReport(DetailView.DataGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 1, ps, 2, "", False)
 				Case 3
-					LedgerReports.gaf(DetailView.DataGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 2, ps, 2, "", False)
+					LedgerReports.OutputReport(DetailView.DataGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 2, ps, 2, "", False)
 				Case 4
 					LedgerReports.ConfigureReportViewer(DetailView.DataGrid, AppHost.kze().lax().__ne1f1162539d7e5bf763507b5(), ResourceStrings.ect(2145865234), bds, ResourceStrings.ect(2145885884), ps, True, False, 2, False)
 					AppHost.kze().lax().Show(Me)

@@ -97,7 +97,7 @@ Public NotInheritable Class MonthYearPicker
         Else
             If YearPicker.Value = AppInfo.CurrentData.ActivedYear() Then
                 Dim DateFinis As DateTime = CDate(YearPicker.Value & ResourceStrings.GetString(2145768153) & AppInfo.CurrentData.ActivedPeriod() & ResourceStrings.GetString(2145704542))
-                MonthPicker.Minimum = QuarterHelper.CurrentQuarterIndex(DateFinis)
+                MonthPicker.Minimum = QuarterHelper.GetQuarter(DateFinis)
             Else
                 MonthPicker.Minimum = 1
             End If

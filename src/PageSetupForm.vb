@@ -14,12 +14,15 @@ Public NotInheritable Class PageSetupForm
         paperSizes = New Hashtable()
         Dim pageSetupDialog As PageSetupDialog = New PageSetupDialog()
         pageSetupDialog.Document = New PrintDocument()
-        For Each pageSize As PaperSize In pageSetupDialog.PrinterSettings.PaperSizes
-            Me.PaperSizeComboBox.Items.Add(pageSize.PaperName)
-            ' Hashtable.Add throws on a repeated key, so two paper sizes with the same PaperName
-            ' stop the load here.
-            paperSizes.Add(pageSize.PaperName, pageSize)
-        Next
+        ' With no printer installed the paper list cannot be read; the boxes below still load.
+        If pageSetupDialog.PrinterSettings.IsValid Then
+            For Each pageSize As PaperSize In pageSetupDialog.PrinterSettings.PaperSizes
+                ' A driver may list one paper name twice; the first size is kept.
+                If paperSizes.ContainsKey(pageSize.PaperName) Then Continue For
+                Me.PaperSizeComboBox.Items.Add(pageSize.PaperName)
+                paperSizes.Add(pageSize.PaperName, pageSize)
+            Next
+        End If
         Me.PaperSizeLabel.Text = "默认打印机(&R) " & pageSetupDialog.PrinterSettings.PrinterName
         ' This box-to-property pairing must match the one in OkButton_Click and
         ' ExportButton_Click, or values move between fields on each save.

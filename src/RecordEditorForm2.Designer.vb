@@ -25,7 +25,7 @@ Partial Class RecordEditorForm2
         Me.DataSet = New TempAccDataSet()
         Me.RecordBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.TableAdapter = New AccountTableAdapter14()
-        Me.TableAdapterManager = New Global.TableAdapterManager()
+        Me.TableAdapterManager = New Global.garlatec.TableAdapterManager()
         Me.Navigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.AddNewButton = New System.Windows.Forms.ToolStripButton()
         Me.CountLabel = New System.Windows.Forms.ToolStripLabel()
@@ -41,7 +41,7 @@ Partial Class RecordEditorForm2
         Me.SaveButton = New System.Windows.Forms.ToolStripButton()
         Me.RefreshSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.RefreshButton = New System.Windows.Forms.ToolStripButton()
-        Me.RecordGrid = New Global.RecordGrid(Me.components)
+        Me.RecordGrid = New Global.garlatec.RecordGrid(Me.components)
         Me.TextColumn01 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TextColumn02 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TextColumn03 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -132,7 +132,7 @@ Partial Class RecordEditorForm2
         Me.TableAdapterManager.SetTableAdapter29(Nothing)
         Me.TableAdapterManager.SetTableAdapter26(Nothing)
         Me.TableAdapterManager.SetTableAdapter30(Nothing)
-        Me.TableAdapterManager.SetUpdateOrder(Global.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete)
+        Me.TableAdapterManager.SetUpdateOrder(Global.garlatec.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete)
         Me.TableAdapterManager.SetTableAdapter31(Nothing)
         Me.TableAdapterManager.SetTableAdapter32(Nothing)
         Me.TableAdapterManager.SetTableAdapter34(Nothing)
@@ -524,7 +524,7 @@ Partial Class RecordEditorForm2
     Friend WithEvents DataSet As TempAccDataSet
     Friend WithEvents RecordBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents TableAdapter As AccountTableAdapter14
-    Friend WithEvents TableAdapterManager As Global.TableAdapterManager
+    Friend WithEvents TableAdapterManager As Global.garlatec.TableAdapterManager
     Friend WithEvents Navigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents AddNewButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents CountLabel As System.Windows.Forms.ToolStripLabel
@@ -538,7 +538,7 @@ Partial Class RecordEditorForm2
     Friend WithEvents MoveLastButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SaveSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents RecordGrid As Global.RecordGrid
+    Friend WithEvents RecordGrid As Global.garlatec.RecordGrid
     Friend WithEvents RefreshSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents RefreshButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents TextColumn01 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -23,7 +23,7 @@ Partial Class RecordGridControl
     Friend WithEvents ItemDataSet As TempAccDataSet
     Friend WithEvents ItemBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents ItemTableAdapter As AccountsTableAdapter10
-    Friend WithEvents TableAdapterManager As Global.TableAdapterManager
+    Friend WithEvents TableAdapterManager As Global.garlatec.TableAdapterManager
     Friend WithEvents RecordGrid As System.Windows.Forms.DataGridView
     Friend WithEvents NameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CheckColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
@@ -36,7 +36,7 @@ Partial Class RecordGridControl
         Me.ItemDataSet = New TempAccDataSet()
         Me.ItemBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ItemTableAdapter = New AccountsTableAdapter10()
-        Me.TableAdapterManager = New Global.TableAdapterManager()
+        Me.TableAdapterManager = New Global.garlatec.TableAdapterManager()
         Me.RecordGrid = New System.Windows.Forms.DataGridView()
         Me.NameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.CheckColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
@@ -98,7 +98,7 @@ Partial Class RecordGridControl
         Me.TableAdapterManager.SetTableAdapter29(Nothing)
         Me.TableAdapterManager.SetTableAdapter26(Nothing)
         Me.TableAdapterManager.SetTableAdapter30(Nothing)
-        Me.TableAdapterManager.SetUpdateOrder(Global.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete)
+        Me.TableAdapterManager.SetUpdateOrder(Global.garlatec.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete)
         Me.TableAdapterManager.SetTableAdapter31(Nothing)
         Me.TableAdapterManager.SetTableAdapter32(Nothing)
         Me.TableAdapterManager.SetTableAdapter34(Nothing)

@@ -28,7 +28,7 @@ Partial Class RecordsForm2
         Me.t_acc_base = New TempAccDataSet()
         Me.a_acc_baseBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.t_acc_baseTableAdapter = New AccountsTableAdapter8()
-        Me.TableAdapterManager = New Global.TableAdapterManager()
+        Me.TableAdapterManager = New Global.garlatec.TableAdapterManager()
         Me.BindingNavigator1 = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
@@ -129,7 +129,7 @@ Partial Class RecordsForm2
         Me.TableAdapterManager.SetTableAdapter29(Nothing)
         Me.TableAdapterManager.SetTableAdapter26(Nothing)
         Me.TableAdapterManager.SetTableAdapter30(Nothing)
-        Me.TableAdapterManager.SetUpdateOrder(Global.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete)
+        Me.TableAdapterManager.SetUpdateOrder(Global.garlatec.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete)
         Me.TableAdapterManager.SetTableAdapter31(Nothing)
         Me.TableAdapterManager.SetTableAdapter32(Nothing)
         Me.TableAdapterManager.SetTableAdapter34(Nothing)
@@ -497,7 +497,7 @@ Partial Class RecordsForm2
     Friend WithEvents t_acc_base As TempAccDataSet
     Friend WithEvents a_acc_baseBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents t_acc_baseTableAdapter As AccountsTableAdapter8
-    Friend WithEvents TableAdapterManager As Global.TableAdapterManager
+    Friend WithEvents TableAdapterManager As Global.garlatec.TableAdapterManager
     Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel

@@ -381,13 +381,13 @@ Public NotInheritable Class RecordsForm3
             ' it owned by this form. Any other value shows nothing.
             Select Case reportType
                 Case 1
-                    LedgerReports.ShowGridReport(Me.GridPanel.GetGridView(), "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Day, rp, LedgerReports.ReportSource.Grid, String.Empty, False)
+                    LedgerReports.OutputReport(Me.GridPanel.GetGridView(), "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Preview, rp, LedgerReports.ReportSource.订货单加数量, String.Empty, False)
                 Case 2
-                    LedgerReports.ShowGridReport(Me.GridPanel.GetGridView(), "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Month, rp, LedgerReports.ReportSource.Grid, String.Empty, False)
+                    LedgerReports.OutputReport(Me.GridPanel.GetGridView(), "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Print, rp, LedgerReports.ReportSource.订货单加数量, String.Empty, False)
                 Case 3
-                    LedgerReports.ShowGridReport(Me.GridPanel.GetGridView(), "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Quarter, rp, LedgerReports.ReportSource.Grid, String.Empty, False)
+                    LedgerReports.OutputReport(Me.GridPanel.GetGridView(), "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Export, rp, LedgerReports.ReportSource.订货单加数量, String.Empty, False)
                 Case 4
-                    LedgerReports.ConfigureReportViewer(Me.GridPanel.GetGridView(), AppHost.Forms.ReportViewerForm.GetReportViewer(), "ReportDataSource", bs2, "产品组合", rp, True, False, LedgerReports.ReportSource.Grid, False)
+                    LedgerReports.ConfigureReportViewer(Me.GridPanel.GetGridView(), AppHost.Forms.ReportViewerForm.GetReportViewer(), "ReportDataSource", bs2, "产品组合", rp, True, False, LedgerReports.ReportSource.订货单加数量, False)
                     AppHost.Forms.ReportViewerForm.Show(Me)
             End Select
 

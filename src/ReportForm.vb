@@ -128,16 +128,16 @@ Public NotInheritable Class ReportForm
             Select Case ActionParam
                 Case 1
                     reportTitle = String.Empty
-                    LedgerReports.PrintGridReport(Me.ResultGrid, "GLLedger.Balanceteste.rdlc", "vinvo", Reportds, LedgerReports.ReportGroupKind.Cash, Dparam, LedgerReports.ReportSource.Local, reportTitle, False)
+                    LedgerReports.OutputReport(Me.ResultGrid, "GLLedger.Balanceteste.rdlc", "vinvo", Reportds, LedgerReports.ReportGroupKind.Preview, Dparam, LedgerReports.ReportSource.Embedded, reportTitle, False)
                 Case 2
                     reportTitle = String.Empty
-                    LedgerReports.PrintGridReport(Me.ResultGrid, "GLLedger.Balanceteste.rdlc", "vinvo", Reportds, LedgerReports.ReportGroupKind.Cheque, Dparam, LedgerReports.ReportSource.Local, reportTitle, False)
+                    LedgerReports.OutputReport(Me.ResultGrid, "GLLedger.Balanceteste.rdlc", "vinvo", Reportds, LedgerReports.ReportGroupKind.Print, Dparam, LedgerReports.ReportSource.Embedded, reportTitle, False)
                 Case 3
                     reportTitle = String.Empty
-                    LedgerReports.PrintGridReport(Me.ResultGrid, "GLLedger.Balanceteste.rdlc", "vinvo", Reportds, LedgerReports.ReportGroupKind.Bank, Dparam, LedgerReports.ReportSource.Local, reportTitle, False)
+                    LedgerReports.OutputReport(Me.ResultGrid, "GLLedger.Balanceteste.rdlc", "vinvo", Reportds, LedgerReports.ReportGroupKind.Export, Dparam, LedgerReports.ReportSource.Embedded, reportTitle, False)
                 Case 4
                     ' The viewer form is shared through AppHost and is shown owned by this form.
-                    LedgerReports.ConfigureReportViewer(Nothing, AppHost.GetForms().GetReportViewerForm().GetReportViewer(), "GLLedger.Balanceteste.rdlc", Reportds, "vinvo", Dparam, True, False, LedgerReports.ReportSource.Local, True)
+                    LedgerReports.ConfigureReportViewer(Nothing, AppHost.GetForms().GetReportViewerForm().GetReportViewer(), "GLLedger.Balanceteste.rdlc", Reportds, "vinvo", Dparam, True, False, LedgerReports.ReportSource.Embedded, True)
                     AppHost.GetForms().GetReportViewerForm().Show(Me)
             End Select
 

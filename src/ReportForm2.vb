@@ -460,7 +460,7 @@ Public NotInheritable Class ReportForm2
       parameters.Add(New ReportParameter(ResourceStrings.ect(2145889818), AppInfo.AppTitle & Now.Date, False))
       ' Wrapping the grid's current DataView means the printout follows the active RowFilter.
       Dim source As New BindingSource() With {.DataSource = ResultGrid.DataSource}
-      LedgerReports.ConfigureReportViewer(ResultGrid, AppHost.kze().lax().__ne1f1162539d7e5bf763507b5(), ResourceStrings.ect(2145865234), source, ResourceStrings.ect(2145885884), parameters, True, False, LedgerReports.ReportSource.GridView, True)
+      LedgerReports.ConfigureReportViewer(ResultGrid, AppHost.kze().lax().__ne1f1162539d7e5bf763507b5(), ResourceStrings.ect(2145865234), source, ResourceStrings.ect(2145885884), parameters, True, False, LedgerReports.ReportSource.新单, True)
       AppHost.kze().lax().Show(Me)
     Catch ex As LocalProcessingException
       ' The message shown is taken from the exception two levels inside LocalProcessingException.
@@ -478,7 +478,7 @@ Public NotInheritable Class ReportForm2
       parameters.Add(New ReportParameter(ResourceStrings.ect(2145890026), FooterLabel.Text, False))
       parameters.Add(New ReportParameter(ResourceStrings.ect(2145889818), AppInfo.AppTitle & Now.Date, False))
       Dim source As New BindingSource() With {.DataSource = SummaryGrid.DataSource}
-      LedgerReports.ConfigureReportViewer(SummaryGrid, AppHost.kze().lax().__ne1f1162539d7e5bf763507b5(), ResourceStrings.ect(2145865234), source, ResourceStrings.ect(2145885884), parameters, True, False, LedgerReports.ReportSource.GridView, True)
+      LedgerReports.ConfigureReportViewer(SummaryGrid, AppHost.kze().lax().__ne1f1162539d7e5bf763507b5(), ResourceStrings.ect(2145865234), source, ResourceStrings.ect(2145885884), parameters, True, False, LedgerReports.ReportSource.新单, True)
       AppHost.kze().lax().Show(Me)
     Catch ex As LocalProcessingException
       MsgBox(ex.InnerException.InnerException.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)

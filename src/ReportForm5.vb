@@ -486,7 +486,7 @@ Public NotInheritable Class ReportForm5
             rpc.Add(New ReportParameter("rptdtsm", AppInfo.AppTitle & CStr(Now.Date), False))
             ' The report reads the grid's current data source through a new BindingSource.
             ce = New BindingSource With {.DataSource = Me.ResultPanel.GetResultsGrid().DataSource}
-            LedgerReports.ConfigureReportViewer(Me.ResultPanel.GetResultsGrid(), AppHost.Forms.ReportViewerForm.Viewer, "sjy", ce, "销售记录明细表", rpc, True, False, LedgerReports.ReportSource.GridData, True)
+            LedgerReports.ConfigureReportViewer(Me.ResultPanel.GetResultsGrid(), AppHost.Forms.ReportViewerForm.Viewer, "sjy", ce, "销售记录明细表", rpc, True, False, LedgerReports.ReportSource.订货单加数量, True)
             AppHost.Forms.ReportViewerForm.Show(Me)
         Catch ex As LocalProcessingException
             MsgBox(ex.InnerException.InnerException.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
@@ -524,7 +524,7 @@ Public NotInheritable Class ReportForm5
             rpc.Add(New ReportParameter("rptdtsm", AppInfo.AppTitle & CStr(Now.Date), False))
 
             Dim ce As New BindingSource With {.DataSource = Me.RecordGrid.DataSource}
-            LedgerReports.ConfigureReportViewer(Me.RecordGrid, AppHost.Forms.ReportViewerForm.Viewer, "sjy", ce, "销售记录明细表", rpc, True, False, LedgerReports.ReportSource.GridData, True)
+            LedgerReports.ConfigureReportViewer(Me.RecordGrid, AppHost.Forms.ReportViewerForm.Viewer, "sjy", ce, "销售记录明细表", rpc, True, False, LedgerReports.ReportSource.订货单加数量, True)
             AppHost.Forms.ReportViewerForm.Show(Me)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
@@ -575,7 +575,7 @@ Public NotInheritable Class ReportForm5
             rpc.Add(New ReportParameter("rptdanw", "" & AppInfo.CurrentData.GetCompanyName(), False)) '显示单位
             rpc.Add(New ReportParameter("rptdate", CStr(_reportYear) & "年" & CStr(_reportMonth) & "" & CStr(_reportDay) & "", False)) '显示时间
             rpc.Add(New ReportParameter("rptdtsm", CStr(Now.Date) & AppInfo.AppTitle, False))
-            LedgerReports.ConfigureReportViewer(Me.ResultPanel.GetResultsGrid(), AppHost.Forms.ReportViewerForm.Viewer, "sjy", ce, "录入期初数据", rpc, True, False, LedgerReports.ReportSource.TableData, True)
+            LedgerReports.ConfigureReportViewer(Me.ResultPanel.GetResultsGrid(), AppHost.Forms.ReportViewerForm.Viewer, "sjy", ce, "录入期初数据", rpc, True, False, LedgerReports.ReportSource.新单, True)
             AppHost.Forms.ProgressForm.Close()
             AppHost.Forms.ReportViewerForm.Show(Me)
         Catch ex As Exception

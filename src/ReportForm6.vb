@@ -473,7 +473,7 @@ Partial Public NotInheritable Class ReportForm6
             parameters.Add(New ReportParameter("<s120>", Me.detailTitleLabel.Text, False))
             parameters.Add(New ReportParameter("<s121>", AppInfo.AppTitle & CStr(Now.Date), False))
             source = New BindingSource() With {.DataSource = Me.detailGrid.DataSource}
-            LedgerReports.ConfigureReportViewer(Me.detailGrid, My.Forms.ReportViewerForm.ReportViewer1, "<s122>", source, "<s123>", parameters, True, False, LedgerReports.ReportSource.GridData, True)
+            LedgerReports.ConfigureReportViewer(Me.detailGrid, My.Forms.ReportViewerForm.ReportViewer1, "<s122>", source, "<s123>", parameters, True, False, LedgerReports.ReportSource.订货单加数量, True)
             My.Forms.ReportViewerForm.Show(Me)
         Catch ex As LocalProcessingException
             ' Shows the message two InnerException levels below a LocalProcessingException, not
@@ -512,7 +512,7 @@ Partial Public NotInheritable Class ReportForm6
             parameters.Add(New ReportParameter("<s120>", Me.summaryLabel.Text, False))
             parameters.Add(New ReportParameter("<s121>", AppInfo.AppTitle & CStr(Now.Date), False))
             Dim source As New BindingSource() With {.DataSource = Me.reportGrid.DataSource}
-            LedgerReports.ConfigureReportViewer(Me.reportGrid, My.Forms.ReportViewerForm.ReportViewer1, "<s122>", source, "<s123>", parameters, True, False, LedgerReports.ReportSource.GridData, True)
+            LedgerReports.ConfigureReportViewer(Me.reportGrid, My.Forms.ReportViewerForm.ReportViewer1, "<s122>", source, "<s123>", parameters, True, False, LedgerReports.ReportSource.订货单加数量, True)
             My.Forms.ReportViewerForm.Show(Me)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
@@ -569,7 +569,7 @@ Partial Public NotInheritable Class ReportForm6
             parameters.Add(New ReportParameter("<s119>", "<s130>" & AppInfo.CurrentData.GetCompanyName(), False))
             parameters.Add(New ReportParameter("<s120>", CStr(_periodYear) & "<s1>" & CStr(_periodMonth) & "<s131>" & CStr(_periodDay) & "<s113>", False))
             parameters.Add(New ReportParameter("<s121>", CStr(Now.Date) & AppInfo.AppTitle, False))
-            LedgerReports.ConfigureReportViewer(Me.detailGrid, My.Forms.ReportViewerForm.ReportViewer1, "<s132>", source, "<s133>", parameters, True, False, LedgerReports.ReportSource.GroupedData, True)
+            LedgerReports.ConfigureReportViewer(Me.detailGrid, My.Forms.ReportViewerForm.ReportViewer1, "<s132>", source, "<s133>", parameters, True, False, LedgerReports.ReportSource.订货单加数量2, True)
             My.Forms.ProgressForm.Close()
             My.Forms.ReportViewerForm.Show(Me)
         Catch ex As Exception

@@ -13,7 +13,7 @@ Partial Public NotInheritable Class ReportOptionsForm
 
         Me.Close()
 
-        LedgerReports.gaf(AppHost.kze().lav(), AppHost.kze().kzm(), FormWindowState.Maximized)
+        LedgerReports.ShowChildForm(AppHost.kze().lav(), AppHost.kze().kzm(), FormWindowState.Maximized)
 
     End Sub
 

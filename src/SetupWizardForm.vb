@@ -91,7 +91,7 @@ Public NotInheritable Class SetupWizardForm
         Dim row As DataRow = Me.RecordDataSet.GetTable31().Rows(0)
         ' This hash reads the row's biy, so it must stay after 1155. Any change to the
         ' concatenation order changes the stored bie.
-        Me.RecordDataSet.GetTable31().Rows(0).Item("bie") = HashUtilities.Md5Hex(CStr(row.Item("wrp") & row.Item("biy") & Me.MonthBox.Value & row.Item("bkw") & LedgerReports.GetKeySuffix(1)))
+        Me.RecordDataSet.GetTable31().Rows(0).Item("bie") = HashUtilities.Md5Hex(CStr(row.Item("wrp") & row.Item("biy") & Me.MonthBox.Value & row.Item("bkw") & LedgerReports.GetKeyPart(1)))
         ' Theme must be set before bgy is hashed at 1169, because that hash includes it.
         AppInfo.CurrentData.Theme = System.Guid.NewGuid.ToString.ToUpper & ".boq"
         Me.RecordDataSet.GetTable31().Rows(0).Item("bgp") = AppInfo.CurrentData.Theme
@@ -106,7 +106,7 @@ Public NotInheritable Class SetupWizardForm
 
         AppInfo.CurrentData.Region = HashUtilities.Execute(Format(beginDate, "yyyyMM") & "." & endDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture), True, True)
         Me.RecordDataSet.GetTable31().Rows(0).Item("bah") = AppInfo.CurrentData.Region
-        Me.RecordDataSet.GetTable31().Rows(0).Item("bgy") = HashUtilities.Md5Hex(Format(beginDate, "yyyyMM") & endDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "." & AppInfo.CurrentData.Theme & LedgerReports.GetKeySuffix(2))
+        Me.RecordDataSet.GetTable31().Rows(0).Item("bgy") = HashUtilities.Md5Hex(Format(beginDate, "yyyyMM") & endDate.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "." & AppInfo.CurrentData.Theme & LedgerReports.GetKeyPart(2))
         AppInfo.CurrentData.ContactEmail = CStr(Me.RecordDataSet.GetTable31().Rows(0).Item("bgy"))
         Me.RecordDataSet.GetTable31().Rows(0).Item("bde") = HashUtilities.Execute(SettingsHelper.GetSettings().HDID & ".", True, True) ' 计算机ID编号
         AppInfo.CurrentData.IsCreated = True

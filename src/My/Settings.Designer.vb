@@ -179,6 +179,19 @@ Namespace My
                 Me("UsedAccFile") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8080/update/version.txt"),  _
+         Global.System.Diagnostics.DebuggerHiddenAttribute()> _
+        Public Property UpdateUrl() As String
+            Get
+                Return CType(Me("UpdateUrl"), String)
+            End Get
+            Set
+                Me("UpdateUrl") = value
+            End Set
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
