@@ -27,20 +27,20 @@ Module AccessDataImporter
             If _db.GetRowCount = 0 Then Exit Sub
             ' When krr is 1 the new row goes into month 12 of the previous year; otherwise it goes
             ' into month bph - 1 of year krs. For example, bph = 5 gives month 4.
-            If AppInfo.CurrentData.krr = 1 Then
-                year = AppInfo.CurrentData.krs - 1
+            If AppInfo.CurrentData.StartMonth = 1 Then
+                year = AppInfo.CurrentData.CurrentYear - 1
                 months = 12
             Else
-                year = AppInfo.CurrentData.krs
-                months = AppInfo.CurrentData.bph - 1
+                year = AppInfo.CurrentData.CurrentYear
+                months = AppInfo.CurrentData.CurrentMonth - 1
             End If
             Do Until _db.IsPastEnd
                 dr = dt.NewRow()
                 With dr
                     .Item("nd") = year
                     .Item("yf") = months
-                    .Item("sx") = _db.GetFieldByIndex(1)
-                    .Item("kjsj") = AppInfo.CurrentData.bnv
+                    .Item("sx") = _db.GetFieldByIndex(0)
+                    .Item("kjsj") = AppInfo.CurrentData.CurrentDate
                     .Item("czjg") = AppInfo.AppVersion
                     dt.Rows.Add(dr)
                 End With
@@ -135,7 +135,7 @@ Module AccessDataImporter
             For Each drcs In dbcsq.Rows
                 dr = dt.NewRow
                 With dr
-                    .Item("nd") = AppInfo.CurrentData.krs
+                    .Item("nd") = AppInfo.CurrentData.CurrentYear
                     .Item("yf") = 12
                     .Item("sx") = drcs("sx")
                     .Item(ResourceStrings.ect(2145774493)) = drcs(ResourceStrings.ect(2145774493))

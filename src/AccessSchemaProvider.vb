@@ -20,7 +20,7 @@ Public NotInheritable Class AccessSchemaProvider
     ''' </summary>
     Public Overrides Sub Open()
         ' 初始化数据库连接
-        drv = New OleDb.OleDbConnection(GetAdapterManager().__n8b9cd63f09bfec5160608c0d())
+        drv = New OleDb.OleDbConnection(GetAdapterManager().DBConnectionString())
         ' 打开服务器数据库连接
         drv.Open()
     End Sub
@@ -253,7 +253,7 @@ Public NotInheritable Class AccessSchemaProvider
     Public Overrides Function GetByRange(ByVal cmdText As String, Optional ByVal tblName As String = "") As DataTable
         Dim table As New DataTable
         Try
-            table = QueryRunner.llh(drv, CommandType.Text, cmdText)
+            table = QueryRunner.GetDataTable(drv, CommandType.Text, cmdText)
             ' The name is only set when one is passed. The default empty string leaves it
             ' unchanged.
             If tblName <> String.Empty Then table.TableName = tblName

@@ -177,7 +177,7 @@ Partial Class AccountManagerForm
         '
         'AccountsSource
         '
-        Me.AccountsSource.DataMember = "users"
+        Me.AccountsSource.DataMember = "UsysUser"
         Me.AccountsSource.DataSource = Me.Database
         Me.AccountsSource.Filter = "lop = 14"
         '
@@ -218,7 +218,7 @@ Partial Class AccountManagerForm
         '
         'RolesSource
         '
-        Me.RolesSource.DataMember = "users"
+        Me.RolesSource.DataMember = "UsysUser"
         Me.RolesSource.DataSource = Me.Database
         Me.RolesSource.Filter = "lop = 14"
         '
@@ -339,7 +339,7 @@ Partial Class AccountManagerForm
         '
         'UsersAdapter
         '
-        Me.UsersAdapter.ClearBeforeFill(True)
+        Me.UsersAdapter.SetClearBeforeFill(True)
         '
         'RolesAdapter
         '
@@ -387,7 +387,7 @@ Partial Class AccountManagerForm
         '
         'HistorySource
         '
-        Me.HistorySource.DataMember = "users"
+        Me.HistorySource.DataMember = "UsysUser"
         Me.HistorySource.DataSource = Me.Database
         Me.HistorySource.Filter = "lop = 14"
         '

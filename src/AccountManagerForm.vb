@@ -7,7 +7,7 @@ Public Class AccountManagerForm
     End Sub
 
     Private Sub AccountManagerForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        Me.UsersAdapter.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        Me.UsersAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.UsersAdapter.Fill20(Me.Database.GetTable33())
         Me.ProfileComboBox.SelectedValue = AppInfo.CurrentData.UserId
         Dim f As Boolean = AppInfo.CurrentData.UserName = "Administrator" '只有管理员才能操作
@@ -20,25 +20,25 @@ Public Class AccountManagerForm
     End Sub
 
     Private Sub New_user(ByVal Paylop As Boolean)
-        AppHost.Forms.InputDialog.ToolStripStatus.Visible = False '无用项目
-        AppHost.Forms.InputDialog.ToolStripProgressBar.Visible = False '无用项目
-        AppHost.Forms.InputDialog.ToolStripStatusLabel.Visible = False '无用项目
-        AppHost.Forms.InputDialog.MenuStrip1.Visible = False '无用项目
-        AppHost.Forms.InputDialog.ToolStripMenuItem4.Visible = True
-        AppHost.Forms.InputDialog.ToolStripMenuItem9.Visible = False '无用项目
-        AppHost.Forms.InputDialog.ToolStripMenuItem5.Visible = False
+        My.Forms.InputDialog.ToolStripStatus.Visible = False '无用项目
+        My.Forms.InputDialog.ToolStripProgressBar.Visible = False '无用项目
+        My.Forms.InputDialog.ToolStripStatusLabel.Visible = False '无用项目
+        My.Forms.InputDialog.MenuStrip1.Visible = False '无用项目
+        My.Forms.InputDialog.ToolStripMenuItem4.Visible = True
+        My.Forms.InputDialog.ToolStripMenuItem9.Visible = False '无用项目
+        My.Forms.InputDialog.ToolStripMenuItem5.Visible = False
         If Paylop = True Then
-            AppHost.Forms.InputDialog.Text = "新增支付账户"
+            My.Forms.InputDialog.Text = "新增支付账户"
         Else
-            AppHost.Forms.InputDialog.Text = "新增支付人"
-            AppHost.Forms.InputDialog.ToolStripMenuItem4.Visible = False '不是支付账户时，隐藏系统基本账户
+            My.Forms.InputDialog.Text = "新增支付人"
+            My.Forms.InputDialog.ToolStripMenuItem4.Visible = False '不是支付账户时，隐藏系统基本账户
         End If
-        AppHost.Forms.InputDialog.ToolStripTextBox1.Text = String.Empty '初始化数据不然，填入信息不会清空
-        If AppHost.Forms.InputDialog.ShowDialog = Windows.Forms.DialogResult.OK Then '弹出输入框，点击确定才添加
-            If AppHost.Forms.InputDialog.ToolStripTextBox1.Text.Length > 0 Then '如果输入信息非空格时
+        My.Forms.InputDialog.ToolStripTextBox1.Text = String.Empty '初始化数据不然，填入信息不会清空
+        If My.Forms.InputDialog.ShowDialog = Windows.Forms.DialogResult.OK Then '弹出输入框，点击确定才添加
+            If My.Forms.InputDialog.ToolStripTextBox1.Text.Length > 0 Then '如果输入信息非空格时
                 Me.AccountsSource.AddNew() '新增加一行记录
                 Dim Txsl2 As DataRowView = CType(Me.AccountsSource.Current, DataRowView)
-                Txsl2("name") = AppHost.Forms.InputDialog.ToolStripTextBox1.Text '同时写入名称
+                Txsl2("name") = My.Forms.InputDialog.ToolStripTextBox1.Text '同时写入名称
                 Txsl2("uid") = "FFO" '写入基本账户的账号
                 If Paylop = True Then
                     Txsl2("lop") = 13 '写入账户标记支付账户lop=13
@@ -47,7 +47,7 @@ Public Class AccountManagerForm
                 End If
                 Me.AccountsSource.EndEdit()
             End If
-            AppHost.Forms.InputDialog.Close()
+            My.Forms.InputDialog.Close()
         End If
     End Sub
 

@@ -4,13 +4,13 @@
 Public NotInheritable Class ActionPanel
 
     Private Sub FirstButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstButton.Click
-        Call KuCunChuKuDan.ShowDialog()
+        Call My.Forms.RecordEditorForm2.ShowDialog()
     End Sub
     Private Sub SecondButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondButton.Click
-        Call KuCunXiaoShouDan.ShowDialog()
+        Call My.Forms.MainForm8.ShowDialog()
     End Sub
     Private Sub ThirdButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdButton.Click
-        Call KuCunTuiHuoDan.ShowDialog()
+        Call My.Forms.MainForm8.ShowDialog()
     End Sub
 
     ''' <summary>
@@ -18,12 +18,12 @@ Public NotInheritable Class ActionPanel
     ''' skips it.
     ''' </summary>
     Private Sub FourthButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourthButton.Click
-        If KuCunJiaGongDan.ShowDialog = DialogResult.OK Then
-            Call KuCunJiaGongDanMingXi.ShowDialog()
+        If My.Forms.MainForm8.ShowDialog = DialogResult.OK Then
+            Call My.Forms.DataBrowserForm.ShowDialog()
         End If
     End Sub
 
     Private Sub FifthButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifthButton.Click
-        Call KuCunBaoFeiDan.ShowDialog()
+        Call My.Forms.MainForm8.ShowDialog()
     End Sub
 End Class

@@ -9,6 +9,10 @@ Module AppInfo
     Public AppVersion As String = My.Application.Info.Version.ToString()
     Public AppProduct As String = ResourceStrings.GetString(2145792847)
     Public BaseYear As Long = 2020
+    ''' <summary>Caption of the program's error message boxes.</summary>
+    Public ErrorCaption As String = AppTitle
+    ''' <summary>The program's name in the links of the notes page (HelpBrowserForm).</summary>
+    Public app_id As String = My.Application.Info.AssemblyName
 
     Public NotInheritable Class PriceRecord
         Public Code As String
@@ -34,6 +38,11 @@ Module AppInfo
 
     End Class
 
+    ''' <summary>
+    ''' The account-code structure: Year holds the number of levels, Month, Day, Hour, Minute, Second
+    ''' and Sequence the digits of levels 1 to 6. MinimumValue is the number of accounts from which
+    ''' fewer levels may no longer be chosen (ConfigurationForm, SetupWizardForm).
+    ''' </summary>
     Public NotInheritable Class CountRecord
         Public Identifier As String
         Public Year As Integer
@@ -43,6 +52,42 @@ Module AppInfo
         Public Minute As Integer
         Public Second As Integer
         Public Sequence As Integer
+        Public MinimumValue As Long = 1
+
+        ''' <summary>Digits of level n (1 to 6); 0 for any other level.</summary>
+        Public Function SegmentLength(ByVal n As Integer) As Integer
+            Select Case n
+                Case 1 : Return Month
+                Case 2 : Return Day
+                Case 3 : Return Hour
+                Case 4 : Return Minute
+                Case 5 : Return Second
+                Case 6 : Return Sequence
+            End Select
+            Return 0
+        End Function
+
+        ''' <summary>
+        ''' Code length of each level: index n holds the digits of levels 1 to n (index 0 holds 0).
+        ''' Levels past the last one (Year) hold 0, so no code has that length.
+        ''' </summary>
+        Public Function LengthOfLevel() As Integer()
+            Dim a(7) As Integer
+            For n As Integer = 1 To Math.Min(Year, 6)
+                a(n) = a(n - 1) + SegmentLength(n)
+            Next
+            Return a
+        End Function
+
+        ''' <summary>Level of a code by its length; a length that is no level's gives 0.</summary>
+        Public Function LevelOfLength() As Hashtable
+            Dim h As New Hashtable
+            Dim a() As Integer = LengthOfLevel()
+            For n As Integer = 1 To Math.Min(Year, 6)
+                h(a(n)) = n
+            Next
+            Return h
+        End Function
 
     End Class
 
@@ -72,15 +117,15 @@ Module AppInfo
         Public Year As Integer
         Public Month As Integer
         Public Sub New(ByVal 当年 As Integer)
-            If 当年 = CurrentData.GetCurrentYear() Then
+            If 当年 = CurrentData.CurrentYear Then
                 ' January wraps to December of the previous year, so Month stays in 1 to 12 as
                 ' long as the current month does.
-                If CurrentData.GetCurrentMonth() = 1 Then
+                If CurrentData.CurrentMonth = 1 Then
                     Year = 当年 - 1
                     Month = 12
                 Else
                     Year = 当年
-                    Month = CurrentData.GetCurrentMonth() - 1
+                    Month = CurrentData.CurrentMonth - 1
 
                 End If
             Else
@@ -163,21 +208,21 @@ Module AppInfo
         Private dataFile As String
         Private dataFolder As String
         Private backupFolder As String
-        Private userName As String
-        Private accountName As String
+        Public Property UserName As String
+        Public Property AccountName As String
         Private periodName As String
         Private recordCount As Long
         Private lastSaved As Date
         Private statusText As String
         Public SourceUrl As String
-        Private currentYear As Integer
-        Private currentMonth As Integer
+        Public Property CurrentYear As Integer
+        Public Property CurrentMonth As Integer
         Private currentDay As Integer
         Private nextId As Long
         Private lastExport As ExportRecord
         Private lastCount As CountRecord
         Private isLoaded As Boolean
-        Private isModified As Boolean
+        Public Property IsModified As Boolean
         Public AutoBackup As Boolean
         Public Precision As Integer
         Public Language As String
@@ -208,6 +253,134 @@ Module AppInfo
         Public Edition As String
         Public Platform As String
         Public Build As String
+
+    End Class
+
+    ''' <summary>
+    ''' Licence state of the running program. It starts restricted and not activated; only the
+    ''' licence checks (WmiEventMonitor) change it.
+    ''' </summary>
+    Public NotInheritable Class LicenseState
+        Public Restricted As Boolean = True
+        Public IsActivated As Boolean = False
+    End Class
+
+    ''' <summary>
+    ''' The open ledger (account set): its file, company, user, periods, code structure and licence
+    ''' fields. A new instance stands for no open ledger: the start and current period are this
+    ''' month and the code structure is 4-2-2-2 until the ledger's own values are set.
+    ''' </summary>
+    Partial Public NotInheritable Class ProgramConfig
+        Private ReadOnly license As New LicenseState
+
+        Public Sub New()
+            CurrentYear = Today.Year
+            CurrentMonth = Today.Month
+            StartYear = CurrentYear
+            StartMonth = CurrentMonth
+            currentDay = 31
+            lastCount = New CountRecord With {.Year = 4, .Month = 4, .Day = 2, .Hour = 2, .Minute = 2}
+            Display = New DisplayOptions
+        End Sub
+
+        ''' <summary>Path of the ledger's database file.</summary>
+        Public Property Patch As String
+            Get
+                Return dataFile
+            End Get
+            Set(value As String)
+                dataFile = value
+            End Set
+        End Property
+
+        Public Function HasOpenLedger() As Boolean
+            Return Not String.IsNullOrEmpty(dataFile)
+        End Function
+
+        Public Property BaseJhjMutiUser As ExportRecord
+            Get
+                Return lastExport
+            End Get
+            Set(value As ExportRecord)
+                lastExport = value
+            End Set
+        End Property
+
+        ''' <summary>The account-code structure (see CountRecord).</summary>
+        Public Property SavedCounts As CountRecord
+            Get
+                Return lastCount
+            End Get
+            Set(value As CountRecord)
+                lastCount = value
+            End Set
+        End Property
+
+        ''' <summary>Day of the month on which a period is closed (31 closes on the month's last day).</summary>
+        Public Property ClosingDay As Integer
+            Get
+                Return currentDay
+            End Get
+            Set(value As Integer)
+                currentDay = value
+            End Set
+        End Property
+
+        ''' <summary>Year and month in which the ledger starts.</summary>
+        Public Property StartYear As Integer
+        Public Property StartMonth As Integer
+
+        ''' <summary>First day of the current period.</summary>
+        Public Function GetPeriodStart() As Date
+            Return New Date(CurrentYear, CurrentMonth, 1)
+        End Function
+
+        ''' <summary>Last day of the current period.</summary>
+        Public Function GetPeriodEnd() As Date
+            Return GetPeriodStart().AddMonths(1).AddDays(-1)
+        End Function
+
+        Public CompanyName As String
+        Public Code As String
+        Public LedgerAlias As String
+        Public UserId As Object
+        Public 主账薄密码 As String
+        Public CurrentDate As Date
+        Public ClosingDate As Date
+        Public IsCanUse As Boolean
+        Public CanImport As Boolean
+        Public IsCreated As Boolean
+        Public IsNewUser As Boolean
+        Public ServiceDate As Date
+        Public GroupedSummary As Hashtable
+        Public Mode As Integer
+        Public StandardType As Integer
+        Public ClosedReference As String
+        Public DebitPrefix As String
+        Public CodePrefix As String
+        Public LedgerAccount As String
+        Public CashAccount As String
+        Public AccountField As String
+        Public BalanceField As String
+        Public TaxRateText As String
+        Public 科目代码H As String
+        Public bkmxsubshow As String
+        Public zituvc As Integer
+        Public yinhvc As Integer
+
+        ' Licence fields: filled only from the licence data; nothing here passes a check.
+        Public CanUpgrade As Boolean
+        Public NumberOfUser As Long
+        Public JHJUserCount As Long
+        Public LimitationDate As Date
+        Public JHJLimitationDate As Date
+        Public EntNo As String
+        Public LicenseKey As String
+        Public ExpiryDate As Date
+
+        Public Function GetLicense() As LicenseState
+            Return license
+        End Function
 
     End Class
 

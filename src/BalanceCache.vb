@@ -67,16 +67,16 @@ Friend NotInheritable Class BalanceCache
         ' Each function is registered with a lowest count and Integer.MaxValue. Every getter reads
         ' args(0) as one account code or a 'first-last' range, and most read args(1) as a
         ' selector.
-        evaluator.hcp(ResourceStrings.ect(2145812028), 3, Integer.MaxValue, New FunctionDelegate(AddressOf GetMarginOrLoss))
-        evaluator.hcp(ResourceStrings.ect(2145812010), 3, Integer.MaxValue, New FunctionDelegate(AddressOf GetExposureOrAsk))
-        evaluator.hcp(ResourceStrings.ect(2145812000), 3, Integer.MaxValue, New FunctionDelegate(AddressOf GetGainOrSpread))
-        evaluator.hcp(ResourceStrings.ect(2145812062), 2, Integer.MaxValue, New FunctionDelegate(AddressOf GetNetOrClose))
-        evaluator.hcp(ResourceStrings.ect(2145812055), 1, Integer.MaxValue, New FunctionDelegate(AddressOf GetOpen))
-        evaluator.hcp(ResourceStrings.ect(2145812044), 2, Integer.MaxValue, New FunctionDelegate(AddressOf GetGrossValue))
-        evaluator.hcp(ResourceStrings.ect(2145812090), 2, Integer.MaxValue, New FunctionDelegate(AddressOf GetBalance))
-        evaluator.hcp(ResourceStrings.ect(2145812080), 1, Integer.MaxValue, New FunctionDelegate(AddressOf GetHigh))
-        evaluator.hcp(ResourceStrings.ect(2145812078), 1, Integer.MaxValue, New FunctionDelegate(AddressOf GetLow))
-        evaluator.hcp(ResourceStrings.ect(2145812068), 3, Integer.MaxValue, New FunctionDelegate(AddressOf GetUnitRate))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812028), 3, Integer.MaxValue, New FunctionDelegate(AddressOf GetMarginOrLoss))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812010), 3, Integer.MaxValue, New FunctionDelegate(AddressOf GetExposureOrAsk))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812000), 3, Integer.MaxValue, New FunctionDelegate(AddressOf GetGainOrSpread))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812062), 2, Integer.MaxValue, New FunctionDelegate(AddressOf GetNetOrClose))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812055), 1, Integer.MaxValue, New FunctionDelegate(AddressOf GetOpen))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812044), 2, Integer.MaxValue, New FunctionDelegate(AddressOf GetGrossValue))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812090), 2, Integer.MaxValue, New FunctionDelegate(AddressOf GetBalance))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812080), 1, Integer.MaxValue, New FunctionDelegate(AddressOf GetHigh))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812078), 1, Integer.MaxValue, New FunctionDelegate(AddressOf GetLow))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812068), 3, Integer.MaxValue, New FunctionDelegate(AddressOf GetUnitRate))
     End Sub
 
     ''' <summary>
@@ -957,7 +957,7 @@ Friend NotInheritable Class BalanceCache
 
         Dim rateFilter As String
         ' For the year returned by krw, the rate filter ends with a different closing fragment.
-        If yearNo = AppInfo.CurrentData.krw() Then
+        If yearNo = AppInfo.CurrentData.StartYear Then
             rateFilter = ResourceStrings.ect(2145811855) & yearNo & ResourceStrings.ect(2145809093) & dayNo & ResourceStrings.ect(2145808920)
         Else
             rateFilter = ResourceStrings.ect(2145811855) & yearNo & ResourceStrings.ect(2145809093) & dayNo & ResourceStrings.ect(2145811529)

@@ -42,12 +42,12 @@ Partial Public NotInheritable Class BillingComponent
                 .Item(dj.JJ_ZY) = "内部转账"
                 .Item(dj.JJ_CWFYCB) = True
                 .Item(dj.JJ_CWKJ) = True
-                .Item(dj.JJ_SJB) = AppInfo.CurrentData.GetNow() '时间
-                .Item(dj.JJ_XGB) = AppInfo.CurrentData.GetNow() '时间
-                .Item(dj.JJ_JZB) = AppInfo.CurrentData.GetNow() '时间
+                .Item(dj.JJ_SJB) = Now '时间
+                .Item(dj.JJ_XGB) = Now '时间
+                .Item(dj.JJ_JZB) = Now '时间
                 ' The number prefix is the year plus a two-digit month, e.g. 2024 and 3 give
                 ' "内部转账202403".
-                _发票号 = RowPainter.Get_New_FPHM(dj.JJ_FPH, "pxl_Zb", "内部转账" & 传入年 & 传入月.ToString().PadLeft(2, "0"c), "内部转账" & 传入年 & 传入月.ToString().PadLeft(2, "0"c) & " 号")
+                _发票号 = RowPainter.NextNumber(dj.JJ_FPH, "pxl_Zb", "内部转账" & 传入年 & 传入月.ToString().PadLeft(2, "0"c), "内部转账" & 传入年 & 传入月.ToString().PadLeft(2, "0"c) & " 号")
 
                 .Item(dj.JJ_FPH) = _发票号   '凭证号
             End With
@@ -136,7 +136,7 @@ Partial Public NotInheritable Class BillingComponent
             Else
 
                 PaymentAdapter.GetConnection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-                InvoiceAdapter.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
+                InvoiceAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
 
                 ' All connections must point at the accounting database before UpdateAll.
                 TableAdapterManager1.GetActiveConnection.ConnectionString = SettingsHelper.GetSettings.accConnectionString

@@ -184,7 +184,7 @@ Partial Public NotInheritable Class ChangeMonitor
         Private _originalValueHash As Integer
         Private _hasChanged As Boolean
         Private _handlerAttached As Boolean
-        Private _changeEventHandler As EventHandler
+        Private _changeEventHandler As [Delegate]
 
         Public Event ValueChanged As EventHandler(Of ControlStateEventArgs)
 
@@ -218,6 +218,94 @@ Partial Public NotInheritable Class ChangeMonitor
 
         End Sub
 
+        Public ReadOnly Property Control As Control
+            Get
+                Return _control
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' While True, the change event is handled and each value change compares the value with
+        ''' the baseline.
+        ''' </summary>
+        Public Property MonitorForChanges As Boolean
+            Get
+                Return _monitorForChanges
+            End Get
+            Set(ByVal value As Boolean)
+                _monitorForChanges = value
+                AttachHandler()
+            End Set
+        End Property
+
+        Public Property ChangeEventToMonitor As String
+            Get
+                Return _changeEventToMonitor
+            End Get
+            Set(ByVal value As String)
+                DetachHandler()
+                _changeEventToMonitor = value
+                AttachHandler()
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Setting the property name takes the control's current value as the new baseline.
+        ''' </summary>
+        Public Property ValueNameToMonitor As String
+            Get
+                Return _valueNameToMonitor
+            End Get
+            Set(ByVal value As String)
+                _valueNameToMonitor = value
+                _originalValueHash = GetValueHash()
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Setting False takes the control's current value as the new baseline.
+        ''' </summary>
+        Public Property HasChanged As Boolean
+            Get
+                Return _hasChanged
+            End Get
+            Set(ByVal value As Boolean)
+                _hasChanged = value
+                If Not value Then _originalValueHash = GetValueHash()
+            End Set
+        End Property
+
+        Private Function GetValueHash() As Integer
+            If String.IsNullOrEmpty(_valueNameToMonitor) Then Return 0
+            Dim value As Object = _control.GetType().GetProperty(_valueNameToMonitor).GetValue(_control, Nothing)
+            If value Is Nothing Then Return 0
+            Return value.GetHashCode()
+        End Function
+
+        Private Sub AttachHandler()
+            DetachHandler()
+            If Not _monitorForChanges OrElse String.IsNullOrEmpty(_changeEventToMonitor) Then Return
+            Dim info As Reflection.EventInfo = _control.GetType().GetEvent(_changeEventToMonitor)
+            _changeEventHandler = [Delegate].CreateDelegate(info.EventHandlerType, Me, GetType(MonitoredControl).GetMethod(NameOf(OnValueChanged)))
+            info.AddEventHandler(_control, _changeEventHandler)
+            _handlerAttached = True
+        End Sub
+
+        Private Sub DetachHandler()
+            If Not _handlerAttached Then Return
+            _control.GetType().GetEvent(_changeEventToMonitor).RemoveEventHandler(_control, _changeEventHandler)
+            _handlerAttached = False
+        End Sub
+
+        ' Raises ValueChanged when the control's value moves away from, or back to, the baseline.
+        Public Sub OnValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+            Dim changed As Boolean = GetValueHash() <> _originalValueHash
+            If changed <> _hasChanged Then
+                _hasChanged = changed
+                RaiseEvent ValueChanged(Me, New ControlStateEventArgs(_control, changed))
+            End If
+        End Sub
+
     End Class ' MonitoredControl
 
 
@@ -225,6 +313,20 @@ Partial Public NotInheritable Class ChangeMonitor
         Inherits List(Of MonitoredControl)
 
         Public Event ValueChanged As EventHandler(Of ControlStateEventArgs)
+
+        ''' <summary>
+        ''' The entry for the control; one is made, not yet monitoring, the first time a control is
+        ''' named.
+        ''' </summary>
+        Public Function FindByControl(ByVal control As Control) As MonitoredControl
+            Dim entry As MonitoredControl = Me.Find(Function(m) m.Control Is control)
+            If entry Is Nothing Then
+                entry = New MonitoredControl(control, False)
+                AddHandler entry.ValueChanged, Sub(sender, e) RaiseEvent ValueChanged(sender, e)
+                Me.Add(entry)
+            End If
+            Return entry
+        End Function
 
     End Class 'MonitoredControlList
 

@@ -140,7 +140,7 @@ Partial NotInheritable Class ConfigurationForm
         '
         'settingsBindingSource
         '
-        Me.settingsBindingSource.DataMember = "dzgls"
+        Me.settingsBindingSource.DataMember = "USysInformation"
         Me.settingsBindingSource.DataSource = Me.settingsData
         '
         'settingsData

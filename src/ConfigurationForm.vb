@@ -43,15 +43,15 @@ Public Class ConfigurationForm
                 ' Reset happens only when the d1 count has reached the threshold and the chosen
                 ' level is below the recommended one; the recommended values are then saved and
                 ' keys are not remapped.
-                If LedgerReports.ExecuteScalar("d1") >= AppInfo.CurrentData.RecommendedCount().Threshold() AndAlso LevelSelector.Value < AppInfo.CurrentData.RecommendedCount().Year Then
+                If LedgerReports.ExecuteScalar("d1") >= AppInfo.CurrentData.SavedCounts.MinimumValue AndAlso LevelSelector.Value < AppInfo.CurrentData.SavedCounts.Year Then
                     MsgBox("位数太多是没有意义的！最少是位数" & vbCrLf & "已设置为推荐值", MsgBoxStyle.Exclamation, AppInfo.AppTitle)
-                    LevelSelector.Value = AppInfo.CurrentData.RecommendedCount().Year
-                    BaseCount.Value = AppInfo.CurrentData.RecommendedCount().Month
-                    FifthCount.Value = AppInfo.CurrentData.RecommendedCount().Day
-                    FourthCount.Value = AppInfo.CurrentData.RecommendedCount().Hour
-                    ThirdCount.Value = AppInfo.CurrentData.RecommendedCount().Minute
-                    SecondCount.Value = AppInfo.CurrentData.RecommendedCount().Second
-                    FirstCount.Value = AppInfo.CurrentData.RecommendedCount().Sequence
+                    LevelSelector.Value = AppInfo.CurrentData.SavedCounts.Year
+                    BaseCount.Value = AppInfo.CurrentData.SavedCounts.Month
+                    FifthCount.Value = AppInfo.CurrentData.SavedCounts.Day
+                    FourthCount.Value = AppInfo.CurrentData.SavedCounts.Hour
+                    ThirdCount.Value = AppInfo.CurrentData.SavedCounts.Minute
+                    SecondCount.Value = AppInfo.CurrentData.SavedCounts.Second
+                    FirstCount.Value = AppInfo.CurrentData.SavedCounts.Sequence
                 Else
                     Dim dataSetTool As New DataSetComponent
                     dataSetTool.ApplyConnectionStrings()
@@ -93,7 +93,7 @@ Public Class ConfigurationForm
             ' Applied only after UpdateAll succeeds, so the rest of the program never sees unsaved
             ' values.
             With AppInfo.CurrentData
-                .ApplyCount(cs_new)
+                .SavedCounts = cs_new
             End With
 
             MsgBox("核算精度已更改", MsgBoxStyle.Information, AppInfo.AppTitle)

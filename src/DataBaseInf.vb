@@ -25,6 +25,18 @@ Module DataBaseInf
     Public Function GetSQLConnectANeW(Optional ByVal _Prefer As Boolean = True) As Boolean
         Return True
     End Function
+    ''' <summary>
+    ''' Creates an account-set database at path (an existing file there is replaced) with the
+    ''' program's tables (AccountSetSchema).
+    ''' </summary>
+    Public Sub CreateAccountSet(ByVal path As String)
+        IO.File.WriteAllBytes(path, New Byte() {})
+        Using con As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path)
+            con.Open()
+            AccountSetSchema.CreateTables(con)
+        End Using
+    End Sub
+
 #Region " 连接数据库 "
     Public Function gfs_SQLConnect(ByVal con As OleDbConnection, Optional ByVal _Prefer As Boolean = True) As Boolean
 

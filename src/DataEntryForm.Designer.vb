@@ -134,51 +134,51 @@ Partial Class DataEntryForm
         '
         'ItemTableAdapter
         '
-        Me.ItemTableAdapter.ClearBeforeFill = True
+        Me.ItemTableAdapter.SetClearBeforeFill(True)
         '
         'NavigationAdapter
         '
-        Me.NavigationAdapter.UseDataSetBackup = False
-        Me.NavigationAdapter.TableAdapter02 = Nothing
-        Me.NavigationAdapter.TableAdapter01 = Nothing
-        Me.NavigationAdapter.TableAdapter04 = Nothing
-        Me.NavigationAdapter.TableAdapter03 = Nothing
-        Me.NavigationAdapter.TableAdapter06 = Me.ItemTableAdapter
-        Me.NavigationAdapter.TableAdapter05 = Nothing
-        Me.NavigationAdapter.TableAdapter07 = Nothing
-        Me.NavigationAdapter.TableAdapter08 = Nothing
-        Me.NavigationAdapter.TableAdapter09 = Nothing
-        Me.NavigationAdapter.TableAdapter10 = Nothing
-        Me.NavigationAdapter.TableAdapter11 = Nothing
-        Me.NavigationAdapter.TableAdapter39 = Nothing
-        Me.NavigationAdapter.TableAdapter12 = Nothing
-        Me.NavigationAdapter.TableAdapter13 = Nothing
-        Me.NavigationAdapter.TableAdapter37 = Nothing
-        Me.NavigationAdapter.TableAdapter14 = Nothing
-        Me.NavigationAdapter.TableAdapter15 = Nothing
-        Me.NavigationAdapter.TableAdapter17 = Nothing
-        Me.NavigationAdapter.TableAdapter18 = Nothing
-        Me.NavigationAdapter.TableAdapter19 = Nothing
-        Me.NavigationAdapter.TableAdapter16 = Nothing
-        Me.NavigationAdapter.TableAdapter20 = Nothing
-        Me.NavigationAdapter.TableAdapter36 = Nothing
-        Me.NavigationAdapter.TableAdapter21 = Nothing
-        Me.NavigationAdapter.TableAdapter23 = Nothing
-        Me.NavigationAdapter.TableAdapter24 = Nothing
-        Me.NavigationAdapter.TableAdapter22 = Nothing
-        Me.NavigationAdapter.TableAdapter25 = Nothing
-        Me.NavigationAdapter.TableAdapter38 = Nothing
-        Me.NavigationAdapter.TableAdapter28 = Nothing
-        Me.NavigationAdapter.TableAdapter27 = Nothing
-        Me.NavigationAdapter.TableAdapter29 = Nothing
-        Me.NavigationAdapter.TableAdapter26 = Nothing
-        Me.NavigationAdapter.TableAdapter30 = Nothing
-        Me.NavigationAdapter.UpdateOrder = TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
-        Me.NavigationAdapter.TableAdapter31 = Nothing
-        Me.NavigationAdapter.TableAdapter32 = Nothing
-        Me.NavigationAdapter.TableAdapter34 = Nothing
-        Me.NavigationAdapter.TableAdapter35 = Nothing
-        Me.NavigationAdapter.TableAdapter33 = Nothing
+        Me.NavigationAdapter.SetUseDataSetBackup(False)
+        Me.NavigationAdapter.SetTableAdapter02(Nothing)
+        Me.NavigationAdapter.SetTableAdapter01(Nothing)
+        Me.NavigationAdapter.SetTableAdapter04(Nothing)
+        Me.NavigationAdapter.SetTableAdapter03(Nothing)
+        Me.NavigationAdapter.SetTableAdapter06(Me.ItemTableAdapter)
+        Me.NavigationAdapter.SetTableAdapter05(Nothing)
+        Me.NavigationAdapter.SetTableAdapter07(Nothing)
+        Me.NavigationAdapter.SetTableAdapter08(Nothing)
+        Me.NavigationAdapter.SetTableAdapter09(Nothing)
+        Me.NavigationAdapter.SetTableAdapter10(Nothing)
+        Me.NavigationAdapter.SetTableAdapter11(Nothing)
+        Me.NavigationAdapter.SetTableAdapter39(Nothing)
+        Me.NavigationAdapter.SetTableAdapter12(Nothing)
+        Me.NavigationAdapter.SetTableAdapter13(Nothing)
+        Me.NavigationAdapter.SetTableAdapter37(Nothing)
+        Me.NavigationAdapter.SetTableAdapter14(Nothing)
+        Me.NavigationAdapter.SetTableAdapter15(Nothing)
+        Me.NavigationAdapter.SetTableAdapter17(Nothing)
+        Me.NavigationAdapter.SetTableAdapter18(Nothing)
+        Me.NavigationAdapter.SetTableAdapter19(Nothing)
+        Me.NavigationAdapter.SetTableAdapter16(Nothing)
+        Me.NavigationAdapter.SetTableAdapter20(Nothing)
+        Me.NavigationAdapter.SetTableAdapter36(Nothing)
+        Me.NavigationAdapter.SetTableAdapter21(Nothing)
+        Me.NavigationAdapter.SetTableAdapter23(Nothing)
+        Me.NavigationAdapter.SetTableAdapter24(Nothing)
+        Me.NavigationAdapter.SetTableAdapter22(Nothing)
+        Me.NavigationAdapter.SetTableAdapter25(Nothing)
+        Me.NavigationAdapter.SetTableAdapter38(Nothing)
+        Me.NavigationAdapter.SetTableAdapter28(Nothing)
+        Me.NavigationAdapter.SetTableAdapter27(Nothing)
+        Me.NavigationAdapter.SetTableAdapter29(Nothing)
+        Me.NavigationAdapter.SetTableAdapter26(Nothing)
+        Me.NavigationAdapter.SetTableAdapter30(Nothing)
+        Me.NavigationAdapter.SetUpdateOrder(TableAdapterManager.UpdateOrderOption.InsertUpdateDelete)
+        Me.NavigationAdapter.SetTableAdapter31(Nothing)
+        Me.NavigationAdapter.SetTableAdapter32(Nothing)
+        Me.NavigationAdapter.SetTableAdapter34(Nothing)
+        Me.NavigationAdapter.SetTableAdapter35(Nothing)
+        Me.NavigationAdapter.SetTableAdapter33(Nothing)
         '
         'BindingNavigator
         '
@@ -248,7 +248,7 @@ Partial Class DataEntryForm
         '
         'CategoryAdapter
         '
-        Me.CategoryAdapter.ClearBeforeFill = True
+        Me.CategoryAdapter.SetClearBeforeFill(True)
         '
         'EntryGrid
         '
@@ -261,27 +261,27 @@ Partial Class DataEntryForm
         Me.EntryGrid.ColumnHeadersHeight = 30
         Me.EntryGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DateColumn, Me.QuantityColumn, Me.RateColumn, Me.TotalColumn, Me.CategoryColumn, Me.UnitColumn, Me.NoteColumn, Me.AccountColumn, Me.PeriodColumn, Me.ProjectColumn, Me.GroupColumn, Me.ScheduleColumn, Me.LookupColumn, Me.LedgerAdapter, Me.AmountColumn, Me.RankColumn, Me.BalanceColumn, Me.LedgerComboColumn, Me.OpeningColumn, Me.DebitColumn, Me.CreditColumn, Me.FlagColumn, Me.SortColumn, Me.StatusColumn, Me.WeightColumn, Me.DurationColumn, Me.StartColumn, Me.PriceColumn, Me.HoursColumn, Me.FeeColumn, Me.TaxColumn, Me.CostColumn, Me.SubtotalColumn, Me.GrandTotalColumn, Me.SummaryColumn, Me.RemarkColumn})
         Me.EntryGrid.DataSource = Me.MainBindingSource
-        Me.EntryGrid.AutoNumber = True
-        Me.EntryGrid.FooterLocked = True
+        Me.EntryGrid.SetAutoNumber(True)
+        Me.EntryGrid.SetFooterLocked(True)
         Me.EntryGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.EntryGrid.EnableHeadersVisualStyles = False
-        Me.EntryGrid.MergeEnabled = False
-        Me.EntryGrid.EnterTabs = True
-        Me.EntryGrid.AutoCommit = True
+        Me.EntryGrid.SetMergeHeaders(False)
+        Me.EntryGrid.SetEnterTabs(True)
+        Me.EntryGrid.SetAllowSort(True)
         Me.EntryGrid.Location = New System.Drawing.Point(0, 25)
-        Me.EntryGrid.MergeLineColor = System.Drawing.SystemColors.Control
+        Me.EntryGrid.SetMergeHeaderColor(System.Drawing.SystemColors.Control)
         Me.EntryGrid.MergeColumnNames = CType(resources.GetObject("MyDataGridView.MergeColumnNames"), System.Collections.Generic.List(Of String))
         Me.EntryGrid.Name = "MyDataGridView"
-        Me.EntryGrid.KeepSelection = True
-        Me.EntryGrid.ShowSummary = True
+        Me.EntryGrid.SetCopyEnabled(True)
+        Me.EntryGrid.SetPasteEnabled(True)
         Me.EntryGrid.RowTemplate.Height = 23
         Me.EntryGrid.Size = New System.Drawing.Size(725, 236)
-        Me.EntryGrid.SearchTerms = New String() {ResourceStrings.GetString(2145892025), ResourceStrings.GetString(2145763575), ResourceStrings.GetString(2145694176), ResourceStrings.GetString(2145890679), ResourceStrings.GetString(2145763507), ResourceStrings.GetString(2145773722), ResourceStrings.GetString(2145890659), ResourceStrings.GetString(2145763490), ResourceStrings.GetString(2145773748), ResourceStrings.GetString(2145890778), ResourceStrings.GetString(2145763538), ResourceStrings.GetString(2145892788), ResourceStrings.GetString(2145890810), ResourceStrings.GetString(2145763520), ResourceStrings.GetString(2145892772), ResourceStrings.GetString(2145892021), ResourceStrings.GetString(2145763459), ResourceStrings.GetString(2145673564)}
-        Me.EntryGrid.FooterColor = System.Drawing.Color.Empty
-        Me.EntryGrid.FooterGap = 0
-        Me.EntryGrid.FooterVisible = True
-        Me.EntryGrid.Title = Nothing
-        Me.EntryGrid.AutoHide = False
+        Me.EntryGrid.SetSearchTerms(New String() {ResourceStrings.GetString(2145892025), ResourceStrings.GetString(2145763575), ResourceStrings.GetString(2145694176), ResourceStrings.GetString(2145890679), ResourceStrings.GetString(2145763507), ResourceStrings.GetString(2145773722), ResourceStrings.GetString(2145890659), ResourceStrings.GetString(2145763490), ResourceStrings.GetString(2145773748), ResourceStrings.GetString(2145890778), ResourceStrings.GetString(2145763538), ResourceStrings.GetString(2145892788), ResourceStrings.GetString(2145890810), ResourceStrings.GetString(2145763520), ResourceStrings.GetString(2145892772), ResourceStrings.GetString(2145892021), ResourceStrings.GetString(2145763459), ResourceStrings.GetString(2145673564)})
+        Me.EntryGrid.SetFooterColor(System.Drawing.Color.Empty)
+        Me.EntryGrid.SetFooterGap(0)
+        Me.EntryGrid.SetFooterVisible(True)
+        Me.EntryGrid.SetTitle(Nothing)
+        Me.EntryGrid.SetAutoHide(False)
         Me.EntryGrid.TabIndex = 1
         '
         'CategoryBindingSource
@@ -316,27 +316,27 @@ Partial Class DataEntryForm
         '
         'RateAdapter
         '
-        Me.RateAdapter.ClearBeforeFill = True
+        Me.RateAdapter.SetClearBeforeFill(True)
         '
         'AccountAdapter
         '
-        Me.AccountAdapter.ClearBeforeFill = True
+        Me.AccountAdapter.SetClearBeforeFill(True)
         '
         'PeriodAdapter
         '
-        Me.PeriodAdapter.ClearBeforeFill = True
+        Me.PeriodAdapter.SetClearBeforeFill(True)
         '
         'ProjectAdapter
         '
-        Me.ProjectAdapter.ClearBeforeFill = True
+        Me.ProjectAdapter.SetClearBeforeFill(True)
         '
         'UnitAdapter
         '
-        Me.UnitAdapter.ClearBeforeFill = True
+        Me.UnitAdapter.SetClearBeforeFill(True)
         '
         'ScheduleAdapter
         '
-        Me.ScheduleAdapter.ClearBeforeFill = True
+        Me.ScheduleAdapter.SetClearBeforeFill(True)
         '
         'DateColumn
         '

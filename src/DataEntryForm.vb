@@ -26,58 +26,58 @@ Public NotInheritable Class DataEntryForm
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FillOperTypeCol()
-        ScheduleAdapter.Connection.ConnectionString = My.Settings.accConnectionString
-        ScheduleAdapter.Fill13(Me.AppDataSet.Table14)
-        UnitAdapter.Connection.ConnectionString = My.Settings.accConnectionString
-        UnitAdapter.Fill12(Me.AppDataSet.Table09)
-        ProjectAdapter.Connection.ConnectionString = My.Settings.accConnectionString
-        ProjectAdapter.Fill7(Me.AppDataSet.Table36)
-        PeriodAdapter.Connection.ConnectionString = My.Settings.accConnectionString
-        PeriodAdapter.Fill14(Me.AppDataSet.Table21)
-        AccountAdapter.Connection.ConnectionString = My.Settings.accConnectionString
-        AccountAdapter.Fill(Me.AppDataSet.Table39)
-        RateAdapter.Connection.ConnectionString = My.Settings.accConnectionString
-        RateAdapter.FillTable(Me.AppDataSet.Table13)
-        CategoryAdapter.Connection.ConnectionString = My.Settings.accConnectionString
-        CategoryAdapter.FillAlternateAccounts(Me.AppDataSet.Table12)
-        ItemTableAdapter.Connection.ConnectionString = My.Settings.accConnectionString
+        ScheduleAdapter.GetConnection().ConnectionString = My.Settings.accConnectionString
+        ScheduleAdapter.Fill13(Me.AppDataSet.GetTable14())
+        UnitAdapter.GetConnection().ConnectionString = My.Settings.accConnectionString
+        UnitAdapter.Fill12(Me.AppDataSet.GetTable09())
+        ProjectAdapter.GetConnection().ConnectionString = My.Settings.accConnectionString
+        ProjectAdapter.Fill7(Me.AppDataSet.GetTable36())
+        PeriodAdapter.GetConnection().ConnectionString = My.Settings.accConnectionString
+        PeriodAdapter.Fill14(Me.AppDataSet.GetTable21())
+        AccountAdapter.GetConnection().ConnectionString = My.Settings.accConnectionString
+        AccountAdapter.Fill(Me.AppDataSet.GetTable39())
+        RateAdapter.GetConnection().ConnectionString = My.Settings.accConnectionString
+        RateAdapter.FillTable(Me.AppDataSet.GetTable13())
+        CategoryAdapter.GetConnection().ConnectionString = My.Settings.accConnectionString
+        CategoryAdapter.FillAccounts(Me.AppDataSet.GetTable12())
+        ItemTableAdapter.GetConnection().ConnectionString = My.Settings.accConnectionString
         Dim setr As StringJoiner.DataRecord
         ' January wraps to December of the year before. For example, month 1 of year Y loads (Y-1,
         ' 12), and month 5 of Y loads (Y, 4).
         If AppInfo.CurrentData.CurrentMonth() = 1 Then
-            ItemTableAdapter.FillFiltered(Me.AppDataSet.Table06, CurrentCode, AppInfo.CurrentData.CurrentYear() - 1, 12)
+            ItemTableAdapter.FillFiltered(Me.AppDataSet.GetTable06(), CurrentCode, AppInfo.CurrentData.CurrentYear() - 1, 12)
         Else
-            ItemTableAdapter.FillFiltered(Me.AppDataSet.Table06, CurrentCode, AppInfo.CurrentData.CurrentYear(), AppInfo.CurrentData.CurrentMonth() - 1)
+            ItemTableAdapter.FillFiltered(Me.AppDataSet.GetTable06(), CurrentCode, AppInfo.CurrentData.CurrentYear(), AppInfo.CurrentData.CurrentMonth() - 1)
         End If
 
         ' coloumns header height
         EntryGrid.ColumnHeadersHeight = 60
         EntryGrid.ColumnHeadersHeightSizeMode = Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing ' to make the column high upper no more wider
 
-        EntryGrid.Cover(14, 7, "حالات طارئة")
-        EntryGrid.Cover(27, 3, "المواظبة علی الحضور و الانصراف")
-        EntryGrid.Cover(30, 3, "حضور اداءات")
-        EntryGrid.Cover(33, 3, "الاستعدادات")
+        EntryGrid.AddMergedHeader(14, 7, "حالات طارئة")
+        EntryGrid.AddMergedHeader(27, 3, "المواظبة علی الحضور و الانصراف")
+        EntryGrid.AddMergedHeader(30, 3, "حضور اداءات")
+        EntryGrid.AddMergedHeader(33, 3, "الاستعدادات")
         ' مشترك
-        AppDataSet.Table06.Columns(ResourceStrings.GetString(2145774493)).DefaultValue = ResourceStrings.GetString(2145774154)
+        AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145774493)).DefaultValue = ResourceStrings.GetString(2145774154)
         ' OpeningColumn starts at 1 so the division by it in CellValidated has a nonzero divisor
         ' on new rows.
-        AppDataSet.Table06.Columns(ResourceStrings.GetString(2145774144)).DefaultValue = 1
-        AppDataSet.Table06.Columns(ResourceStrings.GetString(2145892025)).DefaultValue = 0
-        AppDataSet.Table06.Columns(ResourceStrings.GetString(2145774441)).DefaultValue = 1
+        AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145774144)).DefaultValue = 1
+        AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145892025)).DefaultValue = 0
+        AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145774441)).DefaultValue = 1
         ' New rows carry CurrentCode in NoteColumn, the same value the rows were filtered by.
-        AppDataSet.Table06.Columns(ResourceStrings.GetString(2145773845)).DefaultValue = CurrentCode
-        AppDataSet.Table06.Columns(ResourceStrings.GetString(2145908601)).DefaultValue = ResourceStrings.GetString(2145897250)
-        AppDataSet.Table06.Columns(ResourceStrings.GetString(2145763575)).DefaultValue = 0
-        AppDataSet.Table06.Columns(ResourceStrings.GetString(2145694176)).DefaultValue = 0
+        AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145773845)).DefaultValue = CurrentCode
+        AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145908601)).DefaultValue = ResourceStrings.GetString(2145897250)
+        AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145763575)).DefaultValue = 0
+        AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145694176)).DefaultValue = 0
         ' Only FeeColumn, SubtotalColumn and RemarkColumn keep the visibility set here. The other
         ' six columns are set again from setr further down.
         If AppInfo.CurrentData.CurrentMonth() = 1 Then
             Me.Width = 450
             ' The QuantityColumn and RateColumn defaults repeat the year and month used in
             ' FillFiltered, so added rows belong to the loaded period.
-            AppDataSet.Table06.Columns(ResourceStrings.GetString(2145702880)).DefaultValue = AppInfo.CurrentData.CurrentYear() - 1
-            AppDataSet.Table06.Columns(ResourceStrings.GetString(2145656286)).DefaultValue = 12
+            AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145702880)).DefaultValue = AppInfo.CurrentData.CurrentYear() - 1
+            AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145656286)).DefaultValue = 12
 
             ' ظهور او اختفاء عناوين الجداول
             EntryGrid.Columns(ResourceStrings.GetString(2145890778)).Visible = False
@@ -91,8 +91,8 @@ Public NotInheritable Class DataEntryForm
             EntryGrid.Columns(ResourceStrings.GetString(2145673564)).Visible = False
 
         Else
-            AppDataSet.Table06.Columns(ResourceStrings.GetString(2145702880)).DefaultValue = AppInfo.CurrentData.CurrentYear()
-            AppDataSet.Table06.Columns(ResourceStrings.GetString(2145656286)).DefaultValue = AppInfo.CurrentData.CurrentMonth() - 1
+            AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145702880)).DefaultValue = AppInfo.CurrentData.CurrentYear()
+            AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145656286)).DefaultValue = AppInfo.CurrentData.CurrentMonth() - 1
             EntryGrid.Columns(ResourceStrings.GetString(2145890778)).Visible = True
             EntryGrid.Columns(ResourceStrings.GetString(2145763538)).Visible = True
             EntryGrid.Columns(ResourceStrings.GetString(2145892788)).Visible = True
@@ -228,11 +228,11 @@ Public NotInheritable Class DataEntryForm
                 ' the LedgerComboColumn list.
                 EntryGrid.Rows(e.RowIndex).Cells(ResourceStrings.GetString(2145774144)).Value = CType(GridBindingSource.Current, DataRowView)(ResourceStrings.GetString(2145704617))
                 ' The next new row starts with the last ledger choice and its opening value.
-                AppDataSet.Table06.Columns(ResourceStrings.GetString(2145774493)).DefaultValue = EntryGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
-                AppDataSet.Table06.Columns(ResourceStrings.GetString(2145774144)).DefaultValue = EntryGrid.Rows(e.RowIndex).Cells(ResourceStrings.GetString(2145774144)).Value
+                AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145774493)).DefaultValue = EntryGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+                AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145774144)).DefaultValue = EntryGrid.Rows(e.RowIndex).Cells(ResourceStrings.GetString(2145774144)).Value
             Case ResourceStrings.GetString(2145908601)
                 ' The next new row also starts with the last RankColumn value.
-                AppDataSet.Table06.Columns(ResourceStrings.GetString(2145908601)).DefaultValue = EntryGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+                AppDataSet.GetTable06().Columns(ResourceStrings.GetString(2145908601)).DefaultValue = EntryGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
 
         End Select
         Select Case EntryGrid.Columns(e.ColumnIndex).Name

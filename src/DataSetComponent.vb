@@ -70,11 +70,11 @@ Public NotInheritable Class DataSetComponent
         '
         'GetCustomersAdapter
         '
-        Me.GetCustomersAdapter.ClearBeforeFill = True
+        Me.GetCustomersAdapter.SetClearBeforeFill(True)
         '
         'GetDetailsAdapter
         '
-        Me.GetDetailsAdapter.ClearBeforeFill = True
+        Me.GetDetailsAdapter.SetClearBeforeFill(True)
         '
         'GetProductsAdapter
         '
@@ -195,7 +195,7 @@ Public NotInheritable Class DataSetComponent
         Me.GetPagesAdapter.Fill11(Me.GetDataSet.GetTable01)
 
 
-        Me.GetItemsAdapter.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        Me.GetItemsAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.GetItemsAdapter.FillAccounts(Me.GetDataSet.GetTable02)
 
 
@@ -204,9 +204,9 @@ Public NotInheritable Class DataSetComponent
         Me.GetOrdersAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.GetOrdersAdapter.Fill19(Me.GetDataSet.GetTable04)
 
-        Me.GetCustomersAdapter.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        Me.GetCustomersAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.GetCustomersAdapter.FillTable(Me.GetDataSet.GetTable05)
-        Me.GetDetailsAdapter.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        Me.GetDetailsAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.GetDetailsAdapter.Fill25(Me.GetDataSet.GetTable06)
 
 
@@ -222,7 +222,7 @@ Public NotInheritable Class DataSetComponent
         Me.GetLedgerAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.GetLedgerAdapter.Fill29(Me.GetDataSet.GetTable26)
 
-        Me.GetShippersAdapter.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        Me.GetShippersAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.GetShippersAdapter.Fill15(Me.GetDataSet.GetTable27)
 
         Me.GetTagsAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString

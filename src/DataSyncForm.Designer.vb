@@ -85,7 +85,7 @@ Partial Class DataSyncForm
         '
         'AdapterHolder
         '
-        Me.AdapterHolder.ClearBeforeFill = True
+        Me.AdapterHolder.SetClearBeforeFill(True)
         '
         'ProgressBar
         '
@@ -100,7 +100,7 @@ Partial Class DataSyncForm
         '
         'TableAdapterHost
         '
-        Me.TableAdapterHost.ClearBeforeFill = True
+        Me.TableAdapterHost.SetClearBeforeFill(True)
         '
         'YearPicker
         '

@@ -40,7 +40,7 @@ Public NotInheritable Class DataSyncForm
             ' advance, which is one month past the picked month.
             Me.Close()
             MsgBox("当前启用的帐套(新建)是" & AppInfo.CurrentData.CurrentYear & "年" & AppInfo.CurrentData.CurrentMonth & "月", MsgBoxStyle.Information, AppInfo.AppTitle)
-            LedgerReports.WriteLog("最后结果:当前" & AppInfo.CurrentData.LedgerName & "（帐套别名:" & AppInfo.CurrentData.LedgerAlias & "）启用的帐套(新建)是" & AppInfo.CurrentData.CurrentYear & "年" & AppInfo.CurrentData.CurrentMonth & "月")
+            LedgerReports.WriteLog("最后结果:当前" & AppInfo.CurrentData.AccountName & "（帐套别名:" & AppInfo.CurrentData.LedgerAlias & "）启用的帐套(新建)是" & AppInfo.CurrentData.CurrentYear & "年" & AppInfo.CurrentData.CurrentMonth & "月")
         Catch ex As Exception
             ' AppInfo.CurrentData is changed inside the loop. After a failure, the months already
             ' processed stay written and CurrentMonth/CurrentYear stay at the month reached, so a
@@ -128,10 +128,10 @@ Public NotInheritable Class DataSyncForm
                     dtb83.Rows.Add(nRow90)
                 Next
                 ' Set to the settings connection string before its commands are borrowed for da86.
-                AdapterHolder.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
-                da86.UpdateCommand = AdapterHolder.MainDataAdapter.UpdateCommand
-                da86.InsertCommand = AdapterHolder.MainDataAdapter.InsertCommand
-                da86.DeleteCommand = AdapterHolder.MainDataAdapter.DeleteCommand
+                AdapterHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+                da86.UpdateCommand = AdapterHolder.EnsureAdapter().UpdateCommand
+                da86.InsertCommand = AdapterHolder.EnsureAdapter().InsertCommand
+                da86.DeleteCommand = AdapterHolder.EnsureAdapter().DeleteCommand
                 ' The old rows come before the new ones in dtb83. Update therefore sends their
                 ' DELETEs ahead of the INSERTs, and the month ends up holding only the rebuilt
                 ' rows.
@@ -372,10 +372,10 @@ Public NotInheritable Class DataSyncForm
                 Next
 
                 ' Same as in CreateIt: set before its commands are borrowed for da94.
-                TableAdapterHost.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
-                da94.UpdateCommand = TableAdapterHost.GetAdapter().UpdateCommand
-                da94.InsertCommand = TableAdapterHost.GetAdapter().InsertCommand
-                da94.DeleteCommand = TableAdapterHost.GetAdapter().DeleteCommand
+                TableAdapterHost.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+                da94.UpdateCommand = TableAdapterHost.EnsureAdapter().UpdateCommand
+                da94.InsertCommand = TableAdapterHost.EnsureAdapter().InsertCommand
+                da94.DeleteCommand = TableAdapterHost.EnsureAdapter().DeleteCommand
                 da94.Update(dst91, ResourceStrings.GetString(2145648719))
 
             End Using

@@ -102,4 +102,41 @@ Partial Public NotInheritable Class DataTableAdapter
     Public Sub SetClearBeforeFill(ByVal value As Boolean)
         Me._clearBeforeFill = value
     End Sub
+    
+    Private Function GetAdapterBacking() As Global.System.Data.OleDb.OleDbDataAdapter
+        Return Me._adapter
+    End Function
+    
+    Private Sub SetAdapterBacking(ByVal value As Global.System.Data.OleDb.OleDbDataAdapter)
+        Me._adapter = value
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New Global.System.Data.OleDb.OleDbConnection()
+        Me._connection.ConnectionString = My.MySettings.Default.accConnectionString
+    End Sub
+    
+    '''<summary>The one select, at index 0, reads the whole table that the DataSet table names.</summary>
+    Private Sub InitCommandCollection()
+        Me._commands = New Global.System.Data.OleDb.OleDbCommand(0) {}
+        Me._commands(0) = New Global.System.Data.OleDb.OleDbCommand()
+        Me._commands(0).Connection = Me.GetConnection
+        Me._commands(0).CommandText = "SELECT * FROM [" & New TempAccDataSet.USysInformationDataTable().TableName & "]"
+        Me._commands(0).CommandType = Global.System.Data.CommandType.Text
+    End Sub
+    
+    <Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+    Public Function Fill(ByVal dataTable As TempAccDataSet.USysInformationDataTable) As Integer
+        Me.GetDataAdapter.SelectCommand = Me.GetCommands(0)
+        If (Me.GetClearBeforeFill = true) Then
+            dataTable.Clear
+        End If
+        Return Me.GetDataAdapter.Fill(dataTable)
+    End Function
+    
+    Public Function UpdateRows(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+        Return Me.GetDataAdapter.Update(dataRows)
+    End Function
 End Class

@@ -14,9 +14,9 @@ Partial Public Class DateFilterForm
         If AllRadio.Checked = True Then
             fater = ""
         ElseIf SinceRadio.Checked = True Then
-            fater = "" & CStr(AppInfo.AppSettings.GetPeriodEnd()) & ""
+            fater = "" & CStr(AppInfo.CurrentData.GetPeriodEnd()) & ""
         ElseIf RecentRadio.Checked = True Then
-            fater = "" & CStr(AppInfo.AppSettings.GetPeriodStart()) & "" & CStr(AppInfo.AppSettings.GetPeriodEnd()) & ""
+            fater = "" & CStr(AppInfo.CurrentData.GetPeriodStart()) & "" & CStr(AppInfo.CurrentData.GetPeriodEnd()) & ""
         Else
             fater = "" & CStr(FromPicker.Value.Date) & "" & CStr(ToPicker.Value.Date) & ""
         End If
@@ -45,12 +45,12 @@ Partial Public Class DateFilterForm
 
 
         ' The report window is opened only when hidden; otherwise the visible one is reused.
-        If Not 报表形式.Visible Then
-            LedgerReports.myowner(报表形式, 报表选择窗体, FormWindowState.Maximized)
+        If Not My.Forms.MainForm2.Visible Then
+            LedgerReports.ShowChildForm(My.Forms.MainForm2, My.Forms.MainForm7, FormWindowState.Maximized)
         End If
-        报表形式.fater = fater
-        报表形式.mysearch(mysearch)
-        报表形式.ShowIncomeExpense = False
+        My.Forms.MainForm2.ProjectCode = fater
+        My.Forms.MainForm2.LoadDataFile(mysearch)
+        My.Forms.MainForm2.ValidationEnabled = False
         Me.Close()
     End Sub
 

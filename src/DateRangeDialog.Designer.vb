@@ -120,7 +120,7 @@ Partial Class DateRangeDialog
         '
         'BorderPanel
         '
-        Me.BorderPanel.ClearBeforeFill = True
+        Me.BorderPanel.SetClearBeforeFill(True)
         '
         'OpenLabel
         '

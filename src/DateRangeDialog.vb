@@ -21,14 +21,14 @@ Public NotInheritable Class DateRangeDialog
     Private Sub DateRangeDialog_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Minimums are set before the values because setting a NumericUpDown value outside its
         ' range throws.
-        YearPicker.Minimum = CDec(AppInfo.CurrentData.DefaultYear)
-        EndMonthPicker.Minimum = CDec(AppInfo.CurrentData.DefaultMonth)
+        YearPicker.Minimum = CDec(AppInfo.CurrentData.StartYear)
+        EndMonthPicker.Minimum = CDec(AppInfo.CurrentData.StartMonth)
         StartMonthPicker.Minimum = EndMonthPicker.Minimum
         ' When the year changes, this raises YearPicker_ValueChanged, which resets the month
         ' minimums before the month values below are assigned.
-        YearPicker.Value = CDec(AppInfo.CurrentData.DefaultYear)
-        StartMonthPicker.Value = CDec(AppInfo.CurrentData.DefaultMonth)
-        EndMonthPicker.Value = CDec(AppInfo.CurrentData.DefaultMonth)
+        YearPicker.Value = CDec(AppInfo.CurrentData.StartYear)
+        StartMonthPicker.Value = CDec(AppInfo.CurrentData.StartMonth)
+        EndMonthPicker.Value = CDec(AppInfo.CurrentData.StartMonth)
         ' The end month may not pass the start month. If a minimum is set above the maximum, the
         ' control raises the maximum to match.
         EndMonthPicker.Maximum = StartMonthPicker.Value
@@ -36,14 +36,14 @@ Public NotInheritable Class DateRangeDialog
 
     Private Sub YearPicker_ValueChanged(sender As Object, e As EventArgs) Handles YearPicker.ValueChanged
         ' In the default year, the default month overrides the first-month limit set just above.
-        If YearPicker.Value = CDec(AppInfo.CurrentData.FirstYear) Then
-            StartMonthPicker.Minimum = CDec(AppInfo.CurrentData.FirstMonth)
+        If YearPicker.Value = CDec(AppInfo.CurrentData.StartYear) Then
+            StartMonthPicker.Minimum = CDec(AppInfo.CurrentData.StartMonth)
         Else
             StartMonthPicker.Minimum = 1D
         End If
-        If YearPicker.Value = CDec(AppInfo.CurrentData.DefaultYear) Then
-            StartMonthPicker.Minimum = CDec(AppInfo.CurrentData.DefaultMonth)
-            EndMonthPicker.Minimum = Math.Max(StartMonthPicker.Minimum, CDec(AppInfo.CurrentData.DefaultMonth))
+        If YearPicker.Value = CDec(AppInfo.CurrentData.StartYear) Then
+            StartMonthPicker.Minimum = CDec(AppInfo.CurrentData.StartMonth)
+            EndMonthPicker.Minimum = Math.Max(StartMonthPicker.Minimum, CDec(AppInfo.CurrentData.StartMonth))
         Else
             EndMonthPicker.Minimum = StartMonthPicker.Minimum
         End If

@@ -4,25 +4,25 @@ Partial Class DateRangeForm
     ''' before its value.
     ''' </summary>
     Private Sub DateRangeForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        fromYearBox.Minimum = AppInfo.CurrentData.getMinYear()
-        fromYearBox.Maximum = AppInfo.CurrentData.getMaxYear()
+        fromYearBox.Minimum = AppInfo.CurrentData.StartYear
+        fromYearBox.Maximum = AppInfo.CurrentData.CurrentYear
 
-        If AppInfo.CurrentData.getMaxYear() = AppInfo.CurrentData.getMinYear() Then
-            fromMonthBox.Minimum = AppInfo.CurrentData.getMinMonth()
+        If AppInfo.CurrentData.CurrentYear = AppInfo.CurrentData.StartYear Then
+            fromMonthBox.Minimum = AppInfo.CurrentData.StartMonth
         Else
             fromMonthBox.Minimum = 1
         End If
 
         ' This fires fromYearBox_ValueChanged only if the value actually changes, so the month
         ' minimum is also set above.
-        fromYearBox.Value = AppInfo.CurrentData.getMaxYear()
-        fromMonthBox.Value = AppInfo.CurrentData.getMaxMonth()
+        fromYearBox.Value = AppInfo.CurrentData.CurrentYear
+        fromMonthBox.Value = AppInfo.CurrentData.CurrentMonth
     End Sub
 
     Private Sub okButton_Click(sender As Object, e As EventArgs) Handles okButton.Click
         Me.Close()
 
-        With AppHost.Engine.ThisComponent
+        With My.Forms.MainForm3
             .SetYear(Convert.ToInt32(Me.fromYearBox.Value))
             .SetMonth(Convert.ToInt32(Me.fromMonthBox.Value))
             .SetPeriod(Convert.ToInt32(Me.toMonthBox.Value))
@@ -36,7 +36,7 @@ Partial Class DateRangeForm
 
         End With
 
-        LedgerReports.ShowMainForm(AppHost.Engine.ThisComponent, AppHost.Engine.ThisParent, FormWindowState.Maximized)
+        LedgerReports.ShowChildForm(My.Forms.MainForm3, My.Forms.MainForm7, FormWindowState.Maximized)
     End Sub
 
     Private Sub fromMonthBox_ValueChanged(sender As Object, e As EventArgs) Handles fromMonthBox.ValueChanged
@@ -46,8 +46,8 @@ Partial Class DateRangeForm
     End Sub
 
     Private Sub fromYearBox_ValueChanged(sender As Object, e As EventArgs) Handles fromYearBox.ValueChanged
-        If fromYearBox.Value = AppInfo.CurrentData.getMinYear() Then
-            fromMonthBox.Minimum = AppInfo.CurrentData.getMinMonth()
+        If fromYearBox.Value = AppInfo.CurrentData.StartYear Then
+            fromMonthBox.Minimum = AppInfo.CurrentData.StartMonth
         Else
             fromMonthBox.Minimum = 1
         End If

@@ -675,7 +675,7 @@ Partial Class EntryManagerForm
         '
         'SettingsAdapter
         '
-        Me.SettingsAdapter.ClearBeforeFill = True
+        Me.SettingsAdapter.SetClearBeforeFill(True)
         '
         'RefreshCheck
         '

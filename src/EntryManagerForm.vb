@@ -48,10 +48,10 @@ Public NotInheritable Class EntryManagerForm
         WarningLabel.Text = ResourceStrings.GetString(2145854240) & joined.Substring(0, joined.Length - 1) & suffix & ResourceStrings.GetString(2145766860)
 
         ' All four adapters must share the connection string before the Fill calls below.
-        Me.SettingsAdapter.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        Me.SettingsAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.ItemAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.ModelAdapter.GetActiveConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
-        Me.CodeAdapter.EnsureConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        Me.CodeAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
 
         Me.CodeAdapter.Fill4(Me.AppData.GetTable07())
         Me.ItemAdapter.Fill26(Me.AppData.GetTable11())
@@ -175,7 +175,7 @@ Public NotInheritable Class EntryManagerForm
             If Not c_g_科目.IsLocked Then
                 Throw New Exception(c_g_科目.Code & ResourceStrings.GetString(2145854988))
             Else
-                k = LedgerReports.IsCodeInUse(c_g_科目.Code)
+                k = LedgerReports.IsCodeReferenced(c_g_科目.Code)
                 If k Then
                     Throw New Exception(c_g_科目.Code & ResourceStrings.GetString(2145855065))
                 ElseIf MsgBox(c_g_科目.Code & ResourceStrings.GetString(2145855474), MsgBoxStyle.YesNo + MsgBoxStyle.Information, AppInfo.AppTitle) = MsgBoxResult.Yes Then
@@ -190,7 +190,7 @@ Public NotInheritable Class EntryManagerForm
                     LedgerReports.ExecuteNonQuery(strdelete)
                     ' After the deletes, Reference is updated and the table refilled, then the
                     ' binding moves to Reference.
-                    LedgerReports.ApplyUpdate(c_g_科目.Reference, Me.ItemAdapter.EnsureAdapter().UpdateCommand)
+                    LedgerReports.RefreshFlags(c_g_科目.Reference, Me.ItemAdapter.EnsureAdapter().UpdateCommand)
                     Me.ItemAdapter.Fill26(Me.AppData.GetTable11())
 
                     Dim zz1 As Integer = Me.EntryBinding.Find(ResourceStrings.GetString(2145774178), c_g_科目.Reference)
@@ -207,10 +207,10 @@ Public NotInheritable Class EntryManagerForm
     End Sub
 
     Private Sub DetailButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DetailButton.Click
-        AppHost.GetForms().GetDetailForm().Show(Me)
-        AppHost.GetForms().GetDetailForm().Text = AppHost.GetForms().GetDetailForm().Text & ResourceStrings.GetString(2145772313) & WarningLabel.Text
+        My.Forms.RecordEditorForm.Show(Me)
+        My.Forms.RecordEditorForm.Text = My.Forms.RecordEditorForm.Text & ResourceStrings.GetString(2145772313) & WarningLabel.Text
         ' When the detail form closes, the items are refilled and the tree is rebuilt.
-        AddHandler AppHost.GetForms().GetDetailForm().FormClosed, Sub(closedSender As Object, closedArgs As FormClosedEventArgs) ReloadItems()
+        AddHandler My.Forms.RecordEditorForm.FormClosed, Sub(closedSender As Object, closedArgs As FormClosedEventArgs) ReloadItems()
     End Sub
 
     Private Sub ReloadItems()
@@ -235,7 +235,7 @@ Public NotInheritable Class EntryManagerForm
                     ' name. Note "A s B s C" with name D becomes "A s B s D". Then "B s C" is
                     ' replaced by "B s D" for Key.
                     drv_(ResourceStrings.GetString(2145774702)) = c_g_科目.Note.Remove(c_g_科目.Note.LastIndexOf(ResourceStrings.GetString(2145772170)) + 1) & NewNameBox.Text.Trim
-                    LedgerReports.ReplaceCodePrefix(c_g_科目.Key, c_g_科目.Note.Substring(c_g_科目.Note.IndexOf(ResourceStrings.GetString(2145772170)) + 1), drv_(ResourceStrings.GetString(2145774702)).ToString.Substring(drv_(ResourceStrings.GetString(2145774702)).ToString.IndexOf(ResourceStrings.GetString(2145772170)) + 1), AppData.GetTable11())
+                    LedgerReports.RenameChildren(c_g_科目.Key, c_g_科目.Note.Substring(c_g_科目.Note.IndexOf(ResourceStrings.GetString(2145772170)) + 1), drv_(ResourceStrings.GetString(2145774702)).ToString.Substring(drv_(ResourceStrings.GetString(2145774702)).ToString.IndexOf(ResourceStrings.GetString(2145772170)) + 1), AppData.GetTable11())
                     CatalogTree.SelectedNode.Text = drv_(ResourceStrings.GetString(2145774178)) & Space(3) & drv_(ResourceStrings.GetString(2145699010))
                 End If
                 drv_(ResourceStrings.GetString(2145763001)) = AppInfo.AppVersion
@@ -292,16 +292,16 @@ Public NotInheritable Class EntryManagerForm
     End Sub
 
     Private Sub ExtraTextBox_EnterOrDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExtraTextBox.Enter, ExtraTextBox.DoubleClick
-        AppHost.GetForms().GetLookupForm().Show(Me)
-        AppHost.GetForms().GetLookupForm().LookupHeader.Visible = True
-        AppHost.GetForms().GetLookupForm().LookupFooter.Visible = True
-        AddHandler AppHost.GetForms().GetLookupForm().ResultGrid.MouseDoubleClick, Sub(gridSender As Object, gridArgs As MouseEventArgs) 获取连接科目名称()
+        My.Forms.LookupForm.Show(Me)
+        My.Forms.LookupForm.LookupHeader.Visible = True
+        My.Forms.LookupForm.LookupFooter.Visible = True
+        AddHandler My.Forms.LookupForm.ResultGrid.MouseDoubleClick, Sub(gridSender As Object, gridArgs As MouseEventArgs) 获取连接科目名称()
     End Sub
 
     Private Sub 获取连接科目名称()
         ' Takes the second cell of the current grid row.
-        Me.ExtraTextBox.Text = AppHost.GetForms().GetLookupForm().ResultGrid.CurrentRow.Cells(1).Value
-        AppHost.GetForms().GetLookupForm().Close()
+        Me.ExtraTextBox.Text = My.Forms.LookupForm.ResultGrid.CurrentRow.Cells(1).Value
+        My.Forms.LookupForm.Close()
     End Sub
 
     ''' <summary>

@@ -808,7 +808,7 @@ Partial Class ExportForm
         '
         'AccountsAdapter3
         '
-        Me.AccountsAdapter3.ClearBeforeFill = True
+        Me.AccountsAdapter3.SetClearBeforeFill(True)
         '
         'AccountAdapter6
         '

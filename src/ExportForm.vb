@@ -120,7 +120,7 @@ Public NotInheritable Class ExportForm
             End If
         End If
 
-        With AppHost.Forms.ReportForm2
+        With My.Forms.ReportForm2
             .StartYear = Convert.ToInt32(NUDYear.Value)
             ' NUDEndMonth is the lower bound of the range, because its value becomes
             ' NUDStartMonth.Minimum. That is why it feeds StartMonth and NUDStartMonth feeds
@@ -141,13 +141,13 @@ Public NotInheritable Class ExportForm
             ' index: the selected one and the next. For example, item 3 gives SelectedGroup from
             ' entry 3 and DetailGroup from entry 4. Items run from 1 to GroupCount-1, so Value+1
             ' goes up to GroupCount.
-            .SelectedGroup = CInt(AppInfo.CurrentData.GetGroupTable().GetGroupIndex()(ComboBox1.SelectedItem.Value))
-            .DetailGroup = CInt(AppInfo.CurrentData.GetGroupTable().GetGroupIndex()(ComboBox1.SelectedItem.Value + 1))
+            .SelectedGroup = CInt(AppInfo.CurrentData.SavedCounts.LengthOfLevel()(ComboBox1.SelectedItem.Value))
+            .DetailGroup = CInt(AppInfo.CurrentData.SavedCounts.LengthOfLevel()(ComboBox1.SelectedItem.Value + 1))
             .RefreshGrid()
         End With
 
         ' Opens the configured report maximized, as a child of the main form.
-        LedgerReports.ShowChildForm(AppHost.Forms.ReportForm2, AppHost.Forms.MainForm, FormWindowState.Maximized)
+        LedgerReports.ShowChildForm(My.Forms.ReportForm2, My.Forms.MainForm7, FormWindowState.Maximized)
 
     End Sub
 
@@ -178,21 +178,21 @@ Public NotInheritable Class ExportForm
             Me.AccountsAdapter5.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.AccountsAdapter5.Fill12(Me.MemberInfoBindingSource.GetTable09())
 
-            Me.AccountsAdapter3.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
+            Me.AccountsAdapter3.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.AccountsAdapter3.FillTable(Me.MemberInfoBindingSource.GetTable13())
 
             Me.AccountAdapter7.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.AccountAdapter7.Fill14(Me.MemberInfoBindingSource.GetTable21())
 
             ' The year range comes from the loaded data and replaces the designer limits.
-            NUDYear.Minimum = AppInfo.CurrentData.MinYear
-            NUDYear.Maximum = AppInfo.CurrentData.MaxYear
+            NUDYear.Minimum = AppInfo.CurrentData.StartYear
+            NUDYear.Maximum = AppInfo.CurrentData.CurrentYear
 
 
             ' When all data falls in one year, the earliest month also becomes the lowest allowed
             ' start month.
-            If AppInfo.CurrentData.MaxYear = AppInfo.CurrentData.MinYear Then
-                NUDEndMonth.Minimum = AppInfo.CurrentData.MinMonth
+            If AppInfo.CurrentData.CurrentYear = AppInfo.CurrentData.StartYear Then
+                NUDEndMonth.Minimum = AppInfo.CurrentData.StartMonth
             Else
                 NUDEndMonth.Minimum = 1
             End If
@@ -200,7 +200,7 @@ Public NotInheritable Class ExportForm
             ' Values are set after their ranges, because NumericUpDown rejects a value outside
             ' Minimum..Maximum. Setting them also raises the ValueChanged handlers below, which
             ' adjust the dependent minimums.
-            NUDYear.Value = AppInfo.CurrentData.MaxYear
+            NUDYear.Value = AppInfo.CurrentData.CurrentYear
             NUDEndMonth.Value = AppInfo.CurrentData.CurrentMonth
 
             ' CheckStateChanged fires only on a real change. Boxes that are already unticked
@@ -229,12 +229,12 @@ Public NotInheritable Class ExportForm
                 TabControl2.TabPages.Remove(TabPage1Arr(0))
             End If
 
-            ComboBox1.DisplayMember = "sAccnoName"
+            ComboBox1.DisplayMember = "Key"
             ComboBox1.Items.Clear()
             ' Group 0 is not offered. Each item shows the number followed by two spaces and
             ' carries the number as its value.
-            For i = 1 To AppInfo.CurrentData.GetGroupTable().GroupCount - 1
-                ComboBox1.Items.Add(New KeyValuePair2(Of String, Integer)(CStr(i) & "  ", i))
+            For i = 1 To AppInfo.CurrentData.SavedCounts.Year - 1
+                ComboBox1.Items.Add(New KeyValuePair(Of String, Integer)(CStr(i) & "  ", i))
             Next
             ' With no items this raises an exception, which the Catch below reports.
             ComboBox1.SelectedIndex = 0
@@ -251,8 +251,8 @@ Public NotInheritable Class ExportForm
     ''' </summary>
     Private Sub NUDYear_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NUDYear.ValueChanged
 
-        If NUDYear.Value = AppInfo.CurrentData.MinYear Then
-            NUDEndMonth.Minimum = AppInfo.CurrentData.MinMonth
+        If NUDYear.Value = AppInfo.CurrentData.StartYear Then
+            NUDEndMonth.Minimum = AppInfo.CurrentData.StartMonth
         Else
             NUDEndMonth.Minimum = 1
         End If

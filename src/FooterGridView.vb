@@ -31,7 +31,7 @@ Public Class FooterGridView : Inherits CopyableDataGridView : Implements ISuppor
         AddHandler Me.Resize, AddressOf Resize_Redirect
         AddHandler Me.RowHeadersWidthChanged, AddressOf Resize_Redirect
         _summary.AddColumnsRefreshed(AddressOf Summary_ColumnsRefreshed)
-        AddHandler Me.RowPostPaint, AddressOf RowPainter.bgp
+        AddHandler Me.RowPostPaint, AddressOf RowPainter.显示行序号
     End Sub
 
     Public Function GetEnterTabs() As Boolean

@@ -57,7 +57,7 @@ Friend NotInheritable Class FunctionCallNode
                 ' Simplified operands are written back into the constructor's list, so anyone else
                 ' holding that list sees them too.
                 _operands(idx) = operand
-                If operand.Info.Kind <> ExpressionKind.Cnst Then
+                If operand.上下文.Descriptor <> ExpressionKind.常量 Then
                     constEd = False
                 End If
             Next

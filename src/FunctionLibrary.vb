@@ -5,24 +5,24 @@ Friend NotInheritable Class FunctionLibrary
     Public Shared Sub RegisterFunctions(e As FormulaEvaluator)
         ' Every function here accepts from 1 to Integer.MaxValue arguments, except the conditional
         ' count, which is registered with 2.
-        e.添加(ResourceStrings.GetString(2145796850), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 计数))
-        e.添加(ResourceStrings.GetString(2145796844), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空计数))
-        e.添加(ResourceStrings.GetString(2145796639), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 文本计数))
-        e.添加(ResourceStrings.GetString(2145796619), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空文本计数))
-        e.添加(ResourceStrings.GetString(2145796612), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 空值计数))
-        e.添加(ResourceStrings.GetString(2145796661), 2, New FunctionDelegate(AddressOf 条件计数))
-        e.添加(ResourceStrings.GetString(2145796647), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 求和))
-        e.添加(ResourceStrings.GetString(2145796701), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空求和))
-        e.添加(ResourceStrings.GetString(2145796680), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 平均值))
-        e.添加(ResourceStrings.GetString(2145796678), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空平均值))
-        e.添加(ResourceStrings.GetString(2145796733), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 最大值))
-        e.添加(ResourceStrings.GetString(2145796713), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空最大值))
-        e.添加(ResourceStrings.GetString(2145797018), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 最小值))
-        e.添加(ResourceStrings.GetString(2145797015), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空最小值))
-        e.添加(ResourceStrings.GetString(2145796993), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 标准差))
-        e.添加(ResourceStrings.GetString(2145797055), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空标准差))
-        e.添加(ResourceStrings.GetString(2145797034), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 方差))
-        e.添加(ResourceStrings.GetString(2145797025), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空方差))
+        e.RegisterFunction(ResourceStrings.GetString(2145796850), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 计数))
+        e.RegisterFunction(ResourceStrings.GetString(2145796844), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空计数))
+        e.RegisterFunction(ResourceStrings.GetString(2145796639), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 文本计数))
+        e.RegisterFunction(ResourceStrings.GetString(2145796619), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空文本计数))
+        e.RegisterFunction(ResourceStrings.GetString(2145796612), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 空值计数))
+        e.RegisterFunction(ResourceStrings.GetString(2145796661), 2, New FunctionDelegate(AddressOf 条件计数))
+        e.RegisterFunction(ResourceStrings.GetString(2145796647), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 求和))
+        e.RegisterFunction(ResourceStrings.GetString(2145796701), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空求和))
+        e.RegisterFunction(ResourceStrings.GetString(2145796680), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 平均值))
+        e.RegisterFunction(ResourceStrings.GetString(2145796678), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空平均值))
+        e.RegisterFunction(ResourceStrings.GetString(2145796733), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 最大值))
+        e.RegisterFunction(ResourceStrings.GetString(2145796713), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空最大值))
+        e.RegisterFunction(ResourceStrings.GetString(2145797018), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 最小值))
+        e.RegisterFunction(ResourceStrings.GetString(2145797015), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空最小值))
+        e.RegisterFunction(ResourceStrings.GetString(2145796993), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 标准差))
+        e.RegisterFunction(ResourceStrings.GetString(2145797055), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空标准差))
+        e.RegisterFunction(ResourceStrings.GetString(2145797034), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 方差))
+        e.RegisterFunction(ResourceStrings.GetString(2145797025), 1, Integer.MaxValue, New FunctionDelegate(AddressOf 非空方差))
     End Sub
 
 #Region "计数"
@@ -54,7 +54,7 @@ Friend NotInheritable Class FunctionLibrary
                     End If
                 Next
             Else
-                If 是空(n.值()) Then
+                If 是空(n.求值()) Then
                     result += 1
                 End If
             End If
@@ -68,7 +68,7 @@ Friend NotInheritable Class FunctionLibrary
         ' Anything that is not an IEnumerable in the first argument makes the result 0, not an
         ' error. The second argument is read only when the first is an IEnumerable.
         If TypeOf e(0) Is IEnumerable Then
-            Dim 列 As String = CStr(e(1).值())
+            Dim 列 As String = CStr(e(1).求值())
             For Each n As Object In DirectCast(e(0), IEnumerable)
                 ' Blank items are skipped, so they are never tested against the condition and
                 ' never counted.
@@ -78,7 +78,7 @@ Friend NotInheritable Class FunctionLibrary
                     Dim s As String = String.Format(ResourceStrings.GetString(2145778335), n, 列)
                     ' CBool requires the evaluated result to convert to Boolean. A result that
                     ' cannot convert throws instead of being counted as false.
-                    Dim a As Boolean = CBool(计算器.添加(s))
+                    Dim a As Boolean = CBool(计算器.Evaluate(s))
                     If a Then
                         result += 1
                     End If

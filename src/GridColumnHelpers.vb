@@ -1,4 +1,7 @@
 Module GridColumnHelpers
+    ' The name fragment of the category-code columns HideMatchingColumns hides.
+    Private Const 大类简拼 As String = "大类简拼"
+
     <Diagnostics.DebuggerStepThrough()> _
     Public Sub HideMatchingColumns(ByVal e As DataGridView)
         For Each column As Windows.Forms.DataGridViewColumn In e.Columns

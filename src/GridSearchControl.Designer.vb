@@ -145,7 +145,7 @@ Partial Class GridSearchControl
         'GridView
         '
         Me.GridView.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.GridView.dwp(False)
+        Me.GridView.SetLocked(False)
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle1.Font = New System.Drawing.Font("微软雅黑", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
@@ -156,7 +156,7 @@ Partial Class GridSearchControl
         Me.GridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.GridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.GridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.PageColumn, Me.NameColumn, Me.借方金额颜色1, Me.FormattedTotalColumn, Me.SourceColumn, Me.DescriptionColumn, Me.QuantityColumn, Me.结转处理设置, Me.HiddenIdColumn, Me.贷方科目设置, Me.HiddenFlagColumn, Me.HiddenDetailColumn, Me.向后的手工录入的子目标识, Me.HiddenNoteColumn})
-        Me.GridView.dwp(CObj(Nothing))
+        Me.GridView.DataSource = Nothing
         Me.GridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridView.GridColor = System.Drawing.Color.FromArgb(CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer), CType(CType(240, Byte), Integer))
         Me.GridView.Location = New System.Drawing.Point(0, 21)

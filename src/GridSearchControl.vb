@@ -42,7 +42,7 @@ Public NotInheritable Class GridSearchControl
     ''' </summary>
     Public Sub SetGridLocked(ByVal value As Boolean)
         gridLocked = value
-        GridView.dwp(gridLocked)
+        GridView.SetLocked(gridLocked)
     End Sub
     '默认为True
     Public Function IsAutoCommit() As Boolean
@@ -87,17 +87,17 @@ Public NotInheritable Class GridSearchControl
             cellValue = cell.Value
             cellText = cellValue?.ToString()
             '单元名
-            cellName = GridView.lca(rowIndex, columnIndex)
+            cellName = GridView.GetCellName(rowIndex, columnIndex)
             Dim range As New CellRange(GridView.SelectedCells)
             If Not range.IsSingleCell() Then '多个单元格
-                Dim rangeName As String = GridView.dwp(range) '单元名
+                Dim rangeName As String = GridView.GetRangeName(range) '单元名
                 ' If any of the three formula calls throws, the error is swallowed and the status
                 ' stays "=".
                 Try
                     Dim sumValue, averageValue, countValue As Object  '单元格数值
-                    sumValue = GridView.dwp($"Sum({rangeName})")
-                    averageValue = GridView.dwp($"Average({rangeName})")
-                    countValue = GridView.dwp($"Count({rangeName})")
+                    sumValue = GridView.EvaluateFormula($"Sum({rangeName})")
+                    averageValue = GridView.EvaluateFormula($"Average({rangeName})")
+                    countValue = GridView.EvaluateFormula($"Count({rangeName})")
                     '如果有数
                     If CDbl(averageValue) > 0 Then
                         statusText =

@@ -23,7 +23,7 @@ Public NotInheritable Class HandlerCatalog
 				Dim handlerType = Type.GetType(CStr(row(ResourceStrings.ect(2145810117))))
 				' The handler type needs a public parameterless constructor.
 				Dim handler As TableAdapterBase = Activator.CreateInstance(handlerType)
-				handler.GetAdapterManager().hec = key
+				handler.GetAdapterManager().LabelText = key
 				Return handler
 			End If
 		Next
@@ -33,9 +33,9 @@ Public NotInheritable Class HandlerCatalog
 
 	Public Function BuildAttributeTable(source As Object) As DataTable
 		Dim table As DataTable
-		' Only public types of the entry assembly are scanned, so handlers in other assemblies
-		' never appear.
-		Dim entryAssembly = Assembly.GetEntryAssembly()
+		' Only public types of source's assembly (the program's) are scanned, so handlers in other
+		' assemblies never appear.
+		Dim entryAssembly = source.GetType().Assembly
 		Dim exportedTypes As Type() = entryAssembly.GetExportedTypes()
 		table = New DataTable
 		table.Columns.Add(New DataColumn(ResourceStrings.ect(2145809960)))
@@ -47,8 +47,8 @@ Public NotInheritable Class HandlerCatalog
 			Dim attributes = CType(exportedType.GetCustomAttributes(GetType(ExportInfoAttribute), True), ExportInfoAttribute())
 			For Each attribute In attributes
 				Dim row = table.NewRow
-				row(ResourceStrings.ect(2145810133)) = attribute.kol
-				row(ResourceStrings.ect(2145809960)) = attribute.kok
+				row(ResourceStrings.ect(2145810133)) = attribute.Key
+				row(ResourceStrings.ect(2145809960)) = attribute.DisplayName
 				row(ResourceStrings.ect(2145810117)) = exportedType.FullName
 				table.Rows.Add(row)
 			Next

@@ -16,7 +16,7 @@ Public NotInheritable Class HelpBrowserForm
     ''' </summary>
     Private Sub HelpBrowserForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.Control AndAlso e.KeyCode = Keys.R Then
-            frm_guide.ShowDialog()
+            My.Forms.SystemInfoForm.ShowDialog()
         End If
     End Sub
 

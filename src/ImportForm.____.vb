@@ -15,7 +15,7 @@ Public NotInheritable Class ImportForm
             If 上月.Year & 上月.Month.ToString().PadLeft(2, "0"c) < (AppInfo.CurrentData.StartYear()) & AppInfo.CurrentData.StartMonth().ToString().PadLeft(2, "0"c) Then Throw New Exception("结算日期不能小于起账年月!")
             ' Today's date is read again from the session connection, so the upper bound is
             ' current and not a value cached earlier.
-            AppInfo.CurrentData.CurrentDate = LedgerReports.GetCurrentDate(AppInfo.CurrentData.Session().Connection)
+            AppInfo.CurrentData.CurrentDate = Today
             If DatePicker.Value > AppInfo.CurrentData.CurrentDate Then Throw New Exception("结算日期不能大于当前日期!")
             If FileIO.FileSystem.FileExists(FilePathBox.Text) = False Then Throw New Exception("没有找到用于排单的中间Access文件!")
 
@@ -36,10 +36,10 @@ Public NotInheritable Class ImportForm
 
             ' Both adapters must point at the file before either Fill runs.
             Me.ItemsAdapter.GetConnection().ConnectionString = 连接字符串.ConnectionString
-            Me.DetailsAdapter.Connection().ConnectionString = 连接字符串.ConnectionString
+            Me.DetailsAdapter.GetConnection().ConnectionString = 连接字符串.ConnectionString
             Me.ItemsAdapter.GetSelectCommand().CommandText = "" & 表格后缀 & "" & 表格后缀 & "" & 表格后缀 & "" & 表格后缀 & "" & 表格后缀 & _
                                        "" & 表格后缀 & "" & 表格后缀 & "" & 表格后缀 & "" & 表格后缀 & "" & 表格后缀 & ""
-            Me.DetailsAdapter.GetUpdateCommand().CommandText = "SELECT * FROM [ " & 表格后缀 & "存]" & _
+            Me.DetailsAdapter.GetSelectCommand().CommandText = "SELECT * FROM [ " & 表格后缀 & "存]" & _
                                        " INNER JOIN [ " & 表格后缀 & "现]" & _
                                        " On(    [ " & 表格后缀 & "现].[单据号]=[ " & 表格后缀 & "存].[单据号])" & _
                                        " INNER JOIN [ " & 表格后缀 & "摘]" & _
@@ -57,7 +57,7 @@ Public NotInheritable Class ImportForm
             Me.DataSet.GetTable27().Clear()
             Me.DataSet.GetTable26().Clear()
             ' Only a visible ledger form is flagged to reload.
-            If AppHost.Forms().LedgerForm().Visible Then AppHost.Forms().LedgerForm().NeedsReload = True
+            If My.Forms.MainForm2.Visible Then My.Forms.MainForm2.NeedsRefresh = True
         Catch sx As Exception
             MsgBox(sx.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
             ' This match depends on the text thrown above, so both strings must stay identical.
@@ -65,7 +65,7 @@ Public NotInheritable Class ImportForm
                 If MsgBox("迟误的排单结账可能导致当前库存不正确,你可以:" & vbCrLf & vbCrLf &
                           "1.修改电脑日期; " & vbCrLf & vbCrLf &
                           "2.改正中间文件的最后一笔订单时间.", vbYesNo + vbInformation + vbDefaultButton1, AppInfo.AppTitle) = vbYes Then
-                    AppHost.Forms().DateSettingsForm().ShowDialog()
+                    My.Forms.DateRangeDialog.ShowDialog()
                 End If
             End If
         End Try

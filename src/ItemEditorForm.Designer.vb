@@ -44,7 +44,7 @@ Partial Class ItemEditorForm
         Me.FourthSeparator = New System.Windows.Forms.ToolStripSeparator
         Me.TotalLabel = New System.Windows.Forms.ToolStripLabel
         Me.FilterTextBox = New System.Windows.Forms.ToolStripTextBox
-        Me.ItemGrid = New RecordGrid(Me.components)
+        Me.ItemGrid = New LinedDataGridView()
         Me.IdColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.CodeColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DescriptionColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -78,12 +78,12 @@ Partial Class ItemEditorForm
         '
         'ItemBindingSource
         '
-        Me.ItemBindingSource.DataMember = "SDCUSTOMER"
+        Me.ItemBindingSource.DataMember = "tblCustomers"
         Me.ItemBindingSource.DataSource = Me.DataSet
         '
         'Connection
         '
-        Me.Connection.ClearBeforeFill = True
+        Me.Connection.SetClearBeforeFill(True)
         '
         'TableAdapter
         '
@@ -266,13 +266,13 @@ Partial Class ItemEditorForm
         Me.ItemGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ItemGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdColumn, Me.CodeColumn, Me.DescriptionColumn, Me.PriceColumn, Me.QuantityColumn, Me.CategoryColumn, Me.HiddenKeyColumn, Me.CreatedColumn, Me.ModifiedColumn, Me.CreatedByColumn, Me.ModifiedByColumn, Me.RowVersionColumn, Me.DeletedColumn, Me.NotesColumn, Me.ActiveColumn, Me.ApprovedColumn, Me.SkuColumn, Me.BarcodeColumn, Me.LocationColumn})
         Me.ItemGrid.DataSource = Me.ItemBindingSource
-        Me.ItemGrid.DisplayRowNumbers = False
+        Me.ItemGrid.SetColumnLinesEnabled(False)
         Me.ItemGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ItemGrid.EnableHeadersVisualStyles = False
-        Me.ItemGrid.HighlightCurrentRow = True
+        Me.ItemGrid.SetEnterTabsNext(True)
         Me.ItemGrid.Location = New System.Drawing.Point(0, 25)
         Me.ItemGrid.Name = "ItemGrid"
-        Me.ItemGrid.ReadOnly = True
+        Me.ItemGrid.SetArrowKeyNavigation(True)
         Me.ItemGrid.RowTemplate.Height = 23
         Me.ItemGrid.Size = New System.Drawing.Size(804, 358)
         Me.ItemGrid.TabIndex = 1
@@ -444,7 +444,7 @@ Partial Class ItemEditorForm
     Friend WithEvents MoveLastButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ThirdSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ItemGrid As RecordGrid
+    Friend WithEvents ItemGrid As LinedDataGridView
     Friend WithEvents IdColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents CodeColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DescriptionColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -53,7 +53,7 @@ Public NotInheritable Class ItemEditorForm
     Private Sub ItemEditorForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Both connection strings must be set before FillTable runs.
         Me.TableAdapter.GetActiveConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
-        Me.Connection.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        Me.Connection.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.Connection.FillTable(Me.DataSet.GetTable13())
     End Sub
 
@@ -66,7 +66,7 @@ Public NotInheritable Class ItemEditorForm
             ' query returns any row.
             If DataBoundRowView.Item("CUSTOMERID") > (0) Then
                 Dim sSQL As String
-                sSQL = "SELECT CUSTOMERID FROM FPInvoices where CUSTOMERID = " & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & " and DateDeclared=#" & AppInfo.CurrentData.Month & "/1/20" & AppInfo.CurrentData.Year & "#" & "" & "" & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & ""
+                sSQL = "SELECT CUSTOMERID FROM FPInvoices where CUSTOMERID = " & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & " and DateDeclared=#" & AppInfo.CurrentData.CurrentMonth & "/1/" & AppInfo.CurrentData.CurrentYear & "#" & "" & "" & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & ""
                 Dim Table As DataTable = LedgerReports.QueryTable(sSQL)
                 CurrentRow.Cells.Item("IdColumn").ReadOnly = (Table.Rows.Count > 0)
             End If
@@ -77,7 +77,7 @@ Public NotInheritable Class ItemEditorForm
     Private Sub ItemGrid_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles ItemGrid.UserDeletingRow
         Dim DataBoundRowView As DataRowView = CType(Me.ItemBindingSource.CurrencyManager.Current, DataRowView)
         Dim sSQL As String
-        sSQL = "SELECT CUSTOMERID FROM FPInvoices where CUSTOMERID = " & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & " and DateDeclared=#" & AppInfo.CurrentData.Month & "/1/20" & AppInfo.CurrentData.Year & "#" & "" & "" & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & ""
+        sSQL = "SELECT CUSTOMERID FROM FPInvoices where CUSTOMERID = " & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & " and DateDeclared=#" & AppInfo.CurrentData.CurrentMonth & "/1/" & AppInfo.CurrentData.CurrentYear & "#" & "" & "" & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & ""
         Dim Table As DataTable = LedgerReports.QueryTable(sSQL)
         If (Table.Rows.Count > 0) Then
             MsgBox(DataBoundRowView.Item("CUSTOMERID") & "已经在账月申报单录入相关资料，不能删除。", MsgBoxStyle.Exclamation, AppInfo.AppTitle)
@@ -92,7 +92,7 @@ Public NotInheritable Class ItemEditorForm
         If Me.ItemBindingSource.Position >= 0 Then
             Dim DataBoundRowView As DataRowView = CType(Me.ItemBindingSource.CurrencyManager.Current, DataRowView)
             Dim sSQL As String
-            sSQL = "SELECT CUSTOMERID FROM FPInvoices where CUSTOMERID = " & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & " and DateDeclared=#" & AppInfo.CurrentData.Month & "/1/20" & AppInfo.CurrentData.Year & "#" & "" & "" & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & ""
+            sSQL = "SELECT CUSTOMERID FROM FPInvoices where CUSTOMERID = " & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & " and DateDeclared=#" & AppInfo.CurrentData.CurrentMonth & "/1/" & AppInfo.CurrentData.CurrentYear & "#" & "" & "" & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & ""
             Dim Table As DataTable = LedgerReports.QueryTable(sSQL)
             Me.DeleteButton.Enabled = (Table.Rows.Count <= 0)
         End If

@@ -22,69 +22,69 @@ Public NotInheritable Class ItemListForm
         Me.Close()
     End Sub
     Private Sub 添加_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddButton.Click
-        AppHost.主窗.账套属性窗口.Text = "账套添加"
-        AppHost.主窗.账套属性窗口.账套名称.Text = String.Empty
-        AppHost.主窗.账套属性窗口.小数点位数.Visible = False
-        AppHost.主窗.账套属性窗口.标签6.Visible = True
-        AppHost.主窗.账套属性窗口.期间开始.Visible = True
-        AppHost.主窗.账套属性窗口.标签7.Visible = True
-        AppHost.主窗.账套属性窗口.模板ID.Visible = True
-        AppHost.主窗.账套属性窗口.核算口径.Visible = True
-        AppHost.主窗.账套属性窗口.科目代码.Visible = True
-        AppHost.主窗.账套属性窗口.科目代码.Text = ""
+        My.Forms.账套属性窗口.Text = "账套添加"
+        My.Forms.账套属性窗口.账套名称.Text = String.Empty
+        My.Forms.账套属性窗口.小数点位数.Visible = False
+        My.Forms.账套属性窗口.标签6.Visible = True
+        My.Forms.账套属性窗口.期间开始.Visible = True
+        My.Forms.账套属性窗口.标签7.Visible = True
+        My.Forms.账套属性窗口.模板ID.Visible = True
+        My.Forms.账套属性窗口.核算口径.Visible = True
+        My.Forms.账套属性窗口.科目代码.Visible = True
+        My.Forms.账套属性窗口.科目代码.Text = ""
         ' The rows are cleared before being re-added so that opening the dialog again does not
         ' duplicate options 0 to 2.
-        AppHost.主窗.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Clear()
-        AppHost.主窗.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(0, "金额式")
-        AppHost.主窗.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(1, "数量金额式")
-        AppHost.主窗.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(2, "总账(不建议使用)")
-        If AppHost.主窗.账套属性窗口.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If AppHost.主窗.账套属性窗口.账套名称.Text.Length > 0 Then
+        My.Forms.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Clear()
+        My.Forms.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(0, "金额式")
+        My.Forms.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(1, "数量金额式")
+        My.Forms.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(2, "总账(不建议使用)")
+        If My.Forms.账套属性窗口.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If My.Forms.账套属性窗口.账套名称.Text.Length > 0 Then
                 Me.ItemsBindingSource.AddNew()
                 Dim Item As DataRowView = Me.ItemsBindingSource.Current
-                Item.Item("账套名称") = AppHost.主窗.账套属性窗口.账套名称.Text
-                Item.Item("工作目录") = AppHost.主窗.账套属性窗口.账套名称.Text
-                Item.Item("期间开始") = AppHost.主窗.账套属性窗口.期间开始.Value
-                Item.Item("模板ID") = AppHost.主窗.账套属性窗口.模板ID.SelectedValue
-                Item.Item("核算口径") = AppHost.主窗.账套属性窗口.科目代码.Text
+                Item.Item("账套名称") = My.Forms.账套属性窗口.账套名称.Text
+                Item.Item("工作目录") = My.Forms.账套属性窗口.账套名称.Text
+                Item.Item("期间开始") = My.Forms.账套属性窗口.期间开始.Value
+                Item.Item("模板ID") = My.Forms.账套属性窗口.模板ID.SelectedValue
+                Item.Item("核算口径") = My.Forms.账套属性窗口.科目代码.Text
                 ' AddNew has already put the new row in the list, so Count - 1 places it last;
                 ' with rows at 0 to 4, the new row gets 5.
                 Item.Item("账套顺序") = 往来单位窗口.Items.Count - 1
                 Me.ItemsBindingSource.EndEdit()
             End If
             ' When the name is empty, nothing is saved, but the dialog is still closed.
-            AppHost.主窗.账套属性窗口.Close()
+            My.Forms.账套属性窗口.Close()
         End If
     End Sub
     Private Sub 编辑_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditButton.Click
-        AppHost.主窗.账套属性窗口.Text = "账套编辑"
-        AppHost.主窗.账套属性窗口.小数点位数.Visible = False
-        AppHost.主窗.账套属性窗口.标签6.Visible = True
-        AppHost.主窗.账套属性窗口.期间开始.Visible = True
-        AppHost.主窗.账套属性窗口.标签7.Visible = True
-        AppHost.主窗.账套属性窗口.模板ID.Visible = True
+        My.Forms.账套属性窗口.Text = "账套编辑"
+        My.Forms.账套属性窗口.小数点位数.Visible = False
+        My.Forms.账套属性窗口.标签6.Visible = True
+        My.Forms.账套属性窗口.期间开始.Visible = True
+        My.Forms.账套属性窗口.标签7.Visible = True
+        My.Forms.账套属性窗口.模板ID.Visible = True
         Dim Item = CType(ItemsBindingSource.Current, DataRowView)
-        AppHost.主窗.账套属性窗口.核算口径.Visible = True
-        AppHost.主窗.账套属性窗口.科目代码.Visible = True
+        My.Forms.账套属性窗口.核算口径.Visible = True
+        My.Forms.账套属性窗口.科目代码.Visible = True
         ' Concatenating with an empty string turns a DBNull value into "".
-        AppHost.主窗.账套属性窗口.科目代码.Text = Item.Item("核算口径") & String.Empty
-        AppHost.主窗.账套属性窗口.账套名称.Text = Item.Item("账套名称")
-        AppHost.主窗.账套属性窗口.期间开始.Value = Item.Item("期间开始")
-        AppHost.主窗.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Clear()
-        AppHost.主窗.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(0, "金额式")
-        AppHost.主窗.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(1, "数量金额式")
-        AppHost.主窗.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(2, "总账(不建议使用)")
-        AppHost.主窗.账套属性窗口.模板ID.SelectedValue = Item.Item("模板ID")
-        If AppHost.主窗.账套属性窗口.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            If AppHost.主窗.账套属性窗口.账套名称.Text.Length > 0 Then
-                Item.Item("账套名称") = AppHost.主窗.账套属性窗口.账套名称.Text
-                Item.Item("工作目录") = AppHost.主窗.账套属性窗口.账套名称.Text
-                Item.Item("期间开始") = AppHost.主窗.账套属性窗口.期间开始.Value
-                Item.Item("模板ID") = AppHost.主窗.账套属性窗口.模板ID.SelectedValue
-                Item.Item("核算口径") = AppHost.主窗.账套属性窗口.科目代码.Text
+        My.Forms.账套属性窗口.科目代码.Text = Item.Item("核算口径") & String.Empty
+        My.Forms.账套属性窗口.账套名称.Text = Item.Item("账套名称")
+        My.Forms.账套属性窗口.期间开始.Value = Item.Item("期间开始")
+        My.Forms.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Clear()
+        My.Forms.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(0, "金额式")
+        My.Forms.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(1, "数量金额式")
+        My.Forms.账套属性窗口.好记账DataSet.Tables("期间设置表").Rows.Add(2, "总账(不建议使用)")
+        My.Forms.账套属性窗口.模板ID.SelectedValue = Item.Item("模板ID")
+        If My.Forms.账套属性窗口.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If My.Forms.账套属性窗口.账套名称.Text.Length > 0 Then
+                Item.Item("账套名称") = My.Forms.账套属性窗口.账套名称.Text
+                Item.Item("工作目录") = My.Forms.账套属性窗口.账套名称.Text
+                Item.Item("期间开始") = My.Forms.账套属性窗口.期间开始.Value
+                Item.Item("模板ID") = My.Forms.账套属性窗口.模板ID.SelectedValue
+                Item.Item("核算口径") = My.Forms.账套属性窗口.科目代码.Text
                 Me.ItemsBindingSource.EndEdit()
             End If
-            AppHost.主窗.账套属性窗口.Close()
+            My.Forms.账套属性窗口.Close()
         End If
     End Sub
     Private Sub 删除_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click

@@ -104,7 +104,7 @@ Public Class ItemReportForm
         ' NoteGridColumn binds to 己出, so this column has to exist before the view is bound.
         For Each row As DataRow In 現金銀行查詢r.Rows
 
-            row("己出") = LedgerReports.TranslateCode(CStr(row("單號")))
+            row("己出") = LedgerReports.ToSearchCode(CStr(row("單號")))
 
 
         Next
@@ -212,8 +212,8 @@ Public Class ItemReportForm
                     LedgerReports.OutputReport(RecordGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Export, pars, LedgerReports.ReportSource.Url, fss, True)
 
                 Case 4
-                    LedgerReports.ConfigureReportViewer(RecordGrid, ReportPreviewForm.ReportViewer1, "Reports/詳情查詢r.rdlc", bd, "DataTable1", pars, True, False, LedgerReports.ReportSource.Url, True)
-                    ReportPreviewForm.Show(Me)
+                    LedgerReports.ConfigureReportViewer(RecordGrid, My.Forms.ReportForm4.ReportViewer1, "Reports/詳情查詢r.rdlc", bd, "DataTable1", pars, True, False, LedgerReports.ReportSource.Url, True)
+                    My.Forms.ReportForm4.Show(Me)
             End Select
 
 
@@ -245,8 +245,8 @@ Public Class ItemReportForm
                     LedgerReports.OutputReport(DetailPanel.DataGrid, "Reports/詳情查詢r.rdlc", "DataTable1", bd, LedgerReports.ReportGroupKind.Export, pars, LedgerReports.ReportSource.Url, fss, False)
 
                 Case 4
-                    LedgerReports.ConfigureReportViewer(DetailPanel.DataGrid, ReportPreviewForm.ReportViewer1, "Reports/詳情查詢r.rdlc", bd, "DataTable1", pars, True, False, LedgerReports.ReportSource.Url, False)
-                    ReportPreviewForm.Show(Me)
+                    LedgerReports.ConfigureReportViewer(DetailPanel.DataGrid, My.Forms.ReportForm4.ReportViewer1, "Reports/詳情查詢r.rdlc", bd, "DataTable1", pars, True, False, LedgerReports.ReportSource.Url, False)
+                    My.Forms.ReportForm4.Show(Me)
             End Select
 
 
@@ -319,13 +319,13 @@ Public Class ItemReportForm
             ' just the items the list shows.
             Dim items As DataTable = itemView.ToTable()
             Dim records As Hashtable = LedgerReports.LoadPrinters()
-            ProgressForm.Show(Me)
+            My.Forms.ProgressForm.Show(Me)
             ' The ALL statement is built only for its columns. Its rows are cleared at once, and
             ' the table then collects every listed item's rows.
             Dim allRows As DataTable = LedgerReports.BuildStatement(records("ALL"), ReportYear, ReportMonth, WarehouseId, "ALL", False, False)
             allRows.Rows.Clear()
             ' With no listed items the loop never runs, and an empty report is still shown.
-            ProgressForm.ProgressBar1.Maximum = items.Rows.Count
+            My.Forms.ProgressForm.ProgressBar.Maximum = items.Rows.Count
             For Each row As DataRow In items.Rows
                 Dim part As DataTable = LedgerReports.BuildStatement(records(row("單號")), ReportYear, ReportMonth, WarehouseId, CStr(row("單號")), ShowAllRows, IsDetailed)
                 If part IsNot Nothing Then
@@ -333,7 +333,7 @@ Public Class ItemReportForm
                     ' same column order as the ALL table built above.
                     part.AsEnumerable().CopyToDataTable(allRows, LoadOption.PreserveChanges)
                 End If
-                ProgressForm.ProgressBar1.PerformStep()
+                My.Forms.ProgressForm.ProgressBar.PerformStep()
             Next
             Dim view As DataView = allRows.DefaultView
             view.RowFilter = String.Empty
@@ -345,9 +345,9 @@ Public Class ItemReportForm
             pars.Add(New ReportParameter("tim", (Now.Date & AppInfo.AppTitle), False))
             ' The dataset name must match the one in 總帳查詢.rdlc, which differs from the DataTable1
             ' used by the other reports.
-            LedgerReports.ConfigureReportViewer(DetailPanel.DataGrid, ReportPreviewForm.ReportViewer1, "Reports/總帳查詢.rdlc", bd, "DataSet1", pars, True, False, LedgerReports.ReportSource.Url, False)
-            ProgressForm.Close()
-            ReportPreviewForm.Show(Me)
+            LedgerReports.ConfigureReportViewer(DetailPanel.DataGrid, My.Forms.ReportForm4.ReportViewer1, "Reports/總帳查詢.rdlc", bd, "DataSet1", pars, True, False, LedgerReports.ReportSource.Url, False)
+            My.Forms.ProgressForm.Close()
+            My.Forms.ReportForm4.Show(Me)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         End Try
@@ -376,7 +376,7 @@ Public Class ItemReportForm
     End Sub
 
     Private Sub SettingsButton_Click(sender As Object, e As EventArgs) Handles SettingsButton.Click
-        EXCEL.ShowDialog()
+        My.Forms.ReportForm3.ShowDialog()
     End Sub
 
     Private Sub FilterTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchTextBox.TextChanged
@@ -386,7 +386,7 @@ Public Class ItemReportForm
                 ' first character searches 單號. Only filter syntax errors are caught.
                 CType(ItemBindings.DataSource, DataView).RowFilter = "單號  like '%" & Replace(sender.Text, "'", "''") & "%'"
             Else
-                Dim c = LedgerReports.TranslateCode(sender.單號)
+                Dim c = LedgerReports.ToSearchCode(sender.單號)
                 CType(ItemBindings.DataSource, DataView).RowFilter = "戶頭  like '%" & Replace(c, "'", "''") & "%'"
             End If
         Catch ex As EvaluateException

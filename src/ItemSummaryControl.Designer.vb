@@ -165,7 +165,7 @@ Partial Class ItemSummaryControl
         Me.DataGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGrid.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
         Me.DataGrid.EnableHeadersVisualStyles = False
-        Me.DataGrid.hji(False)
+        Me.DataGrid.SetEnterTabs(False)
         Me.DataGrid.Location = New System.Drawing.Point(0, 44)
         Me.DataGrid.Name = ResourceStrings.ect(2145910340)
         Me.DataGrid.ReadOnly = True
@@ -190,7 +190,7 @@ Partial Class ItemSummaryControl
         Me.SummaryGrid.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.SummaryGrid.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
         Me.SummaryGrid.EnableHeadersVisualStyles = False
-        Me.SummaryGrid.hji(False)
+        Me.SummaryGrid.SetEnterTabs(False)
         Me.SummaryGrid.Location = New System.Drawing.Point(0, 291)
         Me.SummaryGrid.Name = ResourceStrings.ect(2145907569)
         Me.SummaryGrid.ReadOnly = True

@@ -44,7 +44,7 @@ Partial Class ItemsForm
         Me.FourthSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.FilterLabel = New System.Windows.Forms.ToolStripLabel()
         Me.FilterTextBox = New System.Windows.Forms.ToolStripTextBox()
-        Me.ItemsDataGridView = New RecordGrid(Me.components)
+        Me.ItemsDataGridView = New LinedDataGridView()
         Me.NameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DescriptionColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.IdColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -62,7 +62,7 @@ Partial Class ItemsForm
         '
         'BindingSource
         '
-        Me.BindingSource.DataMember = "u科目"
+        Me.BindingSource.DataMember = "tblProject"
         Me.BindingSource.DataSource = Me.DataSet
         '
         'ItemTableAdapter
@@ -250,13 +250,13 @@ Partial Class ItemsForm
         Me.ItemsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ItemsDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NameColumn, Me.DescriptionColumn, Me.IdColumn})
         Me.ItemsDataGridView.DataSource = Me.BindingSource
-        Me.ItemsDataGridView.SetDisplayRowNumbers(False)
+        Me.ItemsDataGridView.SetColumnLinesEnabled(False)
         Me.ItemsDataGridView.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ItemsDataGridView.EnableHeadersVisualStyles = False
-        Me.ItemsDataGridView.SetHighlightCurrentRow(True)
+        Me.ItemsDataGridView.SetEnterTabsNext(True)
         Me.ItemsDataGridView.Location = New System.Drawing.Point(0, 25)
         Me.ItemsDataGridView.Name = "DataGridView1"
-        Me.ItemsDataGridView.SetRowHeaderNumbers(True)
+        Me.ItemsDataGridView.SetArrowKeyNavigation(True)
         Me.ItemsDataGridView.RowTemplate.Height = 23
         Me.ItemsDataGridView.Size = New System.Drawing.Size(566, 289)
         Me.ItemsDataGridView.TabIndex = 1
@@ -321,7 +321,7 @@ Partial Class ItemsForm
     Friend WithEvents MoveLastButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ThirdSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ItemsDataGridView As RecordGrid
+    Friend WithEvents ItemsDataGridView As LinedDataGridView
     Friend WithEvents NameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DescriptionColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents IdColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -33,9 +33,9 @@ Partial Class LauncherPanel
             ' The follow-up dialog opens only when this one returns OK; Cancel or closing the
             ' window skips it. The DialogResult is kept as an Integer and compared by its numeric
             ' value.
-            id = AppHost.kze.kzk.ShowDialog()
+            id = My.Forms.RecordEditorForm2.ShowDialog()
             If id = DialogResult.OK Then
-                AppHost.kze.lbd.ShowDialog()
+                My.Forms.ItemsForm.ShowDialog()
             End If
         Catch ex As Exception
         End Try
@@ -46,56 +46,56 @@ Partial Class LauncherPanel
     ''' </summary>
     Private Sub SecondButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondButton.Click
         Try
-            AppHost.kze.lbj.ShowDialog()
+            My.Forms.AccountManagerForm.ShowDialog()
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub ThirdButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdButton.Click
         Try
-            AppHost.kze.lbl.ShowDialog()
+            My.Forms.DataEntryForm.ShowDialog()
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub FourthButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourthButton.Click
         Try
-            AppHost.kze.lbg.ShowDialog()
+            My.Forms.DataSyncForm.ShowDialog()
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub BottomLeftButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BottomLeftButton.Click
         Try
-            AppHost.kze.lbi.ShowDialog()
+            My.Forms.ItemsForm.ShowDialog()
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub MiddleLeftButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MiddleLeftButton.Click
         Try
-            AppHost.kze.lbf.ShowDialog()
+            My.Forms.DataBrowserForm.ShowDialog()
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub MiddleButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MiddleButton.Click
         Try
-            AppHost.kze.lbk.ShowDialog()
+            My.Forms.EntryManagerForm.ShowDialog()
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub LastButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LastButton.Click
         Try
-            AppHost.kze.lbh.ShowDialog()
+            My.Forms.ReportFilterForm.ShowDialog()
         Catch ex As Exception
         End Try
     End Sub
 
     Private Sub MiddleRightButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MiddleRightButton.Click
         Try
-            AppHost.kze.lbc.ShowDialog()
+            My.Forms.ReportOptionsForm.ShowDialog()
         Catch ex As Exception
         End Try
     End Sub

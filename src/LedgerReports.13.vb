@@ -114,7 +114,7 @@ Partial Module LedgerReports
 
     End Sub
     Public Function BuildLagTable(ByVal reportYear As Integer, ByVal fromMonth As Integer, ByVal toMonth As Integer, ByVal includeAll As Boolean) As DataTable
-        Dim period As New AppInfo.PreviousPeriod(AppInfo.CurrentData.krw)
+        Dim period As New AppInfo.PreviousPeriod(AppInfo.CurrentData.StartYear)
         Dim blankTable As New DataTable
         Dim result As DataTable
 
@@ -211,8 +211,8 @@ Partial Module LedgerReports
         Dim decrease As Decimal
         Dim closingBalance As Decimal
 
-        If reportYear = AppInfo.CurrentData.krw Then
-            If AppInfo.CurrentData.krr = 1 Then
+        If reportYear = AppInfo.CurrentData.StartYear Then
+            If AppInfo.CurrentData.StartMonth = 1 Then
                 If allEntries Then
                     sql = ResourceStrings.ect(2145677186) & Convert.ToDateTime(reportYear & ResourceStrings.ect(2145676480)).Date & ResourceStrings.ect(2145676543) & reportDate & ResourceStrings.ect(2145676307) & accountCode & ResourceStrings.ect(2145676343) & reportYear - 1 & ResourceStrings.ect(2145673870)
 
@@ -221,9 +221,9 @@ Partial Module LedgerReports
                 End If
             Else
                 If allEntries Then
-                    sql = ResourceStrings.ect(2145673830) & Convert.ToDateTime(reportYear & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.krr & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145676543) & reportDate & ResourceStrings.ect(2145676307) & accountCode & ResourceStrings.ect(2145673451) & AppInfo.CurrentData.krr - 1 & ResourceStrings.ect(2145702836) & reportYear & ResourceStrings.ect(2145673870)
+                    sql = ResourceStrings.ect(2145673830) & Convert.ToDateTime(reportYear & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.StartMonth & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145676543) & reportDate & ResourceStrings.ect(2145676307) & accountCode & ResourceStrings.ect(2145673451) & AppInfo.CurrentData.StartMonth - 1 & ResourceStrings.ect(2145702836) & reportYear & ResourceStrings.ect(2145673870)
                 Else
-                    sql = ResourceStrings.ect(2145673830) & Convert.ToDateTime(reportYear & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.krr & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145676543) & reportDate & ResourceStrings.ect(2145673775) & (Not allEntries) & ResourceStrings.ect(2145673795) & accountCode & ResourceStrings.ect(2145673451) & AppInfo.CurrentData.krr - 1 & ResourceStrings.ect(2145702836) & reportYear & ResourceStrings.ect(2145673870)
+                    sql = ResourceStrings.ect(2145673830) & Convert.ToDateTime(reportYear & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.StartMonth & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145676543) & reportDate & ResourceStrings.ect(2145673775) & (Not allEntries) & ResourceStrings.ect(2145673795) & accountCode & ResourceStrings.ect(2145673451) & AppInfo.CurrentData.StartMonth - 1 & ResourceStrings.ect(2145702836) & reportYear & ResourceStrings.ect(2145673870)
                 End If
             End If
 

@@ -119,7 +119,7 @@ Partial Module LedgerReports
                     AddHandler miExportToText.Click, AddressOf viewer.ParentForm.Dispose
                     ' AddHandler runs on every call with customizeToolbar set, so handlers pile up
                     ' on the main menu item, one per call.
-                    AddHandler AppHost.Forms.MainForm.PrintToolStripMenuItem.Click, AddressOf printButton.PerformClick
+                    AddHandler My.Forms.MainForm7.打印PToolStripMenuItem.Click, AddressOf printButton.PerformClick
                 End If
 
             End If

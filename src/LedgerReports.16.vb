@@ -474,7 +474,7 @@ Partial Module LedgerReports
                 ' The viewer's own print button is invoked from the main form's print button. With
                 ' a parent form this handler is added again at 459, so after the RemoveHandler at
                 ' 462 one subscription stays. Without a parent form none stays.
-                AddHandler AppHost.Forms.MainForm.PrintButton.Click, Pprint_Click_Action
+                AddHandler My.Forms.MainForm7.打印PToolStripMenuItem.Click, Pprint_Click_Action
 
                 报表.Controls(0).Controls(0).Controls(2).Controls(1).Cursor = Cursors.Default
 
@@ -498,10 +498,10 @@ Partial Module LedgerReports
                     Dim formHandler As New ParentFormHandler
                     formHandler.Form = 报表.ParentForm
                     AddHandler newPrint.Click, New EventHandler(AddressOf formHandler.OnClick)
-                    AddHandler AppHost.Forms.MainForm.PrintButton.Click, Pprint_Click_Action
+                    AddHandler My.Forms.MainForm7.打印PToolStripMenuItem.Click, Pprint_Click_Action
                 End If
                 ''恢复PRINT
-                RemoveHandler AppHost.Forms.MainForm.PrintButton.Click, Pprint_Click_Action
+                RemoveHandler My.Forms.MainForm7.打印PToolStripMenuItem.Click, Pprint_Click_Action
             End If
 
         Catch ex As Exception

@@ -286,7 +286,7 @@ Partial Module LedgerReports
         Dim i As Integer, zs As Integer
 
         For i = 1 To 6
-            zs += AppInfo.CurrentData.GetCodeLayout().SegmentLength(i)
+            zs += AppInfo.CurrentData.SavedCounts.SegmentLength(i)
             If code.Length = zs Then Return i
         Next
 

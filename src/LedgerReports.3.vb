@@ -35,7 +35,7 @@ Partial Module LedgerReports
             Dim sumjine As Decimal = 0
             For j As Integer = 0 To rows.Count - 1
                 Dim r As DataRow = rows(j)
-                Dim c As AppInfo.AmountRecord = BuildAmountRecord(r, True, lh)
+                Dim c As AppInfo.AmountRecord = CheckRecord(r, True, lh)
                 sumjine += c.Opening
                 If Not String.IsNullOrEmpty(c.Comment) Then
                     If String.IsNullOrEmpty(s) Then

@@ -544,9 +544,9 @@ Partial Module LedgerReports
         Dim currDigitSizeInt As Integer = 0
 
         ' currDigitSizeInt is the total length of levels 1 to j.
-        For j As Integer = 1 To AppInfo.CurrentData.GetCodeStructure().LevelCount
+        For j As Integer = 1 To AppInfo.CurrentData.SavedCounts.Year
 
-            currDigitSizeInt += AppInfo.CurrentData.GetCodeStructure().LevelLength(j)
+            currDigitSizeInt += AppInfo.CurrentData.SavedCounts.SegmentLength(j)
 
             ' Equal means the code ends at level j. Greater means level j is an ancestor that must
             ' exist. Less means the length falls between two level boundaries.
@@ -589,11 +589,11 @@ Partial Module LedgerReports
                             ' The last LevelLength(j) characters are this level's own segment.
                             ' Convert.ToInt16 throws on non-digits or values above 32767, and the
                             ' Catch then returns Nothing.
-                            Dim m As String = reportURL.Substring(reportURL.Length - AppInfo.CurrentData.GetCodeStructure().LevelLength(j), AppInfo.CurrentData.GetCodeStructure().LevelLength(j))
+                            Dim m As String = reportURL.Substring(reportURL.Length - AppInfo.CurrentData.SavedCounts.SegmentLength(j), AppInfo.CurrentData.SavedCounts.SegmentLength(j))
 
                             ' A segment of all zeros, e.g. "00", disables the new code.
                             If Convert.ToInt16(m) = 0 Then
-                                _lm.Owner = (ResourceStrings.GetString(2145699547) & ResourceStrings.GetString(2145766832).PadLeft(AppInfo.CurrentData.GetCodeStructure().LevelLength(j), "0"c) & ResourceStrings.GetString(2145699528))
+                                _lm.Owner = (ResourceStrings.GetString(2145699547) & ResourceStrings.GetString(2145766832).PadLeft(AppInfo.CurrentData.SavedCounts.SegmentLength(j), "0"c) & ResourceStrings.GetString(2145699528))
                                 _lm.IsEnabled = False
                             End If
 
@@ -617,7 +617,7 @@ Partial Module LedgerReports
 
                             ' At the last level a code that is still longer exceeds the whole
                             ' structure. The loop then ends without returning here.
-                            If j = AppInfo.CurrentData.GetCodeStructure().LevelCount Then
+                            If j = AppInfo.CurrentData.SavedCounts.Year Then
 
                                 _lm.Owner = ResourceStrings.GetString(2145699527)
                                 _lm.IsEnabled = False

@@ -134,9 +134,9 @@ Partial Module LedgerReports
                     With 表
                         .bho = ddr_db(ResourceStrings.ect(2145699173))
                         .bhp = ddr_db(ResourceStrings.ect(2145704598))
-                        .bhq = ddr_db(ResourceStrings.ect(2145704579))
+                        .Category = ddr_db(ResourceStrings.ect(2145704579))
                         ' A null value in any of these three columns becomes 1, not 0.
-                        .bhr = IIf(IsDBNull(ddr_db(ResourceStrings.ect(2145704639))), 1, ddr_db(ResourceStrings.ect(2145704639)))
+                        .BaseAmount = IIf(IsDBNull(ddr_db(ResourceStrings.ect(2145704639))), 1, ddr_db(ResourceStrings.ect(2145704639)))
                         .bhs = IIf(IsDBNull(ddr_db(ResourceStrings.ect(2145704617))), 1, ddr_db(ResourceStrings.ect(2145704617)))
                         .bht = IIf(IsDBNull(ddr_db(ResourceStrings.ect(2145704664))), 1, ddr_db(ResourceStrings.ect(2145704664)))
                     End With
@@ -156,18 +156,18 @@ Partial Module LedgerReports
     ''' </summary>
     Function ReformatSegments(ByVal 单号码 As String, ByVal Ex总位数() As String) As String
         ' Ex位数 is the end position of the current segment, starting at the first segment's length.
-        Dim Ex位数 As Integer = AppInfo.CurrentData.krp().blo(1)
+        Dim Ex位数 As Integer = AppInfo.CurrentData.SavedCounts.SegmentLength(1)
         Dim Ex取位 As Integer = 1, 新单号码 As String = String.Empty
         Dim 临时截取 As String
         ' The loop stops once a segment would run past the end of the code or all blh segments are
         ' done. Each segment goes through Int16, so leading zeros are dropped, and a non-numeric
         ' segment or one above 32767 throws.
-        Do While Ex位数 <= 单号码.Length AndAlso Ex取位 <= AppInfo.CurrentData.krp().blh
-            临时截取 = System.Convert.ToInt16(单号码.Substring(Ex位数 - AppInfo.CurrentData.krp().blo(Ex取位), AppInfo.CurrentData.krp().blo(Ex取位))).ToString()
+        Do While Ex位数 <= 单号码.Length AndAlso Ex取位 <= AppInfo.CurrentData.SavedCounts.Year
+            临时截取 = System.Convert.ToInt16(单号码.Substring(Ex位数 - AppInfo.CurrentData.SavedCounts.SegmentLength(Ex取位), AppInfo.CurrentData.SavedCounts.SegmentLength(Ex取位))).ToString()
             新单号码 &= 临时截取.PadLeft(CInt(Ex总位数(Ex取位 - 1)), "0"c)
             Ex取位 += 1
             ' Advances the end position by the next segment's length.
-            Ex位数 = Ex位数 + AppInfo.CurrentData.krp().blo(Ex取位)
+            Ex位数 = Ex位数 + AppInfo.CurrentData.SavedCounts.SegmentLength(Ex取位)
         Loop
         ReformatSegments = 新单号码
     End Function

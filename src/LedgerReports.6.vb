@@ -7,7 +7,7 @@ Partial Module LedgerReports
             Dim ns As DataColumn
             Dim kmLvshu As StringJoiner.DataRecord
             kmLvshu = LoadPrinterRecord(bumen)
-            shunx2 = CInt(AppInfo.AppSettings.GetCurrent().CodeLevels()(AppInfo.AppSettings.GetCurrent().LevelByLength()(Len(bumen)) + 1))
+            shunx2 = CInt(AppInfo.CurrentData.SavedCounts.LengthOfLevel()(AppInfo.CurrentData.SavedCounts.LevelOfLength()(Len(bumen)) + 1))
             ' Single quotes in bumen are doubled for the SQL literal.
             s = ResourceStrings.GetString(2145704651) & Convert.ToDateTime(nian & "-" & yue & "-" & "1").Date & ResourceStrings.GetString(2145704535) & Replace(bumen, "'", "''") & ResourceStrings.GetString(2145704121) & shunx2 & ResourceStrings.GetString(2145704130)
             ns4 = QueryTable(s)

@@ -5,7 +5,7 @@ Partial Module LedgerReports
     Public Function BuildLedgerTable(ByVal am As Integer, ByVal nm As Integer, ByVal ncurrency As Integer, ByVal strAccTyp As String, ByVal Subtotal As Boolean, ByVal overview As Boolean) As DataTable
         Try
             Dim inpAcc As StringJoiner.DataRecord = LoadPrinterRecord(strAccTyp)
-            Dim nextLength As Integer = CInt(AppInfo.CurrentData.GetCodeFormat().LengthOfLevel()(AppInfo.CurrentData.GetCodeFormat().LevelOfLength()(Len(strAccTyp)) + 1))
+            Dim nextLength As Integer = CInt(AppInfo.CurrentData.SavedCounts.LengthOfLevel()(AppInfo.CurrentData.SavedCounts.LevelOfLength()(Len(strAccTyp)) + 1))
 
             Dim strSql As String
             strSql = ResourceStrings.GetString(2145704651) & Convert.ToDateTime(am & ResourceStrings.GetString(2145768153) & nm & ResourceStrings.GetString(2145704542)).Date & ResourceStrings.GetString(2145704535) & strAccTyp & ResourceStrings.GetString(2145704121) & nextLength & ResourceStrings.GetString(2145703411)
@@ -41,7 +41,7 @@ Partial Module LedgerReports
             End If
 
             Dim codeLength As Integer = strAccTyp.Length
-            Dim childLength As Integer = CInt(AppInfo.CurrentData.GetCodeFormat().LengthOfLevel()(AppInfo.CurrentData.GetCodeFormat().LevelOfLength()(codeLength) + 1))
+            Dim childLength As Integer = CInt(AppInfo.CurrentData.SavedCounts.LengthOfLevel()(AppInfo.CurrentData.SavedCounts.LevelOfLength()(codeLength) + 1))
 
             If Subtotal Then
                 If overview Then

@@ -12,7 +12,7 @@ Partial Module LedgerReports
             可可 = LoadPrinterRecord(个人)
             ' Looks up the level of 个人 from its code length, then takes the code length of the
             ' level one deeper.
-            Dim m As Integer = CInt(AppInfo.CurrentData.GetInstance().LengthByLevel()(AppInfo.CurrentData.GetInstance().LevelByLength()(Len(个人)) + 1))
+            Dim m As Integer = CInt(AppInfo.CurrentData.SavedCounts.LengthOfLevel()(AppInfo.CurrentData.SavedCounts.LevelOfLength()(Len(个人)) + 1))
             Dim Sql As String
             ' Single quotes are doubled so the value stays inside its quoted SQL literal.
             Sql = ResourceStrings.GetString(2145704651) & Convert.ToDateTime(年 & ResourceStrings.GetString(2145768153) & 月 & ResourceStrings.GetString(2145704542)).Date & ResourceStrings.GetString(2145691603) & Replace(个人, "'", "''") & ResourceStrings.GetString(2145704121) & _

@@ -172,10 +172,10 @@ Partial Module LedgerReports
                 ' te2 comes from krw/krr and te3 from krs/bph. Convert.ToDateTime parses with the
                 ' current culture, so the joined text must match the machine's date format or this
                 ' step throws.
-                Dim nowData As DateTime = Convert.ToDateTime(AppInfo.CurrentData.krw & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.krr & ResourceStrings.ect(2145768145))
+                Dim nowData As DateTime = Convert.ToDateTime(AppInfo.CurrentData.StartYear & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.StartMonth & ResourceStrings.ect(2145768145))
                 Dim te2 As Date = nowData.Date
 
-                nowData = Convert.ToDateTime(AppInfo.CurrentData.krs & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.bph & ResourceStrings.ect(2145768145))
+                nowData = Convert.ToDateTime(AppInfo.CurrentData.CurrentYear & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.CurrentMonth & ResourceStrings.ect(2145768145))
                 Dim te3 As Date = nowData.Date
 
                 ' AddMonths clamps to the end of the month. A krs/bph date of 31 Oct gives te3 =
@@ -406,7 +406,7 @@ Partial Module LedgerReports
                 AppInfo.CurrentData.Theme = CStr(row(ResourceStrings.ect(2145758719)))
                 AppInfo.CurrentData.Region = CStr(row(ResourceStrings.ect(2145758697)))
 
-                Dim maxDate As DateTime = Convert.ToDateTime(AppInfo.CurrentData.krw & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.krr & ResourceStrings.ect(2145768145))
+                Dim maxDate As DateTime = Convert.ToDateTime(AppInfo.CurrentData.StartYear & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.StartMonth & ResourceStrings.ect(2145768145))
                 Dim te2 As Date
                 Dim te3 As Date
                 te2 = maxDate.Date
@@ -434,7 +434,7 @@ Partial Module LedgerReports
                 AppInfo.CurrentData.Theme = CStr(row(ResourceStrings.ect(2145758719)))
                 AppInfo.CurrentData.Region = CStr(row(ResourceStrings.ect(2145758697)))
 
-                Dim maxDate As DateTime = Convert.ToDateTime(AppInfo.CurrentData.krw & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.krr & ResourceStrings.ect(2145768145))
+                Dim maxDate As DateTime = Convert.ToDateTime(AppInfo.CurrentData.StartYear & ResourceStrings.ect(2145768153) & AppInfo.CurrentData.StartMonth & ResourceStrings.ect(2145768145))
                 Dim te2 As Date
                 Dim te3 As Date
                 te2 = maxDate.Date
@@ -710,13 +710,13 @@ Partial Module LedgerReports
             ' therefore change whenever a new level is reached.
             With AppInfo.CurrentData
                 .Precision = e
-                .Language = HashUtilities.Md5Hex(AppInfo.CurrentData.krt & AppInfo.CurrentData.krw & AppInfo.CurrentData.krr & e & GetKeyPart(1))
+                .Language = HashUtilities.Md5Hex(AppInfo.CurrentData.CompanyName & AppInfo.CurrentData.StartYear & AppInfo.CurrentData.StartMonth & e & GetKeyPart(1))
             End With
 
 
             ' The final record stores the running assembly's revision number together with
             ' Language.
-            ExecuteNonQuery(ResourceStrings.ect(2145761802) & AppHost.kzc().Info.Version.Revision.ToString() & ResourceStrings.ect(2145761870) & AppInfo.CurrentData.Language & ResourceStrings.ect(2145768063))
+            ExecuteNonQuery(ResourceStrings.ect(2145761802) & My.Application.Info.Version.Revision.ToString() & ResourceStrings.ect(2145761870) & AppInfo.CurrentData.Language & ResourceStrings.ect(2145768063))
             ' Reports start and end levels, e.g. 30 and 42 for a database stored at level 30.
             MsgBox(ResourceStrings.ect(2145761901) & startLevel & ResourceStrings.ect(2145762192) & e, MsgBoxStyle.Information, AppInfo.AppTitle)
 

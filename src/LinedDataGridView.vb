@@ -30,7 +30,7 @@ Public NotInheritable Class LinedDataGridView
     Public Sub New()
         ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithAutoHeaderText
         AutoGenerateColumns = False
-        AddHandler RowPostPaint, AddressOf RowPainter.bgp
+        AddHandler RowPostPaint, AddressOf RowPainter.显示行序号
     End Sub
 
     Protected Overrides Function IsInputKey(ByVal e As System.Windows.Forms.Keys) As Boolean

@@ -51,7 +51,7 @@ Public NotInheritable Class MainForm2
         ' Placing the popup among the grid's controls lets RowPostPaint use row bounds directly as
         ' its location.
         Me.RecordGrid.Controls.Add(PopupPanel)
-        Call RowPainter.bgp(Me.RecordGrid)
+        Call RowPainter.显示行序号(Me.RecordGrid)
 
     End Sub
     ''' <summary>
@@ -545,8 +545,8 @@ Public NotInheritable Class MainForm2
         ' The progress form is shown only for more than 50 records. It is stepped only while
         ' visible and closed either way at the end.
         If bba.Count > 50 Then
-            My.Forms.lan.__n06315a56f40f2723bd7db3c3.Maximum = bba.Count
-            My.Forms.lan.Show(Me)
+            My.Forms.ProgressForm.ProgressBar.Maximum = bba.Count
+            My.Forms.ProgressForm.Show(Me)
         End If
         i = 1
         For Each abaa As DataGridViewRow In bba.Values
@@ -675,8 +675,8 @@ Public NotInheritable Class MainForm2
                 GE2yu = GE2yu - 1
             Loop
 
-            If My.Forms.lan.Visible Then
-                My.Forms.lan.__n06315a56f40f2723bd7db3c3.PerformStep()
+            If My.Forms.ProgressForm.Visible Then
+                My.Forms.ProgressForm.ProgressBar.PerformStep()
             End If
 
         Next
@@ -685,20 +685,20 @@ Public NotInheritable Class MainForm2
         myOleDbDataAdapter1.DeleteCommand = sqlTypegg.GetDeleteCommand()
         myOleDbDataAdapter1.InsertCommand = sqlTypegg.GetInsertCommand()
         myOleDbDataAdapter1.Update(daoqi)
-        My.Forms.lan.Close()
+        My.Forms.ProgressForm.Close()
 
     End Sub
 
     Private Sub ShowPrintReport(ByVal parameters() As Microsoft.Reporting.WinForms.ReportParameter)
         Dim tart As String = ResourceStrings.ect(2145650629)
-        Dim options As AppInfo.DisplayOptions = AppInfo.CurrentData.bor
-        options.ShowGrid = My.Forms.kzs.__n6882bbd28ca7896fb811306a.Checked
+        Dim options As AppInfo.DisplayOptions = AppInfo.CurrentData.Display
+        options.ShowGrid = My.Forms.ReportDialog.DefaultRadioButton.Checked
         ' The checkbox chooses between the embedded report and the report file named in the
         ' settings form.
-        If My.Forms.kzs.__n99b4dbdcfd620bac58d9f63f.Checked Then
-            LedgerReports.ShowReport(My.Forms.ReportForm4.ReportViewer, LedgerReports.ReportSource.Embedded, ResourceStrings.ect(2145649775), tart, ResourceStrings.ect(2145650048), parameters, ResourceStrings.ect(2145652420), True, False, options)
+        If My.Forms.ReportDialog.AlternateRadioButton.Checked Then
+            LedgerReports.ShowReport(My.Forms.ReportForm4.ReportViewer1, LedgerReports.ReportSource.Embedded, ResourceStrings.ect(2145649775), tart, ResourceStrings.ect(2145650048), parameters, ResourceStrings.ect(2145652420), True, False, options)
         Else
-            LedgerReports.ShowReport(My.Forms.ReportForm4.ReportViewer, LedgerReports.ReportSource.physical, My.Forms.kzs.__nc32ee855446ca14e570bbbd2.Text, tart, ResourceStrings.ect(2145650048), parameters, ResourceStrings.ect(2145652420), True, False, options)
+            LedgerReports.ShowReport(My.Forms.ReportForm4.ReportViewer1, LedgerReports.ReportSource.physical, My.Forms.ReportDialog.SourceComboBox.Text, tart, ResourceStrings.ect(2145650048), parameters, ResourceStrings.ect(2145652420), True, False, options)
         End If
     End Sub
 
@@ -715,18 +715,18 @@ Public NotInheritable Class MainForm2
         If RecordGrid.Rows.Count > 0 AndAlso count > 0 Then
             ' The dialog must return Yes, not OK. Its numeric value becomes ab in FillPrintTable,
             ' where 0 makes the integer division throw.
-            If My.Forms.kzs.ShowDialog() = DialogResult.Yes Then
-                FillPrintTable(selectedRows, Convert.ToInt32(My.Forms.kzs.__n48e964cebe61f7b529d22e6b.Value))
+            If My.Forms.ReportDialog.ShowDialog() = DialogResult.Yes Then
+                FillPrintTable(selectedRows, Convert.ToInt32(My.Forms.ReportDialog.EndDayUpDown.Value))
                 ' Declares four parameters, indices 0 to 3.
                 Dim parameters(3) As Microsoft.Reporting.WinForms.ReportParameter
-                parameters(0) = New Microsoft.Reporting.WinForms.ReportParameter(ResourceStrings.ect(2145665134), AppInfo.CurrentData.krt(), False)
-                parameters(1) = New Microsoft.Reporting.WinForms.ReportParameter(ResourceStrings.ect(2145650097), My.Forms.kzs.__n42a66557634fe10d94ac9bc9.Text, False)
-                parameters(2) = New Microsoft.Reporting.WinForms.ReportParameter(ResourceStrings.ect(2145650080), My.Forms.kzs.__n8952230e66782ba40ff0a17b.Text, False)
-                parameters(3) = New Microsoft.Reporting.WinForms.ReportParameter(ResourceStrings.ect(2145650129), My.Forms.kzs.__nf139b0940b67c141af1ebe46.Text, False)
+                parameters(0) = New Microsoft.Reporting.WinForms.ReportParameter(ResourceStrings.ect(2145665134), AppInfo.CurrentData.CompanyName, False)
+                parameters(1) = New Microsoft.Reporting.WinForms.ReportParameter(ResourceStrings.ect(2145650097), My.Forms.ReportDialog.YearUpDown.Text, False)
+                parameters(2) = New Microsoft.Reporting.WinForms.ReportParameter(ResourceStrings.ect(2145650080), My.Forms.ReportDialog.MonthUpDown.Text, False)
+                parameters(3) = New Microsoft.Reporting.WinForms.ReportParameter(ResourceStrings.ect(2145650129), My.Forms.ReportDialog.EndMonthUpDown.Text, False)
                 ShowPrintReport(parameters)
                 With My.Forms.ReportForm4
                     .WindowState = FormWindowState.Maximized
-                    .MdiParent = My.Forms.kzm
+                    .MdiParent = My.Forms.MainForm7
                     .Show()
                 End With
             End If
@@ -749,7 +749,7 @@ Public NotInheritable Class MainForm2
             _repaintPending = True
             RecordGrid.Rows(rowIndex).Selected = True
         End If
-        My.Forms.kzq.Show(Me)
+        My.Forms.ExportForm.Show(Me)
     End Sub
 
     Private Sub SelectAllButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SelectAllButton.Click
@@ -797,11 +797,11 @@ Public NotInheritable Class MainForm2
     End Sub
 
     Private Sub SettingsButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SettingsButton.Click
-        My.Forms.kzs.ShowDialog()
+        My.Forms.ReportDialog.ShowDialog()
     End Sub
 
     Private Sub EntryButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EntryButton.Click
-        Dim frm As New EntryForm
+        Dim frm As New DataEntryForm
         frm.Show(Me)
         NeedsRefresh = False
         AddHandler frm.FormClosed, Sub(aa As Object, bb As FormClosedEventArgs)
@@ -810,7 +810,7 @@ Public NotInheritable Class MainForm2
     End Sub
 
     Private Sub ListMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ListMenuItem.Click
-        Dim frm As New BackupDialog
+        Dim frm As New ReportExportForm
         frm.Show(Me)
         NeedsRefresh = False
         AddHandler frm.FormClosed, Sub(aa As Object, bb As FormClosedEventArgs)

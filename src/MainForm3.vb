@@ -128,7 +128,7 @@ Public NotInheritable Class MainForm3
 		dtld.Columns.Add(ResourceStrings.ect(2145865437), GetType(String))
 
 		For Each dr As DataRow In dtld.Rows
-			dr(ResourceStrings.ect(2145865437)) = LedgerReports.lgu(CStr(dr(ResourceStrings.ect(2145774702))))
+			dr(ResourceStrings.ect(2145865437)) = LedgerReports.ToSearchCode(CStr(dr(ResourceStrings.ect(2145774702))))
 		Next
 		' Filter and search handlers cast BindingSource.DataSource to DataView, so it must stay
 		' bound to a view.
@@ -214,7 +214,7 @@ Public NotInheritable Class MainForm3
 
 			Dim ps As New ReportParameterCollection
 			ps.Add(New ReportParameter(ResourceStrings.ect(2145666750), ResourceStrings.ect(2145865449), False))
-			ps.Add(New ReportParameter(ResourceStrings.ect(2145665134), ResourceStrings.ect(2145902165) & AppInfo.CurrentData.krt(), False))
+			ps.Add(New ReportParameter(ResourceStrings.ect(2145665134), ResourceStrings.ect(2145902165) & AppInfo.CurrentData.CompanyName, False))
 			ps.Add(New ReportParameter(ResourceStrings.ect(2145890026), TitleLabel.Text, False))
 			ps.Add(New ReportParameter(ResourceStrings.ect(2145889818), Now.Date & AppInfo.AppTitle, False))
 
@@ -228,8 +228,8 @@ Public NotInheritable Class MainForm3
 				Case 3
 					LedgerReports.OutputReport(ReportGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 2, ps, 2, "", False)
 				Case 4
-					LedgerReports.ConfigureReportViewer(ReportGrid, AppHost.kze().lax().__ne1f1162539d7e5bf763507b5(), ResourceStrings.ect(2145865234), bds, ResourceStrings.ect(2145885884), ps, True, False, 2, True)
-					AppHost.kze().lax().Show(Me)
+					LedgerReports.ConfigureReportViewer(ReportGrid, My.Forms.ReportForm4.ReportViewer1, ResourceStrings.ect(2145865234), bds, ResourceStrings.ect(2145885884), ps, True, False, 2, True)
+					My.Forms.ReportForm4.Show(Me)
 
 			End Select
 		Catch Exp As Exception
@@ -247,7 +247,7 @@ Public NotInheritable Class MainForm3
 
 			Dim ps As New ReportParameterCollection
 			ps.Add(New ReportParameter(ResourceStrings.ect(2145666750), ResourceStrings.ect(2145862182), False))
-			ps.Add(New ReportParameter(ResourceStrings.ect(2145665134), ResourceStrings.ect(2145902165) & AppInfo.CurrentData.krt(), False))
+			ps.Add(New ReportParameter(ResourceStrings.ect(2145665134), ResourceStrings.ect(2145902165) & AppInfo.CurrentData.CompanyName, False))
 			ps.Add(New ReportParameter(ResourceStrings.ect(2145890026), DetailView.TitleLabel.Text, False))
 			ps.Add(New ReportParameter(ResourceStrings.ect(2145889818), Now.Date & AppInfo.AppTitle, False))
 
@@ -261,8 +261,8 @@ Public NotInheritable Class MainForm3
 				Case 3
 					LedgerReports.OutputReport(DetailView.DataGrid, ResourceStrings.ect(2145865234), ResourceStrings.ect(2145885884), bds, 2, ps, 2, "", False)
 				Case 4
-					LedgerReports.ConfigureReportViewer(DetailView.DataGrid, AppHost.kze().lax().__ne1f1162539d7e5bf763507b5(), ResourceStrings.ect(2145865234), bds, ResourceStrings.ect(2145885884), ps, True, False, 2, False)
-					AppHost.kze().lax().Show(Me)
+					LedgerReports.ConfigureReportViewer(DetailView.DataGrid, My.Forms.ReportForm4.ReportViewer1, ResourceStrings.ect(2145865234), bds, ResourceStrings.ect(2145885884), ps, True, False, 2, False)
+					My.Forms.ReportForm4.Show(Me)
 
 
 			End Select
@@ -367,14 +367,14 @@ Public NotInheritable Class MainForm3
 			' loop.
 			Dim source As DataTable = view.ToTable()
 			Dim records As Hashtable = LedgerReports.LoadPrinters()
-			AppHost.kze().lan().Show(Me)
+			My.Forms.ProgressForm.Show(Me)
 			' A statement for a fixed key supplies the result's columns; its rows are then
 			' cleared.
 			Dim result As DataTable = LedgerReports.BuildStatement(CType(records(ResourceStrings.ect(2145882867)), StringJoiner.DataRecord), GetYear(), GetMonth(), GetPeriod(), ResourceStrings.ect(2145882867), False, False)
 			result.Rows.Clear()
 			' One PerformStep per source row, including rows whose table is Nothing, so the bar
 			' ends at its maximum.
-			AppHost.kze().lan().__n06315a56f40f2723bd7db3c3().Maximum = source.Rows.Count
+			My.Forms.ProgressForm.ProgressBar.Maximum = source.Rows.Count
 			Dim table As DataTable
 			For Each dr As DataRow In source.Rows
 				If GetIsPartialMatch() Then
@@ -392,20 +392,20 @@ Public NotInheritable Class MainForm3
 					' are merged instead of appended.
 					table.AsEnumerable().CopyToDataTable(result, LoadOption.PreserveChanges)
 				End If
-				AppHost.kze().lan().__n06315a56f40f2723bd7db3c3().PerformStep()
+				My.Forms.ProgressForm.ProgressBar.PerformStep()
 			Next
 			Dim bds As New System.Windows.Forms.BindingSource
 			bds.DataSource = result
 
 			Dim ps As New ReportParameterCollection
 			ps.Add(New ReportParameter(ResourceStrings.ect(2145666750), ResourceStrings.ect(2145862182), False))
-			ps.Add(New ReportParameter(ResourceStrings.ect(2145665134), ResourceStrings.ect(2145865696) & AppInfo.CurrentData.krt(), False))
+			ps.Add(New ReportParameter(ResourceStrings.ect(2145665134), ResourceStrings.ect(2145865696) & AppInfo.CurrentData.CompanyName, False))
 			ps.Add(New ReportParameter(ResourceStrings.ect(2145890026), CStr(GetYear()) & ResourceStrings.ect(2145773616) & CStr(GetMonth()) & ResourceStrings.ect(2145865489) & CStr(GetPeriod()) & ResourceStrings.ect(2145673195), False))
 			ps.Add(New ReportParameter(ResourceStrings.ect(2145889818), Now.Date & AppInfo.AppTitle, False))
-			LedgerReports.ConfigureReportViewer(DetailView.DataGrid, AppHost.kze().lax().__ne1f1162539d7e5bf763507b5(), ResourceStrings.ect(2145865484), bds, ResourceStrings.ect(2145865510), ps, True, False, 3, False)
+			LedgerReports.ConfigureReportViewer(DetailView.DataGrid, My.Forms.ReportForm4.ReportViewer1, ResourceStrings.ect(2145865484), bds, ResourceStrings.ect(2145865510), ps, True, False, 3, False)
 			' The progress form closes before the viewer is shown.
-			AppHost.kze().lan().Close()
-			AppHost.kze().lax().Show(Me)
+			My.Forms.ProgressForm.Close()
+			My.Forms.ReportForm4.Show(Me)
 		Catch Exp As Exception
 			MsgBox(Exp.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
 		End Try
@@ -443,7 +443,7 @@ Public NotInheritable Class MainForm3
 	End Sub
 
 	Private Sub MainSaveButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainSaveButton.Click
-		AppHost.kze().lau().ShowDialog()
+		My.Forms.DateRangeForm.ShowDialog()
 	End Sub
 
 	Private Sub SearchTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchTextBox.TextChanged
@@ -453,7 +453,7 @@ Public NotInheritable Class MainForm3
 			If Char.IsNumber(CChar(CallByName(sender, ResourceStrings.ect(2145666086), CallType.Get))) Then
 				CType(BindingSource.DataSource, DataView).RowFilter = CStr(ResourceStrings.ect(2145897501) & CallByName(sender, ResourceStrings.ect(2145666086), CallType.Get) & ResourceStrings.ect(2145897479))
 			Else
-				Dim pattern As String = LedgerReports.lgu(CStr(CallByName(sender, ResourceStrings.ect(2145698038), CallType.Get)))
+				Dim pattern As String = LedgerReports.ToSearchCode(CStr(CallByName(sender, ResourceStrings.ect(2145698038), CallType.Get)))
 				CType(BindingSource.DataSource, DataView).RowFilter = ResourceStrings.ect(2145897532) & pattern & ResourceStrings.ect(2145897479)
 			End If
 		Catch ex As EvaluateException

@@ -13,6 +13,27 @@ Public Class MainForm4
     End Sub
 #Region "全局变量"
     Private popupPanel As Panel
+    ' Sidebar tile captions: OnSidebarItemClick routes on them.
+    Private Const clientMenu As String = "功能菜单"
+    Private Const appKey As String = "garlatec"
+    Private Const btnHome As String = "账务处理"
+    Private Const btnHomeKey As String = "账务处理首页"
+    Private Const btnTest As String = "系统首页"
+    Private Const btnRptIn As String = "业务录入"
+    Private Const btnRealTime As String = "库存单据"
+    Private Const btnSetting As String = "统计分析"
+    Private Const saoPlugin As String = "插件："
+    ' Caption pieces: "garlatec - company - user (2020年3月)".
+    Private Const clientTitle As String = "garlatec - "
+    Private Const saoSeparator As String = " - "
+    Private Const clientTitleInfo As String = " ("
+    Private Const clientTitleInfoTail As String = "年"
+    Private Const clientEnd As String = "月)"
+    ' Period start as text: year & "-" & month & "-1".
+    Private Const appKeyBackStr As String = "-"
+    Private Const appKeyDateTail As String = "-1"
+    Private Const helpUrl As String = "http://localhost:8080/JHJ/Manual/MainForm/mainform.html"
+    Private Const borderTip As String = "用户信息"
 #End Region
 
 #Region "Load"
@@ -33,8 +54,8 @@ Public Class MainForm4
     End Sub
     Private Sub BuildPluginMenu()
         If plugins.Count > 0 Then
-            ' "Menu4" must exist in TopMenu. It stays hidden when no plugin loaded.
-            Dim m As ToolStripMenuItem = AppHost.Forms.ShellForm.TopMenu.Items("Menu4")
+            ' The main window's hidden data menu takes the plugins; it stays hidden when no plugin loaded.
+            Dim m As ToolStripMenuItem = My.Forms.MainForm7.数据ToolStripMenuItem
             m.Visible = True
             For Each i As IPlugin In plugins
                 Dim t As New ToolStripMenuItem(saoPlugin + i.Name)
@@ -71,7 +92,7 @@ Public Class MainForm4
 
         Dim m As New SidebarGroup(clientMenu, appKey)
         m.AddClickHandler(New SidebarGroup.ItemClickHandler(AddressOf OnSidebarItemClick))
-        Select Case AppInfo.AppSettings.IsNewUser
+        Select Case AppInfo.CurrentData.IsNewUser
             Case False
                 ' Image indexes follow the key order set in the designer: 0 saoLinks, 1 saoAdd, 2
                 ' saoInCome, 3 saoOutGo.
@@ -81,7 +102,7 @@ Public Class MainForm4
                 m.AddItem(t)
                 t = New ImageTile(btnSetting, Me.IconImages.Images(3), btnSetting)
                 m.AddItem(t)
-                LedgerReports.SetCaption(clientTitle & AppInfo.AppSettings.CompanyName & saoSeparator & AppInfo.AppSettings.UserName)
+                LedgerReports.SetCaption(clientTitle & AppInfo.CurrentData.CompanyName & saoSeparator & AppInfo.CurrentData.UserName)
             Case True
                 Dim t As New ImageTile(btnTest, Me.IconImages.Images(0), btnTest)
 
@@ -96,27 +117,27 @@ Public Class MainForm4
 
 
                 '此处提示用户续费
-                AppHost.Forms.ShellForm.RenewMenu.Visible = True
+                My.Forms.MainForm7.多角色ToolStripMenuItem.Visible = True
 
-                If Not AppInfo.AppSettings.License.IsActivated Then
+                If Not AppInfo.CurrentData.GetLicense().IsActivated Then
                     ' Days from the period start to ServiceDate. For example, 30 days apart gives
                     ' a = 30, so the dialog opens. A ServiceDate before the period start gives a
                     ' negative value, which also opens it. Convert.ToDateTime throws if the joined
                     ' text is not a date.
-                    Dim a As Integer = (AppInfo.AppSettings.ServiceDate - Convert.ToDateTime(AppInfo.AppSettings.PeriodYear & appKeyBackStr & AppInfo.AppSettings.PeriodMonth & appKeyDateTail)).Days
+                    Dim a As Integer = (AppInfo.CurrentData.ServiceDate - Convert.ToDateTime(AppInfo.CurrentData.CurrentYear & appKeyBackStr & AppInfo.CurrentData.CurrentMonth & appKeyDateTail)).Days
                     If a <= 50 Then
                         ' Choose the tab before showing, because the dialog opens on whatever tab
                         ' is selected.
-                        AppHost.Forms.RenewalForm.RenewalTabs.SelectedIndex = 2
+                        My.Forms.RenewalForm.RenewalTabs.SelectedIndex = 2
                         ' ShowDialog is modal, so the sidebar build waits here until the renewal
                         ' form closes.
-                        AppHost.Forms.RenewalForm.ShowDialog()
+                        My.Forms.RenewalForm.ShowDialog()
                     End If
                 End If
 
 
-                LedgerReports.SetCaption(clientTitle & AppInfo.AppSettings.CompanyName & saoSeparator & AppInfo.AppSettings.UserName _
-                      & clientTitleInfo & AppInfo.AppSettings.PeriodYear & clientTitleInfoTail & AppInfo.AppSettings.PeriodMonth & clientEnd)
+                LedgerReports.SetCaption(clientTitle & AppInfo.CurrentData.CompanyName & saoSeparator & AppInfo.CurrentData.UserName _
+                      & clientTitleInfo & AppInfo.CurrentData.CurrentYear & clientTitleInfoTail & AppInfo.CurrentData.CurrentMonth & clientEnd)
 
         End Select
 
@@ -127,7 +148,7 @@ Public Class MainForm4
 
 
     Private Sub MainForm4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-
+        LoadPlugins()
     End Sub
     Private Sub OnSidebarItemClick(ByVal sender As SidebarGroup, ByRef m As ImageTile)
         Dim c As Control
@@ -141,7 +162,7 @@ Public Class MainForm4
             Case btnRptIn
                 c = New LauncherPanel
             Case btnSetting
-                c = New StatsPage
+                c = New EmptyUserControl
             Case btnHome
                 c = New NavigationPanel
             Case Else

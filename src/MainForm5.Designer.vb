@@ -41,7 +41,7 @@ Partial Class MainForm5
         Me.MoveLastButton = New System.Windows.Forms.ToolStripButton
         Me.ThirdSeparator = New System.Windows.Forms.ToolStripSeparator
         Me.SaveItemButton = New System.Windows.Forms.ToolStripButton
-        Me.RecordGrid = New RecordGrid(Me.components)
+        Me.RecordGrid = New LinedDataGridView()
         Me.NameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.TitleColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.IdColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -230,13 +230,13 @@ Partial Class MainForm5
         Me.RecordGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.RecordGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NameColumn, Me.TitleColumn, Me.IdColumn})
         Me.RecordGrid.DataSource = Me.TableBindingSource
-        Me.RecordGrid.SetScrollByPixel(False)
+        Me.RecordGrid.SetColumnLinesEnabled(False)
         Me.RecordGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.RecordGrid.EnableHeadersVisualStyles = False
-        Me.RecordGrid.SetEnterEnabled(True)
+        Me.RecordGrid.SetEnterTabsNext(True)
         Me.RecordGrid.Location = New System.Drawing.Point(0, 25)
         Me.RecordGrid.Name = "RecordGrid"
-        Me.RecordGrid.SetReadOnly(True)
+        Me.RecordGrid.SetArrowKeyNavigation(True)
         Me.RecordGrid.RowTemplate.Height = 23
         Me.RecordGrid.Size = New System.Drawing.Size(342, 146)
         Me.RecordGrid.TabIndex = 1
@@ -300,7 +300,7 @@ Partial Class MainForm5
     Friend WithEvents MoveLastButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ThirdSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveItemButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents RecordGrid As RecordGrid
+    Friend WithEvents RecordGrid As LinedDataGridView
     Friend WithEvents NameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents TitleColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents IdColumn As System.Windows.Forms.DataGridViewTextBoxColumn

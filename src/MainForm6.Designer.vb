@@ -43,7 +43,7 @@ Partial Class MainForm6
         Me.SaveButton = New System.Windows.Forms.ToolStripButton()
         Me.FourthSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.HiddenLabel = New System.Windows.Forms.ToolStripLabel()
-        Me.RecordGrid = New Global.RecordGrid(Me.components)
+        Me.RecordGrid = New LinedDataGridView()
         Me.FirstColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.SecondColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ThirdColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -253,13 +253,13 @@ Partial Class MainForm6
         Me.RecordGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.RecordGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.FirstColumn, Me.SecondColumn, Me.ThirdColumn, Me.FourthColumn, Me.FifthColumn, Me.SixthColumn, Me.HiddenIdColumn, Me.HiddenKeyColumn, Me.LookupColumn})
         Me.RecordGrid.DataSource = Me.BindingSource
-        Me.RecordGrid.SetConfirmDelete(False)
+        Me.RecordGrid.SetColumnLinesEnabled(False)
         Me.RecordGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.RecordGrid.EnableHeadersVisualStyles = False
-        Me.RecordGrid.SetEnterMovesNext(True)
+        Me.RecordGrid.SetEnterTabsNext(True)
         Me.RecordGrid.Location = New System.Drawing.Point(0, 25)
         Me.RecordGrid.Name = "账套DataGridView"
-        Me.RecordGrid.SetShowRowNumbers(True)
+        Me.RecordGrid.SetArrowKeyNavigation(True)
         Me.RecordGrid.RowTemplate.Height = 23
         Me.RecordGrid.Size = New System.Drawing.Size(593, 282)
         Me.RecordGrid.TabIndex = 1
@@ -387,7 +387,7 @@ Partial Class MainForm6
     Friend WithEvents MoveLastButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ThirdSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents RecordGrid As Global.RecordGrid
+    Friend WithEvents RecordGrid As LinedDataGridView
     Friend WithEvents FourthSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents HiddenLabel As System.Windows.Forms.ToolStripLabel
     Friend WithEvents LookupBindingSource As System.Windows.Forms.BindingSource

@@ -37,7 +37,7 @@ Public NotInheritable Class MainForm6
             If 检测空值输入错误() = False Then
                 AdapterManager.UpdateAll(DataSet)
                 DataSet.AcceptChanges()
-                RowPainter.RateEntries = LedgerReports.LoadRateEntries()
+                RowPainter.Accounts = LedgerReports.LoadRateEntries()
                 MsgBox("这个帐套准备好了，你可以带走了.", MsgBoxStyle.Information, AppInfo.AppTitle)
             Else
                 MsgBox("有重复的账套编号或账套名称。", MsgBoxStyle.Information, AppInfo.AppTitle)
@@ -53,7 +53,7 @@ Public NotInheritable Class MainForm6
         ' names for 模板ID.
         Me.LookupAdapter.Fill26(Me.DataSet.GetTable11())
         Me.Adapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
-        Me.Adapter.FillAlternateAccounts(Me.DataSet.GetTable12())
+        Me.Adapter.FillAccounts(Me.DataSet.GetTable12())
     End Sub
 
     Private Sub BindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingSource.CurrentChanged

@@ -38,7 +38,7 @@ Public NotInheritable Class MainForm7
 
     Private Sub 主窗口_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.Control AndAlso e.KeyCode = Keys.R Then
-            My.Forms.MessageForm.ShowDialog()
+            My.Forms.SystemInfoForm.ShowDialog()
         End If
     End Sub
 
@@ -152,7 +152,10 @@ Public NotInheritable Class MainForm7
         Application.Exit()
     End Sub
     Private Sub 通知ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 帮助ToolStripMenuItem.Click
-        My.Forms.NoteForm.Show(Me)
+        With My.Forms.HelpBrowserForm
+            .ShowHtml(SettingsHelper.GetSettings().Notes)
+            .Show(Me)
+        End With
 
     End Sub
 
@@ -175,15 +178,15 @@ Public NotInheritable Class MainForm7
         Next
         数据ToolStripMenuItem.Visible = False
         保存ToolStripMenuItem.Visible = False
-        LedgerReports.ResetArrange(My.Forms.DocumentForm, Me, System.Windows.Forms.FormWindowState.Normal)
+        LedgerReports.ShowChildForm(My.Forms.DocumentForm, Me, System.Windows.Forms.FormWindowState.Normal)
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
-        My.Forms.DataDialogForm1.ShowDialog()
+        My.Forms.DataSyncForm.ShowDialog()
     End Sub
 
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
-        My.Forms.DataDialogForm2.ShowDialog()
+        My.Forms.YearMonthPickerForm.ShowDialog()
     End Sub
 
     Private Sub 保存ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 保存ToolStripMenuItem.Click
@@ -192,6 +195,14 @@ Public NotInheritable Class MainForm7
             .PathBox.Height = 51
             .Show(Me)
         End With
+    End Sub
+
+    Private Sub 新建帐套ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新建NToolStripMenuItem.Click
+        My.Forms.SetupWizardForm.ShowDialog(Me)
+    End Sub
+
+    Private Sub 打印ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印PToolStripMenuItem.Click
+        My.Forms.ReportOptionsForm2.ShowDialog(Me)
     End Sub
 
 #End Region
@@ -330,16 +341,16 @@ Public NotInheritable Class MainForm7
                 MsgBox("授权密匙已经过期，你无法重新设置授权期限和用户人数", MsgBoxStyle.Exclamation, AppInfo.AppTitle)
             Else
                 If My.Forms.SaveCopyForm.ShowDialog = DialogResult.OK Then
-                    LedgerReports.ExecuteNonQuery("重新注加密匙")
+                    LedgerReports.WriteLog("重新注加密匙")
                     AppInfo.CurrentData.CanUpgrade = False
                     Dim SerialNo As String = "授权卡号：" & CStr(AppInfo.CurrentData.EntNo) & Format(AppInfo.CurrentData.LimitationDate, "yyyy年MM月dd日") & "//"
-                    LedgerReports.ExecuteNonQuery(SerialNo)
+                    LedgerReports.WriteLog(SerialNo)
                     SerialNo = "授权期限：" & CStr(AppInfo.CurrentData.EntNo) & Format(AppInfo.CurrentData.LimitationDate, "yyyy年MM月dd日") & "//"
-                    LedgerReports.ExecuteNonQuery(SerialNo)
+                    LedgerReports.WriteLog(SerialNo)
                     My.Forms.LicenseInfoForm.RefreshInfo()
                     数据ToolStripMenuItem.Visible = False
                     LedgerReports.WriteLog("[" & AppInfo.CurrentData.AccountName & "][" & AppInfo.CurrentData.UserName & "] 授权卡号：" & CStr(AppInfo.CurrentData.EntNo) & " 期限：" & CStr(AppInfo.CurrentData.LimitationDate) & "]")
-                    LedgerReports.ExecuteNonQuery("授权卡号：" & CStr(AppInfo.CurrentData.EntNo) & " 期限：" & CStr(AppInfo.CurrentData.LimitationDate) & "。")
+                    LedgerReports.WriteLog("授权卡号：" & CStr(AppInfo.CurrentData.EntNo) & " 期限：" & CStr(AppInfo.CurrentData.LimitationDate) & "。")
                 End If
             End If
         End If

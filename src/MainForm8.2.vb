@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class MainForm8
     Inherits System.Windows.Forms.Form
 
-    Private _lookupPopup As New LookupPopupForm()
+    Private _lookupPopup As New RecordGridControl()
     Private _currentFilter As String = String.Empty
     Private _designWidth As Integer = 1001
     Private _collapsedWidth As Integer = 784

@@ -2,26 +2,26 @@ Partial Class MainForm8
   Inherits Form
 
   Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-    ' Every adapter gets the configured connection string before it fills. SummaryAdapter is set
-    ' and filled first.
-    SummaryAdapter.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    SummaryAdapter.Fill(ValidationHelperHolder.SummaryTable)
-    Navigator.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    ExportOptionsHolder.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    PrintSettingsHolder.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    ImportWorkerHolder.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    SettingsStoreHolder.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    ReportFilterHolder.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    StatusModelHolder.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    StatusModelHolder.Fill(ValidationHelperHolder.StatusTable)
-    ParameterSetHolder.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    ParameterSetHolder.Fill(ValidationHelperHolder.ParameterTable)
-    SortStateHolder.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    SortStateHolder.Fill(ValidationHelperHolder.SortTable)
-    FilterStateHolder.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    FilterStateHolder.Fill(ValidationHelperHolder.FilterTable)
-    SearchPanelStateHolder.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-    SearchPanelStateHolder.Fill(ValidationHelperHolder.SearchTable)
+    ' Every adapter gets the configured connection string before it fills. The currency table
+    ' (the currency box's list) is set and filled first.
+    ImportLoaderHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    ImportLoaderHolder.FillAccounts(ValidationHelperHolder.GetTable12())
+    Navigator.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    ExportOptionsHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    PrintSettingsHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    ImportWorkerHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    SettingsStoreHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    ReportFilterHolder.GetActiveConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    StatusModelHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    StatusModelHolder.Fill13(ValidationHelperHolder.GetTable14())
+    ParameterSetHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    ParameterSetHolder.Fill12(ValidationHelperHolder.GetTable09())
+    SortStateHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    SortStateHolder.FillTable(ValidationHelperHolder.GetTable13())
+    FilterStateHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    FilterStateHolder.Fill14(ValidationHelperHolder.GetTable21())
+    SearchPanelStateHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+    SearchPanelStateHolder.Fill(ValidationHelperHolder.GetTable10())
     ' The popup is added to Panel2, so its Location is in Panel2 coordinates.
     MainSplitContainer.Panel2.Controls.Add(_lookupPopup)
     _lookupPopup.Visible = False
@@ -31,7 +31,7 @@ Partial Class MainForm8
     RowPainter.LookupEntries = LedgerReports.LoadLookupEntries()
     RowPainter.NameEntries = LedgerReports.LoadNameEntries()
     RowPainter.UnitEntries = LedgerReports.LoadUnitEntries()
-    RowPainter.RateEntries = LedgerReports.LoadRateEntries()
+    RowPainter.Accounts = LedgerReports.LoadRateEntries()
     Me.MainSplitContainer.Panel1Collapsed = Not _isLoading
     Me.LeftSplitContainer.Panel2Collapsed = Not _isDirty
     Me.SearchLabel.Visible = _isSearching
@@ -46,34 +46,34 @@ Partial Class MainForm8
     TotalsGrid.DataMember = ResourceStrings.GetText(2145648719)
     ' Default values apply only to rows created after this point, including the new entry started
     ' below.
-    ValidationHelperHolder.HeaderTable.Columns(ResourceStrings.GetText(2145774130)).DefaultValue = Now.Date
-    ValidationHelperHolder.HeaderTable.Columns(ResourceStrings.GetText(2145774124)).DefaultValue = 6
-    ValidationHelperHolder.HeaderTable.Columns(ResourceStrings.GetText(2145661373)).DefaultValue = 0
-    ValidationHelperHolder.HeaderTable.Columns(ResourceStrings.GetText(2145661098)).DefaultValue = Now
-    ValidationHelperHolder.DetailTable.Columns(ResourceStrings.GetText(2145774174)).DefaultValue = ResourceStrings.GetText(2145774154)
-    ValidationHelperHolder.DetailTable.Columns(ResourceStrings.GetText(2145774144)).DefaultValue = 1
-    ValidationHelperHolder.DetailTable.Columns(ResourceStrings.GetText(2145774192)).DefaultValue = 0
-    ValidationHelperHolder.DetailTable.Columns(ResourceStrings.GetText(2145651908)).DefaultValue = 0
-    ValidationHelperHolder.EntryTable.Columns(ResourceStrings.GetText(2145774178)).DefaultValue = String.Empty
-    ValidationHelperHolder.EntryTable.Columns(ResourceStrings.GetText(2145774493)).DefaultValue = ResourceStrings.GetText(2145774154)
-    ValidationHelperHolder.EntryTable.Columns(ResourceStrings.GetText(2145774144)).DefaultValue = 1
-    ValidationHelperHolder.EntryTable.Columns(ResourceStrings.GetText(2145774192)).DefaultValue = 0
-    ValidationHelperHolder.EntryTable.Columns(ResourceStrings.GetText(2145774450)).DefaultValue = 0
-    ValidationHelperHolder.EntryTable.Columns(ResourceStrings.GetText(2145774441)).DefaultValue = 1
-    ValidationHelperHolder.EntryTable.Columns(ResourceStrings.GetText(2145908601)).DefaultValue = ResourceStrings.GetText(2145897250)
+    ValidationHelperHolder.GetTable26().Columns(ResourceStrings.GetText(2145774130)).DefaultValue = Now.Date
+    ValidationHelperHolder.GetTable26().Columns(ResourceStrings.GetText(2145774124)).DefaultValue = 6
+    ValidationHelperHolder.GetTable26().Columns(ResourceStrings.GetText(2145661373)).DefaultValue = 0
+    ValidationHelperHolder.GetTable26().Columns(ResourceStrings.GetText(2145661098)).DefaultValue = Now
+    ValidationHelperHolder.GetTable27().Columns(ResourceStrings.GetText(2145774174)).DefaultValue = ResourceStrings.GetText(2145774154)
+    ValidationHelperHolder.GetTable27().Columns(ResourceStrings.GetText(2145774144)).DefaultValue = 1
+    ValidationHelperHolder.GetTable27().Columns(ResourceStrings.GetText(2145774192)).DefaultValue = 0
+    ValidationHelperHolder.GetTable27().Columns(ResourceStrings.GetText(2145651908)).DefaultValue = 0
+    ValidationHelperHolder.GetTable28().Columns(ResourceStrings.GetText(2145774178)).DefaultValue = String.Empty
+    ValidationHelperHolder.GetTable28().Columns(ResourceStrings.GetText(2145774493)).DefaultValue = ResourceStrings.GetText(2145774154)
+    ValidationHelperHolder.GetTable28().Columns(ResourceStrings.GetText(2145774144)).DefaultValue = 1
+    ValidationHelperHolder.GetTable28().Columns(ResourceStrings.GetText(2145774192)).DefaultValue = 0
+    ValidationHelperHolder.GetTable28().Columns(ResourceStrings.GetText(2145774450)).DefaultValue = 0
+    ValidationHelperHolder.GetTable28().Columns(ResourceStrings.GetText(2145774441)).DefaultValue = 1
+    ValidationHelperHolder.GetTable28().Columns(ResourceStrings.GetText(2145908601)).DefaultValue = ResourceStrings.GetText(2145897250)
     ' AllocationTable takes the same defaults as EntryTable, and the two lists should change
     ' together.
-    ValidationHelperHolder.AllocationTable.Columns(ResourceStrings.GetText(2145774178)).DefaultValue = String.Empty
-    ValidationHelperHolder.AllocationTable.Columns(ResourceStrings.GetText(2145774493)).DefaultValue = ResourceStrings.GetText(2145774154)
-    ValidationHelperHolder.AllocationTable.Columns(ResourceStrings.GetText(2145774144)).DefaultValue = 1
-    ValidationHelperHolder.AllocationTable.Columns(ResourceStrings.GetText(2145774192)).DefaultValue = 0
-    ValidationHelperHolder.AllocationTable.Columns(ResourceStrings.GetText(2145774450)).DefaultValue = 0
-    ValidationHelperHolder.AllocationTable.Columns(ResourceStrings.GetText(2145774441)).DefaultValue = 1
-    ValidationHelperHolder.AllocationTable.Columns(ResourceStrings.GetText(2145908601)).DefaultValue = ResourceStrings.GetText(2145897250)
+    ValidationHelperHolder.GetTable38().Columns(ResourceStrings.GetText(2145774178)).DefaultValue = String.Empty
+    ValidationHelperHolder.GetTable38().Columns(ResourceStrings.GetText(2145774493)).DefaultValue = ResourceStrings.GetText(2145774154)
+    ValidationHelperHolder.GetTable38().Columns(ResourceStrings.GetText(2145774144)).DefaultValue = 1
+    ValidationHelperHolder.GetTable38().Columns(ResourceStrings.GetText(2145774192)).DefaultValue = 0
+    ValidationHelperHolder.GetTable38().Columns(ResourceStrings.GetText(2145774450)).DefaultValue = 0
+    ValidationHelperHolder.GetTable38().Columns(ResourceStrings.GetText(2145774441)).DefaultValue = 1
+    ValidationHelperHolder.GetTable38().Columns(ResourceStrings.GetText(2145908601)).DefaultValue = ResourceStrings.GetText(2145897250)
 
     ' Matching the background makes the totals row read as part of the entry grid.
     TotalsGrid.BackgroundColor = EntryGrid.BackgroundColor
-    AppInfo.CurrentData.GroupedSummary = LedgerReports.BuildGroupedSummary(AppInfo.CurrentData.GetContext().Binding)
+    AppInfo.CurrentData.GroupedSummary = LedgerReports.BuildGroupedSummary(Me.ItemsSource)
     BindComboItems(ComboColumn1, ResourceStrings.GetText(2145774730))
     BindComboItems(ComboColumn2, ResourceStrings.GetText(2145699173))
     BindComboItems(ComboColumn3, ResourceStrings.GetText(2145650218))
@@ -95,14 +95,14 @@ Partial Class MainForm8
         Dim parts As String() = Me._criteria.Split(New Char() {"="c})
         If parts.Length = 2 Then
           Dim filter As String = ResourceStrings.GetText(2145897307) & parts(1) & ResourceStrings.GetText(2145773768)
-          Me.ExportOptionsHolder.SelectCommand.CommandText = ResourceStrings.GetText(2145906429) & filter & ResourceStrings.GetText(2145906179)
-          Me.PrintSettingsHolder.SelectCommand.CommandText = ResourceStrings.GetText(2145906260) & filter & ResourceStrings.GetText(2145766860)
-          Me.ImportWorkerHolder.SelectCommand.CommandText = ResourceStrings.GetText(2145906644) & filter & ResourceStrings.GetText(2145766860)
-          Me.SettingsStoreHolder.SelectCommand.CommandText = ResourceStrings.GetText(2145906544) & filter & ResourceStrings.GetText(2145766860)
-          Me.ExportOptionsHolder.Fill(ValidationHelperHolder.HeaderTable)
-          Me.PrintSettingsHolder.Fill(ValidationHelperHolder.DetailTable)
-          Me.ImportWorkerHolder.Fill(ValidationHelperHolder.EntryTable)
-          Me.SettingsStoreHolder.Fill(ValidationHelperHolder.AllocationTable)
+          Me.ExportOptionsHolder.GetSelectCommand().CommandText = ResourceStrings.GetText(2145906429) & filter & ResourceStrings.GetText(2145906179)
+          Me.PrintSettingsHolder.GetSelectCommand().CommandText = ResourceStrings.GetText(2145906260) & filter & ResourceStrings.GetText(2145766860)
+          Me.ImportWorkerHolder.GetSelectCommand().CommandText = ResourceStrings.GetText(2145906644) & filter & ResourceStrings.GetText(2145766860)
+          Me.SettingsStoreHolder.GetSelectCommand().CommandText = ResourceStrings.GetText(2145906544) & filter & ResourceStrings.GetText(2145766860)
+          Me.ExportOptionsHolder.Fill29(ValidationHelperHolder.GetTable26())
+          Me.PrintSettingsHolder.Fill15(ValidationHelperHolder.GetTable27())
+          Me.ImportWorkerHolder.Fill18(ValidationHelperHolder.GetTable28())
+          Me.SettingsStoreHolder.FillTable(ValidationHelperHolder.GetTable38())
           ' Only the filtered record is loaded, so the search box is hidden.
           Me.SearchLabel.Visible = False
           Me.SearchTextBox.Visible = False
@@ -112,18 +112,18 @@ Partial Class MainForm8
           If parts(2).Length > 1 Then
             Dim keys As String() = _criteria.Split(New Char() {";"c})
             Dim headerSql As String = ResourceStrings.GetText(2145897301) & keys(1) & ResourceStrings.GetText(2145896660)
-            Me.ExportOptionsHolder.SelectCommand.CommandText = headerSql
-            Me.PrintSettingsHolder.SelectCommand.CommandText = ResourceStrings.GetText(2145896533) & keys(1) & ResourceStrings.GetText(2145896906)
-            Me.ImportWorkerHolder.SelectCommand.CommandText = ResourceStrings.GetText(2145896822) & keys(1) & ResourceStrings.GetText(2145898218)
-            Me.SettingsStoreHolder.SelectCommand.CommandText = ResourceStrings.GetText(2145898416) & keys(1) & ResourceStrings.GetText(2145898293)
+            Me.ExportOptionsHolder.GetSelectCommand().CommandText = headerSql
+            Me.PrintSettingsHolder.GetSelectCommand().CommandText = ResourceStrings.GetText(2145896533) & keys(1) & ResourceStrings.GetText(2145896906)
+            Me.ImportWorkerHolder.GetSelectCommand().CommandText = ResourceStrings.GetText(2145896822) & keys(1) & ResourceStrings.GetText(2145898218)
+            Me.SettingsStoreHolder.GetSelectCommand().CommandText = ResourceStrings.GetText(2145898416) & keys(1) & ResourceStrings.GetText(2145898293)
           End If
           ' The tables are filled whether or not the commands were replaced above, so an unchanged
           ' command keeps its previous text.
-          Me.ExportOptionsHolder.Fill(ValidationHelperHolder.HeaderTable)
-          Me.PrintSettingsHolder.Fill(ValidationHelperHolder.DetailTable)
-          Me.ImportWorkerHolder.Fill(ValidationHelperHolder.EntryTable)
-          Me.SettingsStoreHolder.Fill(ValidationHelperHolder.AllocationTable)
-          Me.Navigator.Fill(ValidationHelperHolder.NavigationTable)
+          Me.ExportOptionsHolder.Fill29(ValidationHelperHolder.GetTable26())
+          Me.PrintSettingsHolder.Fill15(ValidationHelperHolder.GetTable27())
+          Me.ImportWorkerHolder.Fill18(ValidationHelperHolder.GetTable28())
+          Me.SettingsStoreHolder.FillTable(ValidationHelperHolder.GetTable38())
+          Me.Navigator.Fill17(ValidationHelperHolder.GetTable40())
           ' This moves to the row whose column named parts(0) holds parts(1).
           Me.ItemsSource.Position = Me.ItemsSource.Find(parts(0), parts(1))
         End If
@@ -251,14 +251,14 @@ Partial Class MainForm8
       If Not EntryGrid.ReadOnly Then
         Select Case e.ColumnIndex
           Case 1
-            EntryGrid.显示下拉(True)
+            EntryGrid.SetDropDownShown(True)
             Dim cellRect = EntryGrid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, True)
             Dim cellPoint As Point = cellRect.Location
             Dim intx = cellPoint.X
             cellRect = EntryGrid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, True)
             cellPoint = cellRect.Location
             Dim inty = cellPoint.Y
-            _lookupPopup.LookupGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            _lookupPopup.RecordGrid.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             _lookupPopup.Width = 348
             Dim offset As Integer = 4
             Dim rowHeight As Integer = EntryGrid.Rows(e.RowIndex).Height
@@ -287,14 +287,14 @@ Partial Class MainForm8
             If flsfl.IsNew Then
               flsfl.EndEdit()
             End If
-            AddHandler AppHost.Current.MainForm.FormClosed, Sub(closedSender, closedArgs) LoadLookupTable()
-            AddHandler _lookupPopup.LookupGrid.MouseDoubleClick, AddressOf ApplyLookupSelection
-            AddHandler _lookupPopup.LookupGrid.KeyDown, AddressOf ApplyLookupOnEnter
+            AddHandler My.Forms.MainForm7.FormClosed, Sub(closedSender, closedArgs) LoadLookupTable()
+            AddHandler _lookupPopup.RecordGrid.MouseDoubleClick, AddressOf ApplyLookupSelection
+            AddHandler _lookupPopup.RecordGrid.KeyDown, AddressOf ApplyLookupOnEnter
           Case Else
-            EntryGrid.显示下拉(False)
+            EntryGrid.SetDropDownShown(False)
             _lookupPopup.Visible = False
             ' Leaving column 1 clears the filter, so the next opening shows every lookup row.
-            CType(_lookupPopup.LookupGrid.DataSource, DataView).RowFilter = String.Empty
+            _lookupPopup.ItemBindingSource.Filter = String.Empty
         End Select
       End If
       ' The edit mode is reset for every column, whether or not the popup opened.
@@ -319,7 +319,7 @@ Partial Class MainForm8
   ''' </summary>
   Private Sub ApplyLookupSelection(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
     Dim Dv As DataRowView = CType(ChildSource.Current, DataRowView)
-    Dv.Item(ResourceStrings.GetText(2145774178)) = _lookupPopup.LookupGrid.CurrentRow.Cells(0).Value
+    Dv.Item(ResourceStrings.GetText(2145774178)) = _lookupPopup.RecordGrid.CurrentRow.Cells(0).Value
     Dim int数量差e As Decimal
     If CategorySource.Current IsNot Nothing Then
       Dim View分录 As Data.DataRow = CType(ChildSource.Current, DataRowView).Row
@@ -329,8 +329,8 @@ Partial Class MainForm8
     Dv.EndEdit()
     ' DBNull counts as 0 on either side. For example, 10 and DBNull give 10, and 10 and 3 give 7.
     int数量差e = IIf(IsDBNull(Dv.Item(ResourceStrings.GetText(2145773722))), 0, Dv.Item(ResourceStrings.GetText(2145773722))) - IIf(IsDBNull(Dv.Item(ResourceStrings.GetText(2145773748))), 0, Dv.Item(ResourceStrings.GetText(2145773748)))
-    CType(EntryGrid.CurrentCell, EditableCell).IsLookupValue = True
-    CType(EntryGrid.CurrentCell, EditableCell).BalanceText = BuildBalanceText(Dv.Item(ResourceStrings.GetText(2145774178)), int数量差e)
+    CType(EntryGrid.CurrentCell, EditableCell).ShowHint = True
+    CType(EntryGrid.CurrentCell, EditableCell).HintText = BuildBalanceText(Dv.Item(ResourceStrings.GetText(2145774178)), int数量差e)
     _lookupPopup.Visible = False   '关闭
     EntryGrid.Focus()
   End Sub
@@ -339,7 +339,7 @@ Partial Class MainForm8
     ' KeyData includes modifiers, so only a plain Enter applies the selection.
     If e.KeyData = Keys.Enter Then
       Dim Dv As DataRowView = CType(ChildSource.Current, DataRowView)
-      Dv.Item(ResourceStrings.GetText(2145774178)) = _lookupPopup.LookupGrid.CurrentRow.Cells(0).Value
+      Dv.Item(ResourceStrings.GetText(2145774178)) = _lookupPopup.RecordGrid.CurrentRow.Cells(0).Value
 
       Dim int数量差e As Decimal
       If CategorySource.Current IsNot Nothing Then
@@ -348,8 +348,8 @@ Partial Class MainForm8
       End If
       Dv.EndEdit()
       int数量差e = IIf(IsDBNull(Dv.Item(ResourceStrings.GetText(2145773722))), 0, Dv.Item(ResourceStrings.GetText(2145773722))) - IIf(IsDBNull(Dv.Item(ResourceStrings.GetText(2145773748))), 0, Dv.Item(ResourceStrings.GetText(2145773748)))
-      CType(EntryGrid.CurrentCell, EditableCell).IsLookupValue = True
-      CType(EntryGrid.CurrentCell, EditableCell).BalanceText = BuildBalanceText(Dv.Item(ResourceStrings.GetText(2145774178)), int数量差e)
+      CType(EntryGrid.CurrentCell, EditableCell).ShowHint = True
+      CType(EntryGrid.CurrentCell, EditableCell).HintText = BuildBalanceText(Dv.Item(ResourceStrings.GetText(2145774178)), int数量差e)
       _lookupPopup.Visible = False   '关闭
       EntryGrid.Focus()
     End If
@@ -368,10 +368,10 @@ Partial Class MainForm8
       If EntryGrid.CurrentCell.ColumnIndex = 1 Then
         Dim rb As Boolean = Char.IsNumber(sender.text)
         If rb Then
-          CType(_lookupPopup.LookupGrid.DataSource, DataView).RowFilter = ResourceStrings.GetText(2145897501) & sender.text & ResourceStrings.GetText(2145897479)
+          _lookupPopup.ItemBindingSource.Filter = ResourceStrings.GetText(2145897501) & sender.text & ResourceStrings.GetText(2145897479)
         Else
-          Dim escapedText = LedgerReports.EscapeFilterText(sender.text)
-          CType(_lookupPopup.LookupGrid.DataSource, DataView).RowFilter = ResourceStrings.GetText(2145897532) & escapedText & ResourceStrings.GetText(2145897479)
+          Dim escapedText = LedgerReports.ToSearchCode(sender.text)
+          _lookupPopup.ItemBindingSource.Filter = ResourceStrings.GetText(2145897532) & escapedText & ResourceStrings.GetText(2145897479)
         End If
       End If
     Catch Ex As EvaluateException
@@ -381,13 +381,13 @@ Partial Class MainForm8
   Private Sub FocusLookupGrid(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
     ' F24 moves focus from the cell editor into the lookup list.
     If e.KeyCode = Keys.F24 Then
-      _lookupPopup.LookupGrid.Focus()
+      _lookupPopup.RecordGrid.Focus()
     End If
   End Sub
 
   Private Sub FocusLookupGridFromEditor(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
     If e.KeyCode = Keys.F24 Then
-      _lookupPopup.LookupGrid.Focus()
+      _lookupPopup.RecordGrid.Focus()
     End If
   End Sub
 

@@ -95,8 +95,8 @@ Partial Public NotInheritable Class MainForm8
                         ' This is the net amount: the first amount cell minus the second, with
                         ' DBNull counted as 0.
                         Dim totalMoney As Decimal = IIf(IsDBNull((selectRow.Cells(ResourceStrings.GetString(2145773722)).Value)), 0, selectRow.Cells(ResourceStrings.GetString(2145773722)).Value) - IIf(IsDBNull(selectRow.Cells(ResourceStrings.GetString(2145773748)).Value), 0, selectRow.Cells(ResourceStrings.GetString(2145773748)).Value)
-                        CType(selectRow.Cells(1), EditableCell).ShowEditor = True
-                        CType(selectRow.Cells(1), EditableCell).BalanceText = Me.BuildBalanceText(selectRow.Cells(1).Value, totalMoney)
+                        CType(selectRow.Cells(1), EditableCell).ShowHint = True
+                        CType(selectRow.Cells(1), EditableCell).HintText = Me.BuildBalanceText(selectRow.Cells(1).Value, totalMoney)
                     End If
 
 
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class MainForm8
 
 
                             Case Else
-                                Dim tempKemu As RowPainter.AccountInfo = RowPainter.AccountTable(YEFX)
+                                Dim tempKemu As RowPainter.AccountInfo = RowPainter.Accounts(YEFX)
                                 If tempKemu IsNot Nothing AndAlso tempKemu.Category = ResourceStrings.GetString(2145897735) Then
 
 
@@ -268,16 +268,16 @@ Partial Public NotInheritable Class MainForm8
                                         ItemSplitContainer.Panel1Collapsed = Not (km.IsReviewed Or km.IsDeleted Or km.IsApproved)
                                         If ItemSplitContainer.Panel1Collapsed = False Then
 
-                                            CategoryGrid.Columns(ResourceStrings.GetString(2145908307)).Visible = km.IsReviewed
-                                            CategoryGrid.Columns(ResourceStrings.GetString(2145908336)).Visible = km.IsDeleted
-                                            CategoryGrid.Columns(ResourceStrings.GetString(2145897791)).Visible = km.IsDeleted
-                                            CategoryGrid.Columns(ResourceStrings.GetString(2145908601)).Visible = km.IsDeleted
-                                            CategoryGrid.Columns(ResourceStrings.GetString(2145774441)).Visible = km.IsDeleted
-                                            CategoryGrid.Columns(ResourceStrings.GetString(2145908236)).Visible = km.IsApproved
+                                            DetailGrid.Columns(ResourceStrings.GetString(2145908307)).Visible = km.IsReviewed
+                                            DetailGrid.Columns(ResourceStrings.GetString(2145908336)).Visible = km.IsDeleted
+                                            DetailGrid.Columns(ResourceStrings.GetString(2145897791)).Visible = km.IsDeleted
+                                            DetailGrid.Columns(ResourceStrings.GetString(2145908601)).Visible = km.IsDeleted
+                                            DetailGrid.Columns(ResourceStrings.GetString(2145774441)).Visible = km.IsDeleted
+                                            DetailGrid.Columns(ResourceStrings.GetString(2145908236)).Visible = km.IsApproved
                                             ' This column starts hidden. It is shown below only
                                             ' for approved accounts with a negative net amount,
                                             ' where it takes the place of the IsApproved column.
-                                            CategoryGrid.Columns(ResourceStrings.GetString(2145897770)).Visible = False
+                                            DetailGrid.Columns(ResourceStrings.GetString(2145897770)).Visible = False
 
 
 
@@ -285,8 +285,8 @@ Partial Public NotInheritable Class MainForm8
 
 
                                             If km.IsApproved AndAlso jine < 0 Then
-                                                CategoryGrid.Columns(ResourceStrings.GetString(2145897770)).Visible = True
-                                                CategoryGrid.Columns(ResourceStrings.GetString(2145908236)).Visible = False
+                                                DetailGrid.Columns(ResourceStrings.GetString(2145897770)).Visible = True
+                                                DetailGrid.Columns(ResourceStrings.GetString(2145908236)).Visible = False
 
 
                                             End If
@@ -473,7 +473,7 @@ Partial Public NotInheritable Class MainForm8
             Try
 
                 Dim _DataRow As DataRow = CType(row.DataBoundItem, DataRowView).Row
-                row.ErrorText = LedgerReports.ValidateEntry(_DataRow, True, _cacheTable).Message
+                row.ErrorText = LedgerReports.CheckRecord(_DataRow, True, _cacheTable).Comment
 
             Catch ex As Exception
                 row.ErrorText = ex.Message
@@ -495,7 +495,7 @@ Partial Public NotInheritable Class MainForm8
         ' Both totals are reset to zero, which assumes TotalsGrid already has row 0.
         TotalsGrid.Rows(0).Cells(2).Value = 0
         TotalsGrid.Rows(0).Cells(3).Value = 0
-        EntryUserTextBox.Text = AppInfo.CurrentData.GetUserName()
+        EntryUserTextBox.Text = AppInfo.CurrentData.UserName
         ' The month is zero-padded, so month 3 becomes "03" and codes keep a fixed length.
         Dim code As String = RowPainter.NextNumber(ResourceStrings.GetString(2145774356), ResourceStrings.GetString(2145774290), ResourceStrings.GetString(2145774336) & CStr(DatePicker.Value.Year) & DatePicker.Value.Month.ToString().PadLeft(2, "0"c), ResourceStrings.GetString(2145774336) & CStr(DatePicker.Value.Year) & DatePicker.Value.Month.ToString().PadLeft(2, "0"c) & ResourceStrings.GetString(2145774392))
         CodeTextBox.Text = code

@@ -11,11 +11,11 @@ Partial Public NotInheritable Class MainForm8
             ' box differs, the number is rebuilt with that value padded to three digits. For
             ' example, a number ending "005" with 7 entered becomes one ending "007", and it is
             ' applied only if no record already uses it.
-            If (QuantityInput.Value <> Convert.ToInt16(订单号.Text.Substring(订单号.Text.Length - 3))) Then
-                Dim temp As String = 订单号.Text.Substring(0, 订单号.Text.Length - 3) + QuantityInput.Value.ToString().PadLeft(3, "0")
+            If (QuantityInput.Value <> Convert.ToInt16(CodeTextBox.Text.Substring(CodeTextBox.Text.Length - 3))) Then
+                Dim temp As String = CodeTextBox.Text.Substring(0, CodeTextBox.Text.Length - 3) + QuantityInput.Value.ToString().PadLeft(3, "0")
                 Dim ck As String = FindExistingNumber(temp)
                 If ck Is Nothing Then
-                    订单号.Text = temp
+                    CodeTextBox.Text = temp
                 Else
                     Throw New Exception("订单号已经存在")
                 End If
@@ -40,7 +40,7 @@ Partial Public NotInheritable Class MainForm8
             End If
             ' SaveRecord recomputes the closing date from the configured closing day before
             ' comparing. SaveAndVerify compares against whatever value is already stored.
-            AppInfo.CurrentData.ClosingDate = LedgerReports.GetLimitDate(AppInfo.CurrentData.Config.ClosingDay)
+            AppInfo.CurrentData.ClosingDate = LedgerReports.GetLimitDate(AppInfo.CurrentData.ClosingDay)
             If DatePicker.Value > AppInfo.CurrentData.ClosingDate Then
                 Throw New Exception("日期操作超出财务结算日期，请重新结算")
             End If
@@ -48,16 +48,16 @@ Partial Public NotInheritable Class MainForm8
             Dim hjj As Decimal = 0
             ' Rows.Count - 2 stops before the grid's trailing new-entry row, which has no bound
             ' DataRowView.
-            For di As Integer = 0 To gjsDataGridView附加.Rows.Count - 2
-                Dim gjsRo2 As DataGridViewRow = gjsDataGridView附加.Rows(di)
+            For di As Integer = 0 To EntryGrid.Rows.Count - 2
+                Dim gjsRo2 As DataGridViewRow = EntryGrid.Rows(di)
                 Dim dr As DataRow = DirectCast(gjsRo2.DataBoundItem, System.Data.DataRowView).Row
                 Dim cb As AppInfo.AmountRecord
-                cb = LedgerReports.检查某个项目uid(dr, True, _cacheTable)
+                cb = LedgerReports.CheckRecord(dr, True, _cacheTable)
                 Dim msg3 As String = cb.Comment
-                gjsDataGridView附加.Rows(di).ErrorText = msg3
+                EntryGrid.Rows(di).ErrorText = msg3
                 hjj += cb.Opening
-                If gjsDataGridView附加.Rows(di).ErrorText.ToString().Trim().Length <> 0 Then
-                    Throw New Exception("第" & (di + 1) & "行发生错误，过程未完成！请检查。错误描述：" + gjsDataGridView附加.Rows(di).ErrorText)
+                If EntryGrid.Rows(di).ErrorText.ToString().Trim().Length <> 0 Then
+                    Throw New Exception("第" & (di + 1) & "行发生错误，过程未完成！请检查。错误描述：" + EntryGrid.Rows(di).ErrorText)
                 End If
             Next
             ' The Opening values of all detail rows must add up to exactly zero.
@@ -66,7 +66,7 @@ Partial Public NotInheritable Class MainForm8
             End If
             ' When the new-entry row is shown, RowCount counts it, so this requires at least two
             ' filled detail rows.
-            If gjsDataGridView附加.RowCount < 3 Then
+            If EntryGrid.RowCount < 3 Then
                 Throw New Exception("请先添加明细再行审核")
             End If
             Dim mm As DataRowView = ItemsSource.Current
@@ -84,25 +84,25 @@ Partial Public NotInheritable Class MainForm8
             End If
             ' Every adapter holder gets the current connection string before the stored procedure
             ' writes through them.
-            Me.ExportOptionsHolder.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
-            Me.PrintSettingsHolder.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
-            Me.ImportWorkerHolder.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
-            Me.SettingsStoreHolder.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
-            Me.ReportFilterHolder.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
+            Me.ExportOptionsHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+            Me.PrintSettingsHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+            Me.ImportWorkerHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+            Me.SettingsStoreHolder.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+            Me.ReportFilterHolder.GetActiveConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Dim mv As DataRowView
             mv = ItemsSource.Current
             mv.Item("shy") = AppInfo.AppVersion
             mv.Item("dcsj") = Now
             mv.EndEdit()
-            Me.ReportFilterHolder.SP_tkTmnew(Me.ValidationHelperHolder)
+            Me.ReportFilterHolder.UpdateAll(Me.ValidationHelperHolder)
             ' Marks the dataset's rows unchanged after the write, so the same edits are not
             ' reported as pending again.
             Me.ValidationHelperHolder.AcceptChanges()
             ' New header rows default to the date just used.
-            Me.ValidationHelperHolder.js_zd.Columns.Item("rq").DefaultValue = DatePicker.Value
+            Me.ValidationHelperHolder.GetTable20().Columns.Item("rq").DefaultValue = DatePicker.Value
             StartNewEntry()
-            If AppHost.Instance.购进.Visible = True Then
-                AppHost.Instance.购进.RefreshPending = True
+            If My.Forms.MainForm2.Visible = True Then
+                My.Forms.MainForm2.NeedsRefresh = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class MainForm8
             ' that message text changes, the offer to open 出库单录入 stops appearing.
             If ex.Message = "日期操作超出财务结算日期，请重新结算" Then
                 If MsgBox("是否进入发货", MsgBoxStyle.Information + MsgBoxStyle.YesNo, AppInfo.AppTitle) = vbYes Then
-                    AppHost.Instance.出库单录入.ShowDialog()
+                    My.Forms.RecordEditorForm2.ShowDialog()
                 End If
             End If
         Finally
@@ -124,11 +124,11 @@ Partial Public NotInheritable Class MainForm8
         Try
             _isFiltered = True
 
-            If (QuantityInput.Value <> Convert.ToInt16(订单号.Text.Substring(订单号.Text.Length - 3))) Then
-                Dim temp As String = 订单号.Text.Substring(0, 订单号.Text.Length - 3) + QuantityInput.Value.ToString().PadLeft(3, "0")
+            If (QuantityInput.Value <> Convert.ToInt16(CodeTextBox.Text.Substring(CodeTextBox.Text.Length - 3))) Then
+                Dim temp As String = CodeTextBox.Text.Substring(0, CodeTextBox.Text.Length - 3) + QuantityInput.Value.ToString().PadLeft(3, "0")
                 Dim ck As String = FindExistingNumber(temp)
                 If ck Is Nothing Then
-                    订单号.Text = temp
+                    CodeTextBox.Text = temp
                 Else
                     Throw New Exception("订单号已经存在")
                 End If
@@ -150,26 +150,26 @@ Partial Public NotInheritable Class MainForm8
                 Throw New Exception("日期操作超出财务结算日期，请重新结算")
             End If
             Dim hjj As Decimal = 0
-            For di As Integer = 0 To gjsDataGridView附加.Rows.Count - 2
-                Dim gjsRo2 As DataGridViewRow = gjsDataGridView附加.Rows(di)
+            For di As Integer = 0 To EntryGrid.Rows.Count - 2
+                Dim gjsRo2 As DataGridViewRow = EntryGrid.Rows(di)
                 Dim dr As DataRow = DirectCast(gjsRo2.DataBoundItem, System.Data.DataRowView).Row
                 Dim cb As AppInfo.AmountRecord
-                cb = LedgerReports.检查某个项目uid(dr, True, _cacheTable)
+                cb = LedgerReports.CheckRecord(dr, True, _cacheTable)
                 Dim msg3 As String = cb.Comment
                 ' Unlike SaveRecord, this only overwrites ErrorText when there is a new message.
                 ' Error text left from an earlier check stays on the row and still stops the save.
                 If Not String.IsNullOrEmpty(msg3) Then
-                    gjsDataGridView附加.Rows(di).ErrorText = msg3
+                    EntryGrid.Rows(di).ErrorText = msg3
                 End If
                 hjj += cb.Opening
-                If gjsDataGridView附加.Rows(di).ErrorText.ToString().Trim().Length <> 0 Then
-                    Throw New Exception("第" & (di + 1) & "行发生错误，过程未完成！请检查。错误描述：" + gjsDataGridView附加.Rows(di).ErrorText)
+                If EntryGrid.Rows(di).ErrorText.ToString().Trim().Length <> 0 Then
+                    Throw New Exception("第" & (di + 1) & "行发生错误，过程未完成！请检查。错误描述：" + EntryGrid.Rows(di).ErrorText)
                 End If
             Next
             If hjj <> 0 Then
                 Throw New Exception("未找到库存数等于0的唯一码，请重新输入")
             End If
-            If gjsDataGridView附加.RowCount < 3 Then
+            If EntryGrid.RowCount < 3 Then
                 Throw New Exception("请先添加明细再行审核")
             End If
             Dim mm As DataRowView = ItemsSource.Current
@@ -198,17 +198,17 @@ Partial Public NotInheritable Class MainForm8
                 Exit Sub
             End If
 
-            Me.ReportFilterHolder.SP_tkTmnew(Me.ValidationHelperHolder)
+            Me.ReportFilterHolder.UpdateAll(Me.ValidationHelperHolder)
             Me.ValidationHelperHolder.AcceptChanges()
             MsgBox("保存成功", MsgBoxStyle.Information, AppInfo.AppTitle)
-            If AppHost.Instance.购进.Visible = True Then
-                AppHost.Instance.购进.RefreshPending = True
+            If My.Forms.MainForm2.Visible = True Then
+                My.Forms.MainForm2.NeedsRefresh = True
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
             If ex.Message = "日期操作超出财务结算日期，请重新结算" Then
                 If MsgBox("是否进入发货", MsgBoxStyle.Information + MsgBoxStyle.YesNo, AppInfo.AppTitle) = vbYes Then
-                    AppHost.Instance.出库单录入.ShowDialog()
+                    My.Forms.RecordEditorForm2.ShowDialog()
                 End If
             End If
         Finally
@@ -219,13 +219,13 @@ Partial Public NotInheritable Class MainForm8
     Private Sub RefreshRowState(ByVal sender As Object, ByVal e As System.EventArgs)
         Try
             Dim msg2 As String
-            For di As Integer = 0 To gjsDataGridView附加.Rows.Count - 2
-                Dim gjsRo2 As DataGridViewRow = gjsDataGridView附加.Rows(di)
+            For di As Integer = 0 To EntryGrid.Rows.Count - 2
+                Dim gjsRo2 As DataGridViewRow = EntryGrid.Rows(di)
                 Dim dr As DataRow = DirectCast(gjsRo2.DataBoundItem, System.Data.DataRowView).Row
                 Dim cb As AppInfo.AmountRecord
-                cb = LedgerReports.检查某个项目uid(dr, True, _cacheTable)
+                cb = LedgerReports.CheckRecord(dr, True, _cacheTable)
                 msg2 = cb.Comment
-                gjsDataGridView附加.Rows(di).ErrorText = msg2
+                EntryGrid.Rows(di).ErrorText = msg2
             Next
             Dim m As DataRowView = ItemsSource.Current
             Dim dck As Boolean, dc As Integer
@@ -236,23 +236,21 @@ Partial Public NotInheritable Class MainForm8
             RefreshButton.Enabled = Not dck
             RowMenu.Enabled = Not dck
             自动审核.Enabled = Not dck
-            hywhfpDataGridView.AddRowButton.Enabled = Not dck
-            dtojlsDataGridView.AddRowButton.Enabled = Not dck
-            osxxDataGridView.AddRowButton.Enabled = Not dck
-            gjsDataGridView附加.AllowUserToAddRows = Not dck
-            gjsDataGridView附加.ReadOnly = dck
-            dtojlsDataGridView.AllowUserToAddRows = Not dck
-            dtojlsDataGridView.ReadOnly = dck
-            osxxDataGridView.AllowUserToAddRows = Not dck
-            osxxDataGridView.ReadOnly = dck
-            hywhfpDataGridView.AllowUserToAddRows = Not dck
-            hywhfpDataGridView.ReadOnly = dck
+            AddButton.Enabled = Not dck
+            EntryGrid.AllowUserToAddRows = Not dck
+            EntryGrid.ReadOnly = dck
+            HistoryGrid.AllowUserToAddRows = Not dck
+            HistoryGrid.ReadOnly = dck
+            RecordGrid.AllowUserToAddRows = Not dck
+            RecordGrid.ReadOnly = dck
+            DetailGrid.AllowUserToAddRows = Not dck
+            DetailGrid.ReadOnly = dck
             TitleLabel.Visible = dck
             ToolsMenuItem.Enabled = Not dck
             QuantityInput.Enabled = Not dck
             ThresholdInput.Enabled = Not dck
             DatePicker.Enabled = Not dck
-            客户.Enabled = Not dck
+            CustomerTextBox.Enabled = Not dck
             RowMenu.Enabled = Not dck
             库房.Enabled = Not dck
             ' Only chr = 7 shows this caption. It also locks the quantity, threshold and date
@@ -280,20 +278,20 @@ Partial Public NotInheritable Class MainForm8
             Dim c As Integer = mv.Item("rq").ToString().Substring(5, 2)
             Dim d As Integer = mv.Item("rq").ToString().Substring(1, 4)
             If c <> DatePicker.Value.Month Or d <> DatePicker.Value.Year Then
-                订单号.Text = RowPainter.NextNumber("rq", ResourceStrings.GetString(2145774290), ResourceStrings.GetString(2145774336) & DatePicker.Value.Year & DatePicker.Value.Month.ToString().PadLeft(2, "0"), ResourceStrings.GetString(2145774336) & DatePicker.Value.Year & DatePicker.Value.Month.ToString().PadLeft(2, "0") & "00")
+                CodeTextBox.Text = RowPainter.NextNumber("rq", ResourceStrings.GetString(2145774290), ResourceStrings.GetString(2145774336) & DatePicker.Value.Year & DatePicker.Value.Month.ToString().PadLeft(2, "0"), ResourceStrings.GetString(2145774336) & DatePicker.Value.Year & DatePicker.Value.Month.ToString().PadLeft(2, "0") & "00")
             Else
-                订单号.Text = mv.Item("rq")
+                CodeTextBox.Text = mv.Item("rq")
             End If
         Catch
-            订单号.Text = RowPainter.NextNumber("rq", ResourceStrings.GetString(2145774290), ResourceStrings.GetString(2145774336) & DatePicker.Value.Year & DatePicker.Value.Month.ToString().PadLeft(2, "0"), ResourceStrings.GetString(2145774336) & DatePicker.Value.Year & DatePicker.Value.Month.ToString().PadLeft(2, "0") & "00")
+            CodeTextBox.Text = RowPainter.NextNumber("rq", ResourceStrings.GetString(2145774290), ResourceStrings.GetString(2145774336) & DatePicker.Value.Year & DatePicker.Value.Month.ToString().PadLeft(2, "0"), ResourceStrings.GetString(2145774336) & DatePicker.Value.Year & DatePicker.Value.Month.ToString().PadLeft(2, "0") & "00")
         End Try
     End Sub
 
     Private Sub SyncAmountFromNumber(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Only numbers longer than three characters carry a sequence suffix to copy into the
         ' quantity box.
-        If 订单号.Text.Length > 3 Then
-            QuantityInput.Value = Convert.ToInt16(订单号.Text.Substring(订单号.Text.Length - 3))
+        If CodeTextBox.Text.Length > 3 Then
+            QuantityInput.Value = Convert.ToInt16(CodeTextBox.Text.Substring(CodeTextBox.Text.Length - 3))
         End If
     End Sub
 
@@ -328,7 +326,7 @@ Partial Public NotInheritable Class MainForm8
         ' Cancelling during commit keeps the bad value in the editor and shows the exception text
         ' on the row instead of losing the edit.
         If e.Context = DataGridViewDataErrorContexts.Commit Then
-            gjsDataGridView附加.Rows(e.RowIndex).ErrorText = e.Exception.ToString()
+            EntryGrid.Rows(e.RowIndex).ErrorText = e.Exception.ToString()
             e.Cancel = True
         End If
     End Sub
@@ -338,7 +336,7 @@ Partial Public NotInheritable Class MainForm8
         ' takes its own index as its sequence value.
         If e.Row.Index > 0 Then
             With e.Row
-                .Cells(ResourceStrings.GetString(2145774390)).Value = gjsDataGridView附加.Rows(e.Row.Index - 1).Cells(0).Value
+                .Cells(ResourceStrings.GetString(2145774390)).Value = EntryGrid.Rows(e.Row.Index - 1).Cells(0).Value
                 .Cells(ResourceStrings.GetString(2145910558)).Value = e.Row.Index
             End With
         End If
@@ -350,50 +348,50 @@ Partial Public NotInheritable Class MainForm8
     Private Sub OnRowsRemoved(ByVal sender As Object, ByVal e As DataGridViewRowsRemovedEventArgs)
         ' The totals grid may have no row yet. Columns 2 and 3 are re-summed after rows are
         ' deleted.
-        If 合计DataGridView.Rows.Count > 0 Then
-            合计DataGridView.Rows(0).Cells(2).Value = LedgerReports.SumColumn(gjsDataGridView附加, 2)
-            合计DataGridView.Rows(0).Cells(3).Value = LedgerReports.SumColumn(gjsDataGridView附加, 3)
+        If TotalsGrid.Rows.Count > 0 Then
+            TotalsGrid.Rows(0).Cells(2).Value = LedgerReports.SumColumn(EntryGrid, 2)
+            TotalsGrid.Rows(0).Cells(3).Value = LedgerReports.SumColumn(EntryGrid, 3)
         End If
     End Sub
 
     Private Sub CopyRowsToChild(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim line As DataRowView
         ' More than one row means at least one real detail row besides the new-entry row.
-        If gjsDataGridView附加.RowCount > 1 Then
-            AppHost.Instance.TransferForm.Show(Me)
-            Dim sortText As String = AppHost.Instance.TransferForm.HeaderSource.Sort
+        If EntryGrid.RowCount > 1 Then
+            My.Forms.RecordsForm5.Show(Me)
+            Dim sortText As String = My.Forms.RecordsForm5.MasterBindingSource.Sort
             ' Sort is cleared while adding rows so a newly added row is not repositioned away from
             ' CurrencyManager.Current. It is restored at the end.
-            AppHost.Instance.TransferForm.HeaderSource.Sort = String.Empty
-            Dim current As DataRowView = AppHost.Instance.TransferForm.HeaderSource.Current
+            My.Forms.RecordsForm5.MasterBindingSource.Sort = String.Empty
+            Dim current As DataRowView = My.Forms.RecordsForm5.MasterBindingSource.Current
             Dim target As DataRowView
             ' A header that is still new is reused rather than adding a second unsaved one.
             If Not current.IsNew Then
-                AppHost.Instance.TransferForm.HeaderSource.AddNew()
+                My.Forms.RecordsForm5.MasterBindingSource.AddNew()
             End If
-            target = AppHost.Instance.TransferForm.HeaderSource.CurrencyManager.Current
-            target(ResourceStrings.GetString(2145661492)) = gjsDataGridView附加.Rows(0).Cells(ResourceStrings.GetString(2145774390)).Value
-            AppHost.Instance.TransferForm.HeaderSource.EndEdit()
-            For Each row As DataGridViewRow In gjsDataGridView附加.Rows
+            target = My.Forms.RecordsForm5.MasterBindingSource.CurrencyManager.Current
+            target(ResourceStrings.GetString(2145661492)) = EntryGrid.Rows(0).Cells(ResourceStrings.GetString(2145774390)).Value
+            My.Forms.RecordsForm5.MasterBindingSource.EndEdit()
+            For Each row As DataGridViewRow In EntryGrid.Rows
                 ' The new-entry placeholder row holds no data and is skipped.
                 If Not row.IsNewRow Then
-                    AppHost.Instance.TransferForm.LinesSource.AddNew()
-                    line = AppHost.Instance.TransferForm.LinesSource.CurrencyManager.Current
+                    My.Forms.RecordsForm5.DetailBindingSource.AddNew()
+                    line = My.Forms.RecordsForm5.DetailBindingSource.CurrencyManager.Current
                     line(ResourceStrings.GetString(2145773859)) = row.Cells(ResourceStrings.GetString(2145774390)).Value
                     line(ResourceStrings.GetString(2145772162)) = row.Cells(ResourceStrings.GetString(2145774178)).Value
                     line("hsjg") = row.Cells("hsjg").Value
                     line("hsje") = row.Cells("hsje").Value
-                    AppHost.Instance.TransferForm.LinesSource.EndEdit()
+                    My.Forms.RecordsForm5.DetailBindingSource.EndEdit()
                 End If
             Next
-            AppHost.Instance.TransferForm.HeaderSource.Sort = sortText
+            My.Forms.RecordsForm5.MasterBindingSource.Sort = sortText
         End If
     End Sub
 
     Private Sub ShowDetailsForm(ByVal sender As Object, ByVal e As System.EventArgs)
-        AppHost.Instance.TransferForm.Show(Me)
-        AppHost.Instance.TransferForm.SelectPanel.Visible = True
-        AddHandler AppHost.Instance.TransferForm.SelectGrid.DoubleClick, Sub(s As Object, args As EventArgs)
+        My.Forms.RecordsForm5.Show(Me)
+        My.Forms.RecordsForm5.MainSplitContainer.Panel1Collapsed = False
+        AddHandler My.Forms.RecordsForm5.MasterGridView.DoubleClick, Sub(s As Object, args As EventArgs)
                                                                             CommitRows()
                                                                         End Sub
     End Sub

@@ -5,14 +5,14 @@ Partial Public NotInheritable Class MainForm8
 
     Friend WithEvents ConfirmButton As ToolStripButton
     Friend WithEvents SubmitButton As ToolStripButton
-    Friend WithEvents EntryGrid As DataGridView
-    Friend WithEvents DetailGrid As DataGridView
-    Friend WithEvents HistoryGrid As DataGridView
+    Friend WithEvents EntryGrid As EntryGrid
+    Friend WithEvents DetailGrid As EntryGrid
+    Friend WithEvents HistoryGrid As EntryGrid
 
     Private Sub CommitRows()
-        If AppHost.Forms.SelectionForm.SelectionGrid.RowCount > 1 Then
+        If My.Forms.DataGridForm.GridView.RowCount > 1 Then
             ItemsSource.EndEdit()
-            For Each row As DataGridViewRow In AppHost.Forms.SelectionForm.SelectionGrid.Rows
+            For Each row As DataGridViewRow In My.Forms.DataGridForm.GridView.Rows
                 If Not row.IsNewRow Then
                     ChildSource.AddNew()
                     Dim entry As DataRowView = CType(ChildSource.CurrencyManager.Current, DataRowView)
@@ -28,7 +28,7 @@ Partial Public NotInheritable Class MainForm8
                 End If
             Next
         End If
-        AppHost.Forms.SelectionForm.Close()
+        My.Forms.DataGridForm.Close()
     End Sub
 
     Private Sub OnGridCellValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
@@ -95,7 +95,7 @@ Partial Public NotInheritable Class MainForm8
         For i As Integer = 0 To EntryGrid.Rows.Count - 2
             Dim row As DataGridViewRow = EntryGrid.Rows(i)
             Dim dataRow As DataRow = CType(row.DataBoundItem, DataRowView).Row
-            Dim message As String = LedgerReports.ValidateRow(dataRow, True, _cacheTable).ErrorMessage
+            Dim message As String = LedgerReports.CheckRecord(dataRow, True, _cacheTable).Comment
             EntryGrid.Rows(i).ErrorText = message
             If EntryGrid.Rows(i).ErrorText.ToString().Trim().Length <> 0 Then
                 Throw New Exception(ResourceStrings.GetText(2145761145) + CStr(i + 1) + ResourceStrings.GetText(2145895187))
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class MainForm8
         For i As Integer = 0 To EntryGrid.Rows.Count - 2
             Dim row As DataGridViewRow = EntryGrid.Rows(i)
             Dim dataRow As DataRow = CType(row.DataBoundItem, DataRowView).Row
-            Dim message As String = LedgerReports.ValidateRow(dataRow, True, _cacheTable).ErrorMessage
+            Dim message As String = LedgerReports.CheckRecord(dataRow, True, _cacheTable).Comment
             EntryGrid.Rows(i).ErrorText = message
             If EntryGrid.Rows(i).ErrorText.ToString().Trim().Length <> 0 Then
                 Throw New Exception(ResourceStrings.GetText(2145761145) + CStr(i + 1) + ResourceStrings.GetText(2145895187))
@@ -251,9 +251,9 @@ Partial Public NotInheritable Class MainForm8
                 Case RowAction.None
                     s = ResourceStrings.GetText(2145895226)
                 Case RowAction.All
-                    s = ResourceStrings.GetText(2145895269) + AppInfo.AppSettings.AccountCode + ResourceStrings.GetText(2145894469) + CStr(lyear.Year) + ResourceStrings.GetText(2145684823) + CStr(lyear.Month) + ResourceStrings.GetText(2145894807) + AppInfo.AppSettings.AccountCode + ResourceStrings.GetText(2145896083) + CStr(DatePicker.Value) + ResourceStrings.GetText(2145896106)
+                    s = ResourceStrings.GetText(2145895269) + AppInfo.CurrentData.Code + ResourceStrings.GetText(2145894469) + CStr(lyear.Year) + ResourceStrings.GetText(2145684823) + CStr(lyear.Month) + ResourceStrings.GetText(2145894807) + AppInfo.CurrentData.Code + ResourceStrings.GetText(2145896083) + CStr(DatePicker.Value) + ResourceStrings.GetText(2145896106)
                 Case RowAction.CashOnly
-                    s = ResourceStrings.GetText(2145895269) + AppInfo.AppSettings.AccountCode + ResourceStrings.GetText(2145894469) + CStr(lyear.Year) + ResourceStrings.GetText(2145684823) + CStr(lyear.Month) + ResourceStrings.GetText(2145894807) + AppInfo.AppSettings.AccountCode + ResourceStrings.GetText(2145896083) + CStr(DatePicker.Value) + ResourceStrings.GetText(2145896056)
+                    s = ResourceStrings.GetText(2145895269) + AppInfo.CurrentData.Code + ResourceStrings.GetText(2145894469) + CStr(lyear.Year) + ResourceStrings.GetText(2145684823) + CStr(lyear.Month) + ResourceStrings.GetText(2145894807) + AppInfo.CurrentData.Code + ResourceStrings.GetText(2145896083) + CStr(DatePicker.Value) + ResourceStrings.GetText(2145896056)
             End Select
             Dim curTb As DataTable = LedgerReports.QueryTable(s)
             HistorySource.DataSource = curTb

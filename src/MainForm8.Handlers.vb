@@ -4,7 +4,7 @@ Partial Public NotInheritable Class MainForm8
     Inherits Form
 
     ''' <summary>
-    ''' Any exception, such as AmountText not converting to Double, is swallowed and RateText keeps
+    ''' Any exception, such as AmountTextBox not converting to Double, is swallowed and RateTextBox keeps
     ''' its old text. The amount is read from the first column, or from the second when the first is
     ''' DBNull.
     ''' </summary>
@@ -17,16 +17,16 @@ Partial Public NotInheritable Class MainForm8
             ' rate of 1.
             If selected = String.Empty Then
             ElseIf selected = ResourceStrings.GetString(2145774154) Then
-                RateText.Text = CStr(1)
+                RateTextBox.Text = CStr(1)
             Else
                 Dim account As RowPainter.AccountInfo = CType(RowPainter.Accounts(CurrencyCombo.SelectedValue), RowPainter.AccountInfo)
                 ' The account kind decides which way the ratio runs. With amount 100 and
-                ' AmountText 50, one kind gives 2 and the other gives 0.5, rounded to four places
+                ' AmountTextBox 50, one kind gives 2 and the other gives 0.5, rounded to four places
                 ' by Math.Round's default to-even rule.
-                If account IsNot Nothing AndAlso account.Kind = ResourceStrings.GetString(2145897735) Then
-                    RateText.Text = CStr(Math.Round(Convert.ToDouble(amount) / CDbl(AmountText.Text), 4))
+                If account IsNot Nothing AndAlso account.Category = ResourceStrings.GetString(2145897735) Then
+                    RateTextBox.Text = CStr(Math.Round(Convert.ToDouble(amount) / CDbl(AmountTextBox.Text), 4))
                 Else
-                    RateText.Text = CStr(Math.Round(CDbl(AmountText.Text) / Convert.ToDouble(amount), 4))
+                    RateTextBox.Text = CStr(Math.Round(CDbl(AmountTextBox.Text) / Convert.ToDouble(amount), 4))
                 End If
             End If
         Catch ex As Exception
@@ -159,7 +159,7 @@ Partial Public NotInheritable Class MainForm8
     End Sub
 
     Private Sub ReloadAfterNaDialog()
-        FilterStateHolder.Fill(ValidationHelperHolder.FilterStateTable())
+        FilterStateHolder.Fill14(ValidationHelperHolder.GetTable21())
     End Sub
 
     Private Sub OpenAuDialog(ByVal sender As Object, ByVal e As EventArgs)
@@ -171,7 +171,7 @@ Partial Public NotInheritable Class MainForm8
     End Sub
 
     Private Sub ReloadAfterAuDialog()
-        SortStateHolder.Fill(ValidationHelperHolder.SortStateTable())
+        SortStateHolder.FillTable(ValidationHelperHolder.GetTable13())
     End Sub
 
     Private Sub OpenKfDialog(ByVal sender As Object, ByVal e As EventArgs)
@@ -183,7 +183,7 @@ Partial Public NotInheritable Class MainForm8
     End Sub
 
     Private Sub ReloadAfterKfDialog()
-        ParameterSetHolder.Fill(ValidationHelperHolder.ParameterSetTable())
+        ParameterSetHolder.Fill12(ValidationHelperHolder.GetTable09())
     End Sub
 
     Private Sub OpenDwDialog(ByVal sender As Object, ByVal e As EventArgs)
@@ -195,7 +195,7 @@ Partial Public NotInheritable Class MainForm8
     End Sub
 
     Private Sub ReloadAfterDwDialog()
-        StatusModelHolder.Fill(ValidationHelperHolder.StatusModelTable())
+        StatusModelHolder.Fill13(ValidationHelperHolder.GetTable14())
     End Sub
 
     Private Sub FilterByComboSelection(ByVal sender As Object, ByVal e As EventArgs)

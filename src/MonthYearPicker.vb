@@ -25,13 +25,13 @@ Public NotInheritable Class MonthYearPicker
         ' The label text is the mode switch. "月" means months 1–12; any other text means quarters
         ' 1–4. Year_ValueChanged tests the same text.
         Me.MonthLabel.Text = columnName
-        Me.YearPicker.Minimum = CDec(AppInfo.CurrentData.ActivedYear())
-        Me.YearPicker.Maximum = CDec(AppInfo.CurrentData.SystemYear())
+        Me.YearPicker.Minimum = CDec(AppInfo.CurrentData.StartYear)
+        Me.YearPicker.Maximum = CDec(AppInfo.CurrentData.CurrentYear)
         If columnName = "月" Then
             MonthPicker.Maximum = 12
             ' Within the active year, months before the active period cannot be chosen.
-            If AppInfo.CurrentData.SystemYear() = AppInfo.CurrentData.ActivedYear() Then
-                MonthPicker.Minimum = CDec(AppInfo.CurrentData.ActivedPeriod())
+            If AppInfo.CurrentData.CurrentYear = AppInfo.CurrentData.StartYear Then
+                MonthPicker.Minimum = CDec(AppInfo.CurrentData.StartMonth)
             Else
                 MonthPicker.Minimum = 1
             End If
@@ -88,15 +88,15 @@ Public NotInheritable Class MonthYearPicker
             MonthPicker.Maximum = 12
             ' Raising Minimum above the current value moves the value, which fires
             ' Month_ValueChanged, so DateChanged can be raised twice.
-            If YearPicker.Value = AppInfo.CurrentData.ActivedYear() Then
-                MonthPicker.Minimum = AppInfo.CurrentData.ActivedPeriod()
+            If YearPicker.Value = AppInfo.CurrentData.StartYear Then
+                MonthPicker.Minimum = AppInfo.CurrentData.StartMonth
             Else
                 MonthPicker.Minimum = 1
             End If
             MonthPicker.Maximum = 12
         Else
-            If YearPicker.Value = AppInfo.CurrentData.ActivedYear() Then
-                Dim DateFinis As DateTime = CDate(YearPicker.Value & ResourceStrings.GetString(2145768153) & AppInfo.CurrentData.ActivedPeriod() & ResourceStrings.GetString(2145704542))
+            If YearPicker.Value = AppInfo.CurrentData.StartYear Then
+                Dim DateFinis As DateTime = CDate(YearPicker.Value & ResourceStrings.GetString(2145768153) & AppInfo.CurrentData.StartMonth & ResourceStrings.GetString(2145704542))
                 MonthPicker.Minimum = QuarterHelper.GetQuarter(DateFinis)
             Else
                 MonthPicker.Minimum = 1

@@ -8,12 +8,12 @@ Public NotInheritable Class NavigationPanel
 
     Private Sub HelpLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles HelpLink.LinkClicked
         ' Show opens the form modeless, with this panel as its owner.
-        AppHost.Instance.InfoForm.Show(Me)
+        My.Forms.SystemInfoForm.Show(Me)
     End Sub
 
 
     Private Sub SettingsTile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsTile.Click
-        AppHost.Instance.CashierForm.ShowDialog()
+        My.Forms.ItemReportForm.ShowDialog()
     End Sub
 
     Private Sub ReportsTile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportsTile.Click
@@ -21,10 +21,10 @@ Public NotInheritable Class NavigationPanel
             MsgBox(ResourceStrings.GetString(19), MsgBoxStyle.Information, AppInfo.AppTitle)
             Return
         End If
-        If Not (AppInfo.CurrentData.TodayYear = AppInfo.CurrentData.LedgerYear) And Not (AppInfo.CurrentData.LedgerMonth = AppInfo.CurrentData.TodayMonth) Then
+        If Not (Today.Year = AppInfo.CurrentData.CurrentYear) And Not (AppInfo.CurrentData.CurrentMonth = Today.Month) Then
             MsgBox(ResourceStrings.GetString(65), MsgBoxStyle.Information, AppInfo.AppTitle)
         Else
-            AppHost.Instance.AccountSubjectsForm.ShowDialog()
+            My.Forms.RecordsForm2.ShowDialog()
         End If
     End Sub
 
@@ -41,30 +41,30 @@ Public NotInheritable Class NavigationPanel
             Return
         End If
 
-        LedgerReports.ExecuteNonQuery("千牛世界.wav")
+        LedgerReports.WriteLog("千牛世界.wav")
         ' The ledger is marked modified before copying begins.
         AppInfo.CurrentData.IsModified = True
 
         ' Both copy steps use the open ledger's year and month, so vouchers land in the period
         ' currently open, not today's period.
-        AccessDataImporter.AppendFilteredRecords(AppInfo.CurrentData.LedgerYear, CInt(AppInfo.CurrentData.LedgerMonth))
-        AccessDataImporter.CopyRecordsForPeriod(AppInfo.CurrentData.LedgerYear, CInt(AppInfo.CurrentData.LedgerMonth))
+        AccessDataImporter.AppendFilteredRecords(AppInfo.CurrentData.CurrentMonth, CInt(AppInfo.CurrentData.CurrentYear))
+        AccessDataImporter.CopyRecordsForPeriod(AppInfo.CurrentData.CurrentMonth, CInt(AppInfo.CurrentData.CurrentYear))
 
         ' Reload after both copies so the journal shows the imported records.
-        AppHost.Instance.JournalForm.ReloadData()
-        AppHost.Instance.MainForm.ImportStatusLabel.Visible = True
+        My.Forms.MainForm3.RefreshData()
+        My.Forms.MainForm7.连接ToolStripStatusLabel.Visible = True
 
     End Sub
 
 
 
     Private Sub ContactLink_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles ContactLink.LinkClicked
-        AppHost.Instance.SwitchLedgerForm.Show(Me)
+        My.Forms.ItemListForm.Show(Me)
     End Sub
 
 
     Private Sub ExportTile_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportTile.Click
-        AppHost.Instance.InfoForm.Show(Me)
+        My.Forms.SystemInfoForm.Show(Me)
     End Sub
 
 

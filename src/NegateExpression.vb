@@ -11,7 +11,7 @@ Friend NotInheritable Class NegateExpression
     ''' throws.
     ''' </summary>
     Public Overrides Function Evaluate() As Object
-        Select Case EvaluationState.Target
+        Select Case 上下文.Target
             Case BinaryOperator.Plus
                 Return CDbl(_value)
             Case BinaryOperator.Minus
@@ -26,6 +26,6 @@ Friend NotInheritable Class NegateExpression
         _value = _value.Simplify()
         ' After the operand is simplified, a constant operand folds this node into a constant.
         ' Otherwise the node is kept.
-        Return If(_value.EvaluationState.Descriptor = ExpressionKind.Constant, New Expression2(Evaluate()), Me)
+        Return If(_value.上下文.Descriptor = ExpressionKind.常量, New Expression2(Evaluate()), Me)
     End Function
 End Class

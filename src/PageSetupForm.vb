@@ -26,14 +26,14 @@ Public NotInheritable Class PageSetupForm
         Me.PaperSizeLabel.Text = "默认打印机(&R) " & pageSetupDialog.PrinterSettings.PrinterName
         ' This box-to-property pairing must match the one in OkButton_Click and
         ' ExportButton_Click, or values move between fields on each save.
-        Me.PaperHeightBox.Text = AppInfo.CurrentData.PrintSetup.ScaleX
-        Me.PaperWidthBox.Text = AppInfo.CurrentData.PrintSetup.ScaleY
-        Me.TopMarginBox.Text = AppInfo.CurrentData.PrintSetup.OffsetX
-        Me.BottomMarginBox.Text = AppInfo.CurrentData.PrintSetup.OffsetY
-        Me.RightMarginBox.Text = AppInfo.CurrentData.PrintSetup.Width
-        Me.LeftMarginBox.Text = AppInfo.CurrentData.PrintSetup.Height
-        Me.FooterMarginBox.Text = AppInfo.CurrentData.PrintSetup.Opacity
-        Me.HeaderMarginBox.Text = AppInfo.CurrentData.PrintSetup.Spacing
+        Me.PaperHeightBox.Text = AppInfo.CurrentData.Display.ScaleX
+        Me.PaperWidthBox.Text = AppInfo.CurrentData.Display.ScaleY
+        Me.TopMarginBox.Text = AppInfo.CurrentData.Display.OffsetX
+        Me.BottomMarginBox.Text = AppInfo.CurrentData.Display.OffsetY
+        Me.RightMarginBox.Text = AppInfo.CurrentData.Display.Width
+        Me.LeftMarginBox.Text = AppInfo.CurrentData.Display.Height
+        Me.FooterMarginBox.Text = AppInfo.CurrentData.Display.Opacity
+        Me.HeaderMarginBox.Text = AppInfo.CurrentData.Display.Spacing
     End Sub
 
     Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
@@ -43,7 +43,7 @@ Public NotInheritable Class PageSetupForm
     Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
         Try
             If Me.CustomMarginsRadio.Checked Then
-                With AppInfo.CurrentData.PrintSetup
+                With AppInfo.CurrentData.Display
                     .ScaleX = PaperHeightBox.Text
                     .ScaleY = PaperWidthBox.Text
                     .OffsetX = TopMarginBox.Text
@@ -56,9 +56,9 @@ Public NotInheritable Class PageSetupForm
                 End With
                 ' This runs after the With block, so the logged text shows the newly assigned
                 ' values.
-                LedgerReports.ExecuteNonQuery("页边距:{上:" & AppInfo.CurrentData.PrintSetup.ScaleX & ",下:" & AppInfo.CurrentData.PrintSetup.ScaleY & ",左:" & AppInfo.CurrentData.PrintSetup.OffsetX &
-                       ",右:" & AppInfo.CurrentData.PrintSetup.OffsetY & "},页脚:{左:" & AppInfo.CurrentData.PrintSetup.Width & ",右:" & AppInfo.CurrentData.PrintSetup.Height &
-                       ",上:" & AppInfo.CurrentData.PrintSetup.Opacity & ",下:" & AppInfo.CurrentData.PrintSetup.Spacing & "}")
+                LedgerReports.WriteLog("页边距:{上:" & AppInfo.CurrentData.Display.ScaleX & ",下:" & AppInfo.CurrentData.Display.ScaleY & ",左:" & AppInfo.CurrentData.Display.OffsetX &
+                       ",右:" & AppInfo.CurrentData.Display.OffsetY & "},页脚:{左:" & AppInfo.CurrentData.Display.Width & ",右:" & AppInfo.CurrentData.Display.Height &
+                       ",上:" & AppInfo.CurrentData.Display.Opacity & ",下:" & AppInfo.CurrentData.Display.Spacing & "}")
             Else
                 ' A blank or whitespace-only path is rejected before the existence check.
                 If Me.ImportPathBox.Text.Trim.Length = 0 Then Throw New Exception("您需要指定普通模式默认打印机文件的路径    。")
@@ -162,7 +162,7 @@ Public NotInheritable Class PageSetupForm
                 xmlDocument.Load(Assembly.GetExecutingAssembly().GetManifestResourceStream("PrinterConfig.xml"))
                 ' Export also writes the boxes into the live PrintSetup, with ShowLegend True and
                 ' Title empty, even if OK is never pressed.
-                With AppInfo.CurrentData.PrintSetup
+                With AppInfo.CurrentData.Display
                     .ScaleX = PaperHeightBox.Text
                     .ScaleY = PaperWidthBox.Text
                     .OffsetX = TopMarginBox.Text
@@ -174,7 +174,7 @@ Public NotInheritable Class PageSetupForm
                     .ShowLegend = True
                     .Title = String.Empty
                 End With
-                Dim resultDocument As XmlDocument = LedgerReports.UpdateReportSettings(xmlDocument, AppInfo.CurrentData.PrintSetup)
+                Dim resultDocument As XmlDocument = LedgerReports.UpdateReportSettings(xmlDocument, AppInfo.CurrentData.Display)
                 ' Reparsing through XElement re-indents the XML, and its ToString writes no XML
                 ' declaration.
                 Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(System.Xml.Linq.XElement.Parse(resultDocument.InnerXml).ToString())

@@ -115,7 +115,7 @@ Partial Class PeriodDeleteForm
         '
         'accountsTableAdapter
         '
-        Me.accountsTableAdapter.ClearBeforeFill = True
+        Me.accountsTableAdapter.SetClearBeforeFill(True)
         '
         'PeriodDeleteForm
         '

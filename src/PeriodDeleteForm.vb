@@ -55,7 +55,7 @@ Public NotInheritable Class PeriodDeleteForm
 
         ' Only rows dated on or before the closing date are removed. counter holds that delete
         ' count, not the number rebuilt.
-        SQL1 = "DELETE * FROM 金额表 where codedate <= " & AppInfo.CurrentData.GetClosingDate & " and period = " & monthPicker.Value & " and periodYear = " & yearPicker.Value
+        SQL1 = "DELETE * FROM 金额表 where codedate <= " & AppInfo.CurrentData.ClosingDate & " and period = " & monthPicker.Value & " and periodYear = " & yearPicker.Value
         counter = LedgerReports.ExecuteNonQuery(SQL1)
 
         '作右边的余额试算表。
@@ -73,13 +73,13 @@ Public NotInheritable Class PeriodDeleteForm
         Try
             Me.yearPicker.Maximum = AppInfo.BaseYear
             ' Math.Min keeps Minimum from rising above the Maximum just set.
-            Me.yearPicker.Minimum = Math.Min(AppInfo.CurrentData.GetDefaultYear, AppInfo.BaseYear)
+            Me.yearPicker.Minimum = Math.Min(AppInfo.CurrentData.StartYear, AppInfo.BaseYear)
             ' A default year outside Minimum..Maximum throws, which the Catch reports before
             ' closing the form.
-            Me.yearPicker.Value = AppInfo.CurrentData.GetDefaultYear
+            Me.yearPicker.Value = AppInfo.CurrentData.StartYear
 
-            Me.monthPicker.Minimum = AppInfo.CurrentData.GetMinimumPeriod
-            Me.monthPicker.Value = AppInfo.CurrentData.GetMinimumPeriod
+            Me.monthPicker.Minimum = AppInfo.CurrentData.StartMonth
+            Me.monthPicker.Value = AppInfo.CurrentData.StartMonth
 
         Catch ex As Exception
             MsgBox(ex.Message, vbInformation, AppInfo.AppTitle)
@@ -91,10 +91,10 @@ Public NotInheritable Class PeriodDeleteForm
     Private Sub yearPicker_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles yearPicker.ValueChanged
         ' Years after the default year open from month 1. Otherwise months start at the minimum
         ' period.
-        If Me.yearPicker.Value > AppInfo.CurrentData.GetDefaultYear Then
+        If Me.yearPicker.Value > AppInfo.CurrentData.StartYear Then
             Me.monthPicker.Minimum = 1
         Else
-            Me.monthPicker.Minimum = AppInfo.CurrentData.GetMinimumPeriod
+            Me.monthPicker.Minimum = AppInfo.CurrentData.StartMonth
         End If
     End Sub
 
@@ -155,10 +155,10 @@ Public NotInheritable Class PeriodDeleteForm
                 dt.Rows.Add(vf)
             Next
             ' Commands are borrowed from the table adapter after its connection string is set.
-            accountsTableAdapter.Connection.ConnectionString = SettingsHelper.GetSettings.accConnectionString
-            da.UpdateCommand = accountsTableAdapter.MainDataAdapter.UpdateCommand
-            da.InsertCommand = accountsTableAdapter.MainDataAdapter.InsertCommand
-            da.DeleteCommand = accountsTableAdapter.MainDataAdapter.DeleteCommand
+            accountsTableAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings.accConnectionString
+            da.UpdateCommand = accountsTableAdapter.EnsureAdapter().UpdateCommand
+            da.InsertCommand = accountsTableAdapter.EnsureAdapter().InsertCommand
+            da.DeleteCommand = accountsTableAdapter.EnsureAdapter().DeleteCommand
             ' Sends the deletes and the new rows in one Update call.
             da.Update(ds, "金额表")
         End Using

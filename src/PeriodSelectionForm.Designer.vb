@@ -83,7 +83,7 @@ Partial Class PeriodSelectionForm
         '
         'periodPicker
         '
-        Me.periodPicker.ClearBeforeFill = True
+        Me.periodPicker.SetClearBeforeFill(True)
         '
         'yearUpDown
         '

@@ -23,7 +23,7 @@ Public NotInheritable Class PluginScanner
         ' Any failure while loading or inspecting a file skips only that file.
         Try
             Dim fi As FileInfo = New FileInfo(filename)
-            filename = fi.Name.Replace(fi.Extension, String.Empty)
+            filename = IO.Path.GetFileNameWithoutExtension(fi.Name)
             ' Loads by assembly name rather than by path, so the runtime's usual probing decides
             ' which file is actually found.
             Dim ass As Assembly = AppDomain.CurrentDomain.Load(filename)

@@ -168,7 +168,7 @@ Public NotInheritable Class PostingComponent
             Me.MainBindingSource.AddNew()
             ' The period and year are joined with the separator and parsed by Convert.ToDateTime.
             ' Only the year and month of the result are used.
-            Dim 财政期间编号日期 As DateTime = Convert.ToDateTime(AppInfo.CurrentData.余额期间 & RowPainter.年月分隔符 & AppInfo.CurrentData.余额年度)
+            Dim 财政期间编号日期 As DateTime = Convert.ToDateTime(AppInfo.CurrentData.CurrentMonth & RowPainter.年月分隔符 & AppInfo.CurrentData.CurrentYear)
             Dim 天数 As Integer = DateTime.DaysInMonth(财政期间编号日期.Year, 财政期间编号日期.Month)
             ' The voucher date is the last day of that month, so period 2 of a leap year gives day
             ' 29.
@@ -178,20 +178,20 @@ Public NotInheritable Class PostingComponent
 
             Dim 当前行 As DataRowView
             当前行 = Me.MainBindingSource.Current
-            当前行.Item("期间") = AppInfo.CurrentData.余额期间
+            当前行.Item("期间") = AppInfo.CurrentData.CurrentMonth
             当前行.Item(4) = 7
             当前行.Item(1) = 原日期
             当前行.Item("记录方式") = 记录方式_.标准
             当前行.Item("借贷标志") = True
             当前行.Item("发生额") = True
-            当前行.Item("原制单人") = AppInfo.CurrentData.操作员
-            当前行.Item("审核人") = AppInfo.CurrentData.操作员
-            当前行.Item("制单人") = AppInfo.CurrentData.操作员
+            当前行.Item("原制单人") = AppInfo.CurrentData.UserName
+            当前行.Item("审核人") = AppInfo.CurrentData.UserName
+            当前行.Item("制单人") = AppInfo.CurrentData.UserName
             ' The number is kept in the field so that SaveAll can report it. The period is padded
             ' to two digits, so period 3 becomes "03".
-            Me.记账凭证号 = RowPainter.GetNextCode(ResourceStrings.GetString(2145774356), "凭证", _
-                ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.余额年度 & AppInfo.CurrentData.余额期间.ToString.PadLeft(2, "0"c), _
-                ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.余额年度 & AppInfo.CurrentData.余额期间.ToString.PadLeft(2, "0"c) & ResourceStrings.GetString(2145774392))
+            Me.记账凭证号 = RowPainter.NextNumber(ResourceStrings.GetString(2145774356), "凭证", _
+                ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.CurrentYear & AppInfo.CurrentData.CurrentMonth.ToString.PadLeft(2, "0"c), _
+                ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.CurrentYear & AppInfo.CurrentData.CurrentMonth.ToString.PadLeft(2, "0"c) & ResourceStrings.GetString(2145774392))
             当前行.Item(ResourceStrings.GetString(2145774356)) = 记账凭证号
 
             ' Committing the header row first lets the detail source, which is bound through the
@@ -207,7 +207,7 @@ Public NotInheritable Class PostingComponent
                     If akuerow.Item("明暗标志") = 0 Then
                         ' An account with 明暗标志 0 that is missing from 报表科目号_账户名称 adds no line.
                         If 报表科目号_账户名称(akuerow.Item("账户")) IsNot Nothing Then
-                            If akuerow.Item("账户") = AppInfo.CurrentData.本年利润 Then
+                            If akuerow.Item("账户") = AppInfo.CurrentData.Endpoint Then
                                 ' For the profit account the sign follows Remarks: "贷方" negates
                                 ' Total. Every other account carries ClosePrice - HighPrice, so
                                 ' ClosePrice 500 and HighPrice 200 gives 300.
@@ -314,7 +314,7 @@ Public NotInheritable Class PostingComponent
         Try
             Me.MainBindingSource.AddNew()
 
-            Dim 财政期间编号日期 As DateTime = Convert.ToDateTime(AppInfo.CurrentData.余额期间 & RowPainter.年月分隔符 & AppInfo.CurrentData.余额年度)
+            Dim 财政期间编号日期 As DateTime = Convert.ToDateTime(AppInfo.CurrentData.CurrentMonth & RowPainter.年月分隔符 & AppInfo.CurrentData.CurrentYear)
             Dim 天数 As Integer = DateTime.DaysInMonth(财政期间编号日期.Year, 财政期间编号日期.Month)
             Dim 日期 As New Date(财政期间编号日期.Year, 财政期间编号日期.Month, 天数)
 
@@ -322,18 +322,18 @@ Public NotInheritable Class PostingComponent
 
             Dim 当前行 As DataRowView
             当前行 = Me.MainBindingSource.Current
-            当前行.Item("期间") = AppInfo.CurrentData.余额期间
+            当前行.Item("期间") = AppInfo.CurrentData.CurrentMonth
             当前行.Item(4) = 7
             当前行.Item(1) = 原日期
             当前行.Item("记录方式") = 记录方式_.标准
             当前行.Item("借贷标志") = True
             当前行.Item("发生额") = True
-            当前行.Item("原制单人") = AppInfo.CurrentData.操作员
-            当前行.Item("审核人") = AppInfo.CurrentData.操作员
-            当前行.Item("制单人") = AppInfo.CurrentData.操作员
-            Me.记账凭证号 = RowPainter.GetNextCode(ResourceStrings.GetString(2145774356), "凭证", _
-                ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.余额年度 & AppInfo.CurrentData.余额期间.ToString.PadLeft(2, "0"c), _
-                ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.余额年度 & AppInfo.CurrentData.余额期间.ToString.PadLeft(2, "0"c) & ResourceStrings.GetString(2145774392))
+            当前行.Item("原制单人") = AppInfo.CurrentData.UserName
+            当前行.Item("审核人") = AppInfo.CurrentData.UserName
+            当前行.Item("制单人") = AppInfo.CurrentData.UserName
+            Me.记账凭证号 = RowPainter.NextNumber(ResourceStrings.GetString(2145774356), "凭证", _
+                ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.CurrentYear & AppInfo.CurrentData.CurrentMonth.ToString.PadLeft(2, "0"c), _
+                ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.CurrentYear & AppInfo.CurrentData.CurrentMonth.ToString.PadLeft(2, "0"c) & ResourceStrings.GetString(2145774392))
             当前行.Item(ResourceStrings.GetString(2145774356)) = 记账凭证号
 
             Me.MainBindingSource.EndEdit()
@@ -347,7 +347,7 @@ Public NotInheritable Class PostingComponent
                             ' 本月发生额 here only decides whether a line is added at all. The amounts
                             ' written to the line are worked out again in the branch after AddNew.
                             If akuerow.Item("借贷标志") = 摘要行_.左借右贷 Then
-                                If akuerow.Item("账户") = AppInfo.CurrentData.本年利润 Then
+                                If akuerow.Item("账户") = AppInfo.CurrentData.Endpoint Then
                                     If CType(报表科目号_账户名称(akuerow.Item("账户")), AppInfo.PriceRecord).Remarks = "贷方" Then
                                         本月发生额 = CType(报表科目号_账户名称(akuerow.Item("账户")), AppInfo.PriceRecord).Total
                                     Else
@@ -357,7 +357,7 @@ Public NotInheritable Class PostingComponent
                                     本月发生额 = CType(报表科目号_账户名称(akuerow.Item("账户")), AppInfo.PriceRecord).HighPrice - CType(报表科目号_账户名称(akuerow.Item("账户")), AppInfo.PriceRecord).ClosePrice
                                 End If
                             Else
-                                If akuerow.Item("账户") = AppInfo.CurrentData.本年利润 Then
+                                If akuerow.Item("账户") = AppInfo.CurrentData.Endpoint Then
                                     If CType(报表科目号_账户名称(akuerow.Item("账户")), AppInfo.PriceRecord).Remarks = 摘要行_.左借右贷 Then
                                         本月发生额 = CType(报表科目号_账户名称(akuerow.Item("账户")), AppInfo.PriceRecord).Total
                                     Else
@@ -375,7 +375,7 @@ Public NotInheritable Class PostingComponent
                                 子行.Item("账户") = akuerow.Item("账户") '暂时假定没有数量，没有外币
 
                                 If akuerow.Item("借贷标志") = 摘要行_.左借右贷 Then
-                                    If akuerow.Item("账户") = AppInfo.CurrentData.本年利润 Then
+                                    If akuerow.Item("账户") = AppInfo.CurrentData.Endpoint Then
                                         ' The new line's amount columns may still be DBNull, so
                                         ' IIf treats them as 0 before the Total is added or
                                         ' subtracted.
@@ -402,7 +402,7 @@ Public NotInheritable Class PostingComponent
                                         本月利润 += 借方差额
                                     End If
                                 Else
-                                    If akuerow.Item("账户") = AppInfo.CurrentData.本年利润 Then
+                                    If akuerow.Item("账户") = AppInfo.CurrentData.Endpoint Then
                                         If CType(报表科目号_账户名称(akuerow.Item("账户")), AppInfo.PriceRecord).Remarks = 摘要行_.左借右贷 Then
                                             累计利润 += CType(报表科目号_账户名称(akuerow.Item("账户")), AppInfo.PriceRecord).Total
                                             子行.Item("发生额_借") = IIf(IsDBNull(子行.Item("发生额_借")), 0, 子行.Item("发生额_借")) + CType(报表科目号_账户名称(akuerow.Item("账户")), AppInfo.PriceRecord).Total
@@ -508,7 +508,7 @@ Public NotInheritable Class PostingComponent
                 ' The connection strings are set from the settings on every save, so UpdateAll
                 ' uses the current accounting database.
                 Me.SummaryAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
-                Me.DetailAdapter.Connection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+                Me.DetailAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
                 Me.AdapterManager.GetActiveConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
 
                 ' Only table adapters 26 and 27 are set on the manager, so only those two tables

@@ -41,15 +41,15 @@ Public NotInheritable Class RecentFilesControl
                 ' Each saved entry is "name,path". Cell 1 gets the name and cell 2 gets the full
                 ' path, and the Delete key rebuilds this same string.
                 b = line.Split(","c)
-                Dim c As String
-                ' Long paths keep the first 3 characters, then "...", then the last 18. A
-                ' 30-character path shows as 24 characters.
-                If b(1).Length > 18 Then
-                    c = b(1).Substring(0, 3) & "..." & b(1).Substring(b(1).Length - 18)
-                Else
-                    c = b(1)
-                End If
                 If b.Length > 1 AndAlso System.IO.File.Exists(b(1)) Then
+                    Dim c As String
+                    ' Long paths keep the first 3 characters, then "...", then the last 18. A
+                    ' 30-character path shows as 24 characters.
+                    If b(1).Length > 18 Then
+                        c = b(1).Substring(0, 3) & "..." & b(1).Substring(b(1).Length - 18)
+                    Else
+                        c = b(1)
+                    End If
                     HistoryGrid.Rows.Insert(0, c, b(0), b(1))
                 Else
                     ' An entry whose file no longer exists is dropped from the settings, and the

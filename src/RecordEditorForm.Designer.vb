@@ -44,7 +44,7 @@ Partial NotInheritable Class RecordEditorForm
         Me.FourthSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.SearchLabel = New System.Windows.Forms.ToolStripLabel()
         Me.SearchBox = New System.Windows.Forms.ToolStripTextBox()
-        Me.Grid = New RecordGrid(Me.components)
+        Me.Grid = New LinedDataGridView()
         Me.FirstColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.SecondColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ThirdColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -64,7 +64,7 @@ Partial NotInheritable Class RecordEditorForm
         '
         'RecordBinding
         '
-        Me.RecordBinding.DataMember = "u"
+        Me.RecordBinding.DataMember = "tblproducts"
         Me.RecordBinding.DataSource = Me.Records
         '
         'Adapter
@@ -252,13 +252,13 @@ Partial NotInheritable Class RecordEditorForm
         Me.Grid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Grid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.FirstColumn, Me.SecondColumn, Me.ThirdColumn, Me.FourthColumn, Me.FifthColumn})
         Me.Grid.DataSource = Me.RecordBinding
-        Me.Grid.SetGridOption3(False)
+        Me.Grid.SetColumnLinesEnabled(False)
         Me.Grid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Grid.EnableHeadersVisualStyles = False
-        Me.Grid.SetGridOption1(True)
+        Me.Grid.SetEnterTabsNext(True)
         Me.Grid.Location = New System.Drawing.Point(0, 25)
         Me.Grid.Name = "DataGridView1"
-        Me.Grid.SetGridOption2(True)
+        Me.Grid.SetArrowKeyNavigation(True)
         Me.Grid.RowTemplate.Height = 23
         Me.Grid.Size = New System.Drawing.Size(626, 316)
         Me.Grid.TabIndex = 1
@@ -335,7 +335,7 @@ Partial NotInheritable Class RecordEditorForm
     Friend WithEvents LastButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ThirdSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents Grid As RecordGrid
+    Friend WithEvents Grid As LinedDataGridView
     Friend WithEvents FirstColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents SecondColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ThirdColumn As System.Windows.Forms.DataGridViewTextBoxColumn

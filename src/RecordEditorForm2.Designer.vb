@@ -41,7 +41,7 @@ Partial Class RecordEditorForm2
         Me.SaveButton = New System.Windows.Forms.ToolStripButton()
         Me.RefreshSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.RefreshButton = New System.Windows.Forms.ToolStripButton()
-        Me.RecordGrid = New Global.garlatec.RecordGrid(Me.components)
+        Me.RecordGrid = New LinedDataGridView()
         Me.TextColumn01 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TextColumn02 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.TextColumn03 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -269,13 +269,13 @@ Partial Class RecordEditorForm2
         Me.RecordGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.RecordGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.TextColumn01, Me.TextColumn02, Me.TextColumn03, Me.CheckColumn01, Me.CheckColumn02, Me.CheckColumn03, Me.CheckColumn04, Me.CheckColumn05, Me.CheckColumn06, Me.CheckColumn07, Me.CheckColumn08, Me.CheckColumn09, Me.CheckColumn10, Me.TextColumn04, Me.TextColumn05, Me.TextColumn06, Me.TextColumn07, Me.TextColumn08, Me.TextColumn09, Me.TextColumn10, Me.CheckColumn11, Me.CheckColumn12, Me.CheckColumn13, Me.CheckColumn14, Me.CheckColumn15, Me.CheckColumn16, Me.TextColumn11, Me.CheckColumn17, Me.CheckColumn18, Me.TextColumn12, Me.TextColumn13})
         Me.RecordGrid.DataSource = Me.RecordBindingSource
-        Me.RecordGrid.SetAutoEdit(False)
+        Me.RecordGrid.SetColumnLinesEnabled(False)
         Me.RecordGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.RecordGrid.EnableHeadersVisualStyles = False
-        Me.RecordGrid.SetImeEnabled(False)
+        Me.RecordGrid.SetEnterTabsNext(False)
         Me.RecordGrid.Location = New System.Drawing.Point(0, 25)
         Me.RecordGrid.Name = "gdJhd"
-        Me.RecordGrid.SetRowHeaderFixed(True)
+        Me.RecordGrid.SetArrowKeyNavigation(True)
         Me.RecordGrid.RowTemplate.Height = 23
         Me.RecordGrid.Size = New System.Drawing.Size(923, 379)
         Me.RecordGrid.TabIndex = 1
@@ -538,7 +538,7 @@ Partial Class RecordEditorForm2
     Friend WithEvents MoveLastButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SaveSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents RecordGrid As Global.garlatec.RecordGrid
+    Friend WithEvents RecordGrid As LinedDataGridView
     Friend WithEvents RefreshSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents RefreshButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents TextColumn01 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -37,7 +37,7 @@ Public NotInheritable Class RecordEditorForm2
                 Else
                     serialValue = CStr(rowView("序号"))
                 End If
-                record = LedgerReports.ParseRecord(receiveValue, serialValue, keyValue, Nothing)
+                record = LedgerReports.CreateRecord(receiveValue, serialValue, keyValue, Nothing)
                 owner = record.Owner
                 row.ErrorText = owner
                 If row.ErrorText.ToString().Trim().Length <> 0 Then
@@ -57,7 +57,7 @@ Public NotInheritable Class RecordEditorForm2
                 LedgerReports.ExecuteNonQuery(sql)
                 Dim missing As Boolean
                 If record.IsChanged Then
-                    missing = LedgerReports.LookupRecordId(record.Reference, record.Code) < 0L
+                    missing = LedgerReports.CopyPeriodRows(record.Reference, record.Code) < 0L
                     If missing Then
                         Throw New Exception(record.Code & ResourceStrings.GetString(2145860933))
                     End If
@@ -71,7 +71,7 @@ Public NotInheritable Class RecordEditorForm2
             Loop
 
             For Each li In lHash.Values
-                LedgerReports.SaveRecord(li.Code, Me.TableAdapter.EnsureAdapter().UpdateCommand)
+                LedgerReports.RefreshFlags(li.Code, Me.TableAdapter.EnsureAdapter().UpdateCommand)
             Next
             Me.DataSet.GetTable11().Clear()
             MsgBox("已保存" + CStr(lHash.Count) + "条进货单记录！", vbInformation, AppInfo.AppTitle)
@@ -87,7 +87,7 @@ Public NotInheritable Class RecordEditorForm2
         If lHash.Count > 0 Then
             ' 保存
             For Each li In lHash.Values
-                LedgerReports.SaveRecord(li.Code, Me.TableAdapter.EnsureAdapter().UpdateCommand)
+                LedgerReports.RefreshFlags(li.Code, Me.TableAdapter.EnsureAdapter().UpdateCommand)
             Next
 
             MsgBox("已保存" + CStr(lHash.Count) + "条进货单记录！", vbInformation, AppInfo.AppTitle)
@@ -99,7 +99,7 @@ Public NotInheritable Class RecordEditorForm2
         Me.TableAdapterManager.GetActiveConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.TableAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
 
-        Me.TableAdapter.FillByFilter(Me.DataSet.GetTable11(), "")
+        Me.TableAdapter.Fill26(Me.DataSet.GetTable11())
 
     End Sub
 

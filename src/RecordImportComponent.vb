@@ -152,7 +152,7 @@ Public Class RecordImportComponent
     ''' </summary>
     Public Sub ImportRecords()
         Try
-            If String.IsNullOrEmpty(userscase) Then Me.userscase = LedgerReports.GetUserName()
+            If String.IsNullOrEmpty(userscase) Then Me.userscase = AppInfo.CurrentData.UserName
             Dim sql_sel_maintot1 As String
             Dim dt_maintot1 As DataTable
             Dim dr_maintot1 As DataRow

@@ -44,7 +44,7 @@ Partial Class RecordsForm
         Me.FourthSeparator = New System.Windows.Forms.ToolStripSeparator
         Me.SearchLabel = New System.Windows.Forms.ToolStripLabel
         Me.SearchBox = New System.Windows.Forms.ToolStripTextBox
-        Me.Grid = New RecordGrid(Me.components)
+        Me.Grid = New LinedDataGridView()
         Me.PrimaryColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.WideColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.HiddenColumnOne = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -70,7 +70,7 @@ Partial Class RecordsForm
         '
         'RecordsBindingSource
         '
-        Me.RecordsBindingSource.DataMember = "客户"
+        Me.RecordsBindingSource.DataMember = "tblEmployees"
         Me.RecordsBindingSource.DataSource = Me.RecordsDataSet
         '
         'LookupAdapter
@@ -258,13 +258,13 @@ Partial Class RecordsForm
         Me.Grid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Grid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.PrimaryColumn, Me.WideColumn, Me.HiddenColumnOne, Me.HiddenColumnTwo, Me.HiddenColumnThree, Me.HiddenColumnFour, Me.HiddenColumnFive, Me.HiddenColumnSix, Me.ImageColumn, Me.HiddenColumnSeven, Me.HiddenColumnEight})
         Me.Grid.DataSource = Me.RecordsBindingSource
-        Me.Grid.amd(False)
+        Me.Grid.SetColumnLinesEnabled(False)
         Me.Grid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Grid.EnableHeadersVisualStyles = False
-        Me.Grid.amb(True)
+        Me.Grid.SetEnterTabsNext(True)
         Me.Grid.Location = New System.Drawing.Point(0, 25)
         Me.Grid.Name = "明细DataGridView"
-        Me.Grid.amc(True)
+        Me.Grid.SetArrowKeyNavigation(True)
         Me.Grid.RowTemplate.Height = 23
         Me.Grid.Size = New System.Drawing.Size(571, 278)
         Me.Grid.TabIndex = 1
@@ -384,7 +384,7 @@ Partial Class RecordsForm
     Friend WithEvents MoveLastButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ThirdSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents Grid As RecordGrid
+    Friend WithEvents Grid As LinedDataGridView
     Friend WithEvents PrimaryColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents WideColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents HiddenColumnOne As System.Windows.Forms.DataGridViewTextBoxColumn

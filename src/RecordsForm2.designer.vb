@@ -48,7 +48,7 @@ Partial Class RecordsForm2
         Me.ToolStripbtdayinjilu = New System.Windows.Forms.ToolStripButton()
         Me.Dvsource = New System.Windows.Forms.BindingSource(Me.components)
         Me.fenvelix_comboxitem = New AccountTableAdapter14()
-        Me.fenvelix_tawitems_acc_subject = New RecordGrid(Me.components)
+        Me.fenvelix_tawitems_acc_subject = New LinedDataGridView()
         Me.IDColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.nuberColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.descriptionColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -293,13 +293,13 @@ Partial Class RecordsForm2
         Me.fenvelix_tawitems_acc_subject.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.fenvelix_tawitems_acc_subject.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IDColumn, Me.nuberColumn1, Me.descriptionColumn1, Me.no2Column1, Me.fchColumn1, Me.basenameColumn1, Me.Column3, Me.cbmxtype, Me.basetypeColumn, Me.basenoColumn1, Me.basemnameColumn1, Me.basemnoColumn1, Me.trade_item, Me.trade_no, Me.trade_ok, Me.a_acc_tb_rule, Me.cs_item, Me.cs_mh, Me.cs_level, Me.cs_mc, Me.cs_ms})
         Me.fenvelix_tawitems_acc_subject.DataSource = Me.a_acc_baseBindingSource
-        Me.fenvelix_tawitems_acc_subject.SetDirtyMarking(False)
+        Me.fenvelix_tawitems_acc_subject.SetColumnLinesEnabled(False)
         Me.fenvelix_tawitems_acc_subject.Dock = System.Windows.Forms.DockStyle.Fill
         Me.fenvelix_tawitems_acc_subject.EnableHeadersVisualStyles = False
-        Me.fenvelix_tawitems_acc_subject.SetHighlightCurrentRow(True)
+        Me.fenvelix_tawitems_acc_subject.SetEnterTabsNext(True)
         Me.fenvelix_tawitems_acc_subject.Location = New System.Drawing.Point(0, 25)
         Me.fenvelix_tawitems_acc_subject.Name = "fenvelix_tawitems_acc_subject"
-        Me.fenvelix_tawitems_acc_subject.SetReadOnlyMode(True)
+        Me.fenvelix_tawitems_acc_subject.SetArrowKeyNavigation(True)
         Me.fenvelix_tawitems_acc_subject.RowTemplate.Height = 23
         Me.fenvelix_tawitems_acc_subject.Size = New System.Drawing.Size(799, 323)
         Me.fenvelix_tawitems_acc_subject.TabIndex = 1
@@ -511,7 +511,7 @@ Partial Class RecordsForm2
     Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
     Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents BindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
-    Friend WithEvents fenvelix_tawitems_acc_subject As RecordGrid
+    Friend WithEvents fenvelix_tawitems_acc_subject As LinedDataGridView
     Friend WithEvents Dvsource As System.Windows.Forms.BindingSource
     Friend WithEvents fenvelix_comboxitem As AccountTableAdapter14
     Friend WithEvents BindingNavigatorSeparator3 As System.Windows.Forms.ToolStripSeparator

@@ -98,7 +98,7 @@ Public NotInheritable Class RecordsForm2
                 Dim dtexists As DataTable = LedgerReports.QueryTable("select * from biaovcd where basehsfb = " & SqlNumber(thisrowd.Item("basekm")) & " ")
                 thisrow.Cells("IDColumn").ReadOnly = dtexists.Rows.Count > 0
 
-                Dim sql As String = "select * from biaovcd where basehsfb = " & SqlNumber(thisrowd.Item("basekm")) & " AND basevcllx in ( " & AppInfo.CurrentData.zituvc() & "," & AppInfo.CurrentData.yinhvc() & " ) " & " and (" & "baseqfcf= " & SqlNumber(thisrowd.Item("basekm")) & ")"
+                Dim sql As String = "select * from biaovcd where basehsfb = " & SqlNumber(thisrowd.Item("basekm")) & " AND basevcllx in ( " & AppInfo.CurrentData.zituvc & "," & AppInfo.CurrentData.yinhvc & " ) " & " and (" & "baseqfcf= " & SqlNumber(thisrowd.Item("basekm")) & ")"
                 dtexists = LedgerReports.QueryTable(sql)
                 Dim isleon As Boolean = dtexists.Rows.Count > 0
                 ' The second query may lock IDColumn but never unlocks what the first query
@@ -127,7 +127,7 @@ Public NotInheritable Class RecordsForm2
 
     Private Sub fenvelix_tawitems_acc_subject_UserDeletingRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles fenvelix_tawitems_acc_subject.UserDeletingRow
         Dim drvcof As System.Data.DataRowView = CType(Me.a_acc_baseBindingSource.CurrencyManager.Current, System.Data.DataRowView)
-        Dim ssql As String = "select * from biaovcd where basehsfb = " & SqlNumber(drvcof.Item("basekm")) & " AND basevcllx in ( " & AppInfo.CurrentData.zituvc() & "," & AppInfo.CurrentData.yinhvc() & " ) " & " and (" & "baseqfcf= " & SqlNumber(drvcof.Item("basekm")) & ")"
+        Dim ssql As String = "select * from biaovcd where basehsfb = " & SqlNumber(drvcof.Item("basekm")) & " AND basevcllx in ( " & AppInfo.CurrentData.zituvc & "," & AppInfo.CurrentData.yinhvc & " ) " & " and (" & "baseqfcf= " & SqlNumber(drvcof.Item("basekm")) & ")"
         Dim dta As System.Data.DataTable = LedgerReports.QueryTable(ssql)
 
         If dta.Rows.Count > 0 Then
@@ -140,7 +140,7 @@ Public NotInheritable Class RecordsForm2
         ' Position is -1 when the list is empty, and Current is then not a row.
         If Me.a_acc_baseBindingSource.Position >= 0 Then
             Dim drvcof As System.Data.DataRowView = CType(Me.a_acc_baseBindingSource.CurrencyManager.Current, System.Data.DataRowView)
-            Dim ssql As String = "select * from biaovcd where basehsfb = " & SqlNumber(drvcof.Item("basekm")) & " AND basevcllx in ( " & AppInfo.CurrentData.zituvc() & "," & AppInfo.CurrentData.yinhvc() & " ) " & " and (" & "baseqfcf= " & SqlNumber(drvcof.Item("basekm")) & ")"
+            Dim ssql As String = "select * from biaovcd where basehsfb = " & SqlNumber(drvcof.Item("basekm")) & " AND basevcllx in ( " & AppInfo.CurrentData.zituvc & "," & AppInfo.CurrentData.yinhvc & " ) " & " and (" & "baseqfcf= " & SqlNumber(drvcof.Item("basekm")) & ")"
             Dim dta As System.Data.DataTable = LedgerReports.QueryTable(ssql)
             Me.BindingNavigatorDeleteItem.Enabled = dta.Rows.Count <= 0
         End If

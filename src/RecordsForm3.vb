@@ -6,7 +6,7 @@ Public NotInheritable Class RecordsForm3
         InitializeComponent()
         ' The row menu goes on the inner grid, so right-clicking rows shows it instead of the
         ' panel's GridContextMenu.
-        Me.GridPanel.GetGridView().ContextMenuStrip = Me.RowContextMenu
+        Me.GridPanel.GridView.ContextMenuStrip = Me.RowContextMenu
     End Sub
 
     ''' <summary>
@@ -23,8 +23,8 @@ Public NotInheritable Class RecordsForm3
 
         ' Load wires the shared toolbar button to the cumulative report, and FormClosed removes
         ' the same handler. Both must stay paired, or a closed form would still answer its clicks.
-        AppHost.Forms.ToolbarForm.GetConfirmedButton().Enabled = True
-        AddHandler AppHost.Forms.ToolbarForm.GetConfirmedButton().Click, AddressOf Report4MenuItem_Click
+        My.Forms.ToolbarForm.GetConfirmedButton().Enabled = True
+        AddHandler My.Forms.ToolbarForm.GetConfirmedButton().Click, AddressOf Report4MenuItem_Click
     End Sub
 
 
@@ -49,7 +49,7 @@ Public NotInheritable Class RecordsForm3
         If Not isViewAll Then
             ' Column settings are keyed by the title text, so they are saved under the old title
             ' before the fill below rebinds and changes it.
-            GridDataStore.SaveColumnsToTable(Me.GridPanel.GetGridView(), Me.TitleLabel.Text)
+            GridDataStore.SaveColumnsToTable(Me.GridPanel.GridView, Me.TitleLabel.Text)
         End If
         Me.MainAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.MainAdapter.FillByName(Me.DataSet.GetTable22(), dateStr)
@@ -63,21 +63,21 @@ Public NotInheritable Class RecordsForm3
 
         ' Reset all nine first, so a smaller 数量 hides the columns a larger one showed.
         For index As Integer = 1 To 9
-            Me.GridPanel.GetGridView().Columns(index).Visible = False
+            Me.GridPanel.GridView.Columns(index).Visible = False
         Next
 
         Dim lastFormat = CInt(last - 1)
         For index As Integer = 1 To lastFormat
-            Me.GridPanel.GetGridView().Columns(index).Visible = True
+            Me.GridPanel.GridView.Columns(index).Visible = True
         Next
 
         Me.GridPanel.SetGridLocked(isViewAll)
-        Me.GridPanel.GetGridView().AutoGenerateColumns = False
-        Me.GridPanel.GetGridView().DataSource = Me.DetailBindingSource
+        Me.GridPanel.GridView.AutoGenerateColumns = False
+        Me.GridPanel.GridView.DataSource = Me.DetailBindingSource
         ' The label text is used as the format string, with dateStr filling any {0} in it. A label
         ' text without placeholders passes through unchanged.
         Me.TitleLabel.Text = String.Format(Me.TitleLabel.Text, dateStr)
-        GridDataStore.ApplyColumnWidths(Me.GridPanel.GetGridView(), Me.TitleLabel.Text)
+        GridDataStore.ApplyColumnWidths(Me.GridPanel.GridView, Me.TitleLabel.Text)
 
         ' showingAll ends up the opposite of isViewAll. The button text chosen here also decides
         ' through FilterButton_TextChanged whether Save is enabled, so view-all mode cannot save.
@@ -190,9 +190,9 @@ Public NotInheritable Class RecordsForm3
     ''' <remarks></remarks>
     Private Sub RecordsForm3_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' The layout is saved under the same title key that ApplyColumnWidths reads.
-        GridDataStore.SaveColumnsToTable(Me.GridPanel.GetGridView(), Me.TitleLabel.Text)
-        RemoveHandler AppHost.Forms.ToolbarForm.GetConfirmedButton().Click, AddressOf Report4MenuItem_Click
-        AppHost.Forms.ToolbarForm.GetConfirmedButton().Enabled = False
+        GridDataStore.SaveColumnsToTable(Me.GridPanel.GridView, Me.TitleLabel.Text)
+        RemoveHandler My.Forms.ToolbarForm.GetConfirmedButton().Click, AddressOf Report4MenuItem_Click
+        My.Forms.ToolbarForm.GetConfirmedButton().Enabled = False
         ' The period that FilterButton_Click stored in BalanceCache is reset here, so later forms
         ' do not inherit it.
         BalanceCache.FiscalYear = 1900
@@ -208,7 +208,7 @@ Public NotInheritable Class RecordsForm3
     ''' <remarks></remarks>
     Private Sub PrintButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintButton.Click
         ' This only saves the column layout.
-        GridDataStore.SaveColumnsToTable(Me.GridPanel.GetGridView(), Me.TitleLabel.Text)
+        GridDataStore.SaveColumnsToTable(Me.GridPanel.GridView, Me.TitleLabel.Text)
     End Sub
 
     ''' <summary>
@@ -297,7 +297,7 @@ Public NotInheritable Class RecordsForm3
     Private Sub ShowReport(ByVal reportType As Integer, ByVal titleText As String)
         Dim progress As Long
         Try
-            Me.GridPanel.GetProgressBar().Visible = True
+            Me.GridPanel.ProgressBar.Visible = True
             Dim rowArray = DirectCast(Me.RecordBindingSource.Current, DataRowView).Row.GetChildRows("PayboardReceipt_Detail")
             ' The rows are copied into a detached table, so the formula results written below
             ' never reach the dataset rows that Save writes. With no child rows, CopyToDataTable
@@ -307,21 +307,21 @@ Public NotInheritable Class RecordsForm3
             dvStatement.Sort = "索引"
 
             Dim w = New MainForm()
-            w.GetContentPanel().GetGridView().AutoGenerateColumns = False
-            w.GetContentPanel().GetGridView().DataSource = dvStatement
+            w.ContentPanel.GridView.AutoGenerateColumns = False
+            w.ContentPanel.GridView.DataSource = dvStatement
 
 
-            Dim dg = w.GetContentPanel().GetGridView()
+            Dim dg = w.ContentPanel.GridView
             ' There is one step per cell, hidden columns included, so Value ends exactly at
             ' Maximum: 10 rows by 5 columns gives 50.
-            Me.GridPanel.GetProgressBar().Maximum = dg.RowCount * dg.ColumnCount
+            Me.GridPanel.ProgressBar.Maximum = dg.RowCount * dg.ColumnCount
             '列
             For Each column As DataGridViewColumn In dg.Columns
                 '行
                 For Each row As DataGridViewRow In dg.Rows
                     '进度条
                     progress += 1
-                    Me.GridPanel.GetProgressBar().Value = CInt(progress)
+                    Me.GridPanel.ProgressBar.Value = CInt(progress)
                     If column.Visible Then
                         Dim theCell = dg.Rows(row.Index).Cells(column.Index)
 
@@ -337,7 +337,7 @@ Public NotInheritable Class RecordsForm3
                                 If cellValue(0) = "="c Then
                                     Try
                                         '表达式处理
-                                        theCell.Value = dg.Evaluate(cellValue)
+                                        theCell.Value = dg.EvaluateFormula(cellValue)
                                         '将null转化为0
                                         If IsDBNull(theCell.Value) Then
                                             theCell.Value = 0
@@ -372,26 +372,26 @@ Public NotInheritable Class RecordsForm3
 
             Dim rp = New Microsoft.Reporting.WinForms.ReportParameterCollection()
             rp.Add(New Microsoft.Reporting.WinForms.ReportParameter("report_Title1", New String() {titleText, qishi}, False))
-            rp.Add(New Microsoft.Reporting.WinForms.ReportParameter("Operator", AppInfo.CurrentData.OperatorName, False))
+            rp.Add(New Microsoft.Reporting.WinForms.ReportParameter("Operator", AppInfo.CurrentData.UserName, False))
             rp.Add(New Microsoft.Reporting.WinForms.ReportParameter("reportTime", Me.periodHost.Text, False))
-            rp.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReportDay", AppInfo.CurrentData.OperatorName, False))
+            rp.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReportDay", AppInfo.CurrentData.UserName, False))
             rp.Add(New Microsoft.Reporting.WinForms.ReportParameter("ReportTitle", titleText, False))
 
             ' Types 1 to 3 go to the grouped report. Type 4 fills the shared viewer form and shows
             ' it owned by this form. Any other value shows nothing.
             Select Case reportType
                 Case 1
-                    LedgerReports.OutputReport(Me.GridPanel.GetGridView(), "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Preview, rp, LedgerReports.ReportSource.订货单加数量, String.Empty, False)
+                    LedgerReports.OutputReport(Me.GridPanel.GridView, "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Preview, rp, LedgerReports.ReportSource.订货单加数量, String.Empty, False)
                 Case 2
-                    LedgerReports.OutputReport(Me.GridPanel.GetGridView(), "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Print, rp, LedgerReports.ReportSource.订货单加数量, String.Empty, False)
+                    LedgerReports.OutputReport(Me.GridPanel.GridView, "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Print, rp, LedgerReports.ReportSource.订货单加数量, String.Empty, False)
                 Case 3
-                    LedgerReports.OutputReport(Me.GridPanel.GetGridView(), "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Export, rp, LedgerReports.ReportSource.订货单加数量, String.Empty, False)
+                    LedgerReports.OutputReport(Me.GridPanel.GridView, "ReportDataSource", "产品组合", bs2, LedgerReports.ReportGroupKind.Export, rp, LedgerReports.ReportSource.订货单加数量, String.Empty, False)
                 Case 4
-                    LedgerReports.ConfigureReportViewer(Me.GridPanel.GetGridView(), AppHost.Forms.ReportViewerForm.GetReportViewer(), "ReportDataSource", bs2, "产品组合", rp, True, False, LedgerReports.ReportSource.订货单加数量, False)
-                    AppHost.Forms.ReportViewerForm.Show(Me)
+                    LedgerReports.ConfigureReportViewer(Me.GridPanel.GridView, My.Forms.ReportForm4.ReportViewer1, "ReportDataSource", bs2, "产品组合", rp, True, False, LedgerReports.ReportSource.订货单加数量, False)
+                    My.Forms.ReportForm4.Show(Me)
             End Select
 
-            Me.GridPanel.GetProgressBar().Visible = False
+            Me.GridPanel.ProgressBar.Visible = False
         Catch ky As Exception
             MsgBox(ky.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         End Try
@@ -455,7 +455,7 @@ Public NotInheritable Class RecordsForm3
 
 
     Private Sub ChildFormMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChildFormMenuItem.Click
-        Dim a As New ChildForm()
+        Dim a As New ReportFilterForm()
         a.Show(Me)
         ' The reload runs only when the child form closes.
         AddHandler a.FormClosed, Sub(s2 As Object, e2 As FormClosedEventArgs) ReloadAfterChildForm()
@@ -474,15 +474,15 @@ Public NotInheritable Class RecordsForm3
 
 
     Private Sub OpenListButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenListButton.Click
-        AppHost.Forms.PeriodTypeForm.Show(Me)
-        AddHandler AppHost.Forms.PeriodTypeForm.FormClosed, Sub(s2 As Object, e2 As FormClosedEventArgs) InitializePeriodMenu()
+        My.Forms.DateRangeDialog.Show(Me)
+        AddHandler My.Forms.DateRangeDialog.FormClosed, Sub(s2 As Object, e2 As FormClosedEventArgs) InitializePeriodMenu()
     End Sub
 
     Private Sub InitializePeriodMenu()
         '禁止列排序
-        Me.GridPanel.GetGridView().AllowUserToOrderColumns = False
-        For intic As Integer = 0 To Me.GridPanel.GetGridView().ColumnCount - 1
-            Me.GridPanel.GetGridView().Columns(intic).SortMode = DataGridViewColumnSortMode.NotSortable
+        Me.GridPanel.GridView.AllowUserToOrderColumns = False
+        For intic As Integer = 0 To Me.GridPanel.GridView.ColumnCount - 1
+            Me.GridPanel.GridView.Columns(intic).SortMode = DataGridViewColumnSortMode.NotSortable
         Next
         Me.PeriodMenuButton.DropDownItems.Clear()
         Dim dt As DataTable = LedgerReports.QueryTable("报表类型")
@@ -522,15 +522,15 @@ Public NotInheritable Class RecordsForm3
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub GridPanel_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridPanel.RowEnter
-        If Me.GridPanel.GetGridView().Rows.Count > 0 Then
-            Dim theRow As DataGridViewRow = Me.GridPanel.GetGridView().Rows(e.RowIndex)
+        If Me.GridPanel.GridView.Rows.Count > 0 Then
+            Dim theRow As DataGridViewRow = Me.GridPanel.GridView.Rows(e.RowIndex)
             ' The first row cannot move up. The last row can neither move down nor be deleted.
             Select Case theRow.Index
                 Case 0
                     Me.MoveUpMenuItem.Enabled = False
                     Me.MoveDownMenuItem.Enabled = True
                     Me.DeleteRowMenuItem.Enabled = True
-                Case Me.GridPanel.GetGridView().RowCount - 1
+                Case Me.GridPanel.GridView.RowCount - 1
                     Me.MoveUpMenuItem.Enabled = True
                     Me.MoveDownMenuItem.Enabled = False
                     Me.DeleteRowMenuItem.Enabled = False
@@ -552,27 +552,27 @@ Public NotInheritable Class RecordsForm3
     Private Sub DeleteRowMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteRowMenuItem.Click
         ' Selected rows are removed, or else the current row. Removal reaches the database only on
         ' Save.
-        If Me.GridPanel.GetGridView().SelectedRows.Count > 0 Then
-            For Each row As DataGridViewRow In Me.GridPanel.GetGridView().SelectedRows
-                Me.GridPanel.GetGridView().Rows.Remove(row)
+        If Me.GridPanel.GridView.SelectedRows.Count > 0 Then
+            For Each row As DataGridViewRow In Me.GridPanel.GridView.SelectedRows
+                Me.GridPanel.GridView.Rows.Remove(row)
             Next
         Else
 
-            Me.GridPanel.GetGridView().Rows.Remove(Me.GridPanel.GetGridView().CurrentRow)
+            Me.GridPanel.GridView.Rows.Remove(Me.GridPanel.GridView.CurrentRow)
         End If
     End Sub
 
 
     Private Sub MoveUpMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveUpMenuItem.Click
         Try
-            If Me.GridPanel.GetGridView().CurrentRow IsNot Nothing AndAlso Me.GridPanel.GetGridView().CurrentRow.Index > 0 Then
+            If Me.GridPanel.GridView.CurrentRow IsNot Nothing AndAlso Me.GridPanel.GridView.CurrentRow.Index > 0 Then
 
                 ' This swaps 索引 with the row above: with the current row at 3, it gets 2 and row 2
                 ' gets 3. The order comes from DetailBindingSource.Sort on 索引.
-                Me.GridPanel.GetGridView().CurrentRow.Cells("索引").Value = Me.GridPanel.GetGridView().CurrentRow.Index - 1
-                Me.GridPanel.GetGridView().Rows(Me.GridPanel.GetGridView().CurrentRow.Index - 1).Cells("索引").Value = Me.GridPanel.GetGridView().CurrentRow.Index
+                Me.GridPanel.GridView.CurrentRow.Cells("索引").Value = Me.GridPanel.GridView.CurrentRow.Index - 1
+                Me.GridPanel.GridView.Rows(Me.GridPanel.GridView.CurrentRow.Index - 1).Cells("索引").Value = Me.GridPanel.GridView.CurrentRow.Index
                 ' Committing the edit lets the sorted view reposition both rows.
-                Me.GridPanel.GetGridView().RefreshEdit()
+                Me.GridPanel.GridView.RefreshEdit()
                 Me.DetailBindingSource.EndEdit()
             End If
         Catch ex As Exception
@@ -583,13 +583,13 @@ Public NotInheritable Class RecordsForm3
 
     Private Sub MoveDownMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MoveDownMenuItem.Click
         Try
-            If Me.GridPanel.GetGridView().CurrentRow IsNot Nothing AndAlso Me.GridPanel.GetGridView().CurrentRow.Index < Me.GridPanel.GetGridView().RowCount - 1 Then
+            If Me.GridPanel.GridView.CurrentRow IsNot Nothing AndAlso Me.GridPanel.GridView.CurrentRow.Index < Me.GridPanel.GridView.RowCount - 1 Then
 
                 ' This is the mirror of moving up: the current row takes the next 索引 and the next
                 ' row takes the current one.
-                Me.GridPanel.GetGridView().CurrentRow.Cells("索引").Value = Me.GridPanel.GetGridView().CurrentRow.Index + 1
-                Me.GridPanel.GetGridView().Rows(Me.GridPanel.GetGridView().CurrentRow.Index + 1).Cells("索引").Value = Me.GridPanel.GetGridView().CurrentRow.Index
-                Me.GridPanel.GetGridView().RefreshEdit()
+                Me.GridPanel.GridView.CurrentRow.Cells("索引").Value = Me.GridPanel.GridView.CurrentRow.Index + 1
+                Me.GridPanel.GridView.Rows(Me.GridPanel.GridView.CurrentRow.Index + 1).Cells("索引").Value = Me.GridPanel.GridView.CurrentRow.Index
+                Me.GridPanel.GridView.RefreshEdit()
                 Me.DetailBindingSource.EndEdit()
             End If
 
@@ -608,7 +608,7 @@ Public NotInheritable Class RecordsForm3
         '将选中的单元格拷贝到剪贴板
         Try
             ' Passing True keeps the copied data on the clipboard after the application exits.
-            Clipboard.SetDataObject(Me.GridPanel.GetGridView().GetClipboardContent(), True)
+            Clipboard.SetDataObject(Me.GridPanel.GridView.GetClipboardContent(), True)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         End Try
@@ -621,6 +621,6 @@ Public NotInheritable Class RecordsForm3
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub PasteMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasteMenuItem.Click
-        LedgerReports.PasteClipboardIfChanged(Me.GridPanel.GetGridView())
+        LedgerReports.PasteClipboardIfChanged(Me.GridPanel.GridView)
     End Sub
 End Class

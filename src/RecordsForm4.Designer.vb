@@ -45,7 +45,7 @@ Partial Class RecordsForm4
         Me.FourthSeparator = New System.Windows.Forms.ToolStripSeparator()
         Me.TotalLabel = New System.Windows.Forms.ToolStripLabel()
         Me.SearchBox = New System.Windows.Forms.ToolStripTextBox()
-        Me.RecordsGrid = New RecordGrid(Me.components)
+        Me.RecordsGrid = New LinedDataGridView()
         Me.IdColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.NameColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ColumnThree = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -73,7 +73,7 @@ Partial Class RecordsForm4
         '
         'BindingSource
         '
-        Me.BindingSource.DataMember = "TAC"
+        Me.BindingSource.DataMember = "tblContract"
         Me.BindingSource.DataSource = Me.DataSet
         '
         'RecordsTableAdapter
@@ -261,13 +261,13 @@ Partial Class RecordsForm4
         Me.RecordsGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.RecordsGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IdColumn, Me.NameColumn, Me.ColumnThree, Me.ColumnFour, Me.ColumnFive, Me.ColumnSix, Me.ColumnSeven, Me.ColumnEight, Me.ColumnNine, Me.ColumnTen, Me.AmountColumn, Me.ColumnTwelve, Me.ColumnThirteen})
         Me.RecordsGrid.DataSource = Me.BindingSource
-        Me.RecordsGrid.EdittingRow = False
+        Me.RecordsGrid.SetColumnLinesEnabled(False)
         Me.RecordsGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.RecordsGrid.EnableHeadersVisualStyles = False
-        Me.RecordsGrid.IsCurrencyOpen = True
+        Me.RecordsGrid.SetEnterTabsNext(True)
         Me.RecordsGrid.Location = New System.Drawing.Point(0, 25)
         Me.RecordsGrid.Name = "DG"
-        Me.RecordsGrid.SelectAllOnFocus = True
+        Me.RecordsGrid.SetArrowKeyNavigation(True)
         Me.RecordsGrid.RowTemplate.Height = 23
         Me.RecordsGrid.Size = New System.Drawing.Size(582, 320)
         Me.RecordsGrid.TabIndex = 1
@@ -403,7 +403,7 @@ Partial Class RecordsForm4
     Friend WithEvents MoveLastButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ThirdSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SaveButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents RecordsGrid As RecordGrid
+    Friend WithEvents RecordsGrid As LinedDataGridView
     Friend WithEvents IdColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents NameColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents ColumnThree As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -39,7 +39,7 @@ Partial Class RecordsForm5
         Me.DetailColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DetailColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DetailColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.SortableDetailColumn = New DetailPanel()
+        Me.SortableDetailColumn = New ContractTextBoxColumn()
         Me.DetailColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DetailColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.DetailColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -224,7 +224,7 @@ Partial Class RecordsForm5
         Me.SortableDetailColumn.HeaderText = "科目名稱"
         Me.SortableDetailColumn.Name = "TransVouhno"
         Me.SortableDetailColumn.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.SortableDetailColumn.SetFlag(False)
+        Me.SortableDetailColumn.SetShowAcctFullName(False)
         Me.SortableDetailColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
         '
         'DetailColumn6
@@ -588,7 +588,7 @@ Partial Class RecordsForm5
     Friend WithEvents DetailColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DetailColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DetailColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
-    Friend WithEvents SortableDetailColumn As DetailPanel
+    Friend WithEvents SortableDetailColumn As ContractTextBoxColumn
     Friend WithEvents DetailColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DetailColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DetailColumn8 As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -18,9 +18,9 @@ Partial Public NotInheritable Class ReportDialog
             ' customer group.
             If SourceComboBox.SelectedValue = 0 Then
                 ' A record's period key is year*100+month, so a March 2014 date gives 201403.
-                condition = "(year(a.dt)*100+month(a.dt)" + ">=" & MonthUpDown.Value & "00+" & EndMonthUpDown.Value & "and year(a.dt)*100+month(a.dt)<=" & StartDayUpDown.Value & "00+" & EndDayUpDown.Value & ")and(ye" & AppInfo.CurrentData.krs() & ")"
+                condition = "(year(a.dt)*100+month(a.dt)" + ">=" & MonthUpDown.Value & "00+" & EndMonthUpDown.Value & "and year(a.dt)*100+month(a.dt)<=" & StartDayUpDown.Value & "00+" & EndDayUpDown.Value & ")and(ye" & AppInfo.CurrentData.CurrentYear & ")"
             Else
-                condition = "(year(a.dt)*100+month(a.dt)" + ">=" & MonthUpDown.Value & "00+" & EndMonthUpDown.Value & "and year(a.dt)*100+month(a.dt)<=" & StartDayUpDown.Value & "00+" & EndDayUpDown.Value & ")and(ye" & AppInfo.CurrentData.krs() & " and compkey=" & SourceComboBox.SelectedValue & ")"
+                condition = "(year(a.dt)*100+month(a.dt)" + ">=" & MonthUpDown.Value & "00+" & EndMonthUpDown.Value & "and year(a.dt)*100+month(a.dt)<=" & StartDayUpDown.Value & "00+" & EndDayUpDown.Value & ")and(ye" & AppInfo.CurrentData.CurrentYear & " and compkey=" & SourceComboBox.SelectedValue & ")"
             End If
             where.ConfigureCommands(" where " + condition)
 
@@ -44,16 +44,16 @@ Partial Public NotInheritable Class ReportDialog
                     MsgBox(ss + (name), MsgBoxStyle.Exclamation, AppInfo.AppTitle)
                 End If
             End If
-            Dim sql As String = "update " + AppInfo.CurrentData.krz() + " set ye:02=" + condition + where3
+            Dim sql As String = "update " + AppInfo.CurrentData.CompanyName + " set ye:02=" + condition + where3
             Dim rdsno As Long = LedgerReports.ExecuteNonQuery(sql)
             MsgBox("更新了" & rdsno & "个客户的背景面。", MsgBoxStyle.Information, AppInfo.AppTitle)
         Else
             '清除信息
             Dim sql As String
             If SourceComboBox.SelectedValue = 0 Then
-                sql = "update " + " set ye:02='' where (year(a.dt)*100+month(a.dt)" + ">=" & MonthUpDown.Value & "00+" & EndMonthUpDown.Value & "and year(a.dt)*100+month(a.dt)<=" & StartDayUpDown.Value & "00+" & EndDayUpDown.Value & ")and(ye" & AppInfo.CurrentData.krs() & ")"
+                sql = "update " + " set ye:02='' where (year(a.dt)*100+month(a.dt)" + ">=" & MonthUpDown.Value & "00+" & EndMonthUpDown.Value & "and year(a.dt)*100+month(a.dt)<=" & StartDayUpDown.Value & "00+" & EndDayUpDown.Value & ")and(ye" & AppInfo.CurrentData.CurrentYear & ")"
             Else
-                sql = "update " + " set ye:02='' where (year(a.dt)*100+month(a.dt)" + ">=" & MonthUpDown.Value & "00+" & EndMonthUpDown.Value & "and year(a.dt)*100+month(a.dt)<=" & StartDayUpDown.Value & "00+" & EndDayUpDown.Value & ")and(ye" & AppInfo.CurrentData.krs() & " and compkey=" & SourceComboBox.SelectedValue & ")"
+                sql = "update " + " set ye:02='' where (year(a.dt)*100+month(a.dt)" + ">=" & MonthUpDown.Value & "00+" & EndMonthUpDown.Value & "and year(a.dt)*100+month(a.dt)<=" & StartDayUpDown.Value & "00+" & EndDayUpDown.Value & ")and(ye" & AppInfo.CurrentData.CurrentYear & " and compkey=" & SourceComboBox.SelectedValue & ")"
             End If
             Dim rdsno As Long = LedgerReports.ExecuteNonQuery(sql)
             MsgBox("清除了" & rdsno & "个客户的背景面。", MsgBoxStyle.Information, AppInfo.AppTitle)
@@ -73,14 +73,14 @@ Partial Public NotInheritable Class ReportDialog
             Me.LookupDataSet.Tables("table").Rows.Add(New Object() {6, "固定客户"})
             Me.LookupDataSet.Tables("table").Rows.Add(New Object() {7, "临时客户"})
 
-            Me.StatusLabel.Text = "客户名称：" + AppInfo.CurrentData.krz()
-            Me.MonthUpDown.Value = AppInfo.CurrentData.bph()
+            Me.StatusLabel.Text = "客户名称：" + AppInfo.CurrentData.CompanyName
+            Me.MonthUpDown.Value = AppInfo.CurrentData.CurrentMonth
             Me.DefaultRadioButton.Checked = True
             Me.SourceComboBox.SelectedValue = 0
             ' Minimum is set before Value so the new Value is never below the old Minimum; a
             ' Minimum above the current Value raises the Value with it.
-            Me.YearUpDown.Minimum = AppInfo.CurrentData.krs()
-            Me.YearUpDown.Value = AppInfo.CurrentData.krs()
+            Me.YearUpDown.Minimum = AppInfo.CurrentData.CurrentYear
+            Me.YearUpDown.Value = AppInfo.CurrentData.CurrentYear
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
             Me.Close()

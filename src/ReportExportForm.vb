@@ -15,10 +15,10 @@ Public NotInheritable Class ReportExportForm
 
     '设置开始时间
     Private Sub 账薄导入进度窗口(sender As Object, e As EventArgs) Handles MyBase.Load
-        年度选择.Minimum = AppInfo.CurrentData.创始年度
-        年度选择.Maximum = AppInfo.CurrentData.当前年度
-        年度选择.Value = AppInfo.CurrentData.当前年度
-        月数选择.Value = AppInfo.CurrentData.最大月份
+        年度选择.Minimum = AppInfo.CurrentData.StartYear
+        年度选择.Maximum = AppInfo.CurrentData.CurrentYear
+        年度选择.Value = AppInfo.CurrentData.CurrentYear
+        月数选择.Value = AppInfo.CurrentData.CurrentMonth
         导入按钮.Enabled = True
         导入按钮.Text = "开始导入..."
         账薄导入进度条.Visible = False
@@ -48,8 +48,8 @@ Public NotInheritable Class ReportExportForm
             ' Substring throws, and this part sits outside the Try.
             .Title = "请选择要导入的账薄"
             '设置初始目录为当前主帐薄目录
-            .InitialDirectory = AppInfo.CurrentData.主账薄路径.Substring(0, AppInfo.CurrentData.主账薄路径.LastIndexOf("\"))
-            Dim 目前账薄名 As String = AppInfo.CurrentData.主账薄路径.Substring(AppInfo.CurrentData.主账薄路径.LastIndexOf("\") + 1)
+            .InitialDirectory = AppInfo.CurrentData.Patch.Substring(0, AppInfo.CurrentData.Patch.LastIndexOf("\"))
+            Dim 目前账薄名 As String = AppInfo.CurrentData.Patch.Substring(AppInfo.CurrentData.Patch.LastIndexOf("\") + 1)
             ' Defaults the name to the current book's file name, so accepting the default points
             ' the copy at the current book's folder and name.
             .FileName = "" & 目前账薄名
@@ -63,7 +63,7 @@ Public NotInheritable Class ReportExportForm
                 ' FileCopy overwrites an existing file at 路径, so any earlier book under that name
                 ' is replaced before any step below runs.
                 Dim 路径 As String = 打开文件窗口.FileName
-                FileCopy(AppInfo.CurrentData.主账薄路径, 路径)
+                FileCopy(AppInfo.CurrentData.Patch, 路径)
                 目标账薄路径 = "Provider=Microsoft.Jet.OLEDB.4.0;data source=" + 路径 + ";Jet OLEDB:Database Password=" + AppInfo.CurrentData.主账薄密码 + ";Persist Security Info=False;"
 
                 ' A fresh upper-case GUID plus a "|" separator, so each created book gets its own
@@ -77,7 +77,7 @@ Public NotInheritable Class ReportExportForm
                 Dim 当月结束日期 As Date = 起始时间.AddMonths(1).AddDays(-1)
                 ' The check values hash the concatenated parts in this exact order. Reordering or
                 ' reformatting any part changes the stored value.
-                Dim 当月期初 As String = HashUtilities.Md5Hex(AppInfo.CurrentData.当月期初日期 & 年度选择.Value & 月数选择.Value & AppInfo.CurrentData.起始月份 & LedgerReports.GetKeyPart(1))
+                Dim 当月期初 As String = HashUtilities.Md5Hex(AppInfo.CurrentData.GetPeriodStart() & 年度选择.Value & 月数选择.Value & AppInfo.CurrentData.StartMonth & LedgerReports.GetKeyPart(1))
                 Dim 当月末 As String = HashUtilities.Execute(Format(当月结束日期, ResourceStrings.GetString(2145758482)) & "-" & 当月结束日期.ToString(ResourceStrings.GetString(2145758477), System.Globalization.CultureInfo.InvariantCulture), True, True)
                 Dim 当月期末 As String = HashUtilities.Md5Hex(Format(当月结束日期, ResourceStrings.GetString(2145758482)) & 当月结束日期.ToString(ResourceStrings.GetString(2145758477), System.Globalization.CultureInfo.InvariantCulture) & "-" & 标识码 & LedgerReports.GetKeyPart(2))
                 ' Year, month, the three check values and the token are spliced into one statement
@@ -346,7 +346,7 @@ Public NotInheritable Class ReportExportForm
                             新行(ResourceStrings.GetString(2145763520)) = 余额行(ResourceStrings.GetString(2145890627)) + 余额行(ResourceStrings.GetString(2145763520))
                         End If
                         ' Substring(0, 4) throws for codes shorter than four characters.
-                        If 新行(ResourceStrings.GetString(2145773845)).ToString.Substring(0, 4) = AppInfo.CurrentData.特定科目代码 AndAlso Not IsDBNull(新行(ResourceStrings.GetString(2145773722))) AndAlso 新行(ResourceStrings.GetString(2145773722)) > 0 AndAlso Not IsDBNull(新行(ResourceStrings.GetString(2145773796))) Then
+                        If 新行(ResourceStrings.GetString(2145773845)).ToString.Substring(0, 4) = AppInfo.CurrentData.Endpoint AndAlso Not IsDBNull(新行(ResourceStrings.GetString(2145773722))) AndAlso 新行(ResourceStrings.GetString(2145773722)) > 0 AndAlso Not IsDBNull(新行(ResourceStrings.GetString(2145773796))) Then
                             新行(ResourceStrings.GetString(2145891999)) = 辅码科目表(余额行(ResourceStrings.GetString(2145773796)))
                         End If
                         If Not IsDBNull(新行(ResourceStrings.GetString(2145908236))) Then
@@ -405,7 +405,7 @@ Public NotInheritable Class ReportExportForm
     ''' </summary>
     Private Function 返回会计科目(ByVal 年度 As Integer, ByVal 月份 As Integer) As Hashtable
         Dim 总帐行科目表 As Hashtable = New Hashtable
-        Dim 会计科目表SQL As String = ResourceStrings.GetString(2145892034) & AppInfo.CurrentData.特定科目代码 & ResourceStrings.GetString(2145892247) & 年度 & ResourceStrings.GetString(2145874651) & 月份 & ResourceStrings.GetString(2145660731)
+        Dim 会计科目表SQL As String = ResourceStrings.GetString(2145892034) & AppInfo.CurrentData.Endpoint & ResourceStrings.GetString(2145892247) & 年度 & ResourceStrings.GetString(2145874651) & 月份 & ResourceStrings.GetString(2145660731)
         Dim 会计科目表 As DataTable = LedgerReports.QueryTable(会计科目表SQL)
         For Each tabrow As DataRow In 会计科目表.Rows
             If Not IsDBNull(tabrow(ResourceStrings.GetString(2145773796))) Then

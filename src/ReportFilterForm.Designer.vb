@@ -857,7 +857,7 @@ Partial Class ReportFilterForm
         '
         'GradeTableAdapter
         '
-        Me.GradeTableAdapter.ClearBeforeFill = True
+        Me.GradeTableAdapter.SetClearBeforeFill(True)
         '
         'TeacherTableAdapter
         '

@@ -124,31 +124,31 @@ Public Class ReportFilterForm
             Me.SubjectTableAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.SubjectTableAdapter.Fill(Me.DataSetReport.GetTable39())
             Me.ExamTableAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
-            Me.ExamTableAdapter.FillAlternateAccounts(Me.DataSetReport.GetTable12())
+            Me.ExamTableAdapter.FillAccounts(Me.DataSetReport.GetTable12())
             Me.TeacherTableAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.TeacherTableAdapter.Fill13(Me.DataSetReport.GetTable14())
             Me.ClassTableAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.ClassTableAdapter.Fill12(Me.DataSetReport.GetTable09())
-            Me.GradeTableAdapter.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
+            Me.GradeTableAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.GradeTableAdapter.FillTable(Me.DataSetReport.GetTable13())
             Me.ScoreTableAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.ScoreTableAdapter.Fill14(Me.DataSetReport.GetTable21())
 
             ' Minimum and Maximum are set before Value because NumericUpDown throws when Value is
             ' outside its range.
-            Me.YearNumeric.Minimum = AppInfo.CurrentData.BeginYear
-            Me.YearNumeric.Maximum = AppInfo.CurrentData.EndYear
-            If AppInfo.CurrentData.EndYear = AppInfo.CurrentData.BeginYear Then
-                Me.MonthFromNumeric.Minimum = AppInfo.CurrentData.BeginPeriod
+            Me.YearNumeric.Minimum = AppInfo.CurrentData.StartYear
+            Me.YearNumeric.Maximum = AppInfo.CurrentData.CurrentYear
+            If AppInfo.CurrentData.CurrentYear = AppInfo.CurrentData.StartYear Then
+                Me.MonthFromNumeric.Minimum = AppInfo.CurrentData.StartMonth
             Else
                 Me.MonthFromNumeric.Minimum = 1
             End If
             ' Setting Value raises YearNumeric_ValueChanged, which sets MonthFromNumeric.Minimum
             ' again for the chosen year.
-            Me.YearNumeric.Value = AppInfo.CurrentData.EndYear
+            Me.YearNumeric.Value = AppInfo.CurrentData.CurrentYear
             ' This raises MonthFromNumeric_ValueChanged, which lifts MonthToNumeric to at least
             ' this period.
-            Me.MonthFromNumeric.Value = AppInfo.CurrentData.EndPeriod
+            Me.MonthFromNumeric.Value = AppInfo.CurrentData.CurrentMonth
             Me.CheckBoxIncludeSummary.Checked = False
             Me.ShowSectionsCheckBox.Checked = False
             Me.SectionCheckBox0.Checked = False
@@ -191,8 +191,8 @@ Public Class ReportFilterForm
     Private Sub YearNumeric_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles YearNumeric.ValueChanged
         ' In the first year, periods before BeginPeriod cannot be chosen. For example, with
         ' BeginPeriod 7, months 1 to 6 are blocked only in BeginYear.
-        If Me.YearNumeric.Value = AppInfo.CurrentData.BeginYear Then
-            Me.MonthFromNumeric.Minimum = AppInfo.CurrentData.BeginPeriod
+        If Me.YearNumeric.Value = AppInfo.CurrentData.StartYear Then
+            Me.MonthFromNumeric.Minimum = AppInfo.CurrentData.StartMonth
         Else
             Me.MonthFromNumeric.Minimum = 1
         End If

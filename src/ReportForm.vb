@@ -11,8 +11,8 @@ Public NotInheritable Class ReportForm
     ''' Both range defaults are read when the form is constructed; callers can overwrite them before
     ''' showing the form, because Load runs RefreshData.
     ''' </summary>
-    Public RangeStart As Long = AppInfo.CurrentData.StartPeriod()
-    Public RangeEnd As Long = AppInfo.CurrentData.EndPeriod()
+    Public RangeStart As Long = AppInfo.CurrentData.StartMonth
+    Public RangeEnd As Long = AppInfo.CurrentData.CurrentMonth
 
     Sub New()
 
@@ -39,7 +39,7 @@ Public NotInheritable Class ReportForm
         Dim SDET As New AppInfo.PreviousPeriod(CInt(RangeStart))
         ' The two queries differ only in the vpi bMo branch. When the range starts at the first
         ' period, that branch also includes rows with bkU = 0.
-        If RangeStart = AppInfo.CurrentData.FirstPeriod() Then
+        If RangeStart = AppInfo.CurrentData.StartMonth Then
             ' UNION drops rows that are identical across branches, and every branch must keep the
             ' same column count and order. The vpi bMp branch also takes rows with bkU = 0 dated
             ' after RangeEnd.
@@ -120,10 +120,10 @@ Public NotInheritable Class ReportForm
             'make the param coll
             Dim Dparam As New Microsoft.Reporting.WinForms.ReportParameterCollection
             Dparam.Add(New Microsoft.Reporting.WinForms.ReportParameter("HaveLoadedSubreportDetails", "No", False))
-            Dparam.Add(New Microsoft.Reporting.WinForms.ReportParameter("PageHeader", "Situação até Data: " & AppInfo.CurrentData.ReportDate(), False))
+            Dparam.Add(New Microsoft.Reporting.WinForms.ReportParameter("PageHeader", "Situação até Data: " & Today, False))
             ' The footer takes its periods from AppInfo.CurrentData, not from RangeStart and
             ' RangeEnd.
-            Dparam.Add(New Microsoft.Reporting.WinForms.ReportParameter("BottomInfo", "Transactions for: " & AppInfo.CurrentData.StartPeriod() & " to " & AppInfo.CurrentData.EndPeriod() & " PAGE:", False))
+            Dparam.Add(New Microsoft.Reporting.WinForms.ReportParameter("BottomInfo", "Transactions for: " & AppInfo.CurrentData.StartMonth & " to " & AppInfo.CurrentData.CurrentMonth & " PAGE:", False))
             Dparam.Add(New Microsoft.Reporting.WinForms.ReportParameter("WaterMark", Now.Date & AppInfo.AppTitle, False))
             Select Case ActionParam
                 Case 1
@@ -136,9 +136,9 @@ Public NotInheritable Class ReportForm
                     reportTitle = String.Empty
                     LedgerReports.OutputReport(Me.ResultGrid, "GLLedger.Balanceteste.rdlc", "vinvo", Reportds, LedgerReports.ReportGroupKind.Export, Dparam, LedgerReports.ReportSource.Embedded, reportTitle, False)
                 Case 4
-                    ' The viewer form is shared through AppHost and is shown owned by this form.
-                    LedgerReports.ConfigureReportViewer(Nothing, AppHost.GetForms().GetReportViewerForm().GetReportViewer(), "GLLedger.Balanceteste.rdlc", Reportds, "vinvo", Dparam, True, False, LedgerReports.ReportSource.Embedded, True)
-                    AppHost.GetForms().GetReportViewerForm().Show(Me)
+                    ' The viewer form (ReportForm4) is shared through My.Forms and is shown owned by this form.
+                    LedgerReports.ConfigureReportViewer(Nothing, My.Forms.ReportForm4.ReportViewer1, "GLLedger.Balanceteste.rdlc", Reportds, "vinvo", Dparam, True, False, LedgerReports.ReportSource.Embedded, True)
+                    My.Forms.ReportForm4.Show(Me)
             End Select
 
         Catch ex As System.IO.FileNotFoundException
@@ -163,6 +163,6 @@ Public NotInheritable Class ReportForm
 
     Private Sub HelpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click
         'here the old ledgeraccount form has to be called.
-        AppHost.GetForms().GetLedgerAccountForm().Show(Me)
+        My.Forms.RecordEditorForm.Show(Me)
     End Sub
 End Class

@@ -222,19 +222,19 @@ Partial Class ReportForm2
     Me.ResultGrid.ColumnHeadersHeight = 35
     Me.ResultGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
     Me.ResultGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.NameColumn, Me.RecordIdColumn, Me.CodeColumn, Me.DateColumn, Me.StateColumn, Me.QuantityColumn, Me.TotalColumn, Me.SubtotalColumn, Me.TaxColumn, Me.HiddenAmountColumn, Me.AmountColumn, Me.PriceColumn, Me.DiscountColumn, Me.PercentColumn, Me.FlagColumn, Me.GradeColumn, Me.ValueColumn, Me.UnitsColumn, Me.RatingColumn, Me.DueColumn, Me.RateColumn, Me.MarkColumn, Me.ShortCodeColumn, Me.GroupColumn, Me.WeightColumn, Me.HitColumn, Me.ScoreColumn, Me.LastValueColumn})
-    Me.ResultGrid.agu(False)
+    Me.ResultGrid.SetAutoNumber(False)
     Me.ResultGrid.SetFooterLocked(False)
     Me.ResultGrid.Dock = System.Windows.Forms.DockStyle.Fill
     Me.ResultGrid.EnableHeadersVisualStyles = False
-    Me.ResultGrid.agq(False)
+    Me.ResultGrid.SetMergeHeaders(False)
     Me.ResultGrid.SetEnterTabs(False)
-    Me.ResultGrid.agr(False)
+    Me.ResultGrid.SetAllowSort(False)
     Me.ResultGrid.Location = New System.Drawing.Point(0, 69)
-    Me.ResultGrid.agq(System.Drawing.SystemColors.Control)
+    Me.ResultGrid.SetMergeHeaderColor(System.Drawing.SystemColors.Control)
     Me.ResultGrid.MergeColumnNames = CType(resources.GetObject(ResourceStrings.ect(2145846569)), System.Collections.Generic.List(Of String))
     Me.ResultGrid.Name = ResourceStrings.ect(2145910340)
-    Me.ResultGrid.ags(True)
-    Me.ResultGrid.agt(False)
+    Me.ResultGrid.SetCopyEnabled(True)
+    Me.ResultGrid.SetPasteEnabled(False)
     Me.ResultGrid.ReadOnly = True
     Me.ResultGrid.RowTemplate.Height = 23
     Me.ResultGrid.SetScrollBarMode(System.Windows.Forms.ScrollBars.Vertical)
@@ -625,7 +625,7 @@ Partial Class ReportForm2
     Me.SummaryGrid.DataSource = Me.SourceBinding
     Me.SummaryGrid.Dock = System.Windows.Forms.DockStyle.Fill
     Me.SummaryGrid.EnableHeadersVisualStyles = False
-    Me.SummaryGrid.hji(False)
+    Me.SummaryGrid.SetEnterTabs(False)
     Me.SummaryGrid.Location = New System.Drawing.Point(0, 69)
     Me.SummaryGrid.Name = ResourceStrings.ect(2145831888)
     Me.SummaryGrid.ReadOnly = True

@@ -17,9 +17,9 @@ Public NotInheritable Class ReportForm2
 
     ' Start and end month both default to the current data's month, giving a one-month range.
     ' Callers may override these fields before calling RefreshGrid.
-    StartYear = CInt(AppInfo.CurrentData.krs())
-    StartMonth = AppInfo.CurrentData.bph()
-    EndMonth = AppInfo.CurrentData.bph()
+    StartYear = CInt(AppInfo.CurrentData.CurrentYear)
+    StartMonth = AppInfo.CurrentData.CurrentMonth
+    EndMonth = AppInfo.CurrentData.CurrentMonth
   End Sub
 
   Private Sub ResultGrid_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles ResultGrid.CellFormatting
@@ -126,34 +126,34 @@ Public NotInheritable Class ReportForm2
       ResultGrid.AutoGenerateColumns = False
       ' The four ranges 14–17, 18–20, 21–23 and 24–27 tile columns 14 to 27 without overlap. They
       ' depend on the same designer column order as the CellFormatting handler.
-      ResultGrid.agq(14, 4, ResourceStrings.ect(2145665219))
-      ResultGrid.agq(18, 3, ResourceStrings.ect(2145665249))
-      ResultGrid.agq(21, 3, ResourceStrings.ect(2145665083))
-      ResultGrid.agq(24, 4, ResourceStrings.ect(2145665057))
+      ResultGrid.AddMergedHeader(14, 4, ResourceStrings.ect(2145665219))
+      ResultGrid.AddMergedHeader(18, 3, ResourceStrings.ect(2145665249))
+      ResultGrid.AddMergedHeader(21, 3, ResourceStrings.ect(2145665083))
+      ResultGrid.AddMergedHeader(24, 4, ResourceStrings.ect(2145665057))
       temp.Columns.Add(ResourceStrings.ect(2145865437), GetType(String))
       For Each row As DataRow In temp.Rows
-        row(ResourceStrings.ect(2145865437)) = LedgerReports.lgu(CStr(row(ResourceStrings.ect(2145774702))))
+        row(ResourceStrings.ect(2145865437)) = LedgerReports.ToSearchCode(CStr(row(ResourceStrings.ect(2145774702))))
         If ShowCodeColumn Then
           ' The & String.Empty turns a DBNull cell into an empty string before CStr. The name
           ' column at the start of this row has no such guard, so it must not be null. Parts are
           ' appended in the fixed order code, date, rate, total, tax, detail, each after one
           ' separator.
-          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.lgu(CStr(row(ResourceStrings.ect(2145650218)) & String.Empty))
+          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.ToSearchCode(CStr(row(ResourceStrings.ect(2145650218)) & String.Empty))
         End If
         If ShowDateColumn Then
-          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.lgu(CStr(row(ResourceStrings.ect(2145650264)) & String.Empty))
+          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.ToSearchCode(CStr(row(ResourceStrings.ect(2145650264)) & String.Empty))
         End If
         If ShowRateColumn Then
-          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.lgu(CStr(row(ResourceStrings.ect(2145650252)) & String.Empty))
+          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.ToSearchCode(CStr(row(ResourceStrings.ect(2145650252)) & String.Empty))
         End If
         If ShowTotalColumn Then
-          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.lgu(CStr(row(ResourceStrings.ect(2145852403)) & String.Empty))
+          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.ToSearchCode(CStr(row(ResourceStrings.ect(2145852403)) & String.Empty))
         End If
         If ShowTaxColumn Then
-          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.lgu(CStr(row(ResourceStrings.ect(2145699080)) & String.Empty))
+          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.ToSearchCode(CStr(row(ResourceStrings.ect(2145699080)) & String.Empty))
         End If
         If ShowDetailColumns Then
-          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.lgu(CStr(row(ResourceStrings.ect(2145699288)) & String.Empty))
+          row(ResourceStrings.ect(2145865437)) = row(ResourceStrings.ect(2145865437)) & ResourceStrings.ect(2145772170) & LedgerReports.ToSearchCode(CStr(row(ResourceStrings.ect(2145699288)) & String.Empty))
         End If
       Next
 
@@ -167,14 +167,14 @@ Public NotInheritable Class ReportForm2
   Private Sub ReportForm2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     ' Item indices follow the AddRange order of ItemsTable. Columns 2–5 are the Decimal amounts; 6
     ' and 8 are untyped DataColumns, so they receive 0 as given.
-    Dim drNewRow As DataRow = Me.LocalData.Tables(ResourceStrings.ect(2145648719)).NewRow()
+    Dim drNewRow As DataRow = Me.ItemsTable.NewRow()
     drNewRow.Item(2) = 0
     drNewRow.Item(3) = 0
     drNewRow.Item(4) = 0
     drNewRow.Item(5) = 0
     drNewRow.Item(6) = 0
     drNewRow.Item(8) = 0
-    Me.LocalData.Tables(ResourceStrings.ect(2145648719)).Rows.Add(drNewRow)
+    Me.ItemsTable.Rows.Add(drNewRow)
   End Sub
 
   Private Sub ResultGrid_CellFormatting1(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
@@ -447,21 +447,21 @@ Public NotInheritable Class ReportForm2
   End Sub
 
   Private Sub SettingsButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsButton.Click
-    AppHost.kze().lbq().ShowDialog()
+    My.Forms.ExportForm.ShowDialog()
   End Sub
 
   Private Sub PrintButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintButton.Click
     Try
       Dim parameters As New ReportParameterCollection()
       parameters.Add(New ReportParameter(ResourceStrings.ect(2145666750), ResourceStrings.ect(2145837246), False))
-      parameters.Add(New ReportParameter(ResourceStrings.ect(2145665134), AppInfo.CurrentData.krt(), False))
+      parameters.Add(New ReportParameter(ResourceStrings.ect(2145665134), AppInfo.CurrentData.CompanyName, False))
       parameters.Add(New ReportParameter(ResourceStrings.ect(2145890026), HeaderLabel.Text, False))
       ' The date is appended directly after the title with no separator.
       parameters.Add(New ReportParameter(ResourceStrings.ect(2145889818), AppInfo.AppTitle & Now.Date, False))
       ' Wrapping the grid's current DataView means the printout follows the active RowFilter.
       Dim source As New BindingSource() With {.DataSource = ResultGrid.DataSource}
-      LedgerReports.ConfigureReportViewer(ResultGrid, AppHost.kze().lax().__ne1f1162539d7e5bf763507b5(), ResourceStrings.ect(2145865234), source, ResourceStrings.ect(2145885884), parameters, True, False, LedgerReports.ReportSource.新单, True)
-      AppHost.kze().lax().Show(Me)
+      LedgerReports.ConfigureReportViewer(ResultGrid, My.Forms.ReportForm4.ReportViewer1, ResourceStrings.ect(2145865234), source, ResourceStrings.ect(2145885884), parameters, True, False, LedgerReports.ReportSource.新单, True)
+      My.Forms.ReportForm4.Show(Me)
     Catch ex As LocalProcessingException
       ' The message shown is taken from the exception two levels inside LocalProcessingException.
       MsgBox(ex.InnerException.InnerException.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
@@ -474,12 +474,12 @@ Public NotInheritable Class ReportForm2
     Try
       Dim parameters As New ReportParameterCollection()
       parameters.Add(New ReportParameter(ResourceStrings.ect(2145666750), ResourceStrings.ect(2145837935), False))
-      parameters.Add(New ReportParameter(ResourceStrings.ect(2145665134), AppInfo.CurrentData.krt(), False))
+      parameters.Add(New ReportParameter(ResourceStrings.ect(2145665134), AppInfo.CurrentData.CompanyName, False))
       parameters.Add(New ReportParameter(ResourceStrings.ect(2145890026), FooterLabel.Text, False))
       parameters.Add(New ReportParameter(ResourceStrings.ect(2145889818), AppInfo.AppTitle & Now.Date, False))
       Dim source As New BindingSource() With {.DataSource = SummaryGrid.DataSource}
-      LedgerReports.ConfigureReportViewer(SummaryGrid, AppHost.kze().lax().__ne1f1162539d7e5bf763507b5(), ResourceStrings.ect(2145865234), source, ResourceStrings.ect(2145885884), parameters, True, False, LedgerReports.ReportSource.新单, True)
-      AppHost.kze().lax().Show(Me)
+      LedgerReports.ConfigureReportViewer(SummaryGrid, My.Forms.ReportForm4.ReportViewer1, ResourceStrings.ect(2145865234), source, ResourceStrings.ect(2145885884), parameters, True, False, LedgerReports.ReportSource.新单, True)
+      My.Forms.ReportForm4.Show(Me)
     Catch ex As LocalProcessingException
       MsgBox(ex.InnerException.InnerException.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
     Catch ex As Exception
@@ -494,7 +494,7 @@ Public NotInheritable Class ReportForm2
       If Char.IsNumber(CChar(CallByName(sender, ResourceStrings.ect(2145666086), CallType.Get))) Then
         CType(ResultGrid.DataSource, DataView).RowFilter = ResourceStrings.ect(2145837200) & CallByName(sender, ResourceStrings.ect(2145666086), CallType.Get) & ResourceStrings.ect(2145897479)
       Else
-        Dim filterText As String = LedgerReports.lgu(CStr(CallByName(sender, ResourceStrings.ect(2145698038), CallType.Get)))
+        Dim filterText As String = LedgerReports.ToSearchCode(CStr(CallByName(sender, ResourceStrings.ect(2145698038), CallType.Get)))
         CType(ResultGrid.DataSource, DataView).RowFilter = ResourceStrings.ect(2145897532) & filterText & ResourceStrings.ect(2145897479)
       End If
     Catch ex As EvaluateException

@@ -30,15 +30,15 @@ Partial Public NotInheritable Class ReportForm3
     ''' </summary>
     Private Sub initFrm(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         With Me
-            .YearPicker.Minimum = AppInfo.CurrentData.GetStartYear()
-            .YearPicker.Maximum = AppInfo.CurrentData.GetEndYear()
-            .YearPicker.Value = AppInfo.CurrentData.GetEndYear()
+            .YearPicker.Minimum = AppInfo.CurrentData.StartYear
+            .YearPicker.Maximum = AppInfo.CurrentData.CurrentYear
+            .YearPicker.Value = AppInfo.CurrentData.CurrentYear
             .LogBox.Text = String.Empty
             .RunButton.Enabled = True
             ba_dao = New HandlerCatalog
             ba_data = New ResourceInstaller
             ba_data.EnsureFiles()
-            m_base = ba_dao.FindHandler("account")
+            m_base = ba_dao.FindHandler("MsAccess2003")
             ' Both folders are created under the temp path. The second name is reused as the
             ' result path given to ReportWriter3.
             FileHelper.CreateDirectory(ResourceStrings.GetString(2145885502), IO.Path.GetTempPath)
@@ -48,8 +48,8 @@ Partial Public NotInheritable Class ReportForm3
                 .DisplayMember = "Key"
                 ' Item order fixes the mode: index 0 runs OutputToExcel and index 1 runs
                 ' OutputOneExcel. WriteItemReport also tests for index 0.
-                .Items.Add(New KeyValuePair2(Of String, Integer)(ResourceStrings.GetString(2145885530), 0))
-                .Items.Add(New KeyValuePair2(Of String, Integer)(ResourceStrings.GetString(2145885509), 1))
+                .Items.Add(New KeyValuePair(Of String, Integer)(ResourceStrings.GetString(2145885530), 0))
+                .Items.Add(New KeyValuePair(Of String, Integer)(ResourceStrings.GetString(2145885509), 1))
                 .SelectedIndex = 0
             End With
             ' Restores the layout used while no result link is shown: LogBox ends at 87 + 235 =
@@ -71,28 +71,28 @@ Partial Public NotInheritable Class ReportForm3
         Me.Close()
         Dim acct_table As DataTable = LedgerReports.QueryTable("account")
         Dim mArgs As Hashtable = LedgerReports.LoadPrinters()
-        AppHost.GetInstance().GetWaitForm().Show(Me)
+        My.Forms.ProgressForm.Show(Me)
         Dim nd As DataTable = LedgerReports.BuildStatement(CType(mArgs(ResourceStrings.GetString(2145882867)), StringJoiner.DataRecord), _
                                    CType(Me.YearPicker.Value, Integer), 1, 12, ResourceStrings.GetString(2145882867), False, False)
         nd.Rows.Clear()
         '获取一级的table
-        AppHost.GetInstance().GetWaitForm().GetProgressBar().Maximum = acct_table.Rows.Count
+        My.Forms.ProgressForm.ProgressBar.Maximum = acct_table.Rows.Count
         For Each tbl_row As DataRow In acct_table.Rows
             Dim tbl As DataTable = LedgerReports.BuildStatement(CType(mArgs(tbl_row(ResourceStrings.GetString(2145774178))), StringJoiner.DataRecord), _
                                    CType(Me.YearPicker.Value, Integer), 1, 12, CStr(tbl_row(ResourceStrings.GetString(2145774178))), False, True)
             If Not tbl Is Nothing Then
                 tbl.AsEnumerable.CopyToDataTable(nd, LoadOption.PreserveChanges)
             End If
-            AppHost.GetInstance().GetWaitForm().GetProgressBar().PerformStep()
+            My.Forms.ProgressForm.ProgressBar.PerformStep()
         Next
         Dim BSDataSource As New BindingSource()
         BSDataSource.DataSource = nd
         Dim parameters(2) As ReportParameter
-        parameters(0) = New ReportParameter("FilterText", "核算单位: " & AppInfo.CurrentData.GetOrganizationName(), False)
+        parameters(0) = New ReportParameter("FilterText", "核算单位: " & AppInfo.CurrentData.CompanyName, False)
         parameters(1) = New ReportParameter("prtm_month", Me.YearPicker.Value & "年初至今", False)
         parameters(2) = New ReportParameter("prtm_today", Now.Date & AppInfo.AppTitle, False)
-        AppHost.GetInstance().GetWaitForm().Close()
-        AppHost.GetInstance().GetReportForm().Show(Me)
+        My.Forms.ProgressForm.Close()
+        My.Forms.ReportForm4.Show(Me)
     End Sub
     Private Sub Start_process(ByVal sender As Object, ByVal e As System.EventArgs) Handles RunButton.Click
         Me.LogBox.Height = 235
@@ -144,7 +144,7 @@ Partial Public NotInheritable Class ReportForm3
                 Return
             End If
             Dim ds As New DataSet("Report")
-            m_base.LoadData()
+            m_base.Open()
             Log("正在查询数据库.", True)
             ' Period of the run. Generation is the first month: the data's start month in the
             ' start year, otherwise 1. Attempts is the last month: 12, or the current month in the
@@ -152,18 +152,18 @@ Partial Public NotInheritable Class ReportForm3
             ' 12 for 2016, 1 to 12 for 2017 and 1 to 9 for 2018.
             With ba_data
                 .IsEnabled = Me.IncludeCarryCheck.Checked
-                .SettingsVersion = AppInfo.CurrentData.GetOrganizationName()
+                .SettingsVersion(AppInfo.CurrentData.CompanyName)
                 .Attempts = 12
                 .SequenceNumber = CType(Me.YearPicker.Value, Integer)
-                .Priority = AppInfo.CurrentData.GetStartYear()
-                .Timeout = AppInfo.CurrentData.GetStartMonth()
+                .Priority = AppInfo.CurrentData.StartYear
+                .Timeout = AppInfo.CurrentData.StartMonth
                 If .SequenceNumber = .Priority Then
                     .Generation = ba_data.Timeout
                 Else
                     .Generation = 1
                 End If
-                If .SequenceNumber = AppInfo.CurrentData.GetEndYear() Then
-                    .Attempts = AppInfo.CurrentData.GetCurrentMonth()
+                If .SequenceNumber = AppInfo.CurrentData.CurrentYear Then
+                    .Attempts = AppInfo.CurrentData.CurrentMonth
                 End If
             End With
             ' Last day of the last month. DaysInMonth handles leap years, so February 2016 gives
@@ -322,7 +322,7 @@ Partial Public NotInheritable Class ReportForm3
             Me.RunButton.Enabled = True
             Me.TaskProgress.Visible = False
             Me.OutputLink.Visible = True
-            Me.m_base.Unload()
+            Me.m_base.Close()
         Catch ex As Exception
             Log("导出excel出错:" & ex.Message, True)
         End Try
@@ -344,22 +344,22 @@ Partial Public NotInheritable Class ReportForm3
                 Return
             End If
             Dim ds As New DataSet("Report")
-            m_base.LoadData()
+            m_base.Open()
             Log("正在查询数据库.", True)
             With ba_data
                 .IsEnabled = Me.IncludeCarryCheck.Checked
-                .SettingsVersion = AppInfo.CurrentData.GetOrganizationName()
+                .SettingsVersion(AppInfo.CurrentData.CompanyName)
                 .Attempts = 12
                 .SequenceNumber = CType(Me.YearPicker.Value, Integer)
-                .Priority = AppInfo.CurrentData.GetStartYear()
-                .Timeout = AppInfo.CurrentData.GetStartMonth()
+                .Priority = AppInfo.CurrentData.StartYear
+                .Timeout = AppInfo.CurrentData.StartMonth
                 If .SequenceNumber = .Priority Then
                     .Generation = ba_data.Timeout
                 Else
                     .Generation = 1
                 End If
-                If .SequenceNumber = AppInfo.CurrentData.GetEndYear() Then
-                    .Attempts = AppInfo.CurrentData.GetCurrentMonth()
+                If .SequenceNumber = AppInfo.CurrentData.CurrentYear Then
+                    .Attempts = AppInfo.CurrentData.CurrentMonth
                 End If
             End With
             Dim sub_dt As DateTime = New DateTime(ba_data.SequenceNumber, ba_data.Attempts, _
@@ -367,7 +367,7 @@ Partial Public NotInheritable Class ReportForm3
             BalanceCache.SetPeriod(New AppInfo.DateParts(sub_dt.Year, sub_dt.Month, sub_dt.Month))
             ' Output file name: the database folder, the organization name with the configured
             ' text removed, then the year and .xls. Example: for 2018 the name ends in 2018.xls.
-            Dim dtdt As String = IO.Path.Combine(IO.Path.GetDirectoryName(AppInfo.CurrentData.GetDatabasePath()), ba_data.SettingsVersion.Replace(ResourceStrings.GetString(2145772313), String.Empty) & ba_data.SequenceNumber & ".xls")
+            Dim dtdt As String = IO.Path.Combine(IO.Path.GetDirectoryName(AppInfo.CurrentData.Patch), ba_data.SettingsVersion.Replace(ResourceStrings.GetString(2145772313), String.Empty) & ba_data.SequenceNumber & ".xls")
             ' FileShare.None keeps the file locked against any other open until ts_fs.Close after
             ' the last sheet.
             Me.ts_fs = System.IO.File.Open(dtdt, IO.FileMode.OpenOrCreate, IO.FileAccess.Write, IO.FileShare.None)
@@ -482,7 +482,7 @@ Partial Public NotInheritable Class ReportForm3
             Me.RunButton.Enabled = True
             Me.TaskProgress.Visible = False
             Me.OutputLink.Visible = True
-            Me.m_base.Unload()
+            Me.m_base.Close()
 
         Catch ex As Exception
             Log("导出excel出错:" & ex.Message, True)
@@ -552,7 +552,7 @@ Partial Public NotInheritable Class ReportForm3
             rowIndex += 1
         End If
         startRow = rowIndex
-        Dim startPeriod As New AppInfo.PreviousPeriod(AppInfo.CurrentData.GetStartYear())
+        Dim startPeriod As New AppInfo.PreviousPeriod(AppInfo.CurrentData.StartYear)
         Dim lagTable As DataTable = LedgerReports.BuildLagTable(ba_data.SequenceNumber, ba_data.Generation, ba_data.Attempts, True)
         Dim codeA As String = String.Empty
         Dim codeB As String = String.Empty
@@ -712,7 +712,7 @@ Partial Public NotInheritable Class ReportForm3
         Else
             ' Example: code lengths of 4 and 2 make the filter use length 6.
             sql = ResourceStrings.GetString(2145870365) & AppInfo.CurrentData.AccountField & ResourceStrings.GetString(2145870728) & _
-                (AppInfo.CurrentData.GetCodeLengths().FirstLength + AppInfo.CurrentData.GetCodeLengths().SecondLength) & ResourceStrings.GetString(2145879092)
+                (AppInfo.CurrentData.SavedCounts.SegmentLength(1) + AppInfo.CurrentData.SavedCounts.SegmentLength(2)) & ResourceStrings.GetString(2145879092)
             query = LedgerReports.QueryTable(sql)
             For Each item As Object In query.Rows
                 formulaTable.Rows.Add(item(ResourceStrings.GetString(2145699010)), _
@@ -751,7 +751,7 @@ Partial Public NotInheritable Class ReportForm3
                 String.Empty, ResourceStrings.GetString(2145756955), ResourceStrings.GetString(2145870712))
             rowIndex += 1
         End If
-        sql = ResourceStrings.GetString(2145870705) & (AppInfo.CurrentData.GetCodeLengths().FirstLength + AppInfo.CurrentData.GetCodeLengths().SecondLength) & ResourceStrings.GetString(2145879092)
+        sql = ResourceStrings.GetString(2145870705) & (AppInfo.CurrentData.SavedCounts.SegmentLength(1) + AppInfo.CurrentData.SavedCounts.SegmentLength(2)) & ResourceStrings.GetString(2145879092)
         query = LedgerReports.QueryTable(sql)
         startRow = rowIndex
         If query.Rows.Count > 0 Then
@@ -775,7 +775,7 @@ Partial Public NotInheritable Class ReportForm3
         firstCode = String.Empty
         secondCode = String.Empty
         thirdCode = String.Empty
-        sql = ResourceStrings.GetString(2145870057) & (AppInfo.CurrentData.GetCodeLengths().FirstLength + AppInfo.CurrentData.GetCodeLengths().SecondLength) & ResourceStrings.GetString(2145879092)
+        sql = ResourceStrings.GetString(2145870057) & (AppInfo.CurrentData.SavedCounts.SegmentLength(1) + AppInfo.CurrentData.SavedCounts.SegmentLength(2)) & ResourceStrings.GetString(2145879092)
         query = LedgerReports.QueryTable(sql)
         For Each codeRow As DataRow In query.Rows
             ' A type of 108 always sets firstCode. 111 and 112 count only when StandardType is 2,
@@ -912,13 +912,13 @@ Partial Public NotInheritable Class ReportForm3
     End Sub
     Private Sub RatioTable(ByVal ds As DataTable, ByVal total As Integer, _
                          ByVal tbl_lb_total As Integer, ByVal sum_one As Integer)
-        Dim vb_page As New TaxSheetWriter
+        Dim vb_page As New TableReport
         Dim local_file As String = (ba_data.SettingsVersion & ResourceStrings.GetString(2145871573)).Replace(ResourceStrings.GetString(2145772313), String.Empty)
         Dim tmp_file As String = IO.Path.Combine(ba_data.DataDirectory, local_file)
         vb_page.SetFileName(local_file)
         vb_page.SetDirectory(ba_data.DataDirectory)
         vb_page.OpenOutput(Nothing)
-        vb_page.WriteSheet(ds, ba_data, total, tbl_lb_total, sum_one)
+        vb_page.ExportWithOptions(ds, ba_data, total, tbl_lb_total, sum_one)
         vb_page.CloseStream()
         If Not writer Is Nothing Then
             writer.WriteLogLine(tmp_file)
@@ -963,13 +963,13 @@ Partial Public NotInheritable Class ReportForm3
     End Sub
     Private Sub WriteRegisterSheet(ByVal ds As DataTable, ByVal total As Integer, _
                          ByVal tbl_lb_total As Integer, ByVal sum_one As Integer)
-        Dim vb_page As New RegisterSheetWriter
+        Dim vb_page As New TableReport
         Dim local_file As String = ba_data.SettingsVersion & ResourceStrings.GetString(2145871767)
         Dim tmp_file As String = IO.Path.Combine(ba_data.DataDirectory, local_file)
         vb_page.SetFileName(local_file)
         vb_page.SetDirectory(ba_data.DataDirectory)
         vb_page.OpenOutput(Nothing)
-        vb_page.WriteSheet(ds, ba_data, total, tbl_lb_total, sum_one)
+        vb_page.ExportWithOptions(ds, ba_data, total, tbl_lb_total, sum_one)
         vb_page.CloseStream()
         If Not writer Is Nothing Then
             writer.WriteLogLine(tmp_file)
@@ -1011,13 +1011,13 @@ Partial Public NotInheritable Class ReportForm3
     End Sub
     Private Sub WriteRecapSheet(ByVal ds As DataTable, ByVal total As Integer, _
                          ByVal tbl_lb_total As Integer, ByVal sum_one As Integer)
-        Dim vb_page As New RecapSheetWriter
+        Dim vb_page As New TableReport
         Dim local_file As String = (ba_data.SettingsVersion & ResourceStrings.GetString(2145871666)).Replace(ResourceStrings.GetString(2145772313), String.Empty)
         Dim tmp_file As String = IO.Path.Combine(ba_data.DataDirectory, local_file)
         vb_page.SetFileName(local_file)
         vb_page.SetDirectory(ba_data.DataDirectory)
         vb_page.OpenOutput(Nothing)
-        vb_page.WriteSheet(ds, ba_data, total, tbl_lb_total, sum_one)
+        vb_page.ExportWithOptions(ds, ba_data, total, tbl_lb_total, sum_one)
         vb_page.CloseStream()
         If Not writer Is Nothing Then
             writer.WriteLogLine(tmp_file)
@@ -1035,7 +1035,7 @@ Partial Public NotInheritable Class ReportForm3
         Log(ResourceStrings.GetString(2145871723), True)
         Log(String.Empty, True)
         For Each sub_row As DataRow In sum_table.Rows
-            Dim vb_page As New SummarySheetWriter
+            Dim vb_page As New ReportWriter6
             Dim code As String = CStr(sub_row(ResourceStrings.GetString(2145871037)))
             Dim local_file As String = (ba_data.SettingsVersion & ResourceStrings.GetString(2145871014) & code & ResourceStrings.GetString(2145871433)).Replace(ResourceStrings.GetString(2145772313), String.Empty)
             Dim tmp_file As String = IO.Path.Combine(ba_data.DataDirectory, local_file)
@@ -1043,7 +1043,7 @@ Partial Public NotInheritable Class ReportForm3
             vb_page.SetDirectory(ba_data.DataDirectory)
             Dim name_table As DataTable = m_base.GetByName(code)
             vb_page.OpenOutput(Nothing)
-            vb_page.WriteSheet(sub_row, name_table, ba_data, total, tbl_lb_total, sum_one)
+            vb_page.Initialize(sub_row, name_table, ba_data, total, tbl_lb_total, sum_one)
             vb_page.CloseStream()
             If Not writer Is Nothing Then
                 writer.WriteLogLine(tmp_file)
@@ -1117,7 +1117,7 @@ Partial Public NotInheritable Class ReportForm3
                          ByVal total As Integer, ByVal tbl_lb_total As Integer, _
                          ByVal sum_one As Integer, ByVal sum_two As Integer, _
                          ByVal sum_three As Integer, ByVal sum_four As Integer)
-        Dim vb_page As New RowSheetWriter
+        Dim vb_page As New MonthlyReportWriter
         Dim sheet_name As String = CStr(row(ResourceStrings.GetString(2145870942)))
         Dim local_file As String = (ba_data.SettingsVersion & ResourceStrings.GetString(2145871241) & sheet_name & ResourceStrings.GetString(2145871433)).Replace(ResourceStrings.GetString(2145772313), String.Empty)
         Dim tmp_file As String = IO.Path.Combine(ba_data.DataDirectory, local_file)
@@ -1126,7 +1126,7 @@ Partial Public NotInheritable Class ReportForm3
         vb_page.OpenOutput(ts_fs)
         Dim provider As New SheetDataProvider(m_base, ba_data)
         Dim sheet_table As DataTable = provider.GetTable(SheetDataProvider.SheetKind.Row)
-        vb_page.WriteSheet(row, sheet_table, ba_data, total, tbl_lb_total, sum_one, sum_two, sum_three, sum_four)
+        vb_page.Initialize(row, sheet_table, ba_data, total, tbl_lb_total, sum_one, sum_two, sum_three, sum_four)
         vb_page.CloseStream()
         If Not writer Is Nothing Then
             writer.WriteLogLine(tmp_file)
@@ -1337,13 +1337,13 @@ Partial Public NotInheritable Class ReportForm3
                          ByVal tbl_lb_total As Integer, _
                          ByVal sum_one As Integer, ByVal sum_two As Integer, _
                          ByVal sum_three As Integer, ByVal sum_four As Integer)
-        Dim vb_page As New BalanceSheetWriter
+        Dim vb_page As New DataTableExporter
         Dim local_file As String = (ba_data.SettingsVersion & ResourceStrings.GetString(2145876927)).Replace(ResourceStrings.GetString(2145772313), String.Empty)
         Dim tmp_file As String = IO.Path.Combine(ba_data.DataDirectory, local_file)
         vb_page.SetFileName(local_file)
         vb_page.SetDirectory(ba_data.DataDirectory)
         vb_page.OpenOutput(ts_fs)
-        vb_page.WriteSheet(ds, ba_data, total, tbl_lb_total, sum_one, sum_two, sum_three, sum_four)
+        vb_page.Configure(ds, ba_data, total, tbl_lb_total, sum_one, sum_two, sum_three, sum_four)
         vb_page.CloseStream()
         If Not writer Is Nothing Then
             writer.WriteLogLine(tmp_file)
@@ -1363,7 +1363,7 @@ Partial Public NotInheritable Class ReportForm3
         Log(ResourceStrings.GetString(2145876985), True)
         Log(String.Empty, True)
         For Each sub_row As DataRow In ds.Rows
-            Dim vb_page As New RegisterRowWriter
+            Dim vb_page As New ReportWriter6
             Dim code As String = CStr(sub_row(ResourceStrings.GetString(2145774178)))
             Dim local_file As String = (ba_data.SettingsVersion & ResourceStrings.GetString(2145876964) & code & ResourceStrings.GetString(2145871433)).Replace(ResourceStrings.GetString(2145772313), String.Empty)
             Dim tmp_file As String = IO.Path.Combine(ba_data.DataDirectory, local_file)
@@ -1376,7 +1376,7 @@ Partial Public NotInheritable Class ReportForm3
             Dim tbl_table As DataTable = LedgerReports.BuildStatement(CType(dtp_map(sub_row(ResourceStrings.GetString(2145774178))), StringJoiner.DataRecord), _
                                                      ba_data.SequenceNumber, ba_data.Generation, ba_data.Attempts, CStr(sub_row(ResourceStrings.GetString(2145774178))), False, True)
             vb_page.OpenOutput(ts_fs)
-            vb_page.WriteSheet(sub_row, tbl_table, ba_data, sum_two, sum_three, sum_four)
+            vb_page.Initialize(sub_row, tbl_table, ba_data, sum_two, sum_three, sum_four)
             vb_page.CloseStream()
             If Not writer Is Nothing Then
                 writer.WriteLogLine(tmp_file)
@@ -1424,7 +1424,7 @@ Partial Public NotInheritable Class ReportForm3
         Log(ResourceStrings.GetString(2145876859), True)
         Log(String.Empty, True)
         For Each sub_row As DataRow In ds.Rows
-            Dim vb_page As New CarryRowWriter
+            Dim vb_page As New ReportWriter6
             Dim code As String = CStr(sub_row(ResourceStrings.GetString(2145876832)))
             Dim ref_code As String = CStr(sub_row(ResourceStrings.GetString(2145876114)))
             Dim local_file As String = (ba_data.SettingsVersion & ResourceStrings.GetString(2145876110) & code & ResourceStrings.GetString(2145871433)).Replace(ResourceStrings.GetString(2145772313), String.Empty)
@@ -1436,7 +1436,7 @@ Partial Public NotInheritable Class ReportForm3
             Dim sql As String = ResourceStrings.GetString(2145876152) & ref_code & ResourceStrings.GetString(2145692959) & ba_data.SequenceNumber & ResourceStrings.GetString(2145876395)
             Dim carry_table As DataTable = LedgerReports.QueryTable(sql)
             vb_page.OpenOutput(ts_fs)
-            vb_page.WriteSheet(sub_row, carry_table, ba_data, sum_two, sum_three, sum_four)
+            vb_page.Initialize(sub_row, carry_table, ba_data, sum_two, sum_three, sum_four)
             vb_page.CloseStream()
             If Not writer Is Nothing Then
                 writer.WriteLogLine(tmp_file)
@@ -1458,7 +1458,7 @@ Partial Public NotInheritable Class ReportForm3
                          ByVal sum_three As Integer, ByVal sum_four As Integer)
         ' Evaluates the formula cells through the grid of a MainForm that is never shown, then
         ' writes the sheet.
-        Dim vb_page As New GridFormatter
+        Dim vb_page As New ReportWriter5
         Dim local_file As String = (ba_data.SettingsVersion & ResourceStrings.GetString(2145876241)).Replace(ResourceStrings.GetString(2145772313), String.Empty)
         Dim tmp_file As String = IO.Path.Combine(ba_data.DataDirectory, local_file)
         vb_page.SetFileName(local_file)
@@ -1467,9 +1467,9 @@ Partial Public NotInheritable Class ReportForm3
         Dim host_form As New MainForm
         ' AutoGenerateColumns is turned off before the data source is assigned, so only the grid's
         ' existing columns appear. Hidden ones are skipped in the loop.
-        host_form.GetContentPanel().ReportGrid.AutoGenerateColumns = False
-        host_form.GetContentPanel().ReportGrid.DataSource = ds
-        Dim grid As ExtendedGridView = host_form.GetContentPanel().ReportGrid
+        host_form.ContentPanel.GridView.AutoGenerateColumns = False
+        host_form.ContentPanel.GridView.DataSource = ds
+        Dim grid As ExtendedGridView = host_form.ContentPanel.GridView
         For Each grid_column As DataGridViewColumn In grid.Columns
             For Each grid_row As DataGridViewRow In grid.Rows
                 If grid_column.Visible Then
@@ -1502,7 +1502,7 @@ Partial Public NotInheritable Class ReportForm3
                 End If
             Next
         Next
-        vb_page.WriteSheet(ds, ba_data, total, tbl_lb_total, sum_one, sum_two, sum_three)
+        vb_page.Configure(ds, ba_data, total, tbl_lb_total, sum_one, sum_two, sum_three)
         vb_page.CloseStream()
         If Not writer Is Nothing Then
             writer.WriteLogLine(tmp_file)

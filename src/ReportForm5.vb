@@ -39,9 +39,9 @@ Public NotInheritable Class ReportForm5
         InitializeComponent()
         ' Year, month and day start from the current data period and can be overwritten before
         ' RefreshGrid.
-        _reportYear = CInt(AppInfo.CurrentData.GetYear())
-        _reportMonth = AppInfo.CurrentData.GetMonth()
-        _reportDay = AppInfo.CurrentData.GetMonth()
+        _reportYear = CInt(AppInfo.CurrentData.CurrentYear)
+        _reportMonth = AppInfo.CurrentData.CurrentMonth
+        _reportDay = AppInfo.CurrentData.CurrentMonth
     End Sub
 
     Private Sub RecordGrid_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RecordGrid.CellFormatting
@@ -431,13 +431,13 @@ Public NotInheritable Class ReportForm5
             record.Line7 = CStr(odgvrow.Cells("ReferenceColumn").Value & "")
 
             ' The item key is passed both inside record.Code and as its own argument.
-            ds = LedgerReports.BuildAccountDetail(record, _reportYear, _reportMonth, _reportDay, CStr(odgvrow.Cells("ItemKeyColumn").Value), _showDetails, _captionText, _headingText, _filterText, _dateText)
+            ds = LedgerReports.LoadAccountBalances(New Date(_reportYear, _reportMonth, _reportDay), CStr(odgvrow.Cells("ItemKeyColumn").Value), _showDetails)
 
             ' Set before DataSource so the results grid shows only its predefined columns. The
             ' visibility lines below need columns with these names in that grid.
-            Me.ResultPanel.GetResultsGrid().AutoGenerateColumns = False
-            Me.ResultPanel.GetResultsGrid().DataSource = ds.DefaultView
-            With Me.ResultPanel.GetResultsGrid()
+            Me.ResultPanel.ResultsGrid.AutoGenerateColumns = False
+            Me.ResultPanel.ResultsGrid.DataSource = ds.DefaultView
+            With Me.ResultPanel.ResultsGrid
                 .Columns("MaximumColumn").Visible = _showItemColumns
                 .Columns("BalanceColumn3").Visible = _showItemColumns
                 .Columns("SupplierColumn").Visible = _showItemColumns
@@ -448,7 +448,7 @@ Public NotInheritable Class ReportForm5
 
             ' This title uses column 0 (ItemNameColumn). PrintButton_Click prints this label text
             ' as the report date.
-            Me.ResultPanel.GetTitleLabel().Text = CStr(odgvrow.Cells(0).Value & "" & _summaryText & "" & _reportYear & "年" & _reportMonth & "月" & _reportDay & "")
+            Me.ResultPanel.TitleLabel.Text = CStr(odgvrow.Cells(0).Value & "" & _summaryText & "" & _reportYear & "年" & _reportMonth & "月" & _reportDay & "")
 
             If Me.MainSplitContainer.Panel2Collapsed Then Me.MainSplitContainer.Panel2Collapsed = False
 
@@ -469,7 +469,7 @@ Public NotInheritable Class ReportForm5
     End Sub
 
     Private Sub HelpToolButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolButton.Click
-        AppHost.Forms.QuickSearchForm.ShowDialog()
+        My.Forms.DateFilterForm.ShowDialog()
     End Sub
 
     ''' <summary>
@@ -481,13 +481,13 @@ Public NotInheritable Class ReportForm5
         Try
             rpc = New ReportParameterCollection
             rpc.Add(New ReportParameter("rptname", "掌心账本", False))
-            rpc.Add(New ReportParameter("rptdanw", AppInfo.CurrentData.GetCompanyName(), False)) '显示单位
-            rpc.Add(New ReportParameter("rptdate", Me.ResultPanel.GetTitleLabel().Text, False)) '显示时间
+            rpc.Add(New ReportParameter("rptdanw", AppInfo.CurrentData.CompanyName, False)) '显示单位
+            rpc.Add(New ReportParameter("rptdate", Me.ResultPanel.TitleLabel.Text, False)) '显示时间
             rpc.Add(New ReportParameter("rptdtsm", AppInfo.AppTitle & CStr(Now.Date), False))
             ' The report reads the grid's current data source through a new BindingSource.
-            ce = New BindingSource With {.DataSource = Me.ResultPanel.GetResultsGrid().DataSource}
-            LedgerReports.ConfigureReportViewer(Me.ResultPanel.GetResultsGrid(), AppHost.Forms.ReportViewerForm.Viewer, "sjy", ce, "销售记录明细表", rpc, True, False, LedgerReports.ReportSource.订货单加数量, True)
-            AppHost.Forms.ReportViewerForm.Show(Me)
+            ce = New BindingSource With {.DataSource = Me.ResultPanel.ResultsGrid.DataSource}
+            LedgerReports.ConfigureReportViewer(Me.ResultPanel.ResultsGrid, My.Forms.ReportForm4.ReportViewer1, "sjy", ce, "销售记录明细表", rpc, True, False, LedgerReports.ReportSource.订货单加数量, True)
+            My.Forms.ReportForm4.Show(Me)
         Catch ex As LocalProcessingException
             MsgBox(ex.InnerException.InnerException.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         Catch ex As Exception
@@ -519,13 +519,13 @@ Public NotInheritable Class ReportForm5
         Try
             Dim rpc As New ReportParameterCollection
             rpc.Add(New ReportParameter("rptname", "出纳日记帐", False))
-            rpc.Add(New ReportParameter("rptdanw", AppInfo.CurrentData.GetCompanyName(), False)) '显示单位
+            rpc.Add(New ReportParameter("rptdanw", AppInfo.CurrentData.CompanyName, False)) '显示单位
             rpc.Add(New ReportParameter("rptdate", Me.HeaderLabel.Text, False)) '显示时间
             rpc.Add(New ReportParameter("rptdtsm", AppInfo.AppTitle & CStr(Now.Date), False))
 
             Dim ce As New BindingSource With {.DataSource = Me.RecordGrid.DataSource}
-            LedgerReports.ConfigureReportViewer(Me.RecordGrid, AppHost.Forms.ReportViewerForm.Viewer, "sjy", ce, "销售记录明细表", rpc, True, False, LedgerReports.ReportSource.订货单加数量, True)
-            AppHost.Forms.ReportViewerForm.Show(Me)
+            LedgerReports.ConfigureReportViewer(Me.RecordGrid, My.Forms.ReportForm4.ReportViewer1, "sjy", ce, "销售记录明细表", rpc, True, False, LedgerReports.ReportSource.订货单加数量, True)
+            My.Forms.ReportForm4.Show(Me)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
@@ -544,11 +544,11 @@ Public NotInheritable Class ReportForm5
         Try
             view = DirectCast(Me.RecordGrid.DataSource, DataView)
             LedgerReports.LoadPrinters()
-            AppHost.Forms.ProgressForm.Show(Me)
+            My.Forms.ProgressForm.Show(Me)
             ' The first row's detail is fetched only for its schema, then its rows are cleared.
             allRows = LoadDetail(0L)
             allRows.Rows.Clear()
-            AppHost.Forms.ProgressForm.ProgressBar.Maximum = view.Count
+            My.Forms.ProgressForm.ProgressBar.Maximum = view.Count
             ' GroupKey is added last both here and on each detail table. CopyToDataTable loads
             ' rows by item array, so the columns must line up by ordinal.
             allRows.Columns.Add("GroupKey", GetType(String))
@@ -565,19 +565,19 @@ Public NotInheritable Class ReportForm5
                 If detail IsNot Nothing Then
                     detail.AsEnumerable().CopyToDataTable(allRows, LoadOption.PreserveChanges)
                 End If
-                AppHost.Forms.ProgressForm.ProgressBar.PerformStep()
+                My.Forms.ProgressForm.ProgressBar.PerformStep()
             Next
 
             ce = New BindingSource
             ce.DataSource = allRows
             rpc = New ReportParameterCollection
             rpc.Add(New ReportParameter("rptname", "录入期初数据", False))
-            rpc.Add(New ReportParameter("rptdanw", "" & AppInfo.CurrentData.GetCompanyName(), False)) '显示单位
+            rpc.Add(New ReportParameter("rptdanw", "" & AppInfo.CurrentData.CompanyName, False)) '显示单位
             rpc.Add(New ReportParameter("rptdate", CStr(_reportYear) & "年" & CStr(_reportMonth) & "" & CStr(_reportDay) & "", False)) '显示时间
             rpc.Add(New ReportParameter("rptdtsm", CStr(Now.Date) & AppInfo.AppTitle, False))
-            LedgerReports.ConfigureReportViewer(Me.ResultPanel.GetResultsGrid(), AppHost.Forms.ReportViewerForm.Viewer, "sjy", ce, "录入期初数据", rpc, True, False, LedgerReports.ReportSource.新单, True)
-            AppHost.Forms.ProgressForm.Close()
-            AppHost.Forms.ReportViewerForm.Show(Me)
+            LedgerReports.ConfigureReportViewer(Me.ResultPanel.ResultsGrid, My.Forms.ReportForm4.ReportViewer1, "sjy", ce, "录入期初数据", rpc, True, False, LedgerReports.ReportSource.新单, True)
+            My.Forms.ProgressForm.Close()
+            My.Forms.ReportForm4.Show(Me)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         End Try

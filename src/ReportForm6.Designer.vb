@@ -214,19 +214,19 @@ Partial Class ReportForm6
         Me.reportGrid.ColumnHeadersHeight = 35
         Me.reportGrid.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.DisableResizing
         Me.reportGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.itemNameColumn, Me.itemCodeColumn, Me.lineNumberColumn, Me.batchCodeColumn, Me.itemDescriptionColumn, Me.unitNameColumn, Me.groupNameColumn, Me.categoryNameColumn, Me.openingQuantityColumn, Me.openingValueColumn, Me.receivedQuantityColumn, Me.receivedValueColumn, Me.issuedQuantityColumn, Me.issuedValueColumn, Me.closingQuantityColumn, Me.closingValueColumn, Me.rowNumberColumn, Me.statusColumn, Me.unitPriceColumn, Me.differenceColumn, Me.remainingColumn, Me.reorderLevelColumn, Me.supplierNameColumn, Me.supplierCodeColumn, Me.notesColumn, Me.locationColumn, Me.warehouseColumn, Me.shelfColumn, Me.lastMovedColumn, Me.ageColumn, Me.adjustmentQuantityColumn, Me.adjustmentPriceColumn, Me.valueDifferenceColumn, Me.balanceColumn})
-        Me.reportGrid.SetCrossTab(False)
+        Me.reportGrid.SetAutoNumber(False)
         Me.reportGrid.SetFooterLocked(False)
         Me.reportGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.reportGrid.EnableHeadersVisualStyles = False
-        Me.reportGrid.SetTreeMode(False)
+        Me.reportGrid.SetMergeHeaders(False)
         Me.reportGrid.SetEnterTabs(False)
-        Me.reportGrid.SetShowPercent(False)
+        Me.reportGrid.SetAllowSort(False)
         Me.reportGrid.Location = New System.Drawing.Point(0, 69)
-        Me.reportGrid.SetZebraColor(System.Drawing.SystemColors.Control)
+        Me.reportGrid.SetMergeHeaderColor(System.Drawing.SystemColors.Control)
         Me.reportGrid.MergeColumnNames = CType(resources.GetObject("reportGrid.MergeColumnNames"), System.Collections.Generic.List(Of String))
         Me.reportGrid.Name = "reportGrid"
-        Me.reportGrid.SetAutoWidth(True)
-        Me.reportGrid.SetLockAutoWidth(False)
+        Me.reportGrid.SetCopyEnabled(True)
+        Me.reportGrid.SetPasteEnabled(False)
         Me.reportGrid.ReadOnly = True
         Me.reportGrid.RowTemplate.Height = 23
         Me.reportGrid.SetScrollBarMode(System.Windows.Forms.ScrollBars.Vertical)

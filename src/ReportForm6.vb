@@ -41,9 +41,9 @@ Partial Public NotInheritable Class ReportForm6
         InitializeComponent()
         ' The period defaults from AppInfo.CurrentData. The fields are public and read by
         ' RefreshReport, LoadDetail and the print handlers.
-        _periodYear = CInt(AppInfo.CurrentData.GetCurrentYear())
-        _periodMonth = AppInfo.CurrentData.GetCurrentMonth()
-        _periodDay = AppInfo.CurrentData.GetCurrentMonth()
+        _periodYear = CInt(AppInfo.CurrentData.CurrentYear)
+        _periodMonth = AppInfo.CurrentData.CurrentMonth
+        _periodDay = AppInfo.CurrentData.CurrentMonth
     End Sub
 
 #Region "加载"
@@ -52,14 +52,14 @@ Partial Public NotInheritable Class ReportForm6
     ''' positions, so reordering the designer's column list changes which fields are set.
     ''' </summary>
     Private Sub 窗口加载(ByVal 发件人 As System.Object, ByVal 事件参数 As System.EventArgs) Handles MyBase.Load
-        Dim newRow As DataRow = Me.reportDataSet.Tables("<s66>").NewRow()
+        Dim newRow As DataRow = Me.reportTable.NewRow()
         newRow(2) = 0
         newRow(3) = 0
         newRow(4) = 0
         newRow(5) = 0
         newRow(6) = 0
         newRow(8) = 0
-        Me.reportDataSet.Tables("<s66>").Rows.Add(newRow)
+        Me.reportTable.Rows.Add(newRow)
     End Sub
 #End Region
 #Region "账表之"
@@ -267,32 +267,32 @@ Partial Public NotInheritable Class ReportForm6
             ' These numbers follow the designer column order: 16+5=21, 21+4=25, 25+4=29 and
             ' 29+5=34, the grid's column count. Adding or moving a designer column shifts every
             ' group.
-            Me.reportGrid.AddHeaderGroup(16, 5, "<s58>")
-            Me.reportGrid.AddHeaderGroup(21, 4, "<s59>")
-            Me.reportGrid.AddHeaderGroup(25, 4, "<s60>")
-            Me.reportGrid.AddHeaderGroup(29, 5, "<s61>")
+            Me.reportGrid.AddMergedHeader(16, 5, "<s58>")
+            Me.reportGrid.AddMergedHeader(21, 4, "<s59>")
+            Me.reportGrid.AddMergedHeader(25, 4, "<s60>")
+            Me.reportGrid.AddMergedHeader(29, 5, "<s61>")
             ' Adds one text column holding the row ID and each grouped value, each passed through
             ' CleanText. & "" turns a DBNull field into an empty string first.
             table.Columns.Add("<s62>", GetType(String))
             For Each labelRow As DataRow In table.Rows
-                labelRow("<s62>") = LedgerReports.CleanText(CStr(labelRow("流水ID")))
+                labelRow("<s62>") = LedgerReports.ToSearchCode(CStr(labelRow("流水ID")))
                 If _groupByItem Then
-                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.CleanText(labelRow("<s135>") & "")
+                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.ToSearchCode(labelRow("<s135>") & "")
                 End If
                 If _groupByCode Then
-                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.CleanText(labelRow("日期") & "")
+                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.ToSearchCode(labelRow("日期") & "")
                 End If
                 If _groupByCustomer Then
-                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.CleanText(labelRow("摘要名") & "")
+                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.ToSearchCode(labelRow("摘要名") & "")
                 End If
                 If _groupByWarehouse Then
-                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.CleanText(labelRow("单位名") & "")
+                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.ToSearchCode(labelRow("单位名") & "")
                 End If
                 If _groupByCategory Then
-                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.CleanText(labelRow("<s64>") & "")
+                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.ToSearchCode(labelRow("<s64>") & "")
                 End If
                 If _groupByMonth Then
-                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.CleanText(labelRow("<s65>") & "")
+                    labelRow("<s62>") = labelRow("<s62>") & "<s63>" & LedgerReports.ToSearchCode(labelRow("<s65>") & "")
                 End If
             Next
             ' Bound as a DataView because the search box and PrintAllItem cast DataSource back to
@@ -457,7 +457,7 @@ Partial Public NotInheritable Class ReportForm6
     End Sub
 
     Private Sub SettingsButton_Click(ByVal 发件人 As Object, ByVal 事件参数 As System.EventArgs) Handles settingsButton.Click
-        My.Forms.PrintSetupForm.ShowDialog()
+        My.Forms.PageSetupForm.ShowDialog()
     End Sub
 
     ''' <summary>
@@ -469,12 +469,12 @@ Partial Public NotInheritable Class ReportForm6
         Try
             parameters = New ReportParameterCollection()
             parameters.Add(New ReportParameter("<s117>", "<s118>", False))
-            parameters.Add(New ReportParameter("<s119>", AppInfo.CurrentData.GetCompanyName(), False))
+            parameters.Add(New ReportParameter("<s119>", AppInfo.CurrentData.CompanyName, False))
             parameters.Add(New ReportParameter("<s120>", Me.detailTitleLabel.Text, False))
             parameters.Add(New ReportParameter("<s121>", AppInfo.AppTitle & CStr(Now.Date), False))
             source = New BindingSource() With {.DataSource = Me.detailGrid.DataSource}
-            LedgerReports.ConfigureReportViewer(Me.detailGrid, My.Forms.ReportViewerForm.ReportViewer1, "<s122>", source, "<s123>", parameters, True, False, LedgerReports.ReportSource.订货单加数量, True)
-            My.Forms.ReportViewerForm.Show(Me)
+            LedgerReports.ConfigureReportViewer(Me.detailGrid, My.Forms.ReportForm4.ReportViewer1, "<s122>", source, "<s123>", parameters, True, False, LedgerReports.ReportSource.订货单加数量, True)
+            My.Forms.ReportForm4.Show(Me)
         Catch ex As LocalProcessingException
             ' Shows the message two InnerException levels below a LocalProcessingException, not
             ' its own.
@@ -494,7 +494,7 @@ Partial Public NotInheritable Class ReportForm6
             If Char.IsNumber(CChar(发件人.Text)) Then
                 CType(Me.reportGrid.DataSource, DataView).RowFilter = "<s124>" & 发件人.Text & "<s125>"
             Else
-                Dim filterText As String = LedgerReports.CleanText(发件人.Text)
+                Dim filterText As String = LedgerReports.ToSearchCode(发件人.Text)
                 CType(Me.reportGrid.DataSource, DataView).RowFilter = "<s126>" & filterText & "<s125>"
             End If
         Catch ex As EvaluateException
@@ -508,12 +508,12 @@ Partial Public NotInheritable Class ReportForm6
         Try
             Dim parameters As New ReportParameterCollection()
             parameters.Add(New ReportParameter("<s117>", "<s127>", False))
-            parameters.Add(New ReportParameter("<s119>", AppInfo.CurrentData.GetCompanyName(), False))
+            parameters.Add(New ReportParameter("<s119>", AppInfo.CurrentData.CompanyName, False))
             parameters.Add(New ReportParameter("<s120>", Me.summaryLabel.Text, False))
             parameters.Add(New ReportParameter("<s121>", AppInfo.AppTitle & CStr(Now.Date), False))
             Dim source As New BindingSource() With {.DataSource = Me.reportGrid.DataSource}
-            LedgerReports.ConfigureReportViewer(Me.reportGrid, My.Forms.ReportViewerForm.ReportViewer1, "<s122>", source, "<s123>", parameters, True, False, LedgerReports.ReportSource.订货单加数量, True)
-            My.Forms.ReportViewerForm.Show(Me)
+            LedgerReports.ConfigureReportViewer(Me.reportGrid, My.Forms.ReportForm4.ReportViewer1, "<s122>", source, "<s123>", parameters, True, False, LedgerReports.ReportSource.订货单加数量, True)
+            My.Forms.ReportForm4.Show(Me)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
@@ -538,7 +538,7 @@ Partial Public NotInheritable Class ReportForm6
             ' reports.
             combined = LoadDetail(0)
             combined.Rows.Clear()
-            My.Forms.ProgressForm.ProgressBar1.Maximum = view.Count
+            My.Forms.ProgressForm.ProgressBar.Maximum = view.Count
             ' The same extra column is added to every rowTable, so both tables have matching
             ' columns when rows are copied.
             combined.Columns.Add("<s128>", GetType(String))
@@ -561,17 +561,17 @@ Partial Public NotInheritable Class ReportForm6
                 If rowTable IsNot Nothing Then
                     rowTable.AsEnumerable().CopyToDataTable(combined, LoadOption.PreserveChanges)
                 End If
-                My.Forms.ProgressForm.ProgressBar1.PerformStep()
+                My.Forms.ProgressForm.ProgressBar.PerformStep()
             Next
             source = New BindingSource() With {.DataSource = combined}
             parameters = New ReportParameterCollection()
             parameters.Add(New ReportParameter("<s117>", "<s129>", False))
-            parameters.Add(New ReportParameter("<s119>", "<s130>" & AppInfo.CurrentData.GetCompanyName(), False))
+            parameters.Add(New ReportParameter("<s119>", "<s130>" & AppInfo.CurrentData.CompanyName, False))
             parameters.Add(New ReportParameter("<s120>", CStr(_periodYear) & "<s1>" & CStr(_periodMonth) & "<s131>" & CStr(_periodDay) & "<s113>", False))
             parameters.Add(New ReportParameter("<s121>", CStr(Now.Date) & AppInfo.AppTitle, False))
-            LedgerReports.ConfigureReportViewer(Me.detailGrid, My.Forms.ReportViewerForm.ReportViewer1, "<s132>", source, "<s133>", parameters, True, False, LedgerReports.ReportSource.订货单加数量2, True)
+            LedgerReports.ConfigureReportViewer(Me.detailGrid, My.Forms.ReportForm4.ReportViewer1, "<s132>", source, "<s133>", parameters, True, False, LedgerReports.ReportSource.订货单加数量2, True)
             My.Forms.ProgressForm.Close()
-            My.Forms.ReportViewerForm.Show(Me)
+            My.Forms.ReportForm4.Show(Me)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         End Try

@@ -883,7 +883,7 @@ Partial Class ReportOptionsForm2
         '
         'TableEightAdapter
         '
-        Me.TableEightAdapter.ClearBeforeFill = True
+        Me.TableEightAdapter.SetClearBeforeFill(True)
         '
         'TableFourAdapter
         '

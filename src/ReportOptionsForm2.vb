@@ -141,7 +141,7 @@ Public NotInheritable Class ReportOptionsForm2
             Me.TableSixAdapter.Fill(Me.AccDataSet.GetTable39())
 
             Me.TableFiveAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
-            Me.TableFiveAdapter.FillAlternateAccounts(Me.AccDataSet.GetTable12())
+            Me.TableFiveAdapter.FillAccounts(Me.AccDataSet.GetTable12())
 
             Me.TableFourAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.TableFourAdapter.Fill13(Me.AccDataSet.GetTable14())
@@ -149,7 +149,7 @@ Public NotInheritable Class ReportOptionsForm2
             Me.TableThreeAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.TableThreeAdapter.Fill12(Me.AccDataSet.GetTable09())
 
-            Me.TableEightAdapter.Connection.ConnectionString = SettingsHelper.GetSettings().accConnectionString
+            Me.TableEightAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.TableEightAdapter.FillTable(Me.AccDataSet.GetTable13())
 
             Me.TableOneAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
@@ -157,23 +157,23 @@ Public NotInheritable Class ReportOptionsForm2
 
             ' Minimum and Maximum are set before Value because a NumericUpDown throws when Value
             ' falls outside its range.
-            Me.YearPicker.Minimum = AppInfo.CurrentData.MinimumYear()
-            Me.YearPicker.Maximum = AppInfo.CurrentData.MaximumYear()
+            Me.YearPicker.Minimum = AppInfo.CurrentData.StartYear
+            Me.YearPicker.Maximum = AppInfo.CurrentData.CurrentYear
             ' With only one year of data, the start month cannot go below the first month that has
             ' data.
-            Dim yesorno As Boolean = (AppInfo.CurrentData.MaximumYear() = AppInfo.CurrentData.MinimumYear()) '此处若为真 则说明数据库只有一个年份的值
+            Dim yesorno As Boolean = (AppInfo.CurrentData.CurrentYear = AppInfo.CurrentData.StartYear) '此处若为真 则说明数据库只有一个年份的值
             If (yesorno) Then
-                Me.StartMonthPicker.Minimum = AppInfo.CurrentData.MinimumBeforeMonth()
+                Me.StartMonthPicker.Minimum = AppInfo.CurrentData.StartMonth
             Else
                 Me.StartMonthPicker.Minimum = 1
             End If
 
             ' If this changes the year, YearPicker_ValueChanged runs and sets the start month
             ' floor again.
-            Me.YearPicker.Value = AppInfo.CurrentData.MaximumYear()
+            Me.YearPicker.Value = AppInfo.CurrentData.CurrentYear
             ' This raises StartMonthPicker_ValueChanged, which lifts the end month to at least the
             ' start month.
-            Me.StartMonthPicker.Value = AppInfo.CurrentData.MaximumBeforeMonth()
+            Me.StartMonthPicker.Value = AppInfo.CurrentData.CurrentMonth
             ' The toggle handlers index rcu and beforercu, which are filled only further down.
             ' These lines raise no events only because every box is already unchecked in the
             ' designer.
@@ -218,8 +218,8 @@ Public NotInheritable Class ReportOptionsForm2
     ''' months 1 to 12.
     ''' </summary>
     Private Sub YearPicker_ValueChanged(sender As Object, e As EventArgs) Handles YearPicker.ValueChanged
-        If Me.YearPicker.Value = AppInfo.CurrentData.MinimumYear() Then
-            Me.StartMonthPicker.Minimum = AppInfo.CurrentData.MinimumBeforeMonth()
+        If Me.YearPicker.Value = AppInfo.CurrentData.StartYear Then
+            Me.StartMonthPicker.Minimum = AppInfo.CurrentData.StartMonth
         Else
             Me.StartMonthPicker.Minimum = 1
         End If

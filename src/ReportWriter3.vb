@@ -104,7 +104,7 @@ Public NotInheritable Class ReportWriter3
     ''' The project file lives next to the program's data file, not in outputFolder.
     ''' </summary>
     Public Function GetProjectFilePath() As String
-        Return Path.Combine(Path.GetDirectoryName(AppInfo.CurrentData.GetDataFilePath()), GetProjectFileName())
+        Return Path.Combine(Path.GetDirectoryName(AppInfo.CurrentData.Patch), GetProjectFileName())
     End Function
 
     Public Sub OpenLogWriter()
@@ -124,7 +124,7 @@ Public NotInheritable Class ReportWriter3
         logWriter.WriteLine(ResourceStrings.GetString(2145806939) & GetConfig().SettingsVersion)
         logWriter.WriteLine(ResourceStrings.GetString(2145806932))
         ' This repeats the GetProjectFilePath computation, so the two must change together.
-        logWriter.WriteLine(ResourceStrings.GetString(2145806965) & Path.Combine(Path.GetDirectoryName(AppInfo.CurrentData.GetDataFilePath()), GetProjectFileName()))
+        logWriter.WriteLine(ResourceStrings.GetString(2145806965) & Path.Combine(Path.GetDirectoryName(AppInfo.CurrentData.Patch), GetProjectFileName()))
         logWriter.WriteLine(ResourceStrings.GetString(2145807262) & GetXmlFileName())
         logWriter.WriteLine(ResourceStrings.GetString(2145807235))
         logWriter.WriteLine(ResourceStrings.GetString(2145807277) & Path.GetFileName(GetSourceFile()))

@@ -21,6 +21,14 @@ Public NotInheritable Class SectionListBox
     Private itemActivatedCallback As ItemActivatedHandler
 
     ''' <summary>
+    ''' How the list answers the mouse: EverVisible handles left presses, HoroScroll ignores them.
+    ''' </summary>
+    Public Enum SelectionMode
+        EverVisible
+        HoroScroll
+    End Enum
+
+    ''' <summary>
     ''' Only Title and Description are drawn; Tag only travels to the activation handler.
     ''' </summary>
     Public Structure ItemInfo

@@ -40,7 +40,7 @@ Public NotInheritable Class ServerInfo
     ''' <summary>
     ''' Builds the text description with entries in a fixed order: label, host, path, query.
     ''' </summary>
-    Public Overrides Function __n8b9cd63f09bfec5160608c0d() As String
+    Public Overrides Function DBConnectionString() As String
         Dim sb As New System.Text.StringBuilder(ResourceStrings.ect(2145811278))
         ' Label must not be Nothing here, or reading Length throws; an empty label leaves its
         ' entry out entirely.

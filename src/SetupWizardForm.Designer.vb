@@ -366,7 +366,7 @@ Partial Class SetupWizardForm
     '
     'RecordBindingSource
     '
-    Me.RecordBindingSource.DataMember = "nick"
+    Me.RecordBindingSource.DataMember = "USysInformation"
     Me.RecordBindingSource.DataSource = Me.RecordDataSet
     '
     'RecordDataSet

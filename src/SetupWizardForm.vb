@@ -13,10 +13,11 @@ Public NotInheritable Class SetupWizardForm
 
     '2 窗体加载
     Private Sub SetupWizardForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' The connection string must be set before Fill. NewNickInsert later reads Rows(0), so
-        ' this table needs at least one row.
+        ' The open account set, if any, gives the starting values. NewNickInsert reads Rows(0), so
+        ' without one the wizard starts from an empty settings row.
         Me.RecordAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
-        Me.RecordAdapter.Fill(Me.RecordDataSet.GetTable31())
+        If SettingsHelper.GetSettings().accConnectionString <> "" Then Me.RecordAdapter.Fill(Me.RecordDataSet.GetTable31())
+        If Me.RecordDataSet.GetTable31().Rows.Count = 0 Then Me.RecordDataSet.GetTable31().Rows.Add(Me.RecordDataSet.GetTable31().NewRow())
 
         tp(0) = Me.IntroTab
         tp(1) = Me.DetailsTab
@@ -84,6 +85,16 @@ Public NotInheritable Class SetupWizardForm
 
     Private Sub NewNickInsert()
         '7 创建新 账簿
+        ' 所在路径 names the new account-set file. It is created with the whole schema and becomes the
+        ' open set, so every statement below writes into it, the settings row as a new row.
+        Dim bookFile As String = IO.Path.GetFullPath(NameBox.Text.Trim())
+        DataBaseInf.CreateAccountSet(bookFile)
+        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & bookFile & ";Persist Security Info=False;"
+        Me.RecordAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        If Me.RecordDataSet.GetTable31().Rows(0).RowState <> DataRowState.Added Then
+            Me.RecordDataSet.GetTable31().Rows(0).AcceptChanges()
+            Me.RecordDataSet.GetTable31().Rows(0).SetAdded()
+        End If
         Me.RecordDataSet.GetTable31().Rows(0).Item("byk") = True
         Me.RecordDataSet.GetTable31().Rows(0).Item("biy") = Me.YearBox.Value
         Me.RecordDataSet.GetTable31().Rows(0).Item("bdc") = Me.YearBox.Value
@@ -164,7 +175,10 @@ Public NotInheritable Class SetupWizardForm
         Me.AdapterManager.UpdateAll(Me.RecordDataSet)
         ProgressBar.Value = 80
 
-        SettingsHelper.GetSettings().UsedAccFile.Remove(AppInfo.CurrentData.BookName & "." & AppInfo.CurrentData.BookCode)
+        ' The recent-files list keeps "name,path" entries, the form DocumentForm writes and reads.
+        Dim recentEntry As String = IO.Path.GetFileNameWithoutExtension(bookFile) & "," & bookFile
+        If SettingsHelper.GetSettings().UsedAccFile Is Nothing Then SettingsHelper.GetSettings().UsedAccFile = New System.Collections.Specialized.StringCollection()
+        SettingsHelper.GetSettings().UsedAccFile.Remove(recentEntry)
         Dim counts As New AppInfo.CountRecord
         With counts
             .Year = CInt(Me.TierCountBox.Value)
@@ -176,21 +190,21 @@ Public NotInheritable Class SetupWizardForm
             .Sequence = CInt(Me.Value6Box.Value)
         End With
         With AppInfo.CurrentData
-            .BookPath = NameBox.Text
+            .Patch = bookFile
             .StartMonth = CInt(MonthBox.Value)
-            .FiscalYear = CLng(YearBox.Value)
+            .CurrentYear = CInt(YearBox.Value)
             .StartYear = CInt(YearBox.Value)
             .CurrentMonth = CInt(MonthBox.Value)
-            .Counts = counts
+            .SavedCounts = counts
             .SourceUrl = HostBox.Text
             .Enabled = PrintCheck.Checked
             ' CDec throws on a DBNull or non-numeric bgo. By that point the database update has
             ' already run.
             .Tolerance = CDec(Me.RecordDataSet.GetTable31().Rows(0).Item("bgo"))
         End With
-        SettingsHelper.GetSettings().UsedAccFile.Add(AppInfo.CurrentData.BookName & "." & AppInfo.CurrentData.BookCode)
+        SettingsHelper.GetSettings().UsedAccFile.Add(recentEntry)
         SettingsHelper.GetSettings().Save()
-        LedgerReports.WriteLog(ResourceStrings.GetString(2145673175) & AppInfo.CurrentData.BookName & ResourceStrings.GetString(2145772253) & AppInfo.CurrentData.BookCode & ResourceStrings.GetString(2145660772) & AppInfo.CurrentData.CurrentYear & ResourceStrings.GetString(2145773616) & AppInfo.CurrentData.StartMonth & "日")
+        LedgerReports.WriteLog(ResourceStrings.GetString(2145673175) & AppInfo.CurrentData.AccountName & ResourceStrings.GetString(2145772253) & AppInfo.CurrentData.Code & ResourceStrings.GetString(2145660772) & AppInfo.CurrentData.CurrentYear & ResourceStrings.GetString(2145773616) & AppInfo.CurrentData.StartMonth & "日")
         Call Search_XMLTik()
         ProgressBar.Value = 90
         AccessDataImporter.AppendNewRecords()

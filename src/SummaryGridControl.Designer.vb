@@ -187,20 +187,20 @@ Partial Class SummaryGridControl
         Me.ResultsGrid.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle2
         Me.ResultsGrid.ColumnHeadersHeight = 35
         Me.ResultsGrid.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.IndexGridColumn, Me.ReferenceGridColumn, Me.NameGridColumn, Me.QuantityGridColumn, Me.AmountGridColumn, Me.DiscountGridColumn, Me.TaxGridColumn, Me.TotalGridColumn, Me.BalanceGridColumn, Me.CountGridColumn, Me.UnitPriceGridColumn, Me.SubtotalGridColumn, Me.MarginGridColumn, Me.HiddenGridColumn})
-        Me.ResultsGrid.SetDisplay(False)
+        Me.ResultsGrid.SetAutoNumber(False)
         Me.ResultsGrid.SetFooterLocked(False)
         Me.ResultsGrid.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ResultsGrid.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
         Me.ResultsGrid.EnableHeadersVisualStyles = False
-        Me.ResultsGrid.SetFill(False)
+        Me.ResultsGrid.SetMergeHeaders(False)
         Me.ResultsGrid.SetEnterTabs(False)
-        Me.ResultsGrid.SetFillingEnabled(False)
+        Me.ResultsGrid.SetAllowSort(False)
         Me.ResultsGrid.Location = New System.Drawing.Point(0, 44)
-        Me.ResultsGrid.SetMergeColumnBackColor(System.Drawing.SystemColors.Control)
+        Me.ResultsGrid.SetMergeHeaderColor(System.Drawing.SystemColors.Control)
         Me.ResultsGrid.MergeColumnNames = CType(resources.GetObject("DataGridView1.MergeColumnNames"), System.Collections.Generic.List(Of String))
         Me.ResultsGrid.Name = "DataGridView1"
-        Me.ResultsGrid.SetPagingEnabled(True)
-        Me.ResultsGrid.SetPrintEnabled(False)
+        Me.ResultsGrid.SetCopyEnabled(True)
+        Me.ResultsGrid.SetPasteEnabled(False)
         Me.ResultsGrid.ReadOnly = True
         Me.ResultsGrid.RowTemplate.Height = 23
         Me.ResultsGrid.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.CellSelect

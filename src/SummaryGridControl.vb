@@ -10,9 +10,9 @@ Public NotInheritable Class SummaryGridControl
 
     Public Sub New()
         InitializeComponent()
-        ResultsGrid.AddStatItem(3, 3, "数量")
-        ResultsGrid.AddStatItem(6, 3, "金额")
-        ResultsGrid.AddStatItem(9, 4, "实际金额")
+        ResultsGrid.AddMergedHeader(3, 3, "数量")
+        ResultsGrid.AddMergedHeader(6, 3, "金额")
+        ResultsGrid.AddMergedHeader(9, 4, "实际金额")
     End Sub
 
     Private Sub ResultsGrid_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles ResultsGrid.CellFormatting

@@ -1,11 +1,15 @@
 Imports System.Configuration
 
 ''' <summary>
-''' Subclasses answer every lookup with a DataTable. Date and range bounds arrive as text, so each
-''' subclass decides how to parse and compare them.
+''' A database schema provider: Open connects with the adapter manager's connection string, the
+''' lookups answer with a DataTable, Close disconnects.
 ''' </summary>
 Public MustInherit Class TableAdapterBase
     Private m_adapterManager As SettingsBase
+    Public MustOverride Sub Open()
+    Public MustOverride Sub Close()
+    Public MustOverride Function GetTables() As DataTable
+    Public MustOverride Function GetViews() As DataTable
     Public MustOverride Function GetAll() As DataTable
     Public MustOverride Function GetByKey(ByVal key As String) As DataTable
     Public MustOverride Function GetByName(ByVal name As String) As DataTable
@@ -14,7 +18,7 @@ Public MustInherit Class TableAdapterBase
     Public MustOverride Function GetByCategory(ByVal category As String) As DataTable
     Public MustOverride Function GetRecent() As DataTable
     Public MustOverride Function GetActive() As DataTable
-    Public MustOverride Function GetByRange(ByVal startValue As String, ByVal endValue As String) As DataTable
+    Public MustOverride Function GetByRange(ByVal sql As String, Optional ByVal tableName As String = "") As DataTable
 
     ''' <summary>
     ''' Returns Nothing until SetAdapterManager has been called.

@@ -436,8 +436,8 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter01) Is Nothing) AndAlso (Not (Me._tableAdapter01.GetConnection()) Is Nothing)) Then
             Return Me._tableAdapter01.GetConnection()
         End If
-        If ((Not (Me._tableAdapter02) Is Nothing) AndAlso (Not (Me._tableAdapter02.Connection()) Is Nothing)) Then
-            Return Me._tableAdapter02.Connection()
+        If ((Not (Me._tableAdapter02) Is Nothing) AndAlso (Not (Me._tableAdapter02.GetConnection()) Is Nothing)) Then
+            Return Me._tableAdapter02.GetConnection()
         End If
         If ((Not (Me._tableAdapter03) Is Nothing) AndAlso (Not (Me._tableAdapter03.GetConnection()) Is Nothing)) Then
             Return Me._tableAdapter03.GetConnection()
@@ -445,17 +445,17 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter04) Is Nothing) AndAlso (Not (Me._tableAdapter04.GetConnection()) Is Nothing)) Then
             Return Me._tableAdapter04.GetConnection()
         End If
-        If ((Not (Me._tableAdapter05) Is Nothing) AndAlso (Not (Me._tableAdapter05.Connection()) Is Nothing)) Then
-            Return Me._tableAdapter05.Connection()
+        If ((Not (Me._tableAdapter05) Is Nothing) AndAlso (Not (Me._tableAdapter05.GetConnection()) Is Nothing)) Then
+            Return Me._tableAdapter05.GetConnection()
         End If
-        If ((Not (Me._tableAdapter06) Is Nothing) AndAlso (Not (Me._tableAdapter06.Connection()) Is Nothing)) Then
-            Return Me._tableAdapter06.Connection()
+        If ((Not (Me._tableAdapter06) Is Nothing) AndAlso (Not (Me._tableAdapter06.GetConnection()) Is Nothing)) Then
+            Return Me._tableAdapter06.GetConnection()
         End If
-        If ((Not (Me._tableAdapter07) Is Nothing) AndAlso (Not (Me._tableAdapter07.EnsureConnection()) Is Nothing)) Then
-            Return Me._tableAdapter07.EnsureConnection()
+        If ((Not (Me._tableAdapter07) Is Nothing) AndAlso (Not (Me._tableAdapter07.GetConnection()) Is Nothing)) Then
+            Return Me._tableAdapter07.GetConnection()
         End If
-        If ((Not (Me._tableAdapter08) Is Nothing) AndAlso (Not (Me._tableAdapter08.EnsureConnection()) Is Nothing)) Then
-            Return Me._tableAdapter08.EnsureConnection()
+        If ((Not (Me._tableAdapter08) Is Nothing) AndAlso (Not (Me._tableAdapter08.GetConnection()) Is Nothing)) Then
+            Return Me._tableAdapter08.GetConnection()
         End If
         If ((Not (Me._tableAdapter09) Is Nothing) AndAlso (Not (Me._tableAdapter09.GetConnection()) Is Nothing)) Then
             Return Me._tableAdapter09.GetConnection()
@@ -469,8 +469,8 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter12) Is Nothing) AndAlso (Not (Me._tableAdapter12.GetConnection()) Is Nothing)) Then
             Return Me._tableAdapter12.GetConnection()
         End If
-        If ((Not (Me._tableAdapter13) Is Nothing) AndAlso (Not (Me._tableAdapter13.Connection()) Is Nothing)) Then
-            Return Me._tableAdapter13.Connection()
+        If ((Not (Me._tableAdapter13) Is Nothing) AndAlso (Not (Me._tableAdapter13.GetConnection()) Is Nothing)) Then
+            Return Me._tableAdapter13.GetConnection()
         End If
         If ((Not (Me._tableAdapter14) Is Nothing) AndAlso (Not (Me._tableAdapter14.GetConnection()) Is Nothing)) Then
             Return Me._tableAdapter14.GetConnection()
@@ -511,8 +511,8 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter26) Is Nothing) AndAlso (Not (Me._tableAdapter26.GetConnection()) Is Nothing)) Then
             Return Me._tableAdapter26.GetConnection()
         End If
-        If ((Not (Me._tableAdapter27) Is Nothing) AndAlso (Not (Me._tableAdapter27.Connection()) Is Nothing)) Then
-            Return Me._tableAdapter27.Connection()
+        If ((Not (Me._tableAdapter27) Is Nothing) AndAlso (Not (Me._tableAdapter27.GetConnection()) Is Nothing)) Then
+            Return Me._tableAdapter27.GetConnection()
         End If
         If ((Not (Me._tableAdapter28) Is Nothing) AndAlso (Not (Me._tableAdapter28.GetConnection()) Is Nothing)) Then
             Return Me._tableAdapter28.GetConnection()
@@ -529,8 +529,8 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter32) Is Nothing) AndAlso (Not (Me._tableAdapter32.GetConnection()) Is Nothing)) Then
             Return Me._tableAdapter32.GetConnection()
         End If
-        If ((Not (Me._tableAdapter33) Is Nothing) AndAlso (Not (Me._tableAdapter33.Connection()) Is Nothing)) Then
-            Return Me._tableAdapter33.Connection()
+        If ((Not (Me._tableAdapter33) Is Nothing) AndAlso (Not (Me._tableAdapter33.GetConnection()) Is Nothing)) Then
+            Return Me._tableAdapter33.GetConnection()
         End If
         If ((Not (Me._tableAdapter34) Is Nothing) AndAlso (Not (Me._tableAdapter34.GetConnection()) Is Nothing)) Then
             Return Me._tableAdapter34.GetConnection()
@@ -790,7 +790,7 @@ Partial Public NotInheritable Class TableAdapterManager
             updatedRows = dataSet.GetTable33().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
             updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
             If ((Not (updatedRows) Is Nothing) AndAlso (0 < updatedRows.Length)) Then
-                result = (result + Me._tableAdapter33.Update13(updatedRows))
+                result = (result + Me._tableAdapter33.UpdateRows(updatedRows))
                 allChangedRows.AddRange(updatedRows)
             End If
         End If
@@ -894,7 +894,7 @@ Partial Public NotInheritable Class TableAdapterManager
             updatedRows = dataSet.GetTable06().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
             updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
             If ((Not (updatedRows) Is Nothing) AndAlso (0 < updatedRows.Length)) Then
-                result = (result + Me._tableAdapter06.Update20(updatedRows))
+                result = (result + Me._tableAdapter06.UpdateRows(updatedRows))
                 allChangedRows.AddRange(updatedRows)
             End If
         End If
@@ -926,7 +926,7 @@ Partial Public NotInheritable Class TableAdapterManager
             updatedRows = dataSet.GetTable39().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
             updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
             If ((Not (updatedRows) Is Nothing) AndAlso (0 < updatedRows.Length)) Then
-                result = (result + Me._tableAdapter39.Update5(updatedRows))
+                result = (result + Me._tableAdapter39.UpdateRows(updatedRows))
                 allChangedRows.AddRange(updatedRows)
             End If
         End If
@@ -1105,7 +1105,7 @@ Partial Public NotInheritable Class TableAdapterManager
         If (Not (Me._tableAdapter33) Is Nothing) Then
             addedRows = dataSet.GetTable33().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
             If ((Not (addedRows) Is Nothing) AndAlso (0 < addedRows.Length)) Then
-                result = (result + Me._tableAdapter33.Update13(addedRows))
+                result = (result + Me._tableAdapter33.UpdateRows(addedRows))
                 allAddedRows.AddRange(addedRows)
             End If
         End If
@@ -1196,7 +1196,7 @@ Partial Public NotInheritable Class TableAdapterManager
         If (Not (Me._tableAdapter06) Is Nothing) Then
             addedRows = dataSet.GetTable06().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
             If ((Not (addedRows) Is Nothing) AndAlso (0 < addedRows.Length)) Then
-                result = (result + Me._tableAdapter06.Update20(addedRows))
+                result = (result + Me._tableAdapter06.UpdateRows(addedRows))
                 allAddedRows.AddRange(addedRows)
             End If
         End If
@@ -1224,7 +1224,7 @@ Partial Public NotInheritable Class TableAdapterManager
         If (Not (Me._tableAdapter39) Is Nothing) Then
             addedRows = dataSet.GetTable39().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
             If ((Not (addedRows) Is Nothing) AndAlso (0 < addedRows.Length)) Then
-                result = (result + Me._tableAdapter39.Update5(addedRows))
+                result = (result + Me._tableAdapter39.UpdateRows(addedRows))
                 allAddedRows.AddRange(addedRows)
             End If
         End If
@@ -1379,7 +1379,7 @@ Partial Public NotInheritable Class TableAdapterManager
         If (Not (Me._tableAdapter39) Is Nothing) Then
             deletedRows = dataSet.GetTable39().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
             If ((Not (deletedRows) Is Nothing) AndAlso (0 < deletedRows.Length)) Then
-                result = (result + Me._tableAdapter39.Update5(deletedRows))
+                result = (result + Me._tableAdapter39.UpdateRows(deletedRows))
                 allChangedRows.AddRange(deletedRows)
             End If
         End If
@@ -1407,7 +1407,7 @@ Partial Public NotInheritable Class TableAdapterManager
         If (Not (Me._tableAdapter06) Is Nothing) Then
             deletedRows = dataSet.GetTable06().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
             If ((Not (deletedRows) Is Nothing) AndAlso (0 < deletedRows.Length)) Then
-                result = (result + Me._tableAdapter06.Update20(deletedRows))
+                result = (result + Me._tableAdapter06.UpdateRows(deletedRows))
                 allChangedRows.AddRange(deletedRows)
             End If
         End If
@@ -1498,7 +1498,7 @@ Partial Public NotInheritable Class TableAdapterManager
         If (Not (Me._tableAdapter33) Is Nothing) Then
             deletedRows = dataSet.GetTable33().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
             If ((Not (deletedRows) Is Nothing) AndAlso (0 < deletedRows.Length)) Then
-                result = (result + Me._tableAdapter33.Update13(deletedRows))
+                result = (result + Me._tableAdapter33.UpdateRows(deletedRows))
                 allChangedRows.AddRange(deletedRows)
             End If
         End If
@@ -1622,7 +1622,7 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter01) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter01.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
-        If ((Not (Me._tableAdapter02) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter02.Connection(), Global.System.Data.IDbConnection)) = False)) Then
+        If ((Not (Me._tableAdapter02) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter02.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
         If ((Not (Me._tableAdapter03) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter03.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
@@ -1631,16 +1631,16 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter04) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter04.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
-        If ((Not (Me._tableAdapter05) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter05.Connection(), Global.System.Data.IDbConnection)) = False)) Then
+        If ((Not (Me._tableAdapter05) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter05.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
-        If ((Not (Me._tableAdapter06) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter06.Connection(), Global.System.Data.IDbConnection)) = False)) Then
+        If ((Not (Me._tableAdapter06) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter06.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
-        If ((Not (Me._tableAdapter07) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter07.EnsureConnection(), Global.System.Data.IDbConnection)) = False)) Then
+        If ((Not (Me._tableAdapter07) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter07.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
-        If ((Not (Me._tableAdapter08) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter08.EnsureConnection(), Global.System.Data.IDbConnection)) = False)) Then
+        If ((Not (Me._tableAdapter08) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter08.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
         If ((Not (Me._tableAdapter09) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter09.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
@@ -1655,7 +1655,7 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter12) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter12.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
-        If ((Not (Me._tableAdapter13) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter13.Connection(), Global.System.Data.IDbConnection)) = False)) Then
+        If ((Not (Me._tableAdapter13) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter13.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
         If ((Not (Me._tableAdapter14) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter14.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
@@ -1697,7 +1697,7 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter26) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter26.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
-        If ((Not (Me._tableAdapter27) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter27.Connection(), Global.System.Data.IDbConnection)) = False)) Then
+        If ((Not (Me._tableAdapter27) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter27.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
         If ((Not (Me._tableAdapter28) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter28.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
@@ -1715,7 +1715,7 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter32) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter32.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
-        If ((Not (Me._tableAdapter33) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter33.Connection(), Global.System.Data.IDbConnection)) = False)) Then
+        If ((Not (Me._tableAdapter33) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter33.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
         If ((Not (Me._tableAdapter34) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter34.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
@@ -1773,27 +1773,27 @@ Partial Public NotInheritable Class TableAdapterManager
                 revertConnections.Add(Me._tableAdapter01, Me._tableAdapter01.GetConnection())
                 Me._tableAdapter01.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter01.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter01.GetDataAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter01.GetDataAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter01.GetDataAdapter())
+                If Me._tableAdapter01.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter01.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter01.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter02) Is Nothing) Then
-                revertConnections.Add(Me._tableAdapter02, Me._tableAdapter02.Connection())
+                revertConnections.Add(Me._tableAdapter02, Me._tableAdapter02.GetConnection())
                 Me._tableAdapter02.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter02.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter02.Adapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter02.Adapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter02.Adapter())
+                If Me._tableAdapter02.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter02.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter02.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter03) Is Nothing) Then
                 revertConnections.Add(Me._tableAdapter03, Me._tableAdapter03.GetConnection())
                 Me._tableAdapter03.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter03.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter03.GetAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter03.GetAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter03.GetAdapter())
+                If Me._tableAdapter03.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter03.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter03.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter04) Is Nothing) Then
@@ -1806,25 +1806,25 @@ Partial Public NotInheritable Class TableAdapterManager
                 End If
             End If
             If (Not (Me._tableAdapter05) Is Nothing) Then
-                revertConnections.Add(Me._tableAdapter05, Me._tableAdapter05.Connection())
-                Me._tableAdapter05.Connection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
-                Me._tableAdapter05.Transaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter05.MainDataAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter05.MainDataAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter05.MainDataAdapter())
+                revertConnections.Add(Me._tableAdapter05, Me._tableAdapter05.GetConnection())
+                Me._tableAdapter05.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
+                Me._tableAdapter05.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
+                If Me._tableAdapter05.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter05.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter05.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter06) Is Nothing) Then
-                revertConnections.Add(Me._tableAdapter06, Me._tableAdapter06.Connection())
-                Me._tableAdapter06.Connection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
-                Me._tableAdapter06.Transaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter06.GetAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter06.GetAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter06.GetAdapter())
+                revertConnections.Add(Me._tableAdapter06, Me._tableAdapter06.GetConnection())
+                Me._tableAdapter06.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
+                Me._tableAdapter06.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
+                If Me._tableAdapter06.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter06.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter06.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter07) Is Nothing) Then
-                revertConnections.Add(Me._tableAdapter07, Me._tableAdapter07.EnsureConnection())
+                revertConnections.Add(Me._tableAdapter07, Me._tableAdapter07.GetConnection())
                 Me._tableAdapter07.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter07.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
                 If Me._tableAdapter07.EnsureAdapter().AcceptChangesDuringUpdate Then
@@ -1833,12 +1833,12 @@ Partial Public NotInheritable Class TableAdapterManager
                 End If
             End If
             If (Not (Me._tableAdapter08) Is Nothing) Then
-                revertConnections.Add(Me._tableAdapter08, Me._tableAdapter08.EnsureConnection())
+                revertConnections.Add(Me._tableAdapter08, Me._tableAdapter08.GetConnection())
                 Me._tableAdapter08.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter08.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter08.EnsureDataAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter08.EnsureDataAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter08.EnsureDataAdapter())
+                If Me._tableAdapter08.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter08.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter08.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter09) Is Nothing) Then
@@ -1872,45 +1872,45 @@ Partial Public NotInheritable Class TableAdapterManager
                 revertConnections.Add(Me._tableAdapter12, Me._tableAdapter12.GetConnection())
                 Me._tableAdapter12.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter12.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter12.GetDataAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter12.GetDataAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter12.GetDataAdapter())
+                If Me._tableAdapter12.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter12.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter12.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter13) Is Nothing) Then
-                revertConnections.Add(Me._tableAdapter13, Me._tableAdapter13.Connection())
-                Me._tableAdapter13.Connection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
-                Me._tableAdapter13.Transaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter13.GetDataAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter13.GetDataAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter13.GetDataAdapter())
+                revertConnections.Add(Me._tableAdapter13, Me._tableAdapter13.GetConnection())
+                Me._tableAdapter13.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
+                Me._tableAdapter13.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
+                If Me._tableAdapter13.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter13.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter13.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter14) Is Nothing) Then
                 revertConnections.Add(Me._tableAdapter14, Me._tableAdapter14.GetConnection())
                 Me._tableAdapter14.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter14.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter14.GetInitializedAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter14.GetInitializedAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter14.GetInitializedAdapter())
+                If Me._tableAdapter14.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter14.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter14.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter15) Is Nothing) Then
                 revertConnections.Add(Me._tableAdapter15, Me._tableAdapter15.GetConnection())
                 Me._tableAdapter15.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter15.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter15.EnsureDataAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter15.EnsureDataAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter15.EnsureDataAdapter())
+                If Me._tableAdapter15.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter15.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter15.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter16) Is Nothing) Then
                 revertConnections.Add(Me._tableAdapter16, Me._tableAdapter16.GetConnection())
                 Me._tableAdapter16.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter16.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter16.GetAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter16.GetAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter16.GetAdapter())
+                If Me._tableAdapter16.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter16.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter16.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter17) Is Nothing) Then
@@ -1926,9 +1926,9 @@ Partial Public NotInheritable Class TableAdapterManager
                 revertConnections.Add(Me._tableAdapter18, Me._tableAdapter18.GetConnection())
                 Me._tableAdapter18.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter18.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter18.GetAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter18.GetAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter18.GetAdapter())
+                If Me._tableAdapter18.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter18.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter18.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter19) Is Nothing) Then
@@ -1944,9 +1944,9 @@ Partial Public NotInheritable Class TableAdapterManager
                 revertConnections.Add(Me._tableAdapter20, Me._tableAdapter20.GetConnection())
                 Me._tableAdapter20.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter20.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter20.GetDataAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter20.GetDataAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter20.GetDataAdapter())
+                If Me._tableAdapter20.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter20.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter20.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter21) Is Nothing) Then
@@ -1962,36 +1962,36 @@ Partial Public NotInheritable Class TableAdapterManager
                 revertConnections.Add(Me._tableAdapter22, Me._tableAdapter22.GetConnection())
                 Me._tableAdapter22.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter22.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter22.GetInitializedAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter22.GetInitializedAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter22.GetInitializedAdapter())
+                If Me._tableAdapter22.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter22.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter22.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter23) Is Nothing) Then
                 revertConnections.Add(Me._tableAdapter23, Me._tableAdapter23.GetConnection())
                 Me._tableAdapter23.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter23.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter23.Adapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter23.Adapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter23.Adapter())
+                If Me._tableAdapter23.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter23.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter23.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter24) Is Nothing) Then
                 revertConnections.Add(Me._tableAdapter24, Me._tableAdapter24.GetConnection())
                 Me._tableAdapter24.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter24.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter24.GetAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter24.GetAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter24.GetAdapter())
+                If Me._tableAdapter24.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter24.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter24.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter25) Is Nothing) Then
                 revertConnections.Add(Me._tableAdapter25, Me._tableAdapter25.GetConnection())
                 Me._tableAdapter25.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter25.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter25.EnsureDataAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter25.EnsureDataAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter25.EnsureDataAdapter())
+                If Me._tableAdapter25.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter25.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter25.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter26) Is Nothing) Then
@@ -2004,12 +2004,12 @@ Partial Public NotInheritable Class TableAdapterManager
                 End If
             End If
             If (Not (Me._tableAdapter27) Is Nothing) Then
-                revertConnections.Add(Me._tableAdapter27, Me._tableAdapter27.Connection())
+                revertConnections.Add(Me._tableAdapter27, Me._tableAdapter27.GetConnection())
                 Me._tableAdapter27.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter27.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter27.Adapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter27.Adapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter27.Adapter())
+                If Me._tableAdapter27.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter27.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter27.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter28) Is Nothing) Then
@@ -2025,18 +2025,18 @@ Partial Public NotInheritable Class TableAdapterManager
                 revertConnections.Add(Me._tableAdapter29, Me._tableAdapter29.GetConnection())
                 Me._tableAdapter29.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter29.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter29.GetDataAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter29.GetDataAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter29.GetDataAdapter())
+                If Me._tableAdapter29.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter29.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter29.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter30) Is Nothing) Then
                 revertConnections.Add(Me._tableAdapter30, Me._tableAdapter30.GetConnection())
                 Me._tableAdapter30.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter30.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter30.GetAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter30.GetAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter30.GetAdapter())
+                If Me._tableAdapter30.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter30.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter30.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter31) Is Nothing) Then
@@ -2052,36 +2052,36 @@ Partial Public NotInheritable Class TableAdapterManager
                 revertConnections.Add(Me._tableAdapter32, Me._tableAdapter32.GetConnection())
                 Me._tableAdapter32.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter32.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter32.GetDataAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter32.GetDataAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter32.GetDataAdapter())
+                If Me._tableAdapter32.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter32.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter32.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter33) Is Nothing) Then
-                revertConnections.Add(Me._tableAdapter33, Me._tableAdapter33.Connection())
-                Me._tableAdapter33.Connection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
-                Me._tableAdapter33.Transaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter33.GetAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter33.GetAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter33.GetAdapter())
+                revertConnections.Add(Me._tableAdapter33, Me._tableAdapter33.GetConnection())
+                Me._tableAdapter33.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
+                Me._tableAdapter33.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
+                If Me._tableAdapter33.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter33.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter33.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter34) Is Nothing) Then
                 revertConnections.Add(Me._tableAdapter34, Me._tableAdapter34.GetConnection())
                 Me._tableAdapter34.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter34.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter34.GetAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter34.GetAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter34.GetAdapter())
+                If Me._tableAdapter34.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter34.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter34.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter35) Is Nothing) Then
                 revertConnections.Add(Me._tableAdapter35, Me._tableAdapter35.GetConnection())
                 Me._tableAdapter35.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter35.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter35.GetAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter35.GetAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter35.GetAdapter())
+                If Me._tableAdapter35.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter35.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter35.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter36) Is Nothing) Then
@@ -2106,9 +2106,9 @@ Partial Public NotInheritable Class TableAdapterManager
                 revertConnections.Add(Me._tableAdapter38, Me._tableAdapter38.GetConnection())
                 Me._tableAdapter38.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter38.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
-                If Me._tableAdapter38.EnsureDataAdapter().AcceptChangesDuringUpdate Then
-                    Me._tableAdapter38.EnsureDataAdapter().AcceptChangesDuringUpdate = False
-                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter38.EnsureDataAdapter())
+                If Me._tableAdapter38.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter38.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter38.EnsureAdapter())
                 End If
             End If
             If (Not (Me._tableAdapter39) Is Nothing) Then
@@ -2205,12 +2205,12 @@ Partial Public NotInheritable Class TableAdapterManager
                 Me._tableAdapter04.SetTransaction(Nothing)
             End If
             If (Not (Me._tableAdapter05) Is Nothing) Then
-                Me._tableAdapter05.Connection(CType(revertConnections(Me._tableAdapter05), Global.System.Data.OleDb.OleDbConnection))
-                Me._tableAdapter05.Transaction(Nothing)
+                Me._tableAdapter05.SetConnection(CType(revertConnections(Me._tableAdapter05), Global.System.Data.OleDb.OleDbConnection))
+                Me._tableAdapter05.SetTransaction(Nothing)
             End If
             If (Not (Me._tableAdapter06) Is Nothing) Then
-                Me._tableAdapter06.Connection(CType(revertConnections(Me._tableAdapter06), Global.System.Data.OleDb.OleDbConnection))
-                Me._tableAdapter06.Transaction(Nothing)
+                Me._tableAdapter06.SetConnection(CType(revertConnections(Me._tableAdapter06), Global.System.Data.OleDb.OleDbConnection))
+                Me._tableAdapter06.SetTransaction(Nothing)
             End If
             If (Not (Me._tableAdapter07) Is Nothing) Then
                 Me._tableAdapter07.SetConnection(CType(revertConnections(Me._tableAdapter07), Global.System.Data.OleDb.OleDbConnection))
@@ -2237,8 +2237,8 @@ Partial Public NotInheritable Class TableAdapterManager
                 Me._tableAdapter12.SetTransaction(Nothing)
             End If
             If (Not (Me._tableAdapter13) Is Nothing) Then
-                Me._tableAdapter13.Connection(CType(revertConnections(Me._tableAdapter13), Global.System.Data.OleDb.OleDbConnection))
-                Me._tableAdapter13.Transaction(Nothing)
+                Me._tableAdapter13.SetConnection(CType(revertConnections(Me._tableAdapter13), Global.System.Data.OleDb.OleDbConnection))
+                Me._tableAdapter13.SetTransaction(Nothing)
             End If
             If (Not (Me._tableAdapter14) Is Nothing) Then
                 Me._tableAdapter14.SetConnection(CType(revertConnections(Me._tableAdapter14), Global.System.Data.OleDb.OleDbConnection))
@@ -2317,8 +2317,8 @@ Partial Public NotInheritable Class TableAdapterManager
                 Me._tableAdapter32.SetTransaction(Nothing)
             End If
             If (Not (Me._tableAdapter33) Is Nothing) Then
-                Me._tableAdapter33.Connection(CType(revertConnections(Me._tableAdapter33), Global.System.Data.OleDb.OleDbConnection))
-                Me._tableAdapter33.Transaction(Nothing)
+                Me._tableAdapter33.SetConnection(CType(revertConnections(Me._tableAdapter33), Global.System.Data.OleDb.OleDbConnection))
+                Me._tableAdapter33.SetTransaction(Nothing)
             End If
             If (Not (Me._tableAdapter34) Is Nothing) Then
                 Me._tableAdapter34.SetConnection(CType(revertConnections(Me._tableAdapter34), Global.System.Data.OleDb.OleDbConnection))

@@ -230,8 +230,8 @@ Partial Public NotInheritable Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            If (Not (Me.DetailRowChangedEvent) Is Nothing) Then
-                RaiseEvent DetailRowChanged(Me, New VoucherDetailRowChangeEvent(CType(e.Row,tblVoucherDetailRow), e.Action))
+            If (Not (Me.tblVoucherDetailRowChangedEvent) Is Nothing) Then
+                RaiseEvent tblVoucherDetailRowChanged(Me, New VoucherDetailRowChangeEvent(CType(e.Row,tblVoucherDetailRow), e.Action))
             End If
         End Sub
         
@@ -239,8 +239,8 @@ Partial Public NotInheritable Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me.DetailRowChangingEvent) Is Nothing) Then
-                RaiseEvent DetailRowChanging(Me, New VoucherDetailRowChangeEvent(CType(e.Row,tblVoucherDetailRow), e.Action))
+            If (Not (Me.tblVoucherDetailRowChangingEvent) Is Nothing) Then
+                RaiseEvent tblVoucherDetailRowChanging(Me, New VoucherDetailRowChangeEvent(CType(e.Row,tblVoucherDetailRow), e.Action))
             End If
         End Sub
         
@@ -248,8 +248,8 @@ Partial Public NotInheritable Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.DetailRowDeletedEvent) Is Nothing) Then
-                RaiseEvent DetailRowDeleted(Me, New VoucherDetailRowChangeEvent(CType(e.Row,tblVoucherDetailRow), e.Action))
+            If (Not (Me.tblVoucherDetailRowDeletedEvent) Is Nothing) Then
+                RaiseEvent tblVoucherDetailRowDeleted(Me, New VoucherDetailRowChangeEvent(CType(e.Row,tblVoucherDetailRow), e.Action))
             End If
         End Sub
         
@@ -257,8 +257,8 @@ Partial Public NotInheritable Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.DetailRowDeletingEvent) Is Nothing) Then
-                RaiseEvent DetailRowDeleting(Me, New VoucherDetailRowChangeEvent(CType(e.Row,tblVoucherDetailRow), e.Action))
+            If (Not (Me.tblVoucherDetailRowDeletingEvent) Is Nothing) Then
+                RaiseEvent tblVoucherDetailRowDeleting(Me, New VoucherDetailRowChangeEvent(CType(e.Row,tblVoucherDetailRow), e.Action))
             End If
         End Sub
         

@@ -141,8 +141,8 @@ Partial Public Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            If (Not (Me.tblVoucherForPrintRowChangedEvent) Is Nothing) Then
-                RaiseEvent tblVoucherForPrintRowChanged(Me, New VoucherForPrintRowChangeEvent(CType(e.Row,tblVoucherForPrintRow), e.Action))
+            If (Not (Me._rowChangedDelegate) Is Nothing) Then
+                Me._rowChangedDelegate.Invoke(Me, New VoucherForPrintRowChangeEvent(CType(e.Row,tblVoucherForPrintRow), e.Action))
             End If
         End Sub
         
@@ -150,8 +150,8 @@ Partial Public Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me.tblVoucherForPrintRowChangingEvent) Is Nothing) Then
-                RaiseEvent tblVoucherForPrintRowChanging(Me, New VoucherForPrintRowChangeEvent(CType(e.Row,tblVoucherForPrintRow), e.Action))
+            If (Not (Me._rowChangedHandler) Is Nothing) Then
+                Me._rowChangedHandler.Invoke(Me, New VoucherForPrintRowChangeEvent(CType(e.Row,tblVoucherForPrintRow), e.Action))
             End If
         End Sub
         
@@ -159,8 +159,8 @@ Partial Public Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.tblVoucherForPrintRowDeletedEvent) Is Nothing) Then
-                RaiseEvent tblVoucherForPrintRowDeleted(Me, New VoucherForPrintRowChangeEvent(CType(e.Row,tblVoucherForPrintRow), e.Action))
+            If (Not (Me._rowDeletedDelegate) Is Nothing) Then
+                Me._rowDeletedDelegate.Invoke(Me, New VoucherForPrintRowChangeEvent(CType(e.Row,tblVoucherForPrintRow), e.Action))
             End If
         End Sub
         
@@ -168,8 +168,8 @@ Partial Public Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.tblVoucherForPrintRowDeletingEvent) Is Nothing) Then
-                RaiseEvent tblVoucherForPrintRowDeleting(Me, New VoucherForPrintRowChangeEvent(CType(e.Row,tblVoucherForPrintRow), e.Action))
+            If (Not (Me._rowDeletedHandler) Is Nothing) Then
+                Me._rowDeletedHandler.Invoke(Me, New VoucherForPrintRowChangeEvent(CType(e.Row,tblVoucherForPrintRow), e.Action))
             End If
         End Sub
         

@@ -702,7 +702,7 @@ Partial Public NotInheritable Class TempAccDataSet
             
             If ((Not (pk) Is Nothing)  _
                         AndAlso (pk.Count() = 1)) Then
-                Dim cmd As Global.System.Data.OleDb.OleDbCommand = New Global.System.Data.OleDb.OleDbCommand(ResourceStrings.GetString(2145661625), transaction.Connection, transaction)
+                Dim cmd As Global.System.Data.OleDb.OleDbCommand = New Global.System.Data.OleDb.OleDbCommand(ResourceStrings.GetString(2145661625), e.Command.Connection, e.Command.Transaction)
                 e.Row(pk(0)) = CInt(cmd.ExecuteScalar)
                 e.Row.AcceptChanges
             End If

@@ -163,8 +163,8 @@ Partial Public NotInheritable Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            If (Not (Me._rowChangedDelegate) Is Nothing) Then
-                Me._rowChangedDelegate.Invoke(Me, New ACCBalanceRowChangeEvent(CType(e.Row,tblACCBalanceRow), e.Action))
+            If (Not (Me.tblACCBalanceRowChangedEvent) Is Nothing) Then
+                Me.tblACCBalanceRowChangedEvent.Invoke(Me, New ACCBalanceRowChangeEvent(CType(e.Row,tblACCBalanceRow), e.Action))
             End If
         End Sub
         
@@ -172,8 +172,8 @@ Partial Public NotInheritable Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me._rowChangingDelegate) Is Nothing) Then
-                Me._rowChangingDelegate.Invoke(Me, New ACCBalanceRowChangeEvent(CType(e.Row,tblACCBalanceRow), e.Action))
+            If (Not (Me.tblACCBalanceRowChangingEvent) Is Nothing) Then
+                Me.tblACCBalanceRowChangingEvent.Invoke(Me, New ACCBalanceRowChangeEvent(CType(e.Row,tblACCBalanceRow), e.Action))
             End If
         End Sub
         
@@ -181,8 +181,8 @@ Partial Public NotInheritable Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me._rowDeletedDelegate) Is Nothing) Then
-                Me._rowDeletedDelegate.Invoke(Me, New ACCBalanceRowChangeEvent(CType(e.Row,tblACCBalanceRow), e.Action))
+            If (Not (Me.tblACCBalanceRowDeletedEvent) Is Nothing) Then
+                Me.tblACCBalanceRowDeletedEvent.Invoke(Me, New ACCBalanceRowChangeEvent(CType(e.Row,tblACCBalanceRow), e.Action))
             End If
         End Sub
         
@@ -190,8 +190,8 @@ Partial Public NotInheritable Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me._rowDeletingDelegate) Is Nothing) Then
-                Me._rowDeletingDelegate.Invoke(Me, New ACCBalanceRowChangeEvent(CType(e.Row,tblACCBalanceRow), e.Action))
+            If (Not (Me.tblACCBalanceRowDeletingEvent) Is Nothing) Then
+                Me.tblACCBalanceRowDeletingEvent.Invoke(Me, New ACCBalanceRowChangeEvent(CType(e.Row,tblACCBalanceRow), e.Action))
             End If
         End Sub
         

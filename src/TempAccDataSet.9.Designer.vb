@@ -507,7 +507,7 @@ Partial Public NotInheritable Class TempAccDataSet
         
         Private _rowDeletedHandler As VoucherRowChangeEventHandler
         
-        Private Shared _defaultDate As Global.System.DateTime = Global.System.DateTime.Parse(ResourceStrings.ect(2145492663))
+        Private Shared _defaultDate As Global.System.DateTime = If(IsDate(ResourceStrings.ect(2145492663)), Global.System.DateTime.Parse(ResourceStrings.ect(2145492663)), Nothing)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _

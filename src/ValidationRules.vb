@@ -2,13 +2,13 @@ Friend NotInheritable Class ValidationRules
     Public Shared Sub RegisterRules(ByVal e As FormulaEvaluator)
         ' At least one argument and no practical upper limit, so AndFunction and OrFunction never
         ' see an empty list.
-        e.hcp(ResourceStrings.ect(2145806665), 1, Int32.MaxValue, AddressOf AndFunction)
-        e.hcp(ResourceStrings.ect(2145806663), 1, Int32.MaxValue, AddressOf OrFunction)
-        e.hcp(ResourceStrings.ect(2145806716), 1, AddressOf NotFunction)
-        e.hcp(ResourceStrings.ect(2145806698), 3, AddressOf IfFunction)
-        e.hcp(ResourceStrings.ect(2145806691), 0, AddressOf TrueFunction)
+        e.RegisterFunction(ResourceStrings.ect(2145806665), 1, Int32.MaxValue, AddressOf AndFunction)
+        e.RegisterFunction(ResourceStrings.ect(2145806663), 1, Int32.MaxValue, AddressOf OrFunction)
+        e.RegisterFunction(ResourceStrings.ect(2145806716), 1, AddressOf NotFunction)
+        e.RegisterFunction(ResourceStrings.ect(2145806698), 3, AddressOf IfFunction)
+        e.RegisterFunction(ResourceStrings.ect(2145806691), 0, AddressOf TrueFunction)
 
-        e.hcp(ResourceStrings.ect(2145808030), 0, AddressOf FalseFunction)
+        e.RegisterFunction(ResourceStrings.ect(2145808030), 0, AddressOf FalseFunction)
     End Sub
 
     Private Shared Function AndFunction(ByVal e As List(Of Expression2)) As Object
@@ -29,11 +29,11 @@ Friend NotInheritable Class ValidationRules
         ' A Nothing condition takes the else branch. Only the chosen branch's e(1) or e(2) member
         ' is called, so the other is never evaluated.
         If e(0) Is Nothing Then
-            Return e(2).__nb04d333449d3ca9d9a75371e()
+            Return e(2).求值()
         ElseIf CBool(e(0)) Then
-            Return e(1).__nb04d333449d3ca9d9a75371e()
+            Return e(1).求值()
         Else
-            Return e(2).__nb04d333449d3ca9d9a75371e()
+            Return e(2).求值()
         End If
     End Function
 

@@ -19,17 +19,17 @@ Public NotInheritable Class VoucherNoColumn
     End Property
 
     ''' <summary>
-    ''' Yields only rows whose cell at this column's index is a VoucherCell. Before the column is
+    ''' Yields only rows whose cell at this column's index is a VoucherNoTextBoxCell. Before the column is
     ''' added to a grid it yields an empty sequence, so callers need no null check.
     ''' </summary>
-    Private Function myCells() As IEnumerable(Of VoucherCell)
+    Private Function myCells() As IEnumerable(Of GoodAccounting.VoucherNoTextBoxCell)
         If Me.DataGridView IsNot Nothing Then
             Return DataGridView.Rows.Cast(Of DataGridViewRow)() _
-    .Where(Function(row) TypeOf row.Cells(Me.Index) Is VoucherCell) _
-    .Select(Function(row) CType(row.Cells(Me.Index), VoucherCell))
+    .Where(Function(row) TypeOf row.Cells(Me.Index) Is GoodAccounting.VoucherNoTextBoxCell) _
+    .Select(Function(row) CType(row.Cells(Me.Index), GoodAccounting.VoucherNoTextBoxCell))
 
         Else
-            Return New VoucherCell() {}
+            Return New GoodAccounting.VoucherNoTextBoxCell() {}
         End If
     End Function
 
@@ -47,7 +47,7 @@ Public NotInheritable Class VoucherNoColumn
     Public Sub SetVoucherNoEnabled(ByVal value As Boolean)
         _logicMode = value
 
-        myCells.ToList().ForEach(Sub(cell) cell.hts(CStr(value)))
+        myCells.ToList().ForEach(Sub(cell) cell.SetVoucherNoEnabled(CStr(value)))
         ' Update the existing cells within the column.
         If Me.DataGridView IsNot Nothing Then
             Me.DataGridView.InvalidateColumn(Me.Index)

@@ -48,7 +48,7 @@ Friend NotInheritable Class WeakCache
                         missCount = 0
                     End If
                 End If
-                Dim parsed As Expression2 = evaluator.ljf(formula)
+                Dim parsed As Expression2 = evaluator.Parse(formula)
                 ' Replaces any dead reference stored under the same formula.
                 cache(formula) = New WeakReference(parsed)
                 result = parsed

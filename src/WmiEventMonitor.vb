@@ -53,13 +53,13 @@ Public NotInheritable Class WmiEventWatcher
                 If Probe.Detect() = 0 And Not AppInfo.CurrentData.GetLicense().Restricted Then
                     AppInfo.CurrentData.GetLicense().Restricted = True
                     AppInfo.CurrentData.ExpiryDate = CDate(ResourceStrings.GetString(2145766558))
-                    AppHost.GetMainForm().TitleLabel.Text = AppInfo.AppTitle & AppInfo.AppVersion & ResourceStrings.GetString(2145766541)
+                    My.Forms.MainForm7.Text = AppInfo.AppTitle & AppInfo.AppVersion & ResourceStrings.GetString(2145766541)
                 End If
             Case ResourceStrings.GetString(2145767292)
                 If Probe.Detect() <> 0 And AppInfo.CurrentData.GetLicense().Restricted Then
                     AppInfo.CurrentData.GetLicense().Restricted = False
                     AppInfo.CurrentData.ExpiryDate = Convert.ToDateTime(HashUtilities.Execute(AppInfo.CurrentData.LicenseKey, False, True).Split(New Char() {"|"c})(1)).Date
-                    AppHost.GetMainForm().TitleLabel.Text = AppInfo.AppTitle & AppInfo.AppVersion
+                    My.Forms.MainForm7.Text = AppInfo.AppTitle & AppInfo.AppVersion
                 End If
         End Select
     End Sub

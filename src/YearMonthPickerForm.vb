@@ -23,26 +23,26 @@ Public Class YearMonthPickerForm
 
 
     Private Sub YearMonthPickerForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        YearPicker.Minimum = AppInfo.CurrentData.db_yr_min
+        YearPicker.Minimum = AppInfo.CurrentData.StartYear
         '按最小年月处理
-        If AppInfo.CurrentData.db_yr_max = AppInfo.CurrentData.db_yr_min Then
-            MonthPicker.Minimum = AppInfo.CurrentData.db_mth_min
+        If AppInfo.CurrentData.CurrentYear = AppInfo.CurrentData.StartYear Then
+            MonthPicker.Minimum = AppInfo.CurrentData.StartMonth
         Else
             MonthPicker.Minimum = 1
         End If
-        YearPicker.Maximum = AppInfo.CurrentData.db_yr_max
+        YearPicker.Maximum = AppInfo.CurrentData.CurrentYear
         ' Limits come first so this value fits; setting it also runs YearPicker_ValueChanged,
         ' which resets the month minimum.
-        YearPicker.Value = AppInfo.CurrentData.db_yr_max
-        MonthPicker.Value = AppInfo.CurrentData.db_mth_now
+        YearPicker.Value = AppInfo.CurrentData.CurrentYear
+        MonthPicker.Value = AppInfo.CurrentData.CurrentMonth
 
     End Sub
 
     Private Sub YearPicker_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YearPicker.ValueChanged
 
         ' Only the earliest year starts at the earliest recorded month; other years allow 1 to 12.
-        If YearPicker.Value = AppInfo.CurrentData.db_yr_min Then
-            MonthPicker.Minimum = AppInfo.CurrentData.db_mth_min
+        If YearPicker.Value = AppInfo.CurrentData.StartYear Then
+            MonthPicker.Minimum = AppInfo.CurrentData.StartMonth
         Else
             MonthPicker.Minimum = 1
         End If

@@ -214,10 +214,10 @@ Public NotInheritable Class MasterDetailComponent
             rowView("精度") = 6
             rowView("日期") = EffectiveDate.ToShortDateString
             rowView("账户") = DefaultValues.DefaultAccount
-            rowView("经手人") = AppInfo.CurrentData.GetUserName()
+            rowView("经手人") = AppInfo.CurrentData.UserName
 
             '主外键关系
-            Me.newKey = RowPainter.GenerateKey("PK", "账单_项目明细", DefaultValues.KeyPrefix & EffectiveDate.Year & EffectiveDate.Month.ToString.PadLeft(2, "0"c), DefaultValues.KeyPrefix & EffectiveDate.Year & EffectiveDate.Month.ToString.PadLeft(2, "0"c) & "01")
+            Me.newKey = RowPainter.NextNumber("PK", "账单_项目明细", DefaultValues.KeyPrefix & EffectiveDate.Year & EffectiveDate.Month.ToString.PadLeft(2, "0"c), DefaultValues.KeyPrefix & EffectiveDate.Year & EffectiveDate.Month.ToString.PadLeft(2, "0"c) & "01")
             ' Only the first header of each call takes the month key. Each later header derives
             ' its key from the one before it, so keys chain in list order. hasKey starts False on
             ' every call.
@@ -330,7 +330,7 @@ Public NotInheritable Class MasterDetailComponent
                 ' Every adapter is pointed at the connection from the current settings before
                 ' UpdateAll runs.
                 Me.NoteAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
-                Me.LineAdapter.Connection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+                Me.LineAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
                 Me.ItemAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
                 Me.ChargeAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
                 Me.HeaderAdapter.GetActiveConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
@@ -348,7 +348,7 @@ Public NotInheritable Class MasterDetailComponent
     Public Sub ConfigureCommands(ByVal ds As String)
 
         Me.NoteAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
-        Me.LineAdapter.Connection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        Me.LineAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.ItemAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.ChargeAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.HeaderAdapter.GetActiveConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
@@ -361,7 +361,7 @@ Public NotInheritable Class MasterDetailComponent
         Dim strHeaderCommandText As String = "SELECT ID, 单号, 日期, 账户, 经手人, 精度, 应收合计, 实收合计, 抵扣, 优惠, 本次欠款, 欠款, 操作员, 最后操作日期, PK, 币别, 汇率, 币别2 FROM [" & tableName & "]"
 
         Me.NoteAdapter.GetSelectCommand().CommandText = strHeaderCommandText
-        Me.LineAdapter.GetUpdateCommand().CommandText = "SELECT ID, Header_ID, PK, 日期, 单据类型, 摘要, 科目编码, 科目, 成本中心, 项目, 雇员, 币别, 汇率, 外币金额, 借方金额, 贷方金额, 备注, 核对,业务类型 FROM [" & tableName & "_账单_应开员工报表]"
+        Me.LineAdapter.GetSelectCommand().CommandText = "SELECT ID, Header_ID, PK, 日期, 单据类型, 摘要, 科目编码, 科目, 成本中心, 项目, 雇员, 币别, 汇率, 外币金额, 借方金额, 贷方金额, 备注, 核对,业务类型 FROM [" & tableName & "_账单_应开员工报表]"
         Me.ItemAdapter.GetSelectCommand().CommandText = "SELECT ID, Header_ID, PK, 日期, 科目编码, 科目, 摘要, 单号, 单位, 借方金额, 贷方金额, 币别, 汇率, 外币金额, 备注, 核对,业务类型 FROM [" & tableName & "_账单_客户往来款报表]"
         Me.ChargeAdapter.GetSelectCommand().CommandText = "SELECT ID,Header_ID,PK,单位,科目编码,会计科目,摘要,单号,借方金额,贷方金额,日期,币别,汇率,外币金额,备注,核对,业务类型 FROM [" & tableName & "_自由账客户往来款]"
 
@@ -380,14 +380,14 @@ Public NotInheritable Class MasterDetailComponent
 
         ' The error form is opened only when hidden, so repeated calls reuse the form already
         ' shown.
-        If Not AppHost.Forms().ErrorForm().Visible Then
-            LedgerReports.ShowChildForm(AppHost.Forms().ErrorForm(), AppHost.Forms().MainForm(), FormWindowState.Maximized)
+        If Not My.Forms.DataGridForm.Visible Then
+            LedgerReports.ShowChildForm(My.Forms.DataGridForm, My.Forms.MainForm7, FormWindowState.Maximized)
         End If
-        AppHost.Forms().ErrorForm().ErrorTitle = hashHead
-        AppHost.Forms().ErrorForm().SetHeader(strErrorText)
-        AppHost.Forms().ErrorForm().HasErrors = True
+        My.Forms.DataGridForm.ErrorTitle = hashHead
+        My.Forms.DataGridForm.Text = strErrorText
+        My.Forms.DataGridForm.HasErrors = True
 
-        For Each CurrentRow In AppHost.Forms().ErrorForm().Grid().Rows
+        For Each CurrentRow In My.Forms.DataGridForm.GridView.Rows
             ' Each grid row's PK is used as a key into connami to set that row's error text.
             CurrentRow.Cells(str.fldController).ErrorText = CType(connami.Item(CurrentRow.Cells("PK").Value), AppInfo.AmountRecord).Comment
         Next

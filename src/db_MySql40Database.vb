@@ -17,7 +17,7 @@ Public NotInheritable Class db_MySql40Database
     ''' inside its Try and returns Nothing.
     ''' </summary>
     Public Overrides Sub Open()
-        conn = New OleDbConnection(GetAdapterManager().Get_ConnectionString())
+        conn = New OleDbConnection(GetAdapterManager().DBConnectionString())
         conn.Open()
     End Sub
 
@@ -29,7 +29,7 @@ Public NotInheritable Class db_MySql40Database
 
     End Sub
 
-    Public Overrides Function Get_Tables() As DataTable
+    Public Overrides Function GetTables() As DataTable
         Try
 
             ' The fourth restriction filters on TABLE_TYPE, so only rows of type "table" are
@@ -60,7 +60,7 @@ Public NotInheritable Class db_MySql40Database
         End Try
     End Function
 
-    Public Overrides Function Get_Views() As DataTable
+    Public Overrides Function GetViews() As DataTable
         Return Nothing
     End Function
 
@@ -222,7 +222,7 @@ Public NotInheritable Class db_MySql40Database
     Public Overrides Function GetByRange(ByVal sql As String, Optional ByVal tablename As String = "") As DataTable
         Dim dt As New DataTable
         Try
-            dt = QueryRunner.Get_Data_DataSet_FromOleDb(conn, CommandType.Text, sql)
+            dt = QueryRunner.GetDataTable(conn, CommandType.Text, sql)
             If tablename <> String.Empty Then
                 dt.TableName = tablename
             End If

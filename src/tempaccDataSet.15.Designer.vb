@@ -25,22 +25,22 @@ Partial Public NotInheritable Class TempAccDataSet
         End Sub
         
         Public Sub AddRowChangingHandler(ByVal handler As USysUserMenuRowChangeEventHandler)
-            Dim current As USysUserMenuRowChangeEventHandler = Me._rowDeleting
+            Dim current As USysUserMenuRowChangeEventHandler = Me._rowChanging
             Dim previous As USysUserMenuRowChangeEventHandler
             Do
                 previous = current
                 Dim combined As USysUserMenuRowChangeEventHandler = CType(Global.System.Delegate.Combine(previous, handler), USysUserMenuRowChangeEventHandler)
-                current = Global.System.Threading.Interlocked.CompareExchange(Of USysUserMenuRowChangeEventHandler)(Me._rowDeleting, combined, previous)
+                current = Global.System.Threading.Interlocked.CompareExchange(Of USysUserMenuRowChangeEventHandler)(Me._rowChanging, combined, previous)
             Loop While current IsNot previous
         End Sub
         
         Public Sub RemoveRowChangingHandler(ByVal handler As USysUserMenuRowChangeEventHandler)
-            Dim current As USysUserMenuRowChangeEventHandler = Me._rowDeleting
+            Dim current As USysUserMenuRowChangeEventHandler = Me._rowChanging
             Dim previous As USysUserMenuRowChangeEventHandler
             Do
                 previous = current
                 Dim remaining As USysUserMenuRowChangeEventHandler = CType(Global.System.Delegate.Remove(previous, handler), USysUserMenuRowChangeEventHandler)
-                current = Global.System.Threading.Interlocked.CompareExchange(Of USysUserMenuRowChangeEventHandler)(Me._rowDeleting, remaining, previous)
+                current = Global.System.Threading.Interlocked.CompareExchange(Of USysUserMenuRowChangeEventHandler)(Me._rowChanging, remaining, previous)
             Loop While current IsNot previous
         End Sub
         

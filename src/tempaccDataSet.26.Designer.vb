@@ -218,28 +218,36 @@ Partial Public Class TempAccDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            RaiseEvent tblVoucherDetailDetailRowChanged(Me, New VoucherDetailRowChangeEventArgs(CType(e.Row,tblVoucherDetailDetailRow), e.Action))
+            If (Not (Me._rowChanged) Is Nothing) Then
+                Me._rowChanged.Invoke(Me, New VoucherDetailRowChangeEventArgs(CType(e.Row,tblVoucherDetailDetailRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            RaiseEvent tblVoucherDetailDetailRowChanging(Me, New VoucherDetailRowChangeEventArgs(CType(e.Row,tblVoucherDetailDetailRow), e.Action))
+            If (Not (Me._rowChanging) Is Nothing) Then
+                Me._rowChanging.Invoke(Me, New VoucherDetailRowChangeEventArgs(CType(e.Row,tblVoucherDetailDetailRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            RaiseEvent tblVoucherDetailDetailRowDeleted(Me, New VoucherDetailRowChangeEventArgs(CType(e.Row,tblVoucherDetailDetailRow), e.Action))
+            If (Not (Me._rowDeleted) Is Nothing) Then
+                Me._rowDeleted.Invoke(Me, New VoucherDetailRowChangeEventArgs(CType(e.Row,tblVoucherDetailDetailRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            RaiseEvent tblVoucherDetailDetailRowDeleting(Me, New VoucherDetailRowChangeEventArgs(CType(e.Row,tblVoucherDetailDetailRow), e.Action))
+            If (Not (Me._rowDeleting) Is Nothing) Then
+                Me._rowDeleting.Invoke(Me, New VoucherDetailRowChangeEventArgs(CType(e.Row,tblVoucherDetailDetailRow), e.Action))
+            End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -11,16 +11,23 @@ Partial Public NotInheritable Class TempAccDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me._columns = CType(Me.Table,USysInformationDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Property ArAccount() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FARAcColumn),String)
+                    Return CType(Me(Me._columns.ThumbColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FARAc.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FARAcColumn) = value
+                Me(Me._columns.ThumbColumn()) = value
             End Set
         End Property
         
@@ -29,13 +36,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property ApAccount() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FAPAcColumn),String)
+                    Return CType(Me(Me._columns.NameColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FAPAc.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FAPAcColumn) = value
+                Me(Me._columns.NameColumn()) = value
             End Set
         End Property
         
@@ -44,13 +51,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FPurchaseAc() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FPurchaseAcColumn),String)
+                    Return CType(Me(Me._columns.NavPaneCategoryColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FPurchaseAc.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FPurchaseAcColumn) = value
+                Me(Me._columns.NavPaneCategoryColumn()) = value
             End Set
         End Property
         
@@ -59,13 +66,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FCostDiffAc() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FCostDiffAcColumn),String)
+                    Return CType(Me(Me._columns.FontNameColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FCostDiffAc.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FCostDiffAcColumn) = value
+                Me(Me._columns.FontNameColumn()) = value
             End Set
         End Property
         
@@ -74,13 +81,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FPurchaseTaxAc() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FPurchaseTaxAcColumn),String)
+                    Return CType(Me(Me._columns.BackColorColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FPurchaseTaxAc.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FPurchaseTaxAcColumn) = value
+                Me(Me._columns.BackColorColumn()) = value
             End Set
         End Property
         
@@ -89,13 +96,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FSaleTaxAc() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FSaleTaxAcColumn),String)
+                    Return CType(Me(Me._columns.ForeColorColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FSaleTaxAc.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FSaleTaxAcColumn) = value
+                Me(Me._columns.ForeColorColumn()) = value
             End Set
         End Property
         
@@ -104,13 +111,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FEarnAc() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FEarnAcColumn),String)
+                    Return CType(Me(Me._columns.GridlineColorColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FEarnAc.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FEarnAcColumn) = value
+                Me(Me._columns.GridlineColorColumn()) = value
             End Set
         End Property
         
@@ -119,13 +126,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FExchAc() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FExchAcColumn),String)
+                    Return CType(Me(Me._columns.RowSourceTypeColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FExchAc.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FExchAcColumn) = value
+                Me(Me._columns.RowSourceTypeColumn()) = value
             End Set
         End Property
         
@@ -134,13 +141,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property PlAdjustmentAccount() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FPLAdjAcColumn),String)
+                    Return CType(Me(Me._columns.RowSourceColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FPLAdjAc.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FPLAdjAcColumn) = value
+                Me(Me._columns.RowSourceColumn()) = value
             End Set
         End Property
         
@@ -149,13 +156,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FTempStoreAcct() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FTempStoreAcctColumn),String)
+                    Return CType(Me(Me._columns.LinkChildFieldsColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FTempStoreAcct.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FTempStoreAcctColumn) = value
+                Me(Me._columns.LinkChildFieldsColumn()) = value
             End Set
         End Property
         
@@ -164,13 +171,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FTempStoreObj() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FTempStoreObjColumn),String)
+                    Return CType(Me(Me._columns.LinkMasterFieldsColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FTempStoreObj.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FTempStoreObjColumn) = value
+                Me(Me._columns.LinkMasterFieldsColumn()) = value
             End Set
         End Property
         
@@ -179,13 +186,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FDCAPLAcct() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FDCAPLAcctColumn),String)
+                    Return CType(Me(Me._columns.CaptionColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FDCAPLAcct.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FDCAPLAcctColumn) = value
+                Me(Me._columns.CaptionColumn()) = value
             End Set
         End Property
         
@@ -194,13 +201,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FDCAPLObj() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FDCAPLObjColumn),String)
+                    Return CType(Me(Me._columns.StartingValueColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FDCAPLObj.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FDCAPLObjColumn) = value
+                Me(Me._columns.StartingValueColumn()) = value
             End Set
         End Property
         
@@ -209,13 +216,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FClosed() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FClosedColumn),Boolean)
+                    Return CType(Me(Me._columns.UseDefaultColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FClosed.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FClosedColumn) = value
+                Me(Me._columns.UseDefaultColumn()) = value
             End Set
         End Property
         
@@ -224,13 +231,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FInitChanged() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FInitChangedColumn),Boolean)
+                    Return CType(Me(Me._columns.FontUnderlineColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FInitChanged.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FInitChangedColumn) = value
+                Me(Me._columns.FontUnderlineColumn()) = value
             End Set
         End Property
         
@@ -239,13 +246,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FICInitChanged() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FICInitChangedColumn),Boolean)
+                    Return CType(Me(Me._columns.FontItalicColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FICInitChanged.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FICInitChangedColumn) = value
+                Me(Me._columns.FontItalicColumn()) = value
             End Set
         End Property
         
@@ -254,13 +261,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FGroupVch() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FGroupVchColumn),Boolean)
+                    Return CType(Me(Me._columns.AllowZeroLengthColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FGroupVch.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FGroupVchColumn) = value
+                Me(Me._columns.AllowZeroLengthColumn()) = value
             End Set
         End Property
         
@@ -269,13 +276,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FCheckVch() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FCheckVchColumn),Boolean)
+                    Return CType(Me(Me._columns.ScrollBarsColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FCheckVch.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FCheckVchColumn) = value
+                Me(Me._columns.ScrollBarsColumn()) = value
             End Set
         End Property
         
@@ -284,13 +291,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FDeprDiffer() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FDeprDifferColumn),Boolean)
+                    Return CType(Me(Me._columns.BorderStyleColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FDeprDiffer.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FDeprDifferColumn) = value
+                Me(Me._columns.BorderStyleColumn()) = value
             End Set
         End Property
         
@@ -299,13 +306,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FDeprMade() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FDeprMadeColumn),Boolean)
+                    Return CType(Me(Me._columns.AttributesColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FDeprMade.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FDeprMadeColumn) = value
+                Me(Me._columns.AttributesColumn()) = value
             End Set
         End Property
         
@@ -314,13 +321,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FUpgrade() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FUpgradeColumn),Boolean)
+                    Return CType(Me(Me._columns.BackTintColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FUpgrade.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FUpgradeColumn) = value
+                Me(Me._columns.BackTintColumn()) = value
             End Set
         End Property
         
@@ -329,13 +336,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FBankCheck() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FBankCheckColumn),Boolean)
+                    Return CType(Me(Me._columns.ForeTintColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FBankCheck.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FBankCheckColumn) = value
+                Me(Me._columns.ForeTintColumn()) = value
             End Set
         End Property
         
@@ -344,13 +351,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FBankStatement() As Date
             Get
                 Try 
-                    Return CType(Me(Me._columns.FBankStatementColumn),Date)
+                    Return CType(Me(Me._columns.DateCreateColumn()),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FBankStatement.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FBankStatementColumn) = value
+                Me(Me._columns.DateCreateColumn()) = value
             End Set
         End Property
         
@@ -359,13 +366,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FModifyVchNum() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FModifyVchNumColumn),Boolean)
+                    Return CType(Me(Me._columns.BackShadeColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FModifyVchNum.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FModifyVchNumColumn) = value
+                Me(Me._columns.BackShadeColumn()) = value
             End Set
         End Property
         
@@ -374,13 +381,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FAutoBalDC() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FAutoBalDCColumn),Boolean)
+                    Return CType(Me(Me._columns.ForeShadeColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FAutoBalDC.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FAutoBalDCColumn) = value
+                Me(Me._columns.ForeShadeColumn()) = value
             End Set
         End Property
         
@@ -389,13 +396,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FSortBalViaVchNum() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FSortBalViaVchNumColumn),Boolean)
+                    Return CType(Me(Me._columns.BackThemeColorIndexColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FSortBalViaVchNum.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FSortBalViaVchNumColumn) = value
+                Me(Me._columns.BackThemeColorIndexColumn()) = value
             End Set
         End Property
         
@@ -404,13 +411,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FAttendCs() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FAttendCsColumn),Boolean)
+                    Return CType(Me(Me._columns.ForeThemeColorIndexColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FAttendCs.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FAttendCsColumn) = value
+                Me(Me._columns.ForeThemeColorIndexColumn()) = value
             End Set
         End Property
         
@@ -419,13 +426,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FCompanyID() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FCompanyIDColumn),String)
+                    Return CType(Me(Me._columns.FilterColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FCompanyID.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FCompanyIDColumn) = value
+                Me(Me._columns.FilterColumn()) = value
             End Set
         End Property
         
@@ -434,13 +441,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FShowDailyTip() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FShowDailyTipColumn),Boolean)
+                    Return CType(Me(Me._columns.OptionValueColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FShowDailyTip.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FShowDailyTipColumn) = value
+                Me(Me._columns.OptionValueColumn()) = value
             End Set
         End Property
         
@@ -449,13 +456,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FSymmetry() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FSymmetryColumn),Boolean)
+                    Return CType(Me(Me._columns.TimeOutColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FSymmetry.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FSymmetryColumn) = value
+                Me(Me._columns.TimeOutColumn()) = value
             End Set
         End Property
         
@@ -464,13 +471,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FAddress() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FAddressColumn),String)
+                    Return CType(Me(Me._columns.OrderByColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FAddress.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FAddressColumn) = value
+                Me(Me._columns.OrderByColumn()) = value
             End Set
         End Property
         
@@ -479,13 +486,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FPhone() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FPhoneColumn),String)
+                    Return CType(Me(Me._columns.CommandColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FPhone.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FPhoneColumn) = value
+                Me(Me._columns.CommandColumn()) = value
             End Set
         End Property
         
@@ -494,13 +501,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FFAX() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FFAXColumn),String)
+                    Return CType(Me(Me._columns.ValidationRuleColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FFAX.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FFAXColumn) = value
+                Me(Me._columns.ValidationRuleColumn()) = value
             End Set
         End Property
         
@@ -509,13 +516,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property Tax() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FTaxColumn),String)
+                    Return CType(Me(Me._columns.ValidationTextColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FTax.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FTaxColumn) = value
+                Me(Me._columns.ValidationTextColumn()) = value
             End Set
         End Property
         
@@ -524,13 +531,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FBank() As String
             Get
                 Try 
-                    Return CType(Me(Me._columns.FBankColumn),String)
+                    Return CType(Me(Me._columns.InputMaskColumn()),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FBank.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FBankColumn) = value
+                Me(Me._columns.InputMaskColumn()) = value
             End Set
         End Property
         
@@ -539,13 +546,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FTaxRate() As Double
             Get
                 Try 
-                    Return CType(Me(Me._columns.FTaxRateColumn),Double)
+                    Return CType(Me(Me._columns.FontSizeColumn()),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FTaxRate.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FTaxRateColumn) = value
+                Me(Me._columns.FontSizeColumn()) = value
             End Set
         End Property
         
@@ -554,13 +561,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FCheckAcctInVoucher() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FCheckAcctInVoucherColumn),Boolean)
+                    Return CType(Me(Me._columns.FontWeightColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FCheckAcctInVoucher.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FCheckAcctInVoucherColumn) = value
+                Me(Me._columns.FontWeightColumn()) = value
             End Set
         End Property
         
@@ -569,13 +576,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FCheckAcctInPosting() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FCheckAcctInPostingColumn),Boolean)
+                    Return CType(Me(Me._columns.AllowEditsColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FCheckAcctInPosting.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FCheckAcctInPostingColumn) = value
+                Me(Me._columns.AllowEditsColumn()) = value
             End Set
         End Property
         
@@ -584,13 +591,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FaddAfterSave() As Short
             Get
                 Try 
-                    Return CType(Me(Me._columns.FaddAfterSaveColumn),Short)
+                    Return CType(Me(Me._columns.DecimalPlacesColumn()),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FaddAfterSave.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FaddAfterSaveColumn) = value
+                Me(Me._columns.DecimalPlacesColumn()) = value
             End Set
         End Property
         
@@ -599,13 +606,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FSaveVchBeforePrn() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FSaveVchBeforePrnColumn),Boolean)
+                    Return CType(Me(Me._columns.AllowDeletionsColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FSaveVchBeforePrn.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FSaveVchBeforePrnColumn) = value
+                Me(Me._columns.AllowDeletionsColumn()) = value
             End Set
         End Property
         
@@ -614,13 +621,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property AisNo() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._columns.FAisNoColumn),Integer)
+                    Return CType(Me(Me._columns.DefaultWidthColumn()),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FAisNo.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FAisNoColumn) = value
+                Me(Me._columns.DefaultWidthColumn()) = value
             End Set
         End Property
         
@@ -629,13 +636,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FDBRevision() As Short
             Get
                 Try 
-                    Return CType(Me(Me._columns.FDBRevisionColumn),Short)
+                    Return CType(Me(Me._columns.TabIndexColumn()),Short)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FDBRevision.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FDBRevisionColumn) = value
+                Me(Me._columns.TabIndexColumn()) = value
             End Set
         End Property
         
@@ -644,13 +651,13 @@ Partial Public NotInheritable Class TempAccDataSet
         Public Property FConverseCal() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._columns.FConverseCalColumn),Boolean)
+                    Return CType(Me(Me._columns.VisibleColumn()),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error in field USysInformation.FConverseCal.Value can not be Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._columns.FConverseCalColumn) = value
+                Me(Me._columns.VisibleColumn()) = value
             End Set
         End Property
         

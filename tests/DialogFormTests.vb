@@ -1,0 +1,328 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports garlatec
+
+' The data-entry and dialog forms (issue 9), each shown as its caller shows it, given input and run through its
+' main handler, on an account set made by DataBaseInf.CreateAccountSet in a temporary file.
+<Collection("AccountSet")>
+Public Class DialogFormTests
+    Implements IDisposable
+
+    Private ReadOnly _path As String = Path.Combine(Path.GetTempPath(), "dialogtests-" & Guid.NewGuid().ToString("N") & ".hjz")
+    Private ReadOnly _saved As String = SettingsHelper.GetSettings().accConnectionString
+    Private ReadOnly _savedData As AppInfo.ProgramConfig = AppInfo.CurrentData
+
+    Public Sub New()
+        DataBaseInf.CreateAccountSet(_path)
+        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _path & ";Persist Security Info=False;"
+        AppInfo.CurrentData = New AppInfo.ProgramConfig()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SettingsHelper.GetSettings().accConnectionString = _saved
+        AppInfo.CurrentData = _savedData
+        File.Delete(_path)
+    End Sub
+
+    ' Runs action while a timer answers the message boxes it opens with the button named answer ("OK", "Yes", "No")
+    ' and closes any other modal form; returns the message texts and the closed forms' class names.
+    Private Shared Function Answering(ByVal action As Action, Optional ByVal answer As String = "OK") As List(Of String)
+        Dim texts As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+                    If box.GetType().Name = "MessageBoxForm" Then
+                        texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                        Dim button As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer)
+                        If button IsNot Nothing Then button.PerformClick() Else box.Close()
+                    Else
+                        texts.Add(box.GetType().Name)
+                        box.Close()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return texts
+    End Function
+
+    Private Shared Function Scalar(ByVal sql As String) As Object
+        Return LedgerReports.ExecuteScalar(sql)
+    End Function
+
+    Private Shared Sub Execute(ByVal sql As String)
+        LedgerReports.ExecuteNonQuery(sql)
+    End Sub
+
+    ' PageSetupForm (打印设置): custom margins are stored in the print setup and the dialog answers Yes; in file mode
+    ' an empty printer-file path is refused and the dialog stays open.
+    <Fact>
+    Public Sub PageSetupStoresCustomMarginsAndRefusesAnEmptyPrinterFile()
+        Using form As New PageSetupForm()
+            form.Show()
+            form.CustomMarginsRadio.Checked = True
+            form.PaperHeightBox.Text = "29.7"
+            form.TopMarginBox.Text = "1.5"
+            form.HeaderMarginBox.Text = "2.46"
+            Dim messages As List(Of String) = Answering(Sub() form.OkButton.PerformClick())
+            Assert.Empty(messages)
+            Assert.Equal(DialogResult.Yes, form.DialogResult)
+            Assert.Equal(29.7F, AppInfo.CurrentData.Display.ScaleX)
+            Assert.Equal(1.5F, AppInfo.CurrentData.Display.OffsetX)
+            Assert.Equal(2.46F, AppInfo.CurrentData.Display.Spacing)
+        End Using
+        Using form As New PageSetupForm()
+            form.Show()
+            form.CustomMarginsRadio.Checked = False
+            form.ImportPathBox.Text = "  "
+            Dim messages As List(Of String) = Answering(Sub() form.OkButton.PerformClick())
+            Assert.Contains(messages, Function(m) m.StartsWith("您需要指定普通模式默认打印机文件的路径"))
+            Assert.Equal(DialogResult.None, form.DialogResult)
+            Assert.True(form.Visible)
+        End Using
+    End Sub
+
+    ' PeriodSelectionForm (激活/关期): in the starting period a book that is not activated is refused, and re-activating
+    ' an activated one needs the renewal dialog's key; closing that dialog changes nothing.
+    <Fact>
+    Public Sub PeriodSelectionRefusesAnUnactivatedBookAndAReactivationWithoutKey()
+        With AppInfo.CurrentData
+            .StartYear = 2020 : .StartMonth = 3
+            .CurrentYear = 2020 : .CurrentMonth = 3
+            .IsCanUse = False
+        End With
+        Using form As New PeriodSelectionForm()
+            form.Show()
+            Assert.Equal("帐套尚未激活！", form.infoLabel.Text)
+            Dim messages As List(Of String) = Answering(Sub() form.okButton.PerformClick())
+            Assert.Equal({"帐套尚未激活！"}, messages)
+            Assert.True(form.Visible)
+            Assert.Equal(2020, CInt(AppInfo.CurrentData.CurrentYear))
+            Assert.Equal(3, AppInfo.CurrentData.CurrentMonth)
+            Assert.False(AppInfo.CurrentData.IsCanUse)
+        End Using
+        AppInfo.CurrentData.IsCanUse = True
+        Using form As New PeriodSelectionForm()
+            form.Show()
+            Assert.Equal("激活", form.infoLabel.Text)
+            Dim messages As List(Of String) = Answering(Sub() form.okButton.PerformClick(), "Yes")
+            Assert.Equal({"要重新激活帐套吗？", "RenewalForm"}, messages)
+            Assert.True(AppInfo.CurrentData.IsCanUse)
+            Assert.Equal(3, AppInfo.CurrentData.CurrentMonth)
+        End Using
+    End Sub
+
+    ' ImportForm (排单): the settlement date may not precede the book's start nor pass today, and the intermediate file
+    ' must exist; each refusal is shown and nothing is read.
+    <Fact>
+    Public Sub ImportRefusesDatesOutsideTheBookAndAMissingFile()
+        AppInfo.CurrentData.StartYear = Today.Year - 1
+        AppInfo.CurrentData.StartMonth = 1
+        Using form As New ImportForm()
+            form.Show()
+            form.DatePicker.Value = New Date(Today.Year - 2, 6, 1)
+            Assert.Equal({"结算日期不能小于起账年月!"}, Answering(Sub() form.订单明细.PerformClick()))
+            form.DatePicker.Value = Today.AddDays(3)
+            Dim messages As List(Of String) = Answering(Sub() form.订单明细.PerformClick(), "No")
+            Assert.Equal("结算日期不能大于当前日期!", messages(0))
+            Assert.Equal(2, messages.Count)
+            form.DatePicker.Value = Today
+            form.FilePathBox.Text = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".excel")
+            Assert.Equal({"没有找到用于排单的中间Access文件!"}, Answering(Sub() form.订单明细.PerformClick()))
+        End Using
+    End Sub
+
+    ' YearMonthPickerForm (删除帐目): OK deletes the vouchers dated before the chosen month, with their lines.
+    <Fact>
+    Public Sub YearMonthPickerDeletesTheVouchersBeforeTheChosenMonth()
+        Execute("INSERT INTO tblVoucher ([No], [Year], [Month]) VALUES (1, 2019, 12)")
+        Execute("INSERT INTO tblVoucher ([No], [Year], [Month]) VALUES (2, 2020, 2)")
+        Execute("INSERT INTO tblVoucher ([No], [Year], [Month]) VALUES (3, 2020, 3)")
+        Execute("INSERT INTO tblVoucherDetail ([id], [VoucherId]) VALUES (1, 1)")
+        Execute("INSERT INTO tblVoucherDetail ([id], [VoucherId]) VALUES (2, 3)")
+        With AppInfo.CurrentData
+            .StartYear = 2019 : .StartMonth = 12
+            .CurrentYear = 2020 : .CurrentMonth = 3
+        End With
+        Using form As New YearMonthPickerForm()
+            form.Show()
+            Assert.Equal(2020D, form.YearPicker.Value)
+            Assert.Equal(3D, form.MonthPicker.Value)
+            form.OkButton.PerformClick()
+        End Using
+        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM tblVoucher")))
+        Assert.Equal(3L, CLng(Scalar("SELECT [No] FROM tblVoucher")))
+        Assert.Equal(3L, CLng(Scalar("SELECT [VoucherId] FROM tblVoucherDetail")))
+        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM tblVoucherDetail")))
+    End Sub
+
+    ' MonthYearPicker (report period menu): in month mode the active year starts at the active month, other years at 1,
+    ' and every change is reported through DateChanged.
+    <Fact>
+    Public Sub MonthYearPickerLimitsTheActiveYearToTheActiveMonth()
+        With AppInfo.CurrentData
+            .StartYear = 2019 : .StartMonth = 5
+            .CurrentYear = 2020 : .CurrentMonth = 2
+        End With
+        Dim picker As New MonthYearPicker("月")
+        Dim changes As Integer = 0
+        AddHandler picker.DateChanged, Sub(s As Object, e As EventArgs) changes += 1
+        Assert.Equal(2019D, picker.YearPicker.Minimum)
+        Assert.Equal(2020D, picker.YearPicker.Maximum)
+        picker.YearPicker.Value = 2020D
+        Assert.Equal(1D, picker.MonthPicker.Minimum)
+        picker.MonthPicker.Value = 2D
+        picker.YearPicker.Value = 2019D
+        Assert.Equal(5D, picker.MonthPicker.Minimum)
+        Assert.Equal(5D, picker.MonthPicker.Value)
+        Assert.True(changes >= 2)
+        Assert.Equal("2019年5月", picker.Text)
+    End Sub
+
+    ' DateRangeDialog (期间): it opens on the book's first period and the end month may never pass the start month.
+    <Fact>
+    Public Sub DateRangeKeepsTheEndMonthAtOrBeforeTheStartMonth()
+        AppInfo.CurrentData.StartYear = 2020
+        AppInfo.CurrentData.StartMonth = 3
+        Using dialog As New DateRangeDialog()
+            dialog.Show()
+            Assert.Equal(2020D, dialog.YearPicker.Value)
+            Assert.Equal(3D, dialog.StartMonthPicker.Value)
+            dialog.StartMonthPicker.Value = 8D
+            dialog.EndMonthPicker.Value = 6D
+            dialog.StartMonthPicker.Value = 5D
+            Assert.Equal(5D, dialog.EndMonthPicker.Maximum)
+            Assert.Equal(5D, dialog.EndMonthPicker.Value)
+        End Using
+    End Sub
+
+    ' ConfigurationForm (核算精度): a book without its settings row cannot be saved; the error is shown and the program
+    ' keeps its counts.
+    <Fact>
+    Public Sub ConfigurationSaveWithoutASettingsRowShowsTheErrorAndKeepsTheCounts()
+        Dim before As AppInfo.CountRecord = AppInfo.CurrentData.SavedCounts
+        Using form As New ConfigurationForm()
+            form.Show()
+            form.LevelSelector.Value = 4D
+            Dim messages As List(Of String) = Answering(Sub() form.saveButton.PerformClick())
+            Assert.Single(messages)
+            Assert.NotEqual("核算精度已更改", messages(0))
+            Assert.True(form.Visible)
+            Assert.Same(before, AppInfo.CurrentData.SavedCounts)
+        End Using
+    End Sub
+
+    ' DateRangeForm and ReportOptionsForm (余额表期间): OK hands the chosen year, months and options to the ledger window
+    ' (MainForm3) before it rebuilds its table; the from month never falls before the book's first month.
+    <Fact>
+    Public Sub PeriodDialogsHandTheirChoiceToTheLedgerWindow()
+        With AppInfo.CurrentData
+            .StartYear = 2019 : .StartMonth = 4
+            .CurrentYear = 2020 : .CurrentMonth = 6
+        End With
+        Try
+            Using form As New DateRangeForm()
+                form.Show()
+                Assert.Equal(2020D, form.fromYearBox.Value)
+                Assert.Equal(6D, form.fromMonthBox.Value)
+                form.fromYearBox.Value = 2019D
+                Assert.Equal(4D, form.fromMonthBox.Minimum)
+                form.fromMonthBox.Value = 5D
+                form.toMonthBox.Value = 9D
+                form.thirdOptionCheck.Checked = True
+                Record.Exception(Sub() Answering(Sub() form.okButton.PerformClick()))
+            End Using
+            Dim ledger As MainForm3 = garlatec.My.MyProject.Forms.MainForm3
+            Assert.Equal({2019, 5, 9}, {ledger.GetYear(), ledger.GetMonth(), ledger.GetPeriod()})
+            Assert.True(ledger.IsSimulation)
+            Using form As New ReportOptionsForm()
+                form.Show()
+                form.YearPicker.Value = 2020D
+                form.StartMonthPicker.Value = 2D
+                form.EndMonthPicker.Value = 3D
+                form.IncludeOptionCheckBox.Checked = False
+                Record.Exception(Sub() Answering(Sub() form.ConfirmButton.PerformClick()))
+            End Using
+            ledger = garlatec.My.MyProject.Forms.MainForm3
+            Assert.Equal({2020, 2, 3}, {ledger.GetYear(), ledger.GetMonth(), ledger.GetPeriod()})
+            Assert.False(ledger.IsSimulation)
+        Finally
+            garlatec.My.MyProject.Forms.MainForm3 = Nothing
+        End Try
+    End Sub
+
+    ' DataSyncForm (一键建月份): it starts at the current period, and a pass that fails reports the error and leaves the
+    ' current period where it was.
+    <Fact>
+    Public Sub DataSyncReportsAFailedMonthAndKeepsTheCurrentPeriod()
+        AppInfo.CurrentData.CurrentYear = 2020
+        AppInfo.CurrentData.CurrentMonth = 11
+        Using form As New DataSyncForm()
+            form.Show()
+            Assert.Equal(2020D, form.YearPicker.Value)
+            Assert.Equal(11D, form.MonthPicker.Value)
+            Assert.Equal(11D, form.MonthPicker.Minimum)
+            form.MonthPicker.Value = 12D
+            Dim messages As List(Of String) = Answering(Sub() form.btnNext.PerformClick())
+            Assert.Single(messages)
+            Assert.StartsWith("有异常", messages(0))
+            Assert.True(form.Visible)
+        End Using
+        Assert.Equal(2020, CInt(AppInfo.CurrentData.CurrentYear))
+        Assert.Equal(11, AppInfo.CurrentData.CurrentMonth)
+    End Sub
+
+    ' DateFilterForm (查询条件): a document number replaces the date range in the filter handed to the ledger list
+    ' (MainForm2), with its quotes doubled; a warehouse name narrows the range instead.
+    <Fact>
+    Public Sub DateFilterBuildsTheFilterForTheLedgerList()
+        Try
+            Using form As New DateFilterForm()
+                form.Show()
+                form.AllRadio.Checked = True
+                form.AdvancedCheck.Checked = True
+                form.NameTextBox.Text = " A'1 "
+                Record.Exception(Sub() Answering(Sub() form.OkButton.PerformClick()))
+            End Using
+            Assert.Equal("单号 like 'A''1'", garlatec.My.MyProject.Forms.MainForm2.ProjectCode)
+            Using form As New DateFilterForm()
+                form.Show()
+                form.AllRadio.Checked = True
+                form.AdvancedCheck.Checked = True
+                form.FilterTextBox.Text = "东库"
+                Record.Exception(Sub() Answering(Sub() form.OkButton.PerformClick()))
+            End Using
+            Assert.Equal(" and (单号 in (SELECT distinct 单号 from 仓库 where 名称 like '东库') )", garlatec.My.MyProject.Forms.MainForm2.ProjectCode)
+        Finally
+            garlatec.My.MyProject.Forms.MainForm2 = Nothing
+        End Try
+    End Sub
+
+    ' AccountManagerForm (支付账户管理): only the Administrator may manage accounts and relations; for anyone else both
+    ' pages are locked, so their buttons do nothing.
+    <Fact>
+    Public Sub AccountManagerLocksItsPagesForOtherUsers()
+        AppInfo.CurrentData.UserName = "guest"
+        Using form As New AccountManagerForm()
+            form.Show()
+            Assert.False(form.ProfileTab.Enabled)
+            Assert.False(form.UserTab.Enabled)
+            Assert.Empty(Answering(Sub() form.ActivateButton.PerformClick()))
+            Assert.Equal(0, form.AccountsSource.Count)
+        End Using
+        AppInfo.CurrentData.UserName = "Administrator"
+        Using form As New AccountManagerForm()
+            form.Show()
+            Assert.True(form.ProfileTab.Enabled)
+            Assert.True(form.UserTab.Enabled)
+        End Using
+    End Sub
+
+End Class

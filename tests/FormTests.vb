@@ -1,0 +1,295 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports garlatec
+
+' The shell forms and the forms written for the missing names (issue 9), each reached the way the program reaches
+' it (menu, tile or caller), on an account set made by DataBaseInf.CreateAccountSet in a temporary file.
+<Collection("AccountSet")>
+Public Class FormTests
+    Implements IDisposable
+
+    Private ReadOnly _path As String = Path.Combine(Path.GetTempPath(), "formtests-" & Guid.NewGuid().ToString("N") & ".hjz")
+    Private ReadOnly _saved As String = SettingsHelper.GetSettings().accConnectionString
+    Private ReadOnly _savedData As AppInfo.ProgramConfig = AppInfo.CurrentData
+
+    Public Sub New()
+        DataBaseInf.CreateAccountSet(_path)
+        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _path & ";Persist Security Info=False;"
+        AppInfo.CurrentData = New AppInfo.ProgramConfig()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        SettingsHelper.GetSettings().accConnectionString = _saved
+        AppInfo.CurrentData = _savedData
+        File.Delete(_path)
+    End Sub
+
+    ' Runs action while a timer answers each modal form: a message box gets the button named answer, any other
+    ' modal form is handed to fill (if given) and else closed. Returns the message texts and the forms' class names.
+    Private Shared Function Answering(ByVal action As Action, Optional ByVal answer As String = "OK", Optional ByVal fill As Action(Of Form) = Nothing) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+                    If box.GetType().Name = "MessageBoxForm" Then
+                        seen.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                        Dim button As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer)
+                        If button IsNot Nothing Then button.PerformClick() Else box.Close()
+                    ElseIf Not seen.Contains(box.GetType().Name) OrElse fill Is Nothing Then
+                        seen.Add(box.GetType().Name)
+                        If fill IsNot Nothing Then fill(box) Else box.Close()
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return seen
+    End Function
+
+    ' The main window as the program shows it at start (behind the licence check, as StartTests does).
+    Private Shared Function ShowMain() As MainForm7
+        garlatec.My.MySettings.Default.Authorized = True
+        Dim main As MainForm7 = garlatec.My.MyProject.Forms.MainForm7
+        Answering(Sub() main.Show())
+        Return main
+    End Function
+
+    ' A user control shown on a form of its own, so its buttons can be clicked.
+    Private Shared Function Hosted(Of T As {Control, New})() As T
+        Dim host As New Form()
+        Dim panel As New T()
+        host.Controls.Add(panel)
+        host.Show()
+        Return panel
+    End Function
+
+    ' DocumentForm (start, 打开帐套): Open points the connection and the current data at the file, records it as
+    ' recent and shows the ledger home (MainForm4) in the main window.
+    <Fact>
+    Public Sub DocumentFormOpensTheAccountSetAndShowsTheLedgerHome()
+        ShowMain()
+        Dim form As DocumentForm = garlatec.My.MyProject.Forms.DocumentForm
+        Assert.True(form.Visible)
+        SettingsHelper.GetSettings().accConnectionString = String.Empty
+        form.FilePathTextBox.Text = _path
+        Assert.Equal("自动打开", form.ModeLabel.Text)
+        Dim seen = Answering(Sub() form.OpenButton.PerformClick())
+        Assert.Empty(seen)
+        Assert.Contains("Data Source=" & _path & ";", SettingsHelper.GetSettings().accConnectionString)
+        Assert.Equal(_path, AppInfo.CurrentData.Patch)
+        Assert.True(AppInfo.CurrentData.HasOpenLedger())
+        Assert.Contains(Path.GetFileNameWithoutExtension(_path) & "," & _path, SettingsHelper.GetSettings().UsedAccFile.Cast(Of String)())
+        Dim home As MainForm4 = garlatec.My.MyProject.Forms.MainForm4
+        Assert.True(home.Visible)
+        Assert.Same(garlatec.My.MyProject.Forms.MainForm7, home.MdiParent)
+        Assert.True(garlatec.My.MyProject.Forms.MainForm7.保存ToolStripMenuItem.Visible)
+        Assert.False(form.Visible)
+    End Sub
+
+    ' DocumentForm refuses an empty path, and a missing file is created only when the user agrees.
+    <Fact>
+    Public Sub DocumentFormRefusesAnEmptyPathAndCreatesAMissingFileOnlyOnYes()
+        Dim missing As String = Path.Combine(Path.GetTempPath(), "formtests-missing-" & Guid.NewGuid().ToString("N") & ".hjz")
+        Dim form As New DocumentForm()
+        form.Show()
+        Assert.Equal("请输入或选择帐套文件。", form.OpenAccountSet(""))
+        Assert.Equal("手动打开", form.ModeLabel.Text)
+        form.FilePathTextBox.Text = missing
+        Dim seen = Answering(Sub() form.OpenButton.PerformClick(), "No")
+        Assert.Contains(seen, Function(t) t.StartsWith("帐套文件不存在，是否新建？"))
+        Assert.Contains(seen, Function(t) t.StartsWith("帐套文件不存在：" & missing))
+        Assert.False(File.Exists(missing))
+        Assert.NotEqual(missing, AppInfo.CurrentData.Patch)
+    End Sub
+
+    ' The licence dialogs (SaveCopyForm on 新建凭证/多角色, RenewalForm on the renewal prompt and re-activation)
+    ' keep their checks: no key passes, and OK/激活 leaves the dialog open without a result.
+    <Fact>
+    Public Sub LicenceDialogsRefuseEveryKey()
+        Dim key As New SaveCopyForm()
+        key.Show()
+        Assert.Equal("请输入授权密匙。", key.CheckKey())
+        key.PathBox.Text = "ABCD-1234-EFGH"
+        Assert.Equal("授权密匙无效。", key.CheckKey())
+        Dim seen = Answering(Sub() key.OK_Button.PerformClick())
+        Assert.Equal(New String() {"授权密匙无效。"}, seen.ToArray())
+        Assert.True(key.Visible)
+        Assert.Equal(DialogResult.None, key.DialogResult)
+
+        Dim renewal As New RenewalForm()
+        renewal.RenewalTabs.SelectedIndex = 2
+        renewal.Show()
+        Assert.Equal("激活", renewal.RenewalTabs.SelectedTab.Text)
+        renewal.KeyBox.Text = "ABCD-1234-EFGH"
+        seen = Answering(Sub() renewal.ActivateButton.PerformClick())
+        Assert.Equal(New String() {"授权密匙无效。"}, seen.ToArray())
+        Assert.Equal(DialogResult.None, renewal.DialogResult)
+    End Sub
+
+    ' InputDialog as AccountManagerForm's 新增 uses it: the typed name becomes a new payment account; an empty
+    ' name adds nothing.
+    <Fact>
+    Public Sub InputDialogAddsTheTypedAccountAndIgnoresAnEmptyName()
+        Dim manager As New AccountManagerForm()
+        manager.Show()
+        Dim before As Integer = manager.AccountsSource.Count
+        Answering(Sub() manager.AddButton.PerformClick(), fill:=Sub(f)
+                                                                  Dim dialog As InputDialog = CType(f, InputDialog)
+                                                                  dialog.ToolStripTextBox1.Text = "工商银行"
+                                                                  dialog.OK_Button.PerformClick()
+                                                              End Sub)
+        Assert.Equal(before + 1, manager.AccountsSource.Count)
+        Assert.Equal("工商银行", CType(manager.AccountsSource.Current, DataRowView)("name"))
+        Answering(Sub() manager.AddButton.PerformClick(), fill:=Sub(f) CType(f, InputDialog).OK_Button.PerformClick())
+        Assert.Equal(before + 1, manager.AccountsSource.Count)
+    End Sub
+
+    ' 账套属性窗口 as ItemListForm's 添加 uses it: the typed name and the chosen format land in a new account-set row;
+    ' with the name left empty nothing is added.
+    <Fact>
+    Public Sub AccountSetPropertiesAddANamedAccountSet()
+        Dim list As New ItemListForm()
+        list.Show()
+        Dim before As Integer = list.ItemsBindingSource.Count
+        Answering(Sub() list.AddButton.PerformClick(), fill:=Sub(f)
+                                                               Dim dialog As 账套属性窗口 = CType(f, 账套属性窗口)
+                                                               dialog.账套名称.Text = "测试账套"
+                                                               dialog.模板ID.SelectedValue = 1
+                                                               dialog.OK_Button.PerformClick()
+                                                           End Sub)
+        Assert.Equal(before + 1, list.ItemsBindingSource.Count)
+        Dim row As DataRowView = CType(list.ItemsBindingSource.Current, DataRowView)
+        Assert.Equal("测试账套", row("账套名称"))
+        Assert.Equal(1, CInt(row("模板ID")))
+        Answering(Sub() list.AddButton.PerformClick(), fill:=Sub(f) CType(f, 账套属性窗口).OK_Button.PerformClick())
+        Assert.Equal(before + 1, list.ItemsBindingSource.Count)
+    End Sub
+
+    ' SystemManagementForm (NavigationPanel2 系统管理): a picked window opens from ApplyButton; an unknown key picks
+    ' nothing and Apply opens nothing.
+    <Fact>
+    Public Sub SystemManagementOpensThePickedWindowOnly()
+        Dim system As New SystemManagementForm()
+        system.Show()
+        system.WindowMode = "设置"
+        Assert.Equal("设置", system.ModeLabel.Text)
+        system.SelectNode("no-such-node")
+        Assert.Empty(Answering(Sub() system.ApplyButton.PerformClick()))
+        system.SelectNode(GetType(ConfigurationForm).Name)
+        Assert.Contains("ConfigurationForm", Answering(Sub() system.ApplyButton.PerformClick()))
+    End Sub
+
+    ' MainForm7 打印 (no handler before) opens the print selection.
+    <Fact>
+    Public Sub MainMenuPrintOpensThePrintSelection()
+        Dim main As MainForm7 = ShowMain()
+        Assert.Contains("ReportOptionsForm2", Answering(Sub() main.打印PToolStripMenuItem.PerformClick()))
+    End Sub
+
+    ' Sidebar tiles: LauncherPanel 进货付款 opens the purchase slip and, closed without OK, nothing after it;
+    ' 查询分析 opens the report filter; ActionPanel 入库单 opens the same slip form.
+    <Fact>
+    Public Sub SidebarTilesOpenTheirForms()
+        Dim launcher As LauncherPanel = Hosted(Of LauncherPanel)()
+        Dim seen = Answering(Sub() launcher.FirstButton.PerformClick())
+        Assert.Contains("RecordEditorForm2", seen)
+        Assert.DoesNotContain("ItemsForm", seen)
+        Assert.Contains("ReportFilterForm", Answering(Sub() launcher.LastButton.PerformClick()))
+        Dim actions As ActionPanel = Hosted(Of ActionPanel)()
+        Assert.Contains("RecordEditorForm2", Answering(Sub() actions.FirstButton.PerformClick()))
+    End Sub
+
+    ' NavigationPanel 科目设置 checks for an open ledger first: without one it only tells so.
+    <Fact>
+    Public Sub AccountSubjectsTileNeedsAnOpenLedger()
+        Dim panel As NavigationPanel = Hosted(Of NavigationPanel)()
+        Dim seen = Answering(Sub() panel.ReportsTile.PerformClick())
+        Assert.Equal(New String() {ResourceStrings.GetString(19)}, seen.ToArray())
+    End Sub
+
+    ' MainForm8 is built whole: the entry grid shows the current voucher's lines, and Load starts a new entry with
+    ' its totals row at zero.
+    <Fact>
+    Public Sub VoucherEntryFormStartsANewEntry()
+        Dim entry As New MainForm8()
+        Assert.Same(entry.ChildSource, entry.EntryGrid.DataSource)
+        Assert.Equal(ResourceStrings.GetText(2145774275), entry.ChildSource.DataMember)
+        Answering(Sub() entry.Show())
+        Assert.Equal(1, entry.ItemsSource.Count)
+        Assert.Equal(1, entry.TotalsGrid.Rows.Count)
+        Assert.Equal(0D, CDec(entry.TotalsGrid.Rows(0).Cells(2).Value))
+        Assert.False(entry.SaveToolButton.Enabled)
+    End Sub
+
+    ' DataGridForm as MasterDetailComponent's error list: the row-error report opens it with its title and flag.
+    <Fact>
+    Public Sub RowErrorsOpenTheErrorList()
+        ShowMain()
+        Dim component As New MasterDetailComponent()
+        component.ShowRowErrors("7", New Hashtable())
+        Assert.True(garlatec.My.MyProject.Forms.DataGridForm.Visible)
+        Dim errors As DataGridForm = garlatec.My.MyProject.Forms.DataGridForm
+        Assert.Equal("7", errors.ErrorTitle)
+        Assert.True(errors.HasErrors)
+        Assert.StartsWith("第{7}客户往来款有错误:", errors.Text)
+    End Sub
+
+    ' RecentFilesControl inside DocumentForm: a recent "name,path" entry is listed and a double click puts its path in
+    ' the path box; an entry of another form (no path) is dropped instead of stopping the form.
+    <Fact>
+    Public Sub RecentAccountSetsAreListedAndMalformedEntriesDropped()
+        SettingsHelper.GetSettings().UsedAccFile = New System.Collections.Specialized.StringCollection()
+        SettingsHelper.GetSettings().UsedAccFile.Add("公司.001")
+        SettingsHelper.GetSettings().UsedAccFile.Add("测试," & _path)
+        Dim form As New DocumentForm()
+        form.Show()
+        Dim grid As DataGridView = form.RecentFiles.HistoryGrid
+        Assert.Equal(1, grid.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Not r.IsNewRow))
+        Assert.Equal(_path, grid.Rows(0).Cells(2).Value)
+        Assert.DoesNotContain("公司.001", SettingsHelper.GetSettings().UsedAccFile.Cast(Of String)())
+        form.GetType().GetMethod("RecentFiles_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, New Object() {grid, New DataGridViewCellEventArgs(0, 0)})
+        Assert.Equal(_path, form.FilePathTextBox.Text)
+    End Sub
+
+    ' LicenseInfoForm (after a licence re-registration) shows the current licence; AccountProcForm (after a
+    ' re-activation) docks into the main window with the account set's period.
+    <Fact>
+    Public Sub LicenceInfoAndAccountStateShowTheCurrentData()
+        AppInfo.CurrentData.EntNo = "JHJ-0007"
+        AppInfo.CurrentData.LimitationDate = New Date(2027, 3, 31)
+        AppInfo.CurrentData.NumberOfUser = 5
+        Dim info As New LicenseInfoForm()
+        info.RefreshInfo()
+        Assert.Equal("授权卡号：JHJ-0007", info.EntNoLabel.Text)
+        Assert.Equal("授权期限：2027年03月31日", info.LimitLabel.Text)
+        Assert.Equal("授权人数：5", info.UsersLabel.Text)
+        AppInfo.CurrentData.CurrentYear = 2026
+        AppInfo.CurrentData.CurrentMonth = 4
+        ShowMain()
+        Dim state As New AccountProcForm()
+        state.DockProcForAccount()
+        Assert.Same(garlatec.My.MyProject.Forms.MainForm7, state.MdiParent)
+        Assert.True(state.Visible)
+        Assert.Equal("账套所在期间：2026年4月", state.PeriodLabel.Text)
+    End Sub
+
+    ' NavigationPanel2 帐簿管理 (LedgerForm) opens the voucher ledger list, MainForm2, beside the panel.
+    <Fact>
+    Public Sub LedgerTileOpensTheLedgerList()
+        ShowMain()
+        Dim home As NavigationPanel2 = Hosted(Of NavigationPanel2)()
+        Answering(Sub() home.LegalMenuButton.PerformClick())
+        Assert.True(garlatec.My.MyProject.Forms.MainForm2.Visible)
+    End Sub
+
+End Class

@@ -1,0 +1,217 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Text
+Imports garlatec
+Imports Microsoft.Reporting.WinForms
+
+<Collection("AccountSet")>
+Public Class ReportTests
+
+    Private Shared Function NewFolder() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "reports-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
+    ' The export run's settings as ReportForm3 fills them: organization, year, first and last month.
+    Private Shared Function RunSettings() As ResourceInstaller
+        Dim settings As New ResourceInstaller
+        settings.SettingsVersion("公司甲")
+        settings.SequenceNumber = 2024
+        settings.Generation = 1
+        settings.Attempts = 3
+        Return settings
+    End Function
+
+    ' Runs a sheet writer the way ReportForm3 does: file name and folder, OpenOutput(Nothing), the
+    ' writer's own entry, CloseStream. Returns the file's text.
+    Private Shared Function WriteSheet(ByVal writer As ReportGenerator, ByVal run As Action) As String
+        Dim folder As String = NewFolder()
+        writer.SetFileName("sheet.htm")
+        writer.SetDirectory(folder)
+        writer.OpenOutput(Nothing)
+        run()
+        writer.CloseStream()
+        Return File.ReadAllText(Path.Combine(folder, "sheet.htm"), Encoding.Default)
+    End Function
+
+    Private Shared Function Table(ByVal ParamArray ids As Integer()) As DataTable
+        Dim t As New DataTable
+        For Each id As Integer In ids
+            t.Columns.Add(ResourceStrings.ect(id), GetType(String))
+        Next
+        Return t
+    End Function
+
+    ' Runs action on a fresh account set while a timer closes each modal window (message boxes too).
+    ' Returns the class names of the modal windows that opened, and the message texts.
+    Private Shared Function OnAccountSet(ByVal action As Action) As List(Of String)
+        Dim book As String = Path.Combine(Path.GetTempPath(), "reports-" & Guid.NewGuid().ToString("N") & ".hjz")
+        Dim savedConnection As String = SettingsHelper.GetSettings().accConnectionString
+        Dim savedData As AppInfo.ProgramConfig = AppInfo.CurrentData
+        Dim seen As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+                    If box.GetType().Name = "MessageBoxForm" Then
+                        seen.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+                    Else
+                        seen.Add(box.GetType().Name)
+                    End If
+                    box.Close()
+                Next
+            End Sub
+        DataBaseInf.CreateAccountSet(book)
+        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & book & ";Persist Security Info=False;"
+        AppInfo.CurrentData = New AppInfo.ProgramConfig()
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+            SettingsHelper.GetSettings().accConnectionString = savedConnection
+            AppInfo.CurrentData = savedData
+            File.Delete(book)
+        End Try
+        Return seen
+    End Function
+
+    ' The report windows open as the home panel's menu buttons open them: My.Forms.<window>.ShowDialog().
+    <Theory>
+    <InlineData("ReportForm")>
+    <InlineData("ItemReportForm")>
+    <InlineData("ReportExportForm")>
+    <InlineData("RecordsForm3")>
+    <InlineData("ReportForm6")>
+    Public Sub ReportWindowOpensAsItsMenuButtonOpensIt(ByVal window As String)
+        Dim opened As List(Of String) = OnAccountSet(Sub() CType(CallByName(garlatec.My.MyProject.Forms, window, CallType.Get), Form).ShowDialog())
+        Assert.Contains(window, opened)
+    End Sub
+
+    <Fact>
+    Public Sub ItemReportWritesEachItemRowWithTwoDecimals()
+        Dim items As New DataTable
+        For Each name As String In {"款号", "编号", "货名", "单位"}
+            items.Columns.Add(name, GetType(String))
+        Next
+        For Each name As String In {"数量", "单价", "折扣", "实价", "金额", "成本"}
+            items.Columns.Add(name, GetType(Decimal))
+        Next
+        items.Rows.Add("K-01", "B7", "球杆", "支", 12.5D, 3D, 0D, 3D, 37.5D, 2D)
+        Dim writer As New ReportWriter4
+        Dim html As String = WriteSheet(writer, Sub() writer.Generate(items, "客户甲", RunSettings(), 0, 0, 0))
+        Assert.Contains("客户甲", html)
+        Assert.Contains(">K-01</span>", html)
+        Assert.Contains(">球杆<", html)
+        Assert.Contains(">" & String.Format("{0:0.00}", 12.5D) & "<", html)
+        Assert.Contains("2024-1-3", html)
+        Assert.EndsWith("</html>", html.TrimEnd())
+    End Sub
+
+    <Fact>
+    Public Sub StoreSheetListsEveryStoreAndPlace()
+        Dim stores As New DataTable
+        stores.Columns.Add("领料仓库名称", GetType(String))
+        stores.Columns.Add("领料仓位", GetType(String))
+        stores.Rows.Add("一号库", "A-3")
+        stores.Rows.Add("二号库", "B-9")
+        Dim writer As New ReportWriter5
+        Dim html As String = WriteSheet(writer, Sub() writer.Configure(stores, RunSettings(), 0, 2024, 3, 0, 0))
+        Assert.Contains("<TITLE>公司甲</TITLE>", html)
+        Assert.Contains("<TD><B>A-3</B></TD>", html)
+        Assert.Contains("<TD><B>B-9</B></TD>", html)
+    End Sub
+
+    <Fact>
+    Public Sub TableReportWritesOneBlockPerRecord()
+        Dim records As DataTable = Table(2145774702, 2145774178, 2145673571, 2145673564, 2145673550, 2145673596, 2145702684, 2145702670, 2145688002, 2145694176)
+        records.Rows.Add("现金", "1001")
+        records.Rows.Add("银行存款", "1002")
+        Dim writer As New TableReport
+        Dim page As String = WriteSheet(writer, Sub() writer.ExportWithOptions(records, RunSettings(), 0, 0, 0))
+        Assert.Contains("现金", page)
+        Assert.Contains("银行存款", page)
+        ' One opening line per record.
+        Dim opening As String = ResourceStrings.ect(2145821082)
+        Assert.Equal(2, page.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None).Count(Function(l) l = opening))
+    End Sub
+
+    <Fact>
+    Public Sub DataSetPageListsAccountsAndLeavesOutKeySectionsWithoutTheFlag()
+        Dim data As New DataSet
+        Dim accounts As DataTable = Table(2145870942)
+        accounts.TableName = ResourceStrings.ect(2145883023)
+        accounts.Rows.Add("资产类")
+        Dim keys As DataTable = Table(2145871406)
+        keys.TableName = ResourceStrings.ect(2145825323)
+        keys.Rows.Add("仅在标志下出现")
+        data.Tables.Add(accounts)
+        data.Tables.Add(keys)
+        Dim writer As New DataSetReportWriter
+        Dim page As String = WriteSheet(writer, Sub() writer.Generate(data, RunSettings(), False))
+        Assert.Contains("资产类", page)
+        Assert.DoesNotContain("仅在标志下出现", page)
+    End Sub
+
+    <Fact>
+    Public Sub AccountRowSheetWritesEachTransactionWithItsTypeAndLength()
+        Dim account As DataTable = Table(2145774390, 2145818015, 2145818019)
+        account.Rows.Add("人民币", "应收账款", "备注")
+        Dim lines As DataTable = Table(2145819508, 2145813948, 2145813983, 2145818773, 2145813655)
+        lines.Rows.Add("L-1", "20", "Text", "other", DBNull.Value)
+        Dim writer As New ReportWriter6
+        Dim page As String = WriteSheet(writer, Sub() writer.Initialize(account.Rows(0), lines, RunSettings(), 0, 0, 0))
+        Assert.Contains("应收账款", page)
+        Assert.Contains("L-1", page)
+        Assert.Contains("Text" & ResourceStrings.ect(2145667047) & "20" & ResourceStrings.ect(2145766860), page)
+    End Sub
+
+    <Fact>
+    Public Sub JobSourceListNamesEachSheetFile()
+        Dim folder As String = NewFolder()
+        Dim writer As New ReportWriter3(folder, Path.Combine(folder, "source.htm"), "viewer", RunSettings())
+        writer.OpenXmlWriter()
+        writer.WriteXmlRootStart()
+        writer.WriteSourceEntry("总账$明细", Path.Combine(folder, "sheet.htm"), 11)
+        writer.EndXmlElement()
+        writer.CloseXmlWriter()
+        writer.WriteEmptyReport()
+        Dim files As String() = Directory.GetFiles(folder)
+        Assert.Equal(2, files.Length)
+        Dim list As String = files.Select(Function(f) File.ReadAllText(f, Encoding.Default)).First(Function(t) t.Contains("sheet.htm"))
+        Assert.Contains("总账.明细", list)
+        Assert.Contains("""11""", list)
+    End Sub
+
+    <Fact>
+    Public Sub GridReportExportWritesThePdfNamedAfterTheCaptionAndAddsThePrintButton()
+        Dim folder As String = NewFolder()
+        Dim previous As String = Environment.CurrentDirectory
+        Dim rows As New DataTable
+        rows.Columns.Add("名称", GetType(String))
+        rows.Rows.Add("甲")
+        Dim grid As New DataGridView With {.DataSource = rows}
+        Dim host As New ReportForm4
+        Dim viewer As ReportViewer = host.ReportViewer1
+        Dim parameters As New ReportParameterCollection
+        parameters.Add(New ReportParameter("Caption", "月报", False))
+        Try
+            Environment.CurrentDirectory = folder
+            LedgerReports.ConfigureReportViewer(grid, viewer, "Reports/月报.rdlc", New BindingSource With {.DataSource = rows}, "DataSet1", parameters, True, True, LedgerReports.ReportSource.Url, False)
+            Environment.CurrentDirectory = previous
+            Assert.True(File.Exists(Path.Combine(folder, "月报.pdf")))
+            Assert.Equal("Reports/月报.rdlc", viewer.LocalReport.ReportPath)
+            Assert.Equal("DataSet1", viewer.LocalReport.DataSources.Single().Name)
+            Assert.Equal("月报", viewer.LocalReport.DisplayName)
+            ' The viewer's toolbar gets the added "print now" button.
+            Dim toolbar As ToolStrip = CType(viewer.Controls(0).Controls(0).Controls(2).Controls(1).Controls(0), ToolStrip)
+            Assert.Equal("立即打印", toolbar.Items(toolbar.Items.Count - 1).Text)
+        Finally
+            Environment.CurrentDirectory = previous
+            host.Dispose()
+        End Try
+    End Sub
+
+End Class
