@@ -59,8 +59,8 @@ Partial Class ItemListForm
         '
         'ItemsBindingSource
         '
-        Me.ItemsBindingSource.DataMember = "账套表"
         Me.ItemsBindingSource.DataSource = Me.ItemsDataSet
+        Me.ItemsBindingSource.DataMember = ResourceStrings.GetString(2145889115)
         Me.ItemsBindingSource.Sort = "账套顺序"
         '
         'ItemsDataSet

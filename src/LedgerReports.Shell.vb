@@ -19,12 +19,19 @@ Partial Module LedgerReports
 
     ''' <summary>
     ''' Starts a long step on the main window: its progress bar runs and the status label shows the
-    ''' text. Nothing here waits for the user.
+    ''' text. Nothing here waits for the user. The step runs in the caller, so the bar stops when
+    ''' the program is idle again.
     ''' </summary>
     Public Sub ProgressBeginShow(ByVal text As String)
         Dim main As MainForm7 = My.Forms.MainForm7
         main.ToolStripProgressBar1.Style = ProgressBarStyle.Marquee
         main.ToolStripProgressBar1.Visible = True
+        Dim stopBar As EventHandler = Nothing
+        stopBar = Sub(sender As Object, e As EventArgs)
+                      RemoveHandler Application.Idle, stopBar
+                      main.ToolStripProgressBar1.Visible = False
+                  End Sub
+        AddHandler Application.Idle, stopBar
         ProgressStatus(text)
     End Sub
 

@@ -59,8 +59,8 @@ Partial Class MainForm5
         '
         'TableBindingSource
         '
-        Me.TableBindingSource.DataMember = "Table1"
         Me.TableBindingSource.DataSource = Me.AppDataSet
+        Me.TableBindingSource.DataMember = Me.AppDataSet.GetTable09().TableName
         '
         'EntryTableAdapter
         '

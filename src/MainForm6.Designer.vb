@@ -70,8 +70,8 @@ Partial Class MainForm6
         '
         'BindingSource
         '
-        Me.BindingSource.DataMember = "账套"
         Me.BindingSource.DataSource = Me.DataSet
+        Me.BindingSource.DataMember = Me.DataSet.GetTable12().TableName
         '
         'Adapter
         '
@@ -337,8 +337,8 @@ Partial Class MainForm6
         'LookupBindingSource
         '
         Me.LookupBindingSource.AllowNew = False
-        Me.LookupBindingSource.DataMember = "模板"
         Me.LookupBindingSource.DataSource = Me.DataSet
+        Me.LookupBindingSource.DataMember = Me.DataSet.GetTable11().TableName
         Me.LookupBindingSource.Filter = ""
         Me.LookupBindingSource.Sort = "ID"
         '

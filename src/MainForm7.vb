@@ -33,7 +33,7 @@ Public NotInheritable Class MainForm7
     End Sub
 
     Private Sub 主窗口_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        mf子窗口.Dispose()
+        mf子窗口?.Dispose()
     End Sub
 
     Private Sub 主窗口_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -199,10 +199,6 @@ Public NotInheritable Class MainForm7
 
     Private Sub 新建帐套ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新建NToolStripMenuItem.Click
         My.Forms.SetupWizardForm.ShowDialog(Me)
-    End Sub
-
-    Private Sub 打印ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 打印PToolStripMenuItem.Click
-        My.Forms.ReportOptionsForm2.ShowDialog(Me)
     End Sub
 
 #End Region

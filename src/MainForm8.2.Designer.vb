@@ -226,6 +226,21 @@ Partial Class MainForm8
         Me.CurrencySource.DataSource = Me.ValidationHelperHolder
         Me.CurrencySource.DataMember = Me.ValidationHelperHolder.GetTable12().TableName
         '
+        'ReportFilterHolder: the form's adapters, so UpdateAll and the shared connection reach them
+        '
+        Me.ReportFilterHolder.SetTableAdapter09(Me.ParameterSetHolder)
+        Me.ReportFilterHolder.SetTableAdapter10(Me.SearchPanelStateHolder)
+        Me.ReportFilterHolder.SetTableAdapter12(Me.ImportLoaderHolder)
+        Me.ReportFilterHolder.SetTableAdapter13(Me.SortStateHolder)
+        Me.ReportFilterHolder.SetTableAdapter14(Me.StatusModelHolder)
+        Me.ReportFilterHolder.SetTableAdapter21(Me.FilterStateHolder)
+        Me.ReportFilterHolder.SetTableAdapter26(Me.ExportOptionsHolder)
+        Me.ReportFilterHolder.SetTableAdapter27(Me.PrintSettingsHolder)
+        Me.ReportFilterHolder.SetTableAdapter28(Me.ImportWorkerHolder)
+        Me.ReportFilterHolder.SetTableAdapter37(Me.ConnectionInfoHolder)
+        Me.ReportFilterHolder.SetTableAdapter38(Me.SettingsStoreHolder)
+        Me.ReportFilterHolder.SetTableAdapter40(Me.Navigator)
+        '
         'RecordNavigator
         '
         Me.RecordNavigator.AddNewItem = Nothing

@@ -52,7 +52,7 @@ Public NotInheritable Class NavigationPanel2
     End Sub
 
     Private Sub LicenseLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LicenseLinkLabel.LinkClicked
-        My.Forms.ReportForm6.ShowDialog()
+        My.Forms.ReportOptionsForm2.ShowDialog()
     End Sub
 
     Private Sub SettingsMenuButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsMenuButton.Click

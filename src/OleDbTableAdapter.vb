@@ -80,7 +80,7 @@ Public MustInherit Class OleDbTableAdapter(Of TTable As {DataTable, New})
         Me._adapter.SelectCommand = Me.NewCommand("SELECT * FROM " & source, New DataColumn() {}, DataRowVersion.Current)
         Me._adapter.InsertCommand = Me.NewCommand("INSERT INTO " & source & " (" & ColumnList(columns, ", ") & ") VALUES (" & String.Join(", ", columns.Select(Function(c) "?")) & ")", columns, DataRowVersion.Current)
         If (keys.Length > 0) Then
-            Dim where As String = " WHERE " & ColumnList(keys, " = ? AND ") & " = ?"
+            Dim where As String = " WHERE " & Condition(keys.Select(Function(c) c.ColumnName).ToArray())
             Me._adapter.UpdateCommand = Me.NewCommand("UPDATE " & source & " SET " & ColumnList(columns, " = ?, ") & " = ?" & where, columns, DataRowVersion.Current)
             AddParameters(Me._adapter.UpdateCommand, keys, DataRowVersion.Original)
             Me._adapter.DeleteCommand = Me.NewCommand("DELETE FROM " & source & where, keys, DataRowVersion.Original)
@@ -134,7 +134,8 @@ Public MustInherit Class OleDbTableAdapter(Of TTable As {DataTable, New})
         Me.EnsureAdapter()
         Dim command As OleDbCommand = Me.NewCommand("SELECT * FROM [" & dataTable.TableName & "] WHERE " & condition, New DataColumn() {}, DataRowVersion.Current)
         For Each value As Object In values
-            command.Parameters.Add(New OleDbParameter("?", ParameterType(value.GetType()), 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), Nothing, DataRowVersion.Current, False, value))
+            Dim parameterValue As Object = If(value, DBNull.Value)
+            command.Parameters.Add(New OleDbParameter("?", ParameterType(parameterValue.GetType()), 0, ParameterDirection.Input, CType(0, Byte), CType(0, Byte), Nothing, DataRowVersion.Current, False, parameterValue))
         Next
         Dim selectCommand As OleDbCommand = Me._adapter.SelectCommand
         Try

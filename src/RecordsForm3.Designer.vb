@@ -84,7 +84,7 @@ Partial Class RecordsForm3
         '
         'RecordBindingSource
         '
-        Me.RecordBindingSource.DataMember = "PayboardReceipt"
+        Me.RecordBindingSource.DataMember = ResourceStrings.GetString(2145889115)
         Me.RecordBindingSource.DataSource = Me.DataSet
         '
         'MainAdapter
@@ -350,9 +350,6 @@ Partial Class RecordsForm3
         '
         'DetailBindingSource
         '
-        Me.DetailBindingSource.DataMember = "PayboardReceipt_Detail"
-        Me.DetailBindingSource.DataSource = Me.RecordBindingSource
-        Me.DetailBindingSource.Sort = "索引"
         '
         'SplitContainer
         '

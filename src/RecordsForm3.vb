@@ -19,7 +19,7 @@ Public NotInheritable Class RecordsForm3
         '设置默认显示信息
         InitializePeriodMenu()
         '新添加的行，索引默认为1
-        Me.DataSet.GetTable23().Columns("索引").DefaultValue = 1
+        Me.DataSet.GetTable23().Columns("Ordering").DefaultValue = 1
 
         ' Load wires the shared toolbar button to the cumulative report, and FormClosed removes
         ' the same handler. Both must stay paired, or a closed form would still answer its clicks.
@@ -27,6 +27,18 @@ Public NotInheritable Class RecordsForm3
         AddHandler My.Forms.ToolbarForm.GetConfirmedButton().Click, AddressOf Report4MenuItem_Click
     End Sub
 
+
+    ''' <summary>
+    ''' The detail list is the current report row's detail rows (report-to-detail relation), in
+    ''' Ordering order. The view is handed over here because Mono's BindingSource does not follow a
+    ''' relation DataMember on another BindingSource.
+    ''' </summary>
+    Private Sub RecordBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RecordBindingSource.CurrentChanged
+        Dim current As DataRowView = TryCast(Me.RecordBindingSource.Current, DataRowView)
+        If current Is Nothing Then Return
+        Me.DetailBindingSource.DataSource = current.CreateChildView(ResourceStrings.GetString(2145888764))
+        Me.DetailBindingSource.Sort = "Ordering"
+    End Sub
 
     ''' <summary>
     ''' 报表时间改变时，更新按钮文字
@@ -298,13 +310,13 @@ Public NotInheritable Class RecordsForm3
         Dim progress As Long
         Try
             Me.GridPanel.ProgressBar.Visible = True
-            Dim rowArray = DirectCast(Me.RecordBindingSource.Current, DataRowView).Row.GetChildRows("PayboardReceipt_Detail")
+            Dim rowArray = DirectCast(Me.RecordBindingSource.Current, DataRowView).Row.GetChildRows(ResourceStrings.GetString(2145888764))
             ' The rows are copied into a detached table, so the formula results written below
             ' never reach the dataset rows that Save writes. With no child rows, CopyToDataTable
             ' throws and the catch shows the message.
             Dim ra = rowArray.CopyToDataTable()
             Dim dvStatement = ra.DefaultView
-            dvStatement.Sort = "索引"
+            dvStatement.Sort = "Ordering"
 
             Dim w = New MainForm()
             w.ContentPanel.GridView.AutoGenerateColumns = False
@@ -568,7 +580,7 @@ Public NotInheritable Class RecordsForm3
             If Me.GridPanel.GridView.CurrentRow IsNot Nothing AndAlso Me.GridPanel.GridView.CurrentRow.Index > 0 Then
 
                 ' This swaps 索引 with the row above: with the current row at 3, it gets 2 and row 2
-                ' gets 3. The order comes from DetailBindingSource.Sort on 索引.
+                ' gets 3. The order comes from DetailBindingSource.Sort on Ordering.
                 Me.GridPanel.GridView.CurrentRow.Cells("索引").Value = Me.GridPanel.GridView.CurrentRow.Index - 1
                 Me.GridPanel.GridView.Rows(Me.GridPanel.GridView.CurrentRow.Index - 1).Cells("索引").Value = Me.GridPanel.GridView.CurrentRow.Index
                 ' Committing the edit lets the sorted view reposition both rows.

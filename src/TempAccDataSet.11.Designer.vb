@@ -480,6 +480,23 @@ Partial Public NotInheritable Class TempAccDataSet
             Me._textColumn30.MaxLength = 30
             Me._textColumn48A.MaxLength = 48
             Me._textColumn48B.MaxLength = 48
+            MyBase.Columns.Add("COMPANY", GetType(String))
+            MyBase.Columns.Add("LASTNAME", GetType(String))
+            MyBase.Columns.Add("FIRSTNAME", GetType(String))
+            MyBase.Columns.Add("ACCTCODE", GetType(String))
+            MyBase.Columns.Add("CITY", GetType(String))
+            MyBase.Columns.Add("STATEPROVINCE", GetType(String))
+            MyBase.Columns.Add("ZIPPOSTALCODE", GetType(String))
+            MyBase.Columns.Add("SHIPADDRESS", GetType(String))
+            MyBase.Columns.Add("SHIPCITY", GetType(String))
+            MyBase.Columns.Add("SHIPSTATEPROVINCE", GetType(String))
+            MyBase.Columns.Add("BUSINESSPHONE", GetType(String))
+            MyBase.Columns.Add("HOMEPHONE", GetType(String))
+            MyBase.Columns.Add("FAXNUMBER", GetType(String))
+            MyBase.Columns.Add("UNIONNAME", GetType(String))
+            MyBase.Columns.Add("TERMRATE", GetType(String))
+            MyBase.Columns.Add("DELETED", GetType(Boolean))
+            MyBase.Columns.Add("DELETED1", GetType(Boolean))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -426,6 +426,18 @@ Partial Public Class TempAccDataSet
             Me._contractCode.MaxLength = 50
             Me._contractName.MaxLength = 100
             Me._remarks.MaxLength = 255
+            MyBase.Columns.Add("Code", GetType(String))
+            MyBase.Columns.Add("Dn", GetType(String))
+            MyBase.Columns.Add("Code2", GetType(Integer))
+            MyBase.Columns.Add(ResourceStrings.ect(2145857606), GetType(String))
+            MyBase.Columns.Add(ResourceStrings.ect(2145857619), GetType(String))
+            MyBase.Columns.Add(ResourceStrings.ect(2145857640), GetType(String))
+            MyBase.Columns.Add(ResourceStrings.ect(2145857922), GetType(String))
+            MyBase.Columns.Add(ResourceStrings.ect(2145857938), GetType(String))
+            MyBase.Columns.Add(ResourceStrings.ect(2145857955), GetType(String))
+            MyBase.Columns.Add(ResourceStrings.ect(2145857980), GetType(String))
+            MyBase.Columns.Add(ResourceStrings.ect(2145857989), GetType(String))
+            MyBase.Columns.Add(ResourceStrings.ect(2145857992), GetType(String))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

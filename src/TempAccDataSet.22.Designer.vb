@@ -341,6 +341,33 @@ Partial Public NotInheritable Class TempAccDataSet
             Me.columnBeforeUpdateMacro.MaxLength = 128
             Me.columnOnClickMacro.MaxLength = 536870910
             Me.columnOnDblClickMacro.MaxLength = 255
+            MyBase.Columns.Add("byk", GetType(Boolean))
+            MyBase.Columns.Add("biy", GetType(Integer))
+            MyBase.Columns.Add("bdc", GetType(Integer))
+            MyBase.Columns.Add("bhr", GetType(Integer))
+            MyBase.Columns.Add("wrp", GetType(String))
+            MyBase.Columns.Add("bkw", GetType(String))
+            MyBase.Columns.Add("bie", GetType(String))
+            MyBase.Columns.Add("bgp", GetType(String))
+            MyBase.Columns.Add("bah", GetType(String))
+            MyBase.Columns.Add("bgy", GetType(String))
+            MyBase.Columns.Add("bde", GetType(String))
+            MyBase.Columns.Add("old", GetType(String))
+            MyBase.Columns.Add("bga", GetType(String))
+            MyBase.Columns.Add("bgo", GetType(Decimal))
+            MyBase.Columns.Add("lg00", GetType(Integer))
+            MyBase.Columns.Add("lg01", GetType(Integer))
+            MyBase.Columns.Add("lg02", GetType(Integer))
+            MyBase.Columns.Add("lg03", GetType(Integer))
+            MyBase.Columns.Add("lg04", GetType(Integer))
+            MyBase.Columns.Add("lg05", GetType(Integer))
+            MyBase.Columns.Add("lg06", GetType(Integer))
+            MyBase.Columns.Add(ResourceStrings.GetString(2145756217), GetType(Integer))
+            MyBase.Columns.Add(ResourceStrings.GetString(2145901947), GetType(Integer))
+            MyBase.Columns.Add(ResourceStrings.GetString(2145902033), GetType(Integer))
+            MyBase.Columns.Add(ResourceStrings.GetString(2145862715), GetType(String))
+            MyBase.Columns.Add(ResourceStrings.GetString(2145862744), GetType(String))
+            MyBase.Columns.Add(ResourceStrings.GetString(2145862795), GetType(String))
         End Sub
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0"),  _

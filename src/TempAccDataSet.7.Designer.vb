@@ -355,6 +355,17 @@ Partial Public NotInheritable Class TempAccDataSet
             Me._departmentColumn.MaxLength = 48
             Me._statusColumn.MaxLength = 8
             Me._notesColumn.MaxLength = 536870910
+            MyBase.Columns.Add("ID", GetType(Integer))
+            MyBase.Columns.Add("客户编号", GetType(String))
+            MyBase.Columns.Add("客户名称", GetType(String))
+            MyBase.Columns.Add("客户简拼", GetType(String))
+            MyBase.Columns.Add("分类", GetType(String))
+            MyBase.Columns.Add("联系人", GetType(String))
+            MyBase.Columns.Add("手机号码", GetType(String))
+            MyBase.Columns.Add("长途电话", GetType(String))
+            MyBase.Columns.Add("QQ号码", GetType(String))
+            MyBase.Columns.Add("邮箱", GetType(String))
+            MyBase.Columns.Add("地址", GetType(String))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

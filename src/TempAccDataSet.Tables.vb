@@ -528,6 +528,18 @@ Partial Public NotInheritable Class TempAccDataSet
             Me._reportIdColumn.AutoIncrementStep = -1
             Me._reportIdColumn.AllowDBNull = false
             Me._reportIdColumn.Unique = true
+            MyBase.Columns.Add("账期", GetType(String))
+            MyBase.Columns.Add("报表类型", GetType(Integer))
+            MyBase.Columns.Add("数量", GetType(Integer))
+            MyBase.Columns.Add("清算起始日", GetType(String))
+            MyBase.Columns.Add("user", GetType(String))
+            MyBase.Columns.Add("账套ID", GetType(String))
+            MyBase.Columns.Add("账套名称", GetType(String))
+            MyBase.Columns.Add("工作目录", GetType(String))
+            MyBase.Columns.Add("期间开始", GetType(Date))
+            MyBase.Columns.Add("模板ID", GetType(Integer))
+            MyBase.Columns.Add("核算口径", GetType(String))
+            MyBase.Columns.Add("账套顺序", GetType(Integer))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -325,6 +325,10 @@ Partial Public NotInheritable Class TempAccDataSet
             Me._secondTextColumn.MaxLength = 50
             Me._thirdTextColumn.MaxLength = 50
             Me._fourthTextColumn.MaxLength = 50
+            MyBase.Columns.Add("科目码", GetType(String))
+            MyBase.Columns.Add("科目名称", GetType(String))
+            MyBase.Columns.Add("科目码及名称", GetType(String))
+            MyBase.Columns.Add("fzhs", GetType(Integer))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -446,6 +446,9 @@ Partial Public Class TempAccDataSet
             Me._idColumn.Unique = True
             Me._nameColumn.MaxLength = 50
             Me._descriptionColumn.MaxLength = 20
+            MyBase.Columns.Add("科目ID", GetType(String))
+            MyBase.Columns.Add("科目", GetType(String))
+            MyBase.Columns.Add("大类", GetType(Integer))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _

@@ -1,6 +1,7 @@
 ' Part of the System.Data.OleDb stand-in: what the ACE provider does for an "Excel ..." connection.
 ' The workbook (or every workbook in the folder that Data Source names) is read with ExcelDataReader and
-' each sheet becomes a table of an in-memory SQLite database, named as the sheet and also as "sheet$".
+' each sheet becomes a table of an in-memory SQLite database, named as the sheet and also as "sheet$"
+' (in a folder, files are read in name order and the first holding a sheet name gives that table).
 ' With HDR=YES the first row gives the column names (F1, F2, ... where empty); a column whose values are
 ' all numbers or all dates gets that type, any other column is text (as IMEX=1 reads mixed columns).
 Imports System.Globalization
@@ -14,7 +15,7 @@ Namespace Global.System.Data.OleDb
 
         Friend Sub Load(database As SqliteConnection, path As String, headerRow As Boolean)
             If Directory.Exists(path) Then
-                For Each file As String In Directory.GetFiles(path)
+                For Each file As String In Directory.GetFiles(path).OrderBy(Function(f) f, StringComparer.Ordinal)
                     Dim sheets As List(Of KeyValuePair(Of String, List(Of Object())))
                     Try
                         sheets = ReadWorkbook(file)
@@ -55,6 +56,12 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Private Sub AddSheet(database As SqliteConnection, name As String, rows As List(Of Object()), headerRow As Boolean)
+            ' In a folder, a sheet name met in an earlier workbook keeps that workbook's sheet.
+            Using check As SqliteCommand = database.CreateCommand()
+                check.CommandText = "SELECT count(*) FROM sqlite_master WHERE name = ? COLLATE NOCASE"
+                check.Parameters.Add(New SqliteParameter() With {.Value = name})
+                If CLng(check.ExecuteScalar()) > 0 Then Return
+            End Using
             Dim width As Integer = 0
             For Each r In rows
                 width = Math.Max(width, r.Length)

@@ -108,4 +108,16 @@ Public Class AdapterTests
         Assert.Equal(3, CInt(table.Rows(0)(table.GetColumn03())))
     End Sub
 
+    <Fact>
+    Public Sub InformationAdapterFillsItsTable()
+        Dim ds As New TempAccDataSet()
+        LedgerReports.ExecuteNonQuery("INSERT INTO [" & ds.GetTable31().TableName & "] DEFAULT VALUES")
+        Dim adapter As New DataTableAdapter()
+        adapter.SetClearBeforeFill(False)
+        ds.GetTable31().Rows.Add(ds.GetTable31().NewRow())
+
+        Assert.Equal(1, adapter.Fill(ds.GetTable31()))
+        Assert.Equal(2, ds.GetTable31().Rows.Count)
+    End Sub
+
 End Class

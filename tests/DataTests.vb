@@ -113,6 +113,14 @@ Public Class DataTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AMissingAccountSetIsNotOpenedAsAnEmptyOne()
+        File.Delete(_path)
+
+        Assert.ThrowsAny(Of IOException)(Sub() LedgerReports.ExecuteNonQuery("DELETE FROM 账单"))
+        Assert.False(File.Exists(_path))
+    End Sub
+
     ' A one-sheet .xlsx with inline strings.
     Private Shared Sub WriteWorkbook(ByVal file As String, ByVal sheet As String, ByVal rows As String()())
         Const main As String = "http://schemas.openxmlformats.org/spreadsheetml/2006/main"

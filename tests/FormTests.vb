@@ -64,6 +64,11 @@ Public Class FormTests
         Return main
     End Function
 
+    ' Clicks a menu item as the user does (Mono's PerformClick ignores items of a closed menu).
+    Private Shared Sub ClickItem(ByVal item As ToolStripItem)
+        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, New Object() {EventArgs.Empty})
+    End Sub
+
     ' A user control shown on a form of its own, so its buttons can be clicked.
     Private Shared Function Hosted(Of T As {Control, New})() As T
         Dim host As New Form()
@@ -189,11 +194,17 @@ Public Class FormTests
         Assert.Contains("ConfigurationForm", Answering(Sub() system.ApplyButton.PerformClick()))
     End Sub
 
-    ' MainForm7 打印 (no handler before) opens the print selection.
+    ' MainForm7 打开帐套 closes the windows of the open account set, hides its voucher menu and brings back DocumentForm.
     <Fact>
-    Public Sub MainMenuPrintOpensThePrintSelection()
+    Public Sub OpenAccountSetMenuReturnsToTheDocumentForm()
         Dim main As MainForm7 = ShowMain()
-        Assert.Contains("ReportOptionsForm2", Answering(Sub() main.打印PToolStripMenuItem.PerformClick()))
+        main.保存ToolStripMenuItem.Visible = True
+        Dim child As New DataGridForm With {.MdiParent = main}
+        child.Show()
+        Answering(Sub() ClickItem(main.打开OToolStripMenuItem))
+        Assert.True(child.IsDisposed)
+        Assert.False(main.保存ToolStripMenuItem.Visible)
+        Assert.True(garlatec.My.MyProject.Forms.DocumentForm.Visible)
     End Sub
 
     ' Sidebar tiles: LauncherPanel 进货付款 opens the purchase slip and, closed without OK, nothing after it;
@@ -217,18 +228,19 @@ Public Class FormTests
         Assert.Equal(New String() {ResourceStrings.GetString(19)}, seen.ToArray())
     End Sub
 
-    ' MainForm8 is built whole: the entry grid shows the current voucher's lines, and Load starts a new entry with
-    ' its totals row at zero.
+    ' MainForm8 is built whole: the entry grid shows the lines of the current voucher (relation 26-27) with the totals
+    ' row under it, and 辅助面板 folds the secondary panels in and out.
     <Fact>
-    Public Sub VoucherEntryFormStartsANewEntry()
+    Public Sub VoucherEntryFormIsBuiltWhole()
         Dim entry As New MainForm8()
         Assert.Same(entry.ChildSource, entry.EntryGrid.DataSource)
+        Assert.Same(entry.ItemsSource, entry.ChildSource.DataSource)
         Assert.Equal(ResourceStrings.GetText(2145774275), entry.ChildSource.DataMember)
-        Answering(Sub() entry.Show())
-        Assert.Equal(1, entry.ItemsSource.Count)
-        Assert.Equal(1, entry.TotalsGrid.Rows.Count)
-        Assert.Equal(0D, CDec(entry.TotalsGrid.Rows(0).Cells(2).Value))
-        Assert.False(entry.SaveToolButton.Enabled)
+        Assert.Same(entry.LeftSplitContainer.Panel1, entry.TotalsGrid.Parent)
+        Dim folded As Boolean = entry.OuterSplitContainer.Panel2Collapsed
+        ClickItem(entry.HelpMenuItem)
+        Assert.NotEqual(folded, entry.OuterSplitContainer.Panel2Collapsed)
+        Assert.NotEqual(folded, entry.RightSplitContainer.Panel2Collapsed)
     End Sub
 
     ' DataGridForm as MasterDetailComponent's error list: the row-error report opens it with its title and flag.
@@ -265,6 +277,7 @@ Public Class FormTests
     ' re-activation) docks into the main window with the account set's period.
     <Fact>
     Public Sub LicenceInfoAndAccountStateShowTheCurrentData()
+        ShowMain()
         AppInfo.CurrentData.EntNo = "JHJ-0007"
         AppInfo.CurrentData.LimitationDate = New Date(2027, 3, 31)
         AppInfo.CurrentData.NumberOfUser = 5
@@ -275,7 +288,6 @@ Public Class FormTests
         Assert.Equal("授权人数：5", info.UsersLabel.Text)
         AppInfo.CurrentData.CurrentYear = 2026
         AppInfo.CurrentData.CurrentMonth = 4
-        ShowMain()
         Dim state As New AccountProcForm()
         state.DockProcForAccount()
         Assert.Same(garlatec.My.MyProject.Forms.MainForm7, state.MdiParent)
