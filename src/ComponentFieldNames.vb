@@ -1,12 +1,15 @@
 ' Name holders the components (PostingComponent, BillingComponent, MasterDetailComponent in _______.vb)
-' name column, relation and filter texts by. As with ResourceStrings, a name holds its own text: the
-' column a component reads as 凭证_.序时 is the column "序时". The DefaultValues hold the values the
+' name column, relation and filter texts by. As with ResourceStrings, a name holds its own text (the
+' column a component reads as dj.JJ_JZR is the column "JJ_JZR"), except where the component's own code
+' shows which column or relation of TempAccDataSet it means. The DefaultValues hold the values the
 ' components give new rows where nothing else is set (none: empty text).
 
 ''' <summary>Voucher header columns (PostingComponent).</summary>
 Friend NotInheritable Class 凭证_
-    Public Const [Date] As String = "Date"
-    Public Const 序时 As String = "序时"
+    ' PostingComponent writes the date to column 1 and 7 to column 4 of the header row, the values
+    ' ApplyColumnDefaults gives these two: they are columns 1 and 4 of table 26.
+    Public Const [Date] As String = "GUID"
+    Public Const 序时 As String = "Day"
 End Class
 
 ''' <summary>Voucher line columns (PostingComponent).</summary>
@@ -76,8 +79,10 @@ Friend NotInheritable Class dj
     Public Const JJ_JZB As String = "JJ_JZB"
     Public Const GYS_KJKM As String = "GYS_KJKM"
     Public Const GYS_QSND As String = "GYS_QSND"
-    Public Const REL_Zb_MX As String = "REL_Zb_MX"
-    Public Const REL_MX_Qs As String = "REL_MX_Qs"
+    ' The header-to-line and line-to-detail relations of tables 26, 27 and 28 (BillingComponent's
+    ' sources bind to them as the header of table 26 and its lines).
+    Public Shared ReadOnly REL_Zb_MX As String = ResourceStrings.GetString(2145774275)
+    Public Shared ReadOnly REL_MX_Qs As String = ResourceStrings.GetString(2145774305)
     ''' <summary>The default currency of a new line (none).</summary>
     Public Const BB_MR As String = ""
     ''' <summary>Filter_KJKM &amp; account &amp; Filter_End selects the rows of one account.</summary>

@@ -109,12 +109,12 @@ Public NotInheritable Class PostingComponent
         '
         'MainBindingSource
         '
-        Me.MainBindingSource.DataMember = "凭证"
+        Me.MainBindingSource.DataMember = Me.DataSet.GetTable26().TableName
         Me.MainBindingSource.DataSource = Me.DataSet
         '
         'BindingSource分录
         '
-        Me.BindingSource分录.DataMember = "明细"
+        Me.BindingSource分录.DataMember = ResourceStrings.GetString(2145774275)
         Me.BindingSource分录.DataSource = Me.MainBindingSource
         CType(Me.DataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MainBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
@@ -189,13 +189,13 @@ Public NotInheritable Class PostingComponent
             当前行.Item("制单人") = AppInfo.CurrentData.UserName
             ' The number is kept in the field so that SaveAll can report it. The period is padded
             ' to two digits, so period 3 becomes "03".
-            Me.记账凭证号 = RowPainter.NextNumber(ResourceStrings.GetString(2145774356), "凭证", _
+            Me.记账凭证号 = RowPainter.NextNumber(ResourceStrings.GetString(2145774356), Me.DataSet.GetTable26().TableName, _
                 ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.CurrentYear & AppInfo.CurrentData.CurrentMonth.ToString.PadLeft(2, "0"c), _
                 ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.CurrentYear & AppInfo.CurrentData.CurrentMonth.ToString.PadLeft(2, "0"c) & ResourceStrings.GetString(2145774392))
             当前行.Item(ResourceStrings.GetString(2145774356)) = 记账凭证号
 
             ' Committing the header row first lets the detail source, which is bound through the
-            ' "明细" relation, attach new lines to this voucher.
+            ' header-to-line relation, attach new lines to this voucher.
             Me.MainBindingSource.EndEdit()
 
             ' Hashtable returns Nothing for a missing key. Accounts absent from 账户指针信息, or whose
@@ -270,7 +270,7 @@ Public NotInheritable Class PostingComponent
             For ii As Integer = 0 To Me.BindingSource分录.Count - 1
                 Dim 借方行 As DataRowView = Me.BindingSource分录.Item(ii)
                 If 借方行.Item("摘要").ToString.StartsWith("结转 ") Then
-                    借方行.Item("摘要") = 借方行.Item("摘要").ToString.Substring(10)
+                    借方行.Item("摘要") = 借方行.Item("摘要").ToString.Substring("结转 ".Length)
                     If Math.Abs(利润) > 0 Then
                         If 利润 > 0 Then
                             借方行.Item("发生额_贷") = 利润
@@ -331,7 +331,7 @@ Public NotInheritable Class PostingComponent
             当前行.Item("原制单人") = AppInfo.CurrentData.UserName
             当前行.Item("审核人") = AppInfo.CurrentData.UserName
             当前行.Item("制单人") = AppInfo.CurrentData.UserName
-            Me.记账凭证号 = RowPainter.NextNumber(ResourceStrings.GetString(2145774356), "凭证", _
+            Me.记账凭证号 = RowPainter.NextNumber(ResourceStrings.GetString(2145774356), Me.DataSet.GetTable26().TableName, _
                 ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.CurrentYear & AppInfo.CurrentData.CurrentMonth.ToString.PadLeft(2, "0"c), _
                 ResourceStrings.GetString(2145773853) & AppInfo.CurrentData.CurrentYear & AppInfo.CurrentData.CurrentMonth.ToString.PadLeft(2, "0"c) & ResourceStrings.GetString(2145774392))
             当前行.Item(ResourceStrings.GetString(2145774356)) = 记账凭证号
