@@ -117,7 +117,7 @@ Partial Class BillingComponent
         '
         'InvoiceBindingSource
         '
-        Me.InvoiceBindingSource.DataMember = "pxl_Zb"
+        Me.InvoiceBindingSource.DataMember = Me.BillingDataSet.GetTable26().TableName
         Me.InvoiceBindingSource.DataSource = Me.BillingDataSet
         '
         'LineItemBindingSource

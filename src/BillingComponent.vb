@@ -47,7 +47,7 @@ Partial Public NotInheritable Class BillingComponent
                 .Item(dj.JJ_JZB) = Now '时间
                 ' The number prefix is the year plus a two-digit month, e.g. 2024 and 3 give
                 ' "内部转账202403".
-                _发票号 = RowPainter.NextNumber(dj.JJ_FPH, "pxl_Zb", "内部转账" & 传入年 & 传入月.ToString().PadLeft(2, "0"c), "内部转账" & 传入年 & 传入月.ToString().PadLeft(2, "0"c) & " 号")
+                _发票号 = RowPainter.NextNumber(dj.JJ_FPH, Me.BillingDataSet.GetTable26().TableName, "内部转账" & 传入年 & 传入月.ToString().PadLeft(2, "0"c), "内部转账" & 传入年 & 传入月.ToString().PadLeft(2, "0"c) & " 号")
 
                 .Item(dj.JJ_FPH) = _发票号   '凭证号
             End With

@@ -84,12 +84,12 @@ Public Class RecordImportComponent
         '
         'LookupSource
         '
-        Me.LookupSource.DataMember = "Tally"
+        Me.LookupSource.DataMember = Me.ReportData.GetTable22().TableName
         Me.LookupSource.DataSource = Me.ReportData
         '
         'HistorySource
         '
-        Me.HistorySource.DataMember = "Tally1"
+        Me.HistorySource.DataMember = ResourceStrings.GetString(2145888764)
         Me.HistorySource.DataSource = Me.LookupSource
         '
         'RecordAdapter
@@ -193,7 +193,7 @@ Public Class RecordImportComponent
                 sql_sel_maintot1 = "select * from tally1 where username=" & "'" & Replace(Me.userscase, "'", "''") & "' and user=" & dt_maintot1.Rows(j).Item("user") & " order by date5"
                 dt_maintot2 = LedgerReports.QueryTable(sql_sel_maintot1)
                 For Each dr_maintot3 In dt_maintot2.Rows
-                    ' HistorySource follows the Tally1 member of LookupSource's current row, so
+                    ' HistorySource follows the table-23 relation of LookupSource's current row, so
                     ' new entries attach to whichever account row is current.
                     HistorySource.AddNew()
                     drv = HistorySource.Current

@@ -639,6 +639,10 @@ Partial Public NotInheritable Class TempAccDataSet
             MyBase.Columns.Add(Me._sortOrderColumn)
             Me._levelColumn = New Global.System.Data.DataColumn(ResourceStrings.ect(2145651748), GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._levelColumn)
+            ' Columns MasterDetailComponent gives new rows.
+            MyBase.Columns.Add("单号", GetType(String))
+            MyBase.Columns.Add("会计科目", GetType(String))
+            MyBase.Columns.Add("核对", GetType(Integer))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint(ResourceStrings.ect(2145792133), New Global.System.Data.DataColumn() {Me._idColumn}, true))
             Me._idColumn.AutoIncrement = true
             Me._idColumn.AutoIncrementSeed = -1

@@ -540,6 +540,7 @@ Partial Public NotInheritable Class TempAccDataSet
             MyBase.Columns.Add("模板ID", GetType(Integer))
             MyBase.Columns.Add("核算口径", GetType(String))
             MyBase.Columns.Add("账套顺序", GetType(Integer))
+            MyBase.Columns.Add("passwd", GetType(String))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -117,19 +117,19 @@ Public NotInheritable Class MasterDetailComponent
         '
         'HeaderSource
         '
-        Me.HeaderSource.DataMember = "账单_项目明细"
+        Me.HeaderSource.DataMember = Me.Dataset.GetTable26().TableName
         Me.HeaderSource.DataSource = Me.Dataset
         '
         'LineSource
         '
         Me.LineSource.AllowNew = True
-        Me.LineSource.DataMember = "账单_项目明细_应开员工报表"
+        Me.LineSource.DataMember = ResourceStrings.GetString(2145774275)
         Me.LineSource.DataSource = Me.HeaderSource
         '
         'DetailSource
         '
         Me.DetailSource.AllowNew = True
-        Me.DetailSource.DataMember = "账单_项目明细_客户往来款报表"
+        Me.DetailSource.DataMember = ResourceStrings.GetString(2145774305)
         Me.DetailSource.DataSource = Me.LineSource
         '
         'ChargeAdapter
@@ -139,7 +139,7 @@ Public NotInheritable Class MasterDetailComponent
         'ChargeSource
         '
         Me.ChargeSource.AllowNew = True
-        Me.ChargeSource.DataMember = "结算信息_结算项目_往来账"
+        Me.ChargeSource.DataMember = ResourceStrings.GetString(2145760848)
         Me.ChargeSource.DataSource = Me.LineSource
         CType(Me.Dataset, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HeaderSource, System.ComponentModel.ISupportInitialize).EndInit()
@@ -217,7 +217,7 @@ Public NotInheritable Class MasterDetailComponent
             rowView("经手人") = AppInfo.CurrentData.UserName
 
             '主外键关系
-            Me.newKey = RowPainter.NextNumber("PK", "账单_项目明细", DefaultValues.KeyPrefix & EffectiveDate.Year & EffectiveDate.Month.ToString.PadLeft(2, "0"c), DefaultValues.KeyPrefix & EffectiveDate.Year & EffectiveDate.Month.ToString.PadLeft(2, "0"c) & "01")
+            Me.newKey = RowPainter.NextNumber("PK", Me.Dataset.GetTable26().TableName, DefaultValues.KeyPrefix & EffectiveDate.Year & EffectiveDate.Month.ToString.PadLeft(2, "0"c), DefaultValues.KeyPrefix & EffectiveDate.Year & EffectiveDate.Month.ToString.PadLeft(2, "0"c) & "01")
             ' Only the first header of each call takes the month key. Each later header derives
             ' its key from the one before it, so keys chain in list order. hasKey starts False on
             ' every call.
@@ -231,7 +231,7 @@ Public NotInheritable Class MasterDetailComponent
             ' The header is committed before any child is added. LineSource follows
             ' HeaderSource.Current through the relation, so new lines must attach to this header.
             Me.HeaderSource.EndEdit()
-            For Each lineRow In headerRowView.Row.GetChildRows("账单_项目明细_应开员工报表")
+            For Each lineRow In headerRowView.Row.GetChildRows(ResourceStrings.GetString(2145774275))
 
                 ' The new line becomes a child of the current header, and DetailSource and
                 ' ChargeSource then attach their rows to this line.
@@ -253,7 +253,7 @@ Public NotInheritable Class MasterDetailComponent
                 Next
                 Me.LineSource.EndEdit()
 
-                For Each detailRow In lineRow.GetChildRows("账单_项目明细_客户往来款报表")
+                For Each detailRow In lineRow.GetChildRows(ResourceStrings.GetString(2145774305))
 
                     Me.DetailSource.AddNew()
                     detailRowView = CType(Me.DetailSource.CurrencyManager.Current, DataRowView)
@@ -271,7 +271,7 @@ Public NotInheritable Class MasterDetailComponent
                 Next
                 Me.DetailSource.EndEdit()
 
-                For Each chargeRow In lineRow.GetChildRows("结算信息_结算项目_往来账")
+                For Each chargeRow In lineRow.GetChildRows(ResourceStrings.GetString(2145760848))
 
                     Me.ChargeSource.AddNew()
                     chargeRowView = CType(Me.ChargeSource.CurrencyManager.Current, DataRowView)

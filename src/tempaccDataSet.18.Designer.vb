@@ -483,6 +483,20 @@ Partial Public NotInheritable Class TempAccDataSet
             MyBase.Columns.Add(Me._typeColumn)
             Me._kindColumn = New Global.System.Data.DataColumn("K9", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._kindColumn)
+            ' Columns RecordImportComponent copies an entry into.
+            MyBase.Columns.Add("user", GetType(String))
+            MyBase.Columns.Add("bzcode", GetType(String))
+            MyBase.Columns.Add("amtgr", GetType(Decimal))
+            MyBase.Columns.Add("amtgb", GetType(Decimal))
+            MyBase.Columns.Add("amtgu", GetType(Decimal))
+            MyBase.Columns.Add("amtnb", GetType(Decimal))
+            MyBase.Columns.Add("amtsb", GetType(Decimal))
+            MyBase.Columns.Add("amtbb", GetType(Decimal))
+            MyBase.Columns.Add("amtpb", GetType(Decimal))
+            MyBase.Columns.Add("amtmb", GetType(Decimal))
+            MyBase.Columns.Add("amtzb", GetType(Decimal))
+            MyBase.Columns.Add("amt3b", GetType(Decimal))
+            MyBase.Columns.Add("amtjb", GetType(Decimal))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._idColumn}, true))
             Me._idColumn.AutoIncrement = true
             Me._idColumn.AutoIncrementSeed = -1

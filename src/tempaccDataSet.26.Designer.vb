@@ -167,6 +167,18 @@ Partial Public Class TempAccDataSet
             MyBase.Columns.Add(Me.Balance)
             Me.Checksum = New Global.System.Data.DataColumn(ResourceStrings.ect(2145908236), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.Checksum)
+            ' Columns PostingComponent, BillingComponent and MasterDetailComponent write to a line's detail rows.
+            MyBase.Columns.Add("账户", GetType(String))
+            MyBase.Columns.Add("原币", GetType(String))
+            MyBase.Columns.Add("余额", GetType(Decimal))
+            MyBase.Columns.Add(dj.JJ_KJKM, GetType(String))
+            MyBase.Columns.Add(dj.JJ_BB_MX, GetType(String))
+            MyBase.Columns.Add(dj.JJ_HL, GetType(Decimal))
+            MyBase.Columns.Add(dj.JJ_DFJE, GetType(Decimal))
+            MyBase.Columns.Add(dj.JJ_KJKM_QS, GetType(String))
+            MyBase.Columns.Add("单号", GetType(String))
+            MyBase.Columns.Add("会计科目", GetType(String))
+            MyBase.Columns.Add("核对", GetType(Integer))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint(ResourceStrings.ect(2145792133), New Global.System.Data.DataColumn() {Me.DetailId}, true))
             Me.DetailId.AutoIncrement = true
             Me.DetailId.AutoIncrementSeed = -1
