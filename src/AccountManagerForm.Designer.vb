@@ -167,19 +167,19 @@ Partial Class AccountManagerForm
         'ProfileComboBox
         '
         Me.ProfileComboBox.DataSource = Me.AccountsSource
-        Me.ProfileComboBox.DisplayMember = "name"
+        Me.ProfileComboBox.DisplayMember = "columnName"
         Me.ProfileComboBox.FormattingEnabled = True
         Me.ProfileComboBox.Location = New System.Drawing.Point(103, 36)
         Me.ProfileComboBox.Name = "ComboBox3"
         Me.ProfileComboBox.Size = New System.Drawing.Size(171, 20)
         Me.ProfileComboBox.TabIndex = 5
-        Me.ProfileComboBox.ValueMember = "uid"
+        Me.ProfileComboBox.ValueMember = "columnPassword"
         '
         'AccountsSource
         '
         Me.AccountsSource.DataMember = "UsysUser"
         Me.AccountsSource.DataSource = Me.Database
-        Me.AccountsSource.Filter = "lop = 14"
+        Me.AccountsSource.Filter = "columnUserLevel = 14"
         '
         'Database
         '
@@ -206,21 +206,21 @@ Partial Class AccountManagerForm
         '
         'StatusComboBox
         '
-        Me.StatusComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.AccountsSource, "lop", True))
+        Me.StatusComboBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.AccountsSource, "columnUserLevel", True))
         Me.StatusComboBox.DataSource = Me.RolesSource
-        Me.StatusComboBox.DisplayMember = "name"
+        Me.StatusComboBox.DisplayMember = "columnName"
         Me.StatusComboBox.FormattingEnabled = True
         Me.StatusComboBox.Location = New System.Drawing.Point(103, 87)
         Me.StatusComboBox.Name = "StatusComboBox"
         Me.StatusComboBox.Size = New System.Drawing.Size(171, 20)
         Me.StatusComboBox.TabIndex = 2
-        Me.StatusComboBox.ValueMember = "uid"
+        Me.StatusComboBox.ValueMember = "columnPassword"
         '
         'RolesSource
         '
         Me.RolesSource.DataMember = "UsysUser"
         Me.RolesSource.DataSource = Me.Database
-        Me.RolesSource.Filter = "lop = 14"
+        Me.RolesSource.Filter = "columnUserLevel = 14"
         '
         'AddButton
         '
@@ -249,13 +249,13 @@ Partial Class AccountManagerForm
         'RoleComboBox
         '
         Me.RoleComboBox.DataSource = Me.HistorySource
-        Me.RoleComboBox.DisplayMember = "name"
+        Me.RoleComboBox.DisplayMember = "columnName"
         Me.RoleComboBox.FormattingEnabled = True
         Me.RoleComboBox.Location = New System.Drawing.Point(87, 55)
         Me.RoleComboBox.Name = "ComboBox4"
         Me.RoleComboBox.Size = New System.Drawing.Size(180, 20)
         Me.RoleComboBox.TabIndex = 6
-        Me.RoleComboBox.ValueMember = "uid"
+        Me.RoleComboBox.ValueMember = "columnPassword"
         '
         'DeleteAccountButton
         '
@@ -330,7 +330,7 @@ Partial Class AccountManagerForm
         '
         'NameBox
         '
-        Me.NameBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountsSource, "name", True))
+        Me.NameBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.AccountsSource, "columnName", True))
         Me.NameBox.Enabled = False
         Me.NameBox.Location = New System.Drawing.Point(101, 38)
         Me.NameBox.Name = "TextBox1"
@@ -389,7 +389,7 @@ Partial Class AccountManagerForm
         '
         Me.HistorySource.DataMember = "UsysUser"
         Me.HistorySource.DataSource = Me.Database
-        Me.HistorySource.Filter = "lop = 14"
+        Me.HistorySource.Filter = "columnUserLevel = 14"
         '
         'AccountManagerForm
         '

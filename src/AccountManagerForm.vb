@@ -38,12 +38,12 @@ Public Class AccountManagerForm
             If My.Forms.InputDialog.ToolStripTextBox1.Text.Length > 0 Then '如果输入信息非空格时
                 Me.AccountsSource.AddNew() '新增加一行记录
                 Dim Txsl2 As DataRowView = CType(Me.AccountsSource.Current, DataRowView)
-                Txsl2("name") = My.Forms.InputDialog.ToolStripTextBox1.Text '同时写入名称
-                Txsl2("uid") = "FFO" '写入基本账户的账号
+                Txsl2("columnName") = My.Forms.InputDialog.ToolStripTextBox1.Text '同时写入名称
+                Txsl2("columnPassword") = "FFO" '写入基本账户的账号
                 If Paylop = True Then
-                    Txsl2("lop") = 13 '写入账户标记支付账户lop=13
+                    Txsl2("columnUserLevel") = 13 '写入账户标记支付账户lop=13
                 Else
-                    Txsl2("lop") = 0 '所有人登记有关人为lop=0
+                    Txsl2("columnUserLevel") = 0 '所有人登记有关人为lop=0
                 End If
                 Me.AccountsSource.EndEdit()
             End If
@@ -53,7 +53,7 @@ Public Class AccountManagerForm
 
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
         Dim Dicl21 As DataRowView = CType(Me.AccountsSource.Current, DataRowView)
-        If Dicl21("name") = "Administrator" Then
+        If Dicl21("columnName") = "Administrator" Then
             MsgBox("系统基本支付人, 不能删除。！", MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         Else
             Me.AccountsSource.RemoveCurrent()
@@ -63,7 +63,7 @@ Public Class AccountManagerForm
     Private Sub ActivateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActivateButton.Click
         If AppInfo.CurrentData.UserName = "Administrator" Then
             Dim Txsl2 As DataRowView = CType(Me.AccountsSource.Current, DataRowView)
-            Txsl2("uid") = "FFO"
+            Txsl2("columnPassword") = "FFO"
             MsgBox("FFO是支付账户基本账号，不能删除！", MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         Else
             MsgBox("只有系统管理员才能登记支付账户！", MsgBoxStyle.Exclamation, AppInfo.AppTitle)
@@ -76,7 +76,7 @@ Public Class AccountManagerForm
 
     Private Sub DeleteAccountButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteAccountButton.Click
         Dim Dicma1 As DataRowView = CType(Me.RolesSource.Current, DataRowView)
-        If Dicma1("name") = "14" Or Dicma1("name") = "4" Then
+        If Dicma1("columnName") = "14" Or Dicma1("columnName") = "4" Then
             MsgBox("支付人和支付账户不能删除！", MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         Else
             Me.RolesSource.RemoveCurrent()
@@ -84,10 +84,10 @@ Public Class AccountManagerForm
     End Sub
 
     Private Sub ChangePasswordButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChangePasswordButton.Click
-        If HashUtilities.Md5Hex(OldPasswordBox.Text & "#") = CType(Me.AccountsSource.Current, DataRowView)("uid") Then
+        If HashUtilities.Md5Hex(OldPasswordBox.Text & "#") = CType(Me.AccountsSource.Current, DataRowView)("columnPassword") Then
             If NewPasswordBox.Text = ConfirmPasswordBox.Text Then
                 Dim Txsl2 As DataRowView = CType(Me.AccountsSource.Current, DataRowView)
-                Txsl2("uid") = HashUtilities.Md5Hex(NewPasswordBox.Text & "#")
+                Txsl2("columnPassword") = HashUtilities.Md5Hex(NewPasswordBox.Text & "#")
                 MsgBox("密码已经修改！", MsgBoxStyle.Information, AppInfo.AppTitle)
             Else
                 MsgBox("两次输入的密码不同！", MsgBoxStyle.Information, AppInfo.AppTitle)
@@ -110,7 +110,7 @@ Public Class AccountManagerForm
                 ConfirmPasswordBox.Text = String.Empty
                 If AppInfo.CurrentData.UserName = "Administrator" Then
                     Dim Txsl2 As DataRowView = CType(Me.AccountsSource.Current, DataRowView)
-                    If Txsl2("name") = "Administrator" AndAlso HashUtilities.Md5Hex("FFO" & "#") = CType(Me.AccountsSource.Current, DataRowView)("uid") Then
+                    If Txsl2("columnName") = "Administrator" AndAlso HashUtilities.Md5Hex("FFO" & "#") = CType(Me.AccountsSource.Current, DataRowView)("columnPassword") Then
                         OldPasswordBox.Text = "FFO"
                     End If
                 End If

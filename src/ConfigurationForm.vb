@@ -68,7 +68,7 @@ Public Class ConfigurationForm
             drwORG = settingsData.GetTable31().Rows(0)
             drwORG.Item("lg01") = LevelSelector.Value  '位数
             For i = 1 To Convert.ToInt32(LevelSelector.Value)
-                drwORG.Item("lg0" & i) = CType(Controls("lg0" & i & "_tosthide"), System.Windows.Forms.NumericUpDown).Value  '精确度
+                drwORG.Item("lg0" & i) = CType(Controls("lg0" & i), System.Windows.Forms.NumericUpDown).Value  '精确度
             Next
             drwORG = Nothing
 

@@ -61,7 +61,6 @@ Partial Class ItemListForm
         '
         Me.ItemsBindingSource.DataSource = Me.ItemsDataSet
         Me.ItemsBindingSource.DataMember = ResourceStrings.GetString(2145889115)
-        Me.ItemsBindingSource.Sort = "账套顺序"
         '
         'ItemsDataSet
         '
@@ -197,6 +196,8 @@ Partial Class ItemListForm
         CType(Me.ItemsDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenu.ResumeLayout(False)
         Me.ResumeLayout(False)
+        ' Sorted once the list is bound (Mono's BindingSource rejects a sort while it initializes).
+        Me.ItemsBindingSource.Sort = "账套顺序"
 
     End Sub
     Friend WithEvents 往来单位窗口 As System.Windows.Forms.ListBox

@@ -340,7 +340,6 @@ Partial Class MainForm6
         Me.LookupBindingSource.DataSource = Me.DataSet
         Me.LookupBindingSource.DataMember = Me.DataSet.GetTable11().TableName
         Me.LookupBindingSource.Filter = ""
-        Me.LookupBindingSource.Sort = "ID"
         '
         'LookupAdapter
         '
@@ -368,6 +367,8 @@ Partial Class MainForm6
         CType(Me.LookupBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
+        ' Sorted once the list is bound (Mono's BindingSource rejects a sort while it initializes).
+        Me.LookupBindingSource.Sort = "ID"
 
     End Sub
     Friend WithEvents DataSet As TempAccDataSet

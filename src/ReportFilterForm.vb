@@ -105,7 +105,7 @@ Public Class ReportFilterForm
         ' The grid is refreshed with the new settings before the form is shown.
         frm.RefreshGrid()
         frm = Nothing
-        LedgerReports.ShowChildForm(My.Forms.ReportForm5, My.Forms.MainForm, FormWindowState.Maximized)
+        LedgerReports.ShowChildForm(My.Forms.ReportForm5, My.Forms.MainForm7, FormWindowState.Maximized)
     End Sub
 
     Private Sub ReportFilterForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

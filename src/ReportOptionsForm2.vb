@@ -118,7 +118,7 @@ Public NotInheritable Class ReportOptionsForm2
             ._trailingText = tableselectrequest
             .RefreshReport()
         End With
-        LedgerReports.ShowChildForm(My.Forms.ReportForm6, My.Forms.MainForm, FormWindowState.Maximized)
+        LedgerReports.ShowChildForm(My.Forms.ReportForm6, My.Forms.MainForm7, FormWindowState.Maximized)
     End Sub
 
     Private Sub ReportOptionsForm2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed

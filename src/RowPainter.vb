@@ -53,8 +53,8 @@ Public NotInheritable Class RowPainter
     Public Shared bgf As Object
     ''' <summary>Separator between month and year in a period text given to Convert.ToDateTime.</summary>
     Public Shared ReadOnly 年月分隔符 As String = "/"
-    ''' <summary>Cell style of the columns a grid searches in.</summary>
-    Public Shared ReadOnly bgl As New DataGridViewCellStyle With {.BackColor = Color.LightYellow}
+    ''' <summary>Cell style of the summed columns in a grid's totals row (SummaryPanel): right-aligned amounts.</summary>
+    Public Shared ReadOnly bgl As New DataGridViewCellStyle With {.Format = "N2", .Alignment = DataGridViewContentAlignment.MiddleRight}
 
     ''' <summary>
     ''' The next number in a numbered column: one more than the highest value of field in table

@@ -1,3 +1,4 @@
+Imports System.Collections
 Imports System.IO
 Imports garlatec
 
@@ -9,6 +10,7 @@ Public Class ComponentTests
 
     Private ReadOnly _path As String = Path.Combine(Path.GetTempPath(), "componenttests-" & Guid.NewGuid().ToString("N") & ".hjz")
     Private ReadOnly _saved As String = SettingsHelper.GetSettings().accConnectionString
+    Private ReadOnly _savedData As AppInfo.ProgramConfig = AppInfo.CurrentData
 
     Public Sub New()
         DataBaseInf.CreateAccountSet(_path)
@@ -16,6 +18,7 @@ Public Class ComponentTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        AppInfo.CurrentData = _savedData
         SettingsHelper.GetSettings().accConnectionString = _saved
         File.Delete(_path)
     End Sub
@@ -99,6 +102,75 @@ Public Class ComponentTests
         System.IO.File.Delete(Path.Combine(folder, file))
         Assert.Contains("first caption", text)
         Assert.True(text.IndexOf("tblA", StringComparison.Ordinal) < text.IndexOf("tblB", StringComparison.Ordinal))
+    End Sub
+
+    ' Month-end transfer: a revenue account's balance (ClosePrice - HighPrice) becomes a debit line and the
+    ' profit account's line takes the balancing credit, both under one voucher header of the last day.
+    <Fact>
+    Public Sub PostingTransfersABalanceToTheProfitAccount()
+        AppInfo.CurrentData = New AppInfo.ProgramConfig With {.CurrentYear = 2024, .CurrentMonth = 2, .UserName = "clerk", .Endpoint = "4103"}
+        Dim accounts As New DataTable()
+        accounts.Columns.Add("账户")
+        accounts.Columns.Add("摘要内容")
+        accounts.Columns.Add("明暗标志", GetType(Integer))
+        accounts.Rows.Add("6001", "sales", 0)
+        accounts.Rows.Add("4103", "profit", 1)
+        Dim open As New Hashtable From {{"6001", New StringJoiner.DataRecord With {.IsLocked = True}},
+                                        {"4103", New StringJoiner.DataRecord With {.IsLocked = True}}}
+        Dim balances As New Hashtable From {{"6001", New AppInfo.PriceRecord With {.ClosePrice = 500, .HighPrice = 200}}}
+        Dim posting As New PostingComponent()
+
+        posting.ApplyColumnDefaults()
+        posting.FillPostingRows(balances, accounts, open)
+
+        Dim header As DataRow = posting.DataSet.GetTable26().Rows.Cast(Of DataRow)().Single()
+        Assert.Equal(New Date(2024, 2, 29), CDate(header(1)))
+        Assert.Equal("clerk", header("制单人"))
+        Assert.False(String.IsNullOrEmpty(CStr(header(ResourceStrings.GetString(2145774356)))))
+        Dim lines As DataRow() = header.GetChildRows(ResourceStrings.GetString(2145774275))
+        Assert.Equal(2, lines.Length)
+        Assert.Equal("sales", lines(0)("摘要"))
+        Assert.Equal(300D, lines(0)("发生额_借"))
+        Assert.Equal("profit", lines(1)("摘要"))
+        Assert.Equal(300D, lines(1)("发生额_贷"))
+    End Sub
+
+    ' Internal transfer voucher: one line per cost row, one per receivable row, and under the latter a credit
+    ' row for each of its account's open items whose total less receipts is above 0.
+    <Fact>
+    Public Sub BillingBuildsATransferVoucherFromOpenItems()
+        AppInfo.CurrentData = New AppInfo.ProgramConfig()
+        Dim costs As New DataTable()
+        costs.Columns.Add(dj.JJ_KM)
+        costs.Columns.Add(dj.JJ_JE, GetType(Decimal))
+        costs.Rows.Add("5401", 100D)
+        Dim totals As New DataTable()
+        totals.Columns.Add(dj.JJ_KMMC_DB)
+        totals.Columns.Add(dj.JJ_JE, GetType(Decimal))
+        totals.Rows.Add("1122", 100.25D)
+        Dim items As New DataTable()
+        items.Columns.Add(dj.JJ_KJKM)
+        items.Columns.Add(dj.JJ_ZJE, GetType(Decimal))
+        items.Columns.Add(dj.JJ_SR, GetType(Decimal))
+        items.Columns.Add(dj.GYS_KJKM)
+        items.Rows.Add("1122", 120.5D, 20.25D, "A")
+        items.Rows.Add("1122", 50D, 50D, "B")
+        items.Rows.Add("2202", 10D, DBNull.Value, "C")
+        Dim billing As New BillingComponent()
+
+        billing.ApplyColumnDefaults()
+        billing.GenerateMonthlyInvoices(costs, totals, items, New Hashtable(), 2024, 2)
+
+        Dim header As DataRow = billing.BillingDataSet.GetTable26().Rows.Cast(Of DataRow)().Single()
+        Assert.Equal(New Date(2024, 2, 29), CDate(header(dj.JJ_JZR)))
+        Assert.Equal(2, CInt(header(dj.GYS_QSND)))
+        Dim lines As DataRow() = header.GetChildRows(dj.REL_Zb_MX)
+        Assert.Equal({"5401", "1122"}, lines.Select(Function(r) CStr(r(dj.JJ_KJKM))).ToArray())
+        Assert.Equal(100D, lines(0)(dj.JJ_JFJE))
+        Assert.Equal(100.25D, lines(1)(dj.JJ_JFJE_DB))
+        Dim credits As DataRow() = lines(1).GetChildRows(dj.REL_MX_Qs)
+        Assert.Equal("A", credits.Single()(dj.JJ_KJKM_QS))
+        Assert.Equal(100.25D, credits.Single()(dj.JJ_DFJE))
     End Sub
 
 End Class

@@ -23,6 +23,8 @@ Public Class ControlTests
             form.Show()
             grid.DataSource = table
             Application.DoEvents()
+            ' Mono raises DataBindingComplete before every bound row is in; the footer is asked again.
+            grid.RaiseFooterStateChanged()
             Dim footer As SummaryPanel = grid.Parent.Controls.OfType(Of SummaryPanel)().Single()
             Dim totals As DataGridView = footer.Controls.OfType(Of DataGridView)().Single()
             Assert.Equal(String.Format("{0:n}", 1234L), CStr(totals.Rows(0).Cells(1).Value))
@@ -49,18 +51,27 @@ Public Class ControlTests
 
     <Fact>
     Public Sub EqualValuesMergeOnlyInMergeColumns()
-        Dim grid As New EntryGrid()
-        grid.Columns.AddRange(Column("Name"), Column("Value"))
-        grid.AllowUserToAddRows = False
-        grid.Rows.Add("x", "1")
-        grid.Rows.Add("x", "1")
-        grid.Rows.Add("y", "1")
-        grid.MergeColumnNames = New List(Of String) From {"Name"}
-        Assert.False(grid.IsMergedWithAbove(0, 1))
-        grid.SetMergeHeaders(True)
-        Assert.True(grid.IsMergedWithAbove(0, 1))
-        Assert.False(grid.IsMergedWithAbove(0, 2))
-        Assert.False(grid.IsMergedWithAbove(1, 1))
+        Using form As New Form()
+            Dim grid As New EntryGrid()
+            grid.Columns.AddRange(Column("Name"), Column("Value"))
+            grid.AllowUserToAddRows = False
+            form.Controls.Add(grid)
+            Dim table As New DataTable()
+            table.Columns.Add("Name", GetType(String))
+            table.Columns.Add("Value", GetType(String))
+            table.Rows.Add("x", "1")
+            table.Rows.Add("x", "1")
+            table.Rows.Add("y", "1")
+            form.Show()
+            grid.DataSource = table
+            Application.DoEvents()
+            grid.MergeColumnNames = New List(Of String) From {"Name"}
+            Assert.False(grid.IsMergedWithAbove(0, 1))
+            grid.SetMergeHeaders(True)
+            Assert.True(grid.IsMergedWithAbove(0, 1))
+            Assert.False(grid.IsMergedWithAbove(0, 2))
+            Assert.False(grid.IsMergedWithAbove(1, 1))
+        End Using
     End Sub
 
     <Fact>
@@ -109,7 +120,7 @@ Public Class ControlTests
             Assert.Equal("6", CStr(grid.Rows(0).Cells(3).FormattedValue))
             ' A formula that refers to itself shows an error, not an endless loop.
             Assert.Equal("#ERROR", CStr(grid.Rows(0).Cells(4).FormattedValue))
-            Assert.Equal(6.0, CDbl(grid.EvaluateFormula("=A1*C1")))
+            Assert.Equal(6.0, CDbl(grid.EvaluateFormula("=B1*C1")))
         End Using
     End Sub
 

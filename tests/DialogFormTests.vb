@@ -325,4 +325,27 @@ Public Class DialogFormTests
         End Using
     End Sub
 
+    ' AccountManagerForm (修改密码): the Administrator's password changes only when the old one matches and the new one is
+    ' typed twice alike; closing the form writes the change to the book.
+    <Fact>
+    Public Sub AccountManagerChangesThePasswordOnlyWhenTheOldOneMatches()
+        Execute("INSERT INTO UsysUser (columnName, columnPassword, columnUserLevel) VALUES ('Administrator', '" & HashUtilities.Md5Hex("FFO#") & "', 14)")
+        AppInfo.CurrentData.UserName = "Administrator"
+        Using form As New AccountManagerForm()
+            form.Show()
+            form.MainTabs.SelectedIndex = 2
+            Assert.Equal("FFO", form.OldPasswordBox.Text)
+            form.NewPasswordBox.Text = "abc"
+            form.ConfirmPasswordBox.Text = "abd"
+            Assert.Equal({"两次输入的密码不同！"}, Answering(Sub() form.ChangePasswordButton.PerformClick()))
+            form.OldPasswordBox.Text = "wrong"
+            form.ConfirmPasswordBox.Text = "abc"
+            Assert.Equal({"密码错误！"}, Answering(Sub() form.ChangePasswordButton.PerformClick()))
+            form.OldPasswordBox.Text = "FFO"
+            Assert.Equal({"密码已经修改！"}, Answering(Sub() form.ChangePasswordButton.PerformClick()))
+            form.Close()
+        End Using
+        Assert.Equal(HashUtilities.Md5Hex("abc#"), CStr(Scalar("SELECT columnPassword FROM UsysUser")))
+    End Sub
+
 End Class

@@ -97,7 +97,7 @@ Public Class FormTests
         Dim home As MainForm4 = garlatec.My.MyProject.Forms.MainForm4
         Assert.True(home.Visible)
         Assert.Same(garlatec.My.MyProject.Forms.MainForm7, home.MdiParent)
-        Assert.True(garlatec.My.MyProject.Forms.MainForm7.保存ToolStripMenuItem.Visible)
+        Assert.True(garlatec.My.MyProject.Forms.MainForm7.保存ToolStripMenuItem.Available)
         Assert.False(form.Visible)
     End Sub
 
@@ -198,12 +198,12 @@ Public Class FormTests
     <Fact>
     Public Sub OpenAccountSetMenuReturnsToTheDocumentForm()
         Dim main As MainForm7 = ShowMain()
-        main.保存ToolStripMenuItem.Visible = True
+        main.保存ToolStripMenuItem.Available = True
         Dim child As New DataGridForm With {.MdiParent = main}
         child.Show()
         Answering(Sub() ClickItem(main.打开OToolStripMenuItem))
         Assert.True(child.IsDisposed)
-        Assert.False(main.保存ToolStripMenuItem.Visible)
+        Assert.False(main.保存ToolStripMenuItem.Available)
         Assert.True(garlatec.My.MyProject.Forms.DocumentForm.Visible)
     End Sub
 
@@ -302,6 +302,31 @@ Public Class FormTests
         Dim home As NavigationPanel2 = Hosted(Of NavigationPanel2)()
         Answering(Sub() home.LegalMenuButton.PerformClick())
         Assert.True(garlatec.My.MyProject.Forms.MainForm2.Visible)
+    End Sub
+
+    ' MainForm3 (the statement, ThisComponent) as DateRangeForm's OK sets it up: the chosen period goes to it and it
+    ' opens in the main window.
+    <Fact>
+    Public Sub PeriodDialogOpensTheStatementForThatPeriod()
+        Dim main As MainForm7 = ShowMain()
+        Dim dialog As New DateRangeForm()
+        dialog.Show()
+        Dim year As Integer = CInt(dialog.fromYearBox.Value)
+        Answering(Sub() dialog.okButton.PerformClick())
+        Dim statement As MainForm3 = garlatec.My.MyProject.Forms.MainForm3
+        Assert.True(statement.Visible)
+        Assert.Same(main, statement.MdiParent)
+        Assert.Equal(year, statement.GetYear())
+        Assert.Equal(CInt(dialog.toMonthBox.Value), statement.GetPeriod())
+    End Sub
+
+    ' MainForm7 通知 (NoteForm) shows the notes in HelpBrowserForm.
+    <Fact>
+    Public Sub NoticeMenuShowsTheNotes()
+        Dim main As MainForm7 = ShowMain()
+        Answering(Sub() ClickItem(main.帮助ToolStripMenuItem))
+        Assert.True(garlatec.My.MyProject.Forms.HelpBrowserForm.Visible)
+        Assert.Same(main, garlatec.My.MyProject.Forms.HelpBrowserForm.Owner)
     End Sub
 
 End Class

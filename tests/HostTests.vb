@@ -84,8 +84,7 @@ Public Class HostTests
         Using form As New SystemInfoForm()
             form.Show()
             Application.DoEvents()
-            Dim osList = form.Controls.Find("OsList", True).OfType(Of ListView)().First()
-            Assert.Equal(My.Computer.Info.OSFullName, osList.Items(0).SubItems(1).Text)
+            Assert.Equal(My.Computer.Info.OSFullName, form.OsList.Items(0).SubItems(1).Text)
         End Using
     End Sub
 
