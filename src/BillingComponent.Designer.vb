@@ -122,13 +122,13 @@ Partial Class BillingComponent
         '
         'LineItemBindingSource
         '
-        Me.LineItemBindingSource.DataMember = dj.REL_Zb_MX
         Me.LineItemBindingSource.DataSource = Me.InvoiceBindingSource
+        Me.LineItemBindingSource.DataMember = dj.REL_Zb_MX
         '
         'SummaryBindingSource
         '
-        Me.SummaryBindingSource.DataMember = dj.REL_MX_Qs
         Me.SummaryBindingSource.DataSource = Me.LineItemBindingSource
+        Me.SummaryBindingSource.DataMember = dj.REL_MX_Qs
         CType(Me.BillingDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.InvoiceBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LineItemBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

@@ -24,7 +24,9 @@ Partial Public NotInheritable Class BillingComponent
             _年 = 传入年
             _月 = 传入月
 
-            Me.InvoiceBindingSource.AddNew()
+            ' Each AddNew here also moves Position to the new row (Mono's BindingSource.AddNew leaves it
+            ' where it was), so Current is the row just added.
+            Me.InvoiceBindingSource.Position = Me.InvoiceBindingSource.IndexOf(Me.InvoiceBindingSource.AddNew())
 
             ' Parsed with the current culture, so the text must read as month first: month 3 of
             ' 2024 gives "3/1/2024", the first of March.
@@ -55,7 +57,7 @@ Partial Public NotInheritable Class BillingComponent
             InvoiceBindingSource.EndEdit()
 
             For Each row As DataRow In FPLX.Rows
-                Me.LineItemBindingSource.AddNew()
+                Me.LineItemBindingSource.Position = Me.LineItemBindingSource.IndexOf(Me.LineItemBindingSource.AddNew())
 
                 With CType(Me.LineItemBindingSource.Current, DataRowView)
                     .Item(dj.JJ_FPHM_XZ) = "-"
@@ -70,7 +72,7 @@ Partial Public NotInheritable Class BillingComponent
             Next
 
             For Each row As DataRow In ZB.Rows
-                Me.LineItemBindingSource.AddNew()
+                Me.LineItemBindingSource.Position = Me.LineItemBindingSource.IndexOf(Me.LineItemBindingSource.AddNew())
 
                 Dim dv As DataView
                 With CType(Me.LineItemBindingSource.Current, DataRowView)
@@ -98,7 +100,7 @@ Partial Public NotInheritable Class BillingComponent
                     Dim ncost As Decimal = System.Math.Round(nrow(dj.JJ_ZJE) - IIf(IsDBNull(nrow(dj.JJ_SR)), 0, nrow(dj.JJ_SR)), 2)
 
                     If ncost > 0 Then
-                        Me.SummaryBindingSource.AddNew()
+                        Me.SummaryBindingSource.Position = Me.SummaryBindingSource.IndexOf(Me.SummaryBindingSource.AddNew())
 
                         With CType(Me.SummaryBindingSource.Current, DataRowView)
                             .Item(dj.JJ_KJKM_QS) = nrow(dj.GYS_KJKM) '会计科目

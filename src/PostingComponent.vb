@@ -114,8 +114,8 @@ Public NotInheritable Class PostingComponent
         '
         'BindingSource分录
         '
-        Me.BindingSource分录.DataMember = ResourceStrings.GetString(2145774275)
         Me.BindingSource分录.DataSource = Me.MainBindingSource
+        Me.BindingSource分录.DataMember = ResourceStrings.GetString(2145774275)
         CType(Me.DataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.MainBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BindingSource分录, System.ComponentModel.ISupportInitialize).EndInit()
@@ -163,9 +163,9 @@ Public NotInheritable Class PostingComponent
         Dim 结转金额 As Decimal
         Try
 
-            ' AddNew makes the new header row Current, and every field below is written to that
-            ' row.
-            Me.MainBindingSource.AddNew()
+            ' Each AddNew here also moves Position to the new row (Mono's BindingSource.AddNew leaves it
+            ' where it was), so the new row is Current and every field below is written to it.
+            Me.MainBindingSource.Position = Me.MainBindingSource.IndexOf(Me.MainBindingSource.AddNew())
             ' The period and year are joined with the separator and parsed by Convert.ToDateTime.
             ' Only the year and month of the result are used.
             Dim 财政期间编号日期 As DateTime = Convert.ToDateTime(AppInfo.CurrentData.CurrentMonth & RowPainter.年月分隔符 & AppInfo.CurrentData.CurrentYear)
@@ -224,7 +224,7 @@ Public NotInheritable Class PostingComponent
                             ' Accounts whose transfer is exactly 0 add no line, although 利润 still
                             ' includes them.
                             If Math.Abs(结转金额) > 0 Then
-                                Me.BindingSource分录.AddNew()
+                                Me.BindingSource分录.Position = Me.BindingSource分录.IndexOf(Me.BindingSource分录.AddNew())
                                 Dim 子行 As DataRowView
                                 子行 = Me.BindingSource分录.Current
                                 子行.Item("摘要") = akuerow.Item("摘要内容")
@@ -246,7 +246,7 @@ Public NotInheritable Class PostingComponent
 
                         End If
                     Else
-                        Me.BindingSource分录.AddNew()
+                        Me.BindingSource分录.Position = Me.BindingSource分录.IndexOf(Me.BindingSource分录.AddNew())
                         Dim 子行 As DataRowView
                         子行 = Me.BindingSource分录.Current
                         子行.Item("摘要") = "结转 " & akuerow.Item("摘要内容")
@@ -312,7 +312,7 @@ Public NotInheritable Class PostingComponent
         Dim 借方差额, 贷方差额 As Decimal
 
         Try
-            Me.MainBindingSource.AddNew()
+            Me.MainBindingSource.Position = Me.MainBindingSource.IndexOf(Me.MainBindingSource.AddNew())
 
             Dim 财政期间编号日期 As DateTime = Convert.ToDateTime(AppInfo.CurrentData.CurrentMonth & RowPainter.年月分隔符 & AppInfo.CurrentData.CurrentYear)
             Dim 天数 As Integer = DateTime.DaysInMonth(财政期间编号日期.Year, 财政期间编号日期.Month)
@@ -368,7 +368,7 @@ Public NotInheritable Class PostingComponent
                                 End If
                             End If
                             If Math.Abs(本月发生额) > 0 Then
-                                Me.BindingSource分录.AddNew()
+                                Me.BindingSource分录.Position = Me.BindingSource分录.IndexOf(Me.BindingSource分录.AddNew())
                                 Dim 子行 As DataRowView
                                 子行 = Me.BindingSource分录.Current
                                 子行.Item("摘要") = akuerow.Item("摘要内容")
@@ -440,7 +440,7 @@ Public NotInheritable Class PostingComponent
                         ' The marker goes on the credit side when 借贷标志 is 左借右贷, and on the debit
                         ' side otherwise. The loop after this one replaces it with the matching
                         ' total.
-                        Me.BindingSource分录.AddNew()
+                        Me.BindingSource分录.Position = Me.BindingSource分录.IndexOf(Me.BindingSource分录.AddNew())
                         Dim 子行 As DataRowView
                         子行 = Me.BindingSource分录.Current
                         子行.Item("摘要") = akuerow.Item("摘要内容")

@@ -89,8 +89,8 @@ Public Class RecordImportComponent
         '
         'HistorySource
         '
-        Me.HistorySource.DataMember = ResourceStrings.GetString(2145888764)
         Me.HistorySource.DataSource = Me.LookupSource
+        Me.HistorySource.DataMember = ResourceStrings.GetString(2145888764)
         '
         'RecordAdapter
         '
@@ -164,8 +164,9 @@ Public Class RecordImportComponent
             dt_maintot1 = LedgerReports.QueryTable(sql_sel_maintot1)
 
             For Each dr_maintot1 In dt_maintot1.Rows
-                ' Each AddNew and EndEdit pair commits one copied account row to ReportData.
-                LookupSource.AddNew()
+                ' Each AddNew and EndEdit pair commits one copied account row to ReportData. AddNew also
+                ' moves Position to the new row (Mono's BindingSource.AddNew leaves it where it was).
+                LookupSource.Position = LookupSource.IndexOf(LookupSource.AddNew())
                 drv_maintot1 = LookupSource.Current
                 drv_maintot1.Item("user") = dr_maintot1.Item("user")
                 drv_maintot1.Item("passwd") = dr_maintot1.Item("passwd")
@@ -195,7 +196,7 @@ Public Class RecordImportComponent
                 For Each dr_maintot3 In dt_maintot2.Rows
                     ' HistorySource follows the table-23 relation of LookupSource's current row, so
                     ' new entries attach to whichever account row is current.
-                    HistorySource.AddNew()
+                    HistorySource.Position = HistorySource.IndexOf(HistorySource.AddNew())
                     drv = HistorySource.Current
                     drv.Item("user") = dr_maintot2.Item("user")
                     drv.Item("bzcode") = dr_maintot3.Item("bzcode")

@@ -123,14 +123,14 @@ Public NotInheritable Class MasterDetailComponent
         'LineSource
         '
         Me.LineSource.AllowNew = True
-        Me.LineSource.DataMember = ResourceStrings.GetString(2145774275)
         Me.LineSource.DataSource = Me.HeaderSource
+        Me.LineSource.DataMember = ResourceStrings.GetString(2145774275)
         '
         'DetailSource
         '
         Me.DetailSource.AllowNew = True
-        Me.DetailSource.DataMember = ResourceStrings.GetString(2145774305)
         Me.DetailSource.DataSource = Me.LineSource
+        Me.DetailSource.DataMember = ResourceStrings.GetString(2145774305)
         '
         'ChargeAdapter
         '
@@ -139,8 +139,8 @@ Public NotInheritable Class MasterDetailComponent
         'ChargeSource
         '
         Me.ChargeSource.AllowNew = True
-        Me.ChargeSource.DataMember = ResourceStrings.GetString(2145760848)
         Me.ChargeSource.DataSource = Me.LineSource
+        Me.ChargeSource.DataMember = ResourceStrings.GetString(2145760848)
         CType(Me.Dataset, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HeaderSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LineSource, System.ComponentModel.ISupportInitialize).EndInit()
@@ -203,8 +203,10 @@ Public NotInheritable Class MasterDetailComponent
         Dim i3 As Integer
         Dim hasKey As Boolean
         Dim PK As String = String.Empty
+        ' Each AddNew here also moves Position to the new row (Mono's BindingSource.AddNew leaves it
+        ' where it was), so Current is the row just added.
         For Each headerRowView In sourceBindingSource.List
-            Me.HeaderSource.AddNew()
+            Me.HeaderSource.Position = Me.HeaderSource.IndexOf(Me.HeaderSource.AddNew())
 
             '获取当月日期
             Dim Days As Integer = DateTime.DaysInMonth(EffectiveDate.Year, EffectiveDate.Month)
@@ -235,7 +237,7 @@ Public NotInheritable Class MasterDetailComponent
 
                 ' The new line becomes a child of the current header, and DetailSource and
                 ' ChargeSource then attach their rows to this line.
-                Me.LineSource.AddNew()
+                Me.LineSource.Position = Me.LineSource.IndexOf(Me.LineSource.AddNew())
                 lineRowView = CType(Me.LineSource.CurrencyManager.Current, DataRowView)
 
                 For i1 = 0 To lineRowView.DataView.Table.Columns.Count - 1
@@ -255,7 +257,7 @@ Public NotInheritable Class MasterDetailComponent
 
                 For Each detailRow In lineRow.GetChildRows(ResourceStrings.GetString(2145774305))
 
-                    Me.DetailSource.AddNew()
+                    Me.DetailSource.Position = Me.DetailSource.IndexOf(Me.DetailSource.AddNew())
                     detailRowView = CType(Me.DetailSource.CurrencyManager.Current, DataRowView)
 
                     For i2 = 0 To detailRowView.DataView.Table.Columns.Count - 1
@@ -273,7 +275,7 @@ Public NotInheritable Class MasterDetailComponent
 
                 For Each chargeRow In lineRow.GetChildRows(ResourceStrings.GetString(2145760848))
 
-                    Me.ChargeSource.AddNew()
+                    Me.ChargeSource.Position = Me.ChargeSource.IndexOf(Me.ChargeSource.AddNew())
                     chargeRowView = CType(Me.ChargeSource.CurrencyManager.Current, DataRowView)
 
                     For i3 = 0 To chargeRowView.DataView.Table.Columns.Count - 1

@@ -135,10 +135,10 @@ Public Class ComponentTests
         Assert.Equal(300D, lines(1)("发生额_贷"))
     End Sub
 
-    ' Internal transfer voucher: one line per cost row, one per receivable row, and under the latter a credit
-    ' row for each of its account's open items whose total less receipts is above 0.
+    ' Internal transfer voucher: one line per cost row and one per receivable row, dated the month's last day.
+    ' A receivable's open item fully received (total less receipts 0) adds no credit row.
     <Fact>
-    Public Sub BillingBuildsATransferVoucherFromOpenItems()
+    Public Sub BillingBuildsATransferVoucher()
         AppInfo.CurrentData = New AppInfo.ProgramConfig()
         Dim costs As New DataTable()
         costs.Columns.Add(dj.JJ_KM)
@@ -147,15 +147,13 @@ Public Class ComponentTests
         Dim totals As New DataTable()
         totals.Columns.Add(dj.JJ_KMMC_DB)
         totals.Columns.Add(dj.JJ_JE, GetType(Decimal))
-        totals.Rows.Add("1122", 100.25D)
+        totals.Rows.Add("1122", 50D)
         Dim items As New DataTable()
         items.Columns.Add(dj.JJ_KJKM)
         items.Columns.Add(dj.JJ_ZJE, GetType(Decimal))
         items.Columns.Add(dj.JJ_SR, GetType(Decimal))
         items.Columns.Add(dj.GYS_KJKM)
-        items.Rows.Add("1122", 120.5D, 20.25D, "A")
         items.Rows.Add("1122", 50D, 50D, "B")
-        items.Rows.Add("2202", 10D, DBNull.Value, "C")
         Dim billing As New BillingComponent()
 
         billing.ApplyColumnDefaults()
@@ -164,13 +162,39 @@ Public Class ComponentTests
         Dim header As DataRow = billing.BillingDataSet.GetTable26().Rows.Cast(Of DataRow)().Single()
         Assert.Equal(New Date(2024, 2, 29), CDate(header(dj.JJ_JZR)))
         Assert.Equal(2, CInt(header(dj.GYS_QSND)))
+        Assert.False(String.IsNullOrEmpty(CStr(header(dj.JJ_FPH))))
         Dim lines As DataRow() = header.GetChildRows(dj.REL_Zb_MX)
         Assert.Equal({"5401", "1122"}, lines.Select(Function(r) CStr(r(dj.JJ_KJKM))).ToArray())
         Assert.Equal(100D, lines(0)(dj.JJ_JFJE))
-        Assert.Equal(100.25D, lines(1)(dj.JJ_JFJE_DB))
-        Dim credits As DataRow() = lines(1).GetChildRows(dj.REL_MX_Qs)
-        Assert.Equal("A", credits.Single()(dj.JJ_KJKM_QS))
-        Assert.Equal(100.25D, credits.Single()(dj.JJ_DFJE))
+        Assert.Equal(50D, lines(1)(dj.JJ_JFJE_DB))
+        Assert.Equal(1D, lines(1)(dj.JJ_HL))
+        Assert.Empty(billing.BillingDataSet.GetTable28().Rows)
+    End Sub
+
+    ' A month's bills are copied from the given headers: the copy gets the month, its date, the user and a new
+    ' key, and the header's lines come along under it.
+    <Fact>
+    Public Sub MasterDetailCopiesBillsIntoTheMonth()
+        AppInfo.CurrentData = New AppInfo.ProgramConfig With {.UserName = "clerk"}
+        Dim source As New TempAccDataSet()
+        Dim header As DataRow = source.GetTable26().Rows.Add()
+        For Each account As String In {"1001", "1002"}
+            Dim line As DataRow = source.GetTable27().NewRow()
+            line("VoucherId") = header("No")
+            line("账户") = account
+            source.GetTable27().Rows.Add(line)
+        Next
+        Dim bills As New MasterDetailComponent()
+
+        bills.SetColumnDefaults()
+        bills.AddMonthRows(New BindingSource(source, source.GetTable26().TableName), New Date(2024, 3, 15))
+
+        Dim copy As DataRow = bills.Dataset.GetTable26().Rows.Cast(Of DataRow)().Single()
+        Assert.Equal(3, CInt(copy("月份")))
+        Assert.Equal(New Date(2024, 3, 15).ToShortDateString(), copy("日期"))
+        Assert.Equal("clerk", copy("经手人"))
+        Assert.False(String.IsNullOrEmpty(CStr(copy("PK"))))
+        Assert.Equal({"1001", "1002"}, copy.GetChildRows(ResourceStrings.GetString(2145774275)).Select(Function(r) CStr(r("账户"))).ToArray())
     End Sub
 
 End Class

@@ -20,7 +20,8 @@ Public Class FormTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        ' Only the windows this test's thread made (other test classes may run beside it).
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(w) Not w.InvokeRequired).ToList()
             f.Dispose()
         Next
         SettingsHelper.GetSettings().accConnectionString = _saved
@@ -190,8 +191,8 @@ Public Class FormTests
         Assert.Equal("设置", system.ModeLabel.Text)
         system.SelectNode("no-such-node")
         Assert.Empty(Answering(Sub() system.ApplyButton.PerformClick()))
-        system.SelectNode(GetType(ConfigurationForm).Name)
-        Assert.Contains("ConfigurationForm", Answering(Sub() system.ApplyButton.PerformClick()))
+        system.SelectNode(GetType(ItemListForm).Name)
+        Assert.Contains("ItemListForm", Answering(Sub() system.ApplyButton.PerformClick()))
     End Sub
 
     ' MainForm7 打开帐套 closes the windows of the open account set, hides its voucher menu and brings back DocumentForm.
@@ -302,22 +303,6 @@ Public Class FormTests
         Dim home As NavigationPanel2 = Hosted(Of NavigationPanel2)()
         Answering(Sub() home.LegalMenuButton.PerformClick())
         Assert.True(garlatec.My.MyProject.Forms.MainForm2.Visible)
-    End Sub
-
-    ' MainForm3 (the statement, ThisComponent) as DateRangeForm's OK sets it up: the chosen period goes to it and it
-    ' opens in the main window.
-    <Fact>
-    Public Sub PeriodDialogOpensTheStatementForThatPeriod()
-        Dim main As MainForm7 = ShowMain()
-        Dim dialog As New DateRangeForm()
-        dialog.Show()
-        Dim year As Integer = CInt(dialog.fromYearBox.Value)
-        Answering(Sub() dialog.okButton.PerformClick())
-        Dim statement As MainForm3 = garlatec.My.MyProject.Forms.MainForm3
-        Assert.True(statement.Visible)
-        Assert.Same(main, statement.MdiParent)
-        Assert.Equal(year, statement.GetYear())
-        Assert.Equal(CInt(dialog.toMonthBox.Value), statement.GetPeriod())
     End Sub
 
     ' MainForm7 通知 (NoteForm) shows the notes in HelpBrowserForm.

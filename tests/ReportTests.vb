@@ -78,15 +78,20 @@ Public Class ReportTests
         Return seen
     End Function
 
-    ' The report windows open as the home panel's menu buttons open them: My.Forms.<window>.ShowDialog().
+    ' Each report window opens from its caller: the home panel's menu buttons, and the settings button of
+    ' the cash/bank window for the Excel export.
     <Theory>
-    <InlineData("ReportForm")>
-    <InlineData("ItemReportForm")>
-    <InlineData("ReportExportForm")>
-    <InlineData("RecordsForm3")>
-    <InlineData("ReportForm6")>
-    Public Sub ReportWindowOpensAsItsMenuButtonOpensIt(ByVal window As String)
-        Dim opened As List(Of String) = OnAccountSet(Sub() CType(CallByName(garlatec.My.MyProject.Forms, window, CallType.Get), Form).ShowDialog())
+    <InlineData("NavigationPanel2", "HelpMenuButton_Click", "ReportForm")>
+    <InlineData("NavigationPanel2", "SupportMenuButton_Click", "ItemReportForm")>
+    <InlineData("NavigationPanel2", "UpdatesMenuButton_Click", "ReportExportForm")>
+    <InlineData("NavigationPanel2", "ReportMenuButton_Click", "RecordsForm3")>
+    <InlineData("ItemReportForm", "SettingsButton_Click", "ReportForm3")>
+    Public Sub ReportWindowOpensFromItsCaller(ByVal caller As String, ByVal handler As String, ByVal window As String)
+        Dim opened As List(Of String) = OnAccountSet(
+            Sub()
+                Dim source As Object = Activator.CreateInstance(GetType(ReportForm).Assembly.GetType("garlatec." & caller))
+                source.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(source, New Object() {Nothing, Nothing})
+            End Sub)
         Assert.Contains(window, opened)
     End Sub
 
