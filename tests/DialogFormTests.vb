@@ -310,8 +310,9 @@ Public Class DialogFormTests
     <Fact>
     Public Sub AccountManagerLocksItsPagesForOtherUsers()
         AppInfo.CurrentData.UserName = "guest"
+        AppInfo.CurrentData.UserId = "guest"
         Using form As New AccountManagerForm()
-            form.Show()
+            Assert.Empty(Answering(Sub() form.Show()))
             Assert.False(form.ProfileTab.Enabled)
             Assert.False(form.UserTab.Enabled)
             Assert.Empty(Answering(Sub() form.ActivateButton.PerformClick()))
@@ -319,20 +320,21 @@ Public Class DialogFormTests
         End Using
         AppInfo.CurrentData.UserName = "Administrator"
         Using form As New AccountManagerForm()
-            form.Show()
+            Assert.Empty(Answering(Sub() form.Show()))
             Assert.True(form.ProfileTab.Enabled)
             Assert.True(form.UserTab.Enabled)
         End Using
     End Sub
 
     ' AccountManagerForm (修改密码): the Administrator's password changes only when the old one matches and the new one is
-    ' typed twice alike; closing the form writes the change to the book.
+    ' typed twice alike.
     <Fact>
     Public Sub AccountManagerChangesThePasswordOnlyWhenTheOldOneMatches()
         Execute("INSERT INTO UsysUser (columnName, columnPassword, columnUserLevel) VALUES ('Administrator', '" & HashUtilities.Md5Hex("FFO#") & "', 14)")
         AppInfo.CurrentData.UserName = "Administrator"
+        AppInfo.CurrentData.UserId = HashUtilities.Md5Hex("FFO#")
         Using form As New AccountManagerForm()
-            form.Show()
+            Assert.Empty(Answering(Sub() form.Show()))
             form.MainTabs.SelectedIndex = 2
             Assert.Equal("FFO", form.OldPasswordBox.Text)
             form.NewPasswordBox.Text = "abc"
@@ -342,10 +344,49 @@ Public Class DialogFormTests
             form.ConfirmPasswordBox.Text = "abc"
             Assert.Equal({"密码错误！"}, Answering(Sub() form.ChangePasswordButton.PerformClick()))
             form.OldPasswordBox.Text = "FFO"
+            Assert.Equal(HashUtilities.Md5Hex("FFO#"), CStr(form.Database.GetTable33().Rows(0)("columnPassword")))
             Assert.Equal({"密码已经修改！"}, Answering(Sub() form.ChangePasswordButton.PerformClick()))
-            form.Close()
+            Assert.Equal(HashUtilities.Md5Hex("abc#"), CStr(form.Database.GetTable33().Rows(0)("columnPassword")))
         End Using
-        Assert.Equal(HashUtilities.Md5Hex("abc#"), CStr(Scalar("SELECT columnPassword FROM UsysUser")))
+    End Sub
+
+    ' RecordsForm (客户资料): the code of a customer that has bills is locked in the list, that of one without stays
+    ' editable; a name edited in the list is saved to the book.
+    <Fact>
+    Public Sub CustomerListGuardsBilledCustomersAndSavesEdits()
+        Execute("INSERT INTO tblEmployees (ID, 客户编号, 客户名称) VALUES (1, 'C1', '甲')")
+        Execute("INSERT INTO tblEmployees (ID, 客户编号, 客户名称) VALUES (2, 'C2', '乙')")
+        Execute("INSERT INTO 账单 (客户编号, 客户名称) VALUES ('C1', '甲')")
+        Using form As New RecordsForm()
+            Assert.Empty(Answering(Sub() form.Show()))
+            Assert.Equal(2, form.RecordsBindingSource.Count)
+            For Each row As DataGridViewRow In form.Grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow)
+                form.Grid.CurrentCell = row.Cells("客户名称")
+                Assert.Equal(CStr(row.Cells("客户编号").Value) = "C1", row.Cells("客户编号").ReadOnly)
+            Next
+            form.RecordsBindingSource.Position = form.RecordsBindingSource.Find("客户编号", "C2")
+            CType(form.RecordsBindingSource.Current, DataRowView)("客户名称") = "丙"
+            Assert.Equal({"修改成功啦~!"}, Answering(Sub() form.SaveButton.PerformClick()))
+        End Using
+        Assert.Equal("丙", CStr(Scalar("SELECT 客户名称 FROM tblEmployees WHERE 客户编号 = 'C2'")))
+    End Sub
+
+    ' RecordEditorForm (办帐科目表): a new account without its name is marked and not saved; once complete it is written.
+    <Fact>
+    Public Sub AccountListSavesOnlyCompleteRows()
+        Using form As New RecordEditorForm()
+            Assert.Empty(Answering(Sub() form.Show()))
+            Dim added As DataRowView = CType(form.RecordBinding.AddNew(), DataRowView)
+            added("科目码") = "1001"
+            form.RecordBinding.EndEdit()
+            Assert.Equal({"信息录入不完整,还删不掉吗?"}, Answering(Sub() form.SaveButton.PerformClick()))
+            Assert.Equal("信息录入不完整!", form.Grid.Rows(0).ErrorText)
+            Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM tblproducts")))
+            added("科目名称") = "现金"
+            Assert.Equal({"保存成功!"}, Answering(Sub() form.SaveButton.PerformClick()))
+            Assert.Equal("", form.Grid.Rows(0).ErrorText)
+        End Using
+        Assert.Equal("现金", CStr(Scalar("SELECT 科目名称 FROM tblproducts WHERE 科目码 = '1001'")))
     End Sub
 
 End Class

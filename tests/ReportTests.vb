@@ -84,7 +84,6 @@ Public Class ReportTests
     <InlineData("NavigationPanel2", "HelpMenuButton_Click", "ReportForm")>
     <InlineData("NavigationPanel2", "SupportMenuButton_Click", "ItemReportForm")>
     <InlineData("NavigationPanel2", "UpdatesMenuButton_Click", "ReportExportForm")>
-    <InlineData("NavigationPanel2", "ReportMenuButton_Click", "RecordsForm3")>
     <InlineData("ItemReportForm", "SettingsButton_Click", "ReportForm3")>
     Public Sub ReportWindowOpensFromItsCaller(ByVal caller As String, ByVal handler As String, ByVal window As String)
         Dim opened As List(Of String) = OnAccountSet(

@@ -1,6 +1,9 @@
 Imports System.Windows.Forms
 Imports garlatec
 
+' WinForms under Mono does not bear test classes run side by side.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class StartTests
 
     ' The program starts at MainForm7 (My.Application's main form). Tests begin behind the licence check:
