@@ -146,18 +146,21 @@ Public Class FormTests
     ' name adds nothing.
     <Fact>
     Public Sub InputDialogAddsTheTypedAccountAndIgnoresAnEmptyName()
+        AppInfo.CurrentData.UserId = 1
+        AppInfo.CurrentData.UserName = "Administrator"
         Dim manager As New AccountManagerForm()
         manager.Show()
-        Dim before As Integer = manager.AccountsSource.Count
+        Dim users As DataTable = manager.Database.GetTable33()
+        Dim before As Integer = users.Rows.Count
         Answering(Sub() manager.AddButton.PerformClick(), fill:=Sub(f)
                                                                   Dim dialog As InputDialog = CType(f, InputDialog)
                                                                   dialog.ToolStripTextBox1.Text = "工商银行"
                                                                   dialog.OK_Button.PerformClick()
                                                               End Sub)
-        Assert.Equal(before + 1, manager.AccountsSource.Count)
-        Assert.Equal("工商银行", CType(manager.AccountsSource.Current, DataRowView)("name"))
+        Assert.Equal(before + 1, users.Rows.Count)
+        Assert.Equal("工商银行", users.Rows(users.Rows.Count - 1)("columnName"))
         Answering(Sub() manager.AddButton.PerformClick(), fill:=Sub(f) CType(f, InputDialog).OK_Button.PerformClick())
-        Assert.Equal(before + 1, manager.AccountsSource.Count)
+        Assert.Equal(before + 1, users.Rows.Count)
     End Sub
 
     ' 账套属性窗口 as ItemListForm's 添加 uses it: the typed name and the chosen format land in a new account-set row;
