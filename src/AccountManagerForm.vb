@@ -41,7 +41,7 @@ Public Class AccountManagerForm
                 Txsl2("columnName") = My.Forms.InputDialog.ToolStripTextBox1.Text '同时写入名称
                 Txsl2("columnPassword") = "FFO" '写入基本账户的账号
                 If Paylop = True Then
-                    Txsl2("columnUserLevel") = 13 '写入账户标记支付账户lop=13
+                    Txsl2("columnUserLevel") = 14 '写入账户标记支付账户lop=14，与账户列表的筛选相同
                 Else
                     Txsl2("columnUserLevel") = 0 '所有人登记有关人为lop=0
                 End If

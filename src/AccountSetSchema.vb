@@ -21,7 +21,7 @@ Friend Module AccountSetSchema
         "CREATE TABLE unitandpro (Sid VARCHAR(255));" &
         "CREATE TABLE 账套数据 (账套ID INT);" &
         "CREATE TABLE 科目表 (帐套ID INT);" &
-        "CREATE TABLE 金额表 (period INT, periodYear INT, TypeCode INT, codedate DATETIME);" &
+        "CREATE TABLE 金额表 (period INT, periodYear INT, TypeCode INT, codedate DATETIME, Code VARCHAR(50), Title1 VARCHAR(255), Amount1 DOUBLE, Title3 VARCHAR(255), Title4 VARCHAR(255), title5 VARCHAR(255), title6 VARCHAR(255), Amount2 DOUBLE);" &
         "CREATE TABLE 帐证汇总摘要 (科目码 VARCHAR(50));" &
         "CREATE TABLE tally (user INTEGER PRIMARY KEY AUTOINCREMENT, username VARCHAR(50), passwd VARCHAR(50));" &
         "CREATE TABLE tally1 (ID INTEGER PRIMARY KEY AUTOINCREMENT, username VARCHAR(50), user INT, date5 DATETIME, bzcode VARCHAR(50), amtgr CURRENCY, amtgb CURRENCY, amtgu CURRENCY, amtnb CURRENCY, amtsb CURRENCY, amtbb CURRENCY, amtpb CURRENCY, amtmb CURRENCY, amtzb CURRENCY, amt3b CURRENCY, amtjb CURRENCY);" &
