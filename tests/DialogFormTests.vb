@@ -25,34 +25,6 @@ Public Class DialogFormTests
         File.Delete(_path)
     End Sub
 
-    ' Runs action while a timer answers the message boxes it opens with the button named answer ("OK", "Yes", "No")
-    ' and closes any other modal form; returns the message texts and the closed forms' class names.
-    Private Shared Function Answering(ByVal action As Action, Optional ByVal answer As String = "OK") As List(Of String)
-        Dim texts As New List(Of String)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
-                    If box.GetType().Name = "MessageBoxForm" Then
-                        texts.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                        Dim button As Button = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = answer)
-                        If button IsNot Nothing Then button.PerformClick() Else box.Close()
-                    Else
-                        texts.Add(box.GetType().Name)
-                        box.Close()
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
-        Return texts
-    End Function
-
     Private Shared Function Scalar(ByVal sql As String) As Object
         Return LedgerReports.ExecuteScalar(sql)
     End Function
