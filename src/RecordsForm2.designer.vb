@@ -85,7 +85,7 @@ Partial Class RecordsForm2
         '
         'a_acc_baseBindingSource
         '
-        Me.a_acc_baseBindingSource.DataMember = "t_acc_base"
+        Me.a_acc_baseBindingSource.DataMember = Me.t_acc_base.GetTable37().TableName
         Me.a_acc_baseBindingSource.DataSource = Me.t_acc_base
         '
         't_acc_baseTableAdapter
@@ -275,10 +275,9 @@ Partial Class RecordsForm2
         'Dvsource
         '
         Me.Dvsource.AllowNew = False
-        Me.Dvsource.DataMember = "acc_base"
+        Me.Dvsource.DataMember = Me.t_acc_base.GetTable11().TableName
         Me.Dvsource.DataSource = Me.t_acc_base
         Me.Dvsource.Filter = String.Empty
-        Me.Dvsource.Sort = "basevno"
         '
         'fenvelix_comboxitem
         '
@@ -491,6 +490,8 @@ Partial Class RecordsForm2
         CType(Me.fenvelix_tawitems_acc_subject, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
+        ' Sorted once the list is bound (Mono's BindingSource rejects a sort while it initializes).
+        Me.Dvsource.Sort = "basevno"
 
     End Sub
 

@@ -129,9 +129,8 @@ Partial Class RecordsForm5
         'MasterBindingSource
         '
         Me.MasterBindingSource.AllowNew = True
-        Me.MasterBindingSource.DataMember = "TransMaster"
+        Me.MasterBindingSource.DataMember = Me.DataSet.GetTable03().TableName
         Me.MasterBindingSource.DataSource = Me.DataSet
-        Me.MasterBindingSource.Sort = "VOUHNO"
         '
         'DataSet
         '
@@ -173,8 +172,8 @@ Partial Class RecordsForm5
         'DetailBindingSource
         '
         Me.DetailBindingSource.AllowNew = True
-        Me.DetailBindingSource.DataMember = "TRANSDETAIL"
         Me.DetailBindingSource.DataSource = Me.MasterBindingSource
+        Me.DetailBindingSource.DataMember = ResourceStrings.GetString(2145661888)
         '
         'DetailGridView
         '
@@ -556,6 +555,8 @@ Partial Class RecordsForm5
         Me.DetailSplitContainer.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
+        ' Sorted once the list is bound (Mono's BindingSource rejects a sort while it initializes).
+        Me.MasterBindingSource.Sort = "VOUHNO"
 
     End Sub
     Friend WithEvents DataSet As TempAccDataSet

@@ -76,6 +76,11 @@ Partial Public NotInheritable Class TempAccDataSet
             MyBase.Columns.Add(Me._column32)
             Me._column33 = New Global.System.Data.DataColumn(ResourceStrings.ect(2145698933), GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._column33)
+            MyBase.Columns.Add("ID", GetType(Integer))
+            MyBase.Columns.Add("名称", GetType(String))
+            MyBase.Columns.Add("basevno", GetType(Integer))
+            MyBase.Columns.Add("basename", GetType(String))
+            MyBase.Columns.Add("baseskm", GetType(Integer))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint(ResourceStrings.ect(2145792133), New Global.System.Data.DataColumn() {Me._idColumn}, true))
             Me._idColumn.AutoIncrement = true
             Me._idColumn.AutoIncrementSeed = -1

@@ -372,6 +372,7 @@ Partial Public NotInheritable Class TempAccDataSet
             MyBase.Columns.Add(Me.SortOrder)
             Me.Remarks = New Global.System.Data.DataColumn("Remarks", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.Remarks)
+            MyBase.Columns.Add("VOUHNO", GetType(String))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.Id}, true))
             Me.Id.AutoIncrement = true
             Me.Id.AutoIncrementSeed = -1
