@@ -3,22 +3,8 @@ Imports garlatec
 
 ' The table adapters and TableAdapterManager (issue 5), on an account set made by DataBaseInf.CreateAccountSet
 ' in a temporary file and opened through the program's connection string setting.
-<Collection("AccountSet")>
 Public Class AdapterTests
-    Implements IDisposable
-
-    Private ReadOnly _path As String = Path.Combine(Path.GetTempPath(), "adaptertests-" & Guid.NewGuid().ToString("N") & ".hjz")
-    Private ReadOnly _saved As String = SettingsHelper.GetSettings().accConnectionString
-
-    Public Sub New()
-        DataBaseInf.CreateAccountSet(_path)
-        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _path & ";Persist Security Info=False;"
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        SettingsHelper.GetSettings().accConnectionString = _saved
-        File.Delete(_path)
-    End Sub
+    Inherits AccountSetTest
 
     ' A manager over the parent table (slot 01) and its child table (slot 02), holding one stored parent row.
     Private Function ManagerWithStoredRow(ByVal ds As TempAccDataSet) As TableAdapterManager

@@ -3,28 +3,8 @@ Imports garlatec
 
 ' The list forms whose binding sources name the tables their Load fills (账套管理, 会计科目, 雜項支出), shown on an
 ' account set made by DataBaseInf.CreateAccountSet in a temporary file.
-<Collection("AccountSet")>
 Public Class BoundFormsTests
-    Implements IDisposable
-
-    Private ReadOnly _path As String = Path.Combine(Path.GetTempPath(), "boundforms-" & Guid.NewGuid().ToString("N") & ".hjz")
-    Private ReadOnly _saved As String = SettingsHelper.GetSettings().accConnectionString
-    Private ReadOnly _savedData As AppInfo.ProgramConfig = AppInfo.CurrentData
-
-    Public Sub New()
-        DataBaseInf.CreateAccountSet(_path)
-        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _path & ";Persist Security Info=False;"
-        AppInfo.CurrentData = New AppInfo.ProgramConfig()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(w) Not w.InvokeRequired).ToList()
-            f.Dispose()
-        Next
-        SettingsHelper.GetSettings().accConnectionString = _saved
-        AppInfo.CurrentData = _savedData
-        File.Delete(_path)
-    End Sub
+    Inherits AccountSetTest
 
     <Fact>
     Public Sub AccountSetFormListsTemplatesSortedById()

@@ -4,24 +4,8 @@ Imports garlatec
 
 ' The components' jobs (issue 12) through the program's own classes, on an account set made by
 ' DataBaseInf.CreateAccountSet.
-<Collection("AccountSet")>
 Public Class ComponentTests
-    Implements IDisposable
-
-    Private ReadOnly _path As String = Path.Combine(Path.GetTempPath(), "componenttests-" & Guid.NewGuid().ToString("N") & ".hjz")
-    Private ReadOnly _saved As String = SettingsHelper.GetSettings().accConnectionString
-    Private ReadOnly _savedData As AppInfo.ProgramConfig = AppInfo.CurrentData
-
-    Public Sub New()
-        DataBaseInf.CreateAccountSet(_path)
-        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _path
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        AppInfo.CurrentData = _savedData
-        SettingsHelper.GetSettings().accConnectionString = _saved
-        File.Delete(_path)
-    End Sub
+    Inherits AccountSetTest
 
     <Fact>
     Public Sub RecordCursorMovesOverTheRowsOfItsQuery()

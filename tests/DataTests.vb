@@ -4,22 +4,8 @@ Imports garlatec
 
 ' The data paths the program rests on (issue 3), through its own callers, on an account set made by
 ' DataBaseInf.CreateAccountSet in a temporary file and opened as the program opens it.
-<Collection("AccountSet")>
 Public Class DataTests
-    Implements IDisposable
-
-    Private ReadOnly _path As String = Path.Combine(Path.GetTempPath(), "datatests-" & Guid.NewGuid().ToString("N") & ".hjz")
-    Private ReadOnly _saved As String = SettingsHelper.GetSettings().accConnectionString
-
-    Public Sub New()
-        DataBaseInf.CreateAccountSet(_path)
-        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _path & ";Persist Security Info=False;"
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        SettingsHelper.GetSettings().accConnectionString = _saved
-        File.Delete(_path)
-    End Sub
+    Inherits AccountSetTest
 
     <Fact>
     Public Sub QueryTableFillsTheRowsTheSqlSelects()

@@ -5,25 +5,8 @@ Imports garlatec
 
 ' The data-entry and dialog forms (issue 9), each shown as its caller shows it, given input and run through its
 ' main handler, on an account set made by DataBaseInf.CreateAccountSet in a temporary file.
-<Collection("AccountSet")>
 Public Class DialogFormTests
-    Implements IDisposable
-
-    Private ReadOnly _path As String = Path.Combine(Path.GetTempPath(), "dialogtests-" & Guid.NewGuid().ToString("N") & ".hjz")
-    Private ReadOnly _saved As String = SettingsHelper.GetSettings().accConnectionString
-    Private ReadOnly _savedData As AppInfo.ProgramConfig = AppInfo.CurrentData
-
-    Public Sub New()
-        DataBaseInf.CreateAccountSet(_path)
-        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _path & ";Persist Security Info=False;"
-        AppInfo.CurrentData = New AppInfo.ProgramConfig()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        SettingsHelper.GetSettings().accConnectionString = _saved
-        AppInfo.CurrentData = _savedData
-        File.Delete(_path)
-    End Sub
+    Inherits AccountSetTest
 
     Private Shared Function Scalar(ByVal sql As String) As Object
         Return LedgerReports.ExecuteScalar(sql)

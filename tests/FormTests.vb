@@ -5,29 +5,8 @@ Imports garlatec
 
 ' The shell forms and the forms written for the missing names (issue 9), each reached the way the program reaches
 ' it (menu, tile or caller), on an account set made by DataBaseInf.CreateAccountSet in a temporary file.
-<Collection("AccountSet")>
 Public Class FormTests
-    Implements IDisposable
-
-    Private ReadOnly _path As String = Path.Combine(Path.GetTempPath(), "formtests-" & Guid.NewGuid().ToString("N") & ".hjz")
-    Private ReadOnly _saved As String = SettingsHelper.GetSettings().accConnectionString
-    Private ReadOnly _savedData As AppInfo.ProgramConfig = AppInfo.CurrentData
-
-    Public Sub New()
-        DataBaseInf.CreateAccountSet(_path)
-        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _path & ";Persist Security Info=False;"
-        AppInfo.CurrentData = New AppInfo.ProgramConfig()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ' Only the windows this test's thread made (other test classes may run beside it).
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(w) Not w.InvokeRequired).ToList()
-            f.Dispose()
-        Next
-        SettingsHelper.GetSettings().accConnectionString = _saved
-        AppInfo.CurrentData = _savedData
-        File.Delete(_path)
-    End Sub
+    Inherits AccountSetTest
 
     ' The main window as the program shows it at start (behind the licence check, as StartTests does).
     Private Shared Function ShowMain() As MainForm7
