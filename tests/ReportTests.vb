@@ -49,33 +49,16 @@ Public Class ReportTests
         Dim book As String = Path.Combine(Path.GetTempPath(), "reports-" & Guid.NewGuid().ToString("N") & ".hjz")
         Dim savedConnection As String = SettingsHelper.GetSettings().accConnectionString
         Dim savedData As AppInfo.ProgramConfig = AppInfo.CurrentData
-        Dim seen As New List(Of String)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                For Each box As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
-                    If box.GetType().Name = "MessageBoxForm" Then
-                        seen.Add(CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
-                    Else
-                        seen.Add(box.GetType().Name)
-                    End If
-                    box.Close()
-                Next
-            End Sub
         DataBaseInf.CreateAccountSet(book)
         SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & book & ";Persist Security Info=False;"
         AppInfo.CurrentData = New AppInfo.ProgramConfig()
-        timer.Start()
         Try
-            action()
+            Return Answering(action)
         Finally
-            timer.Stop()
-            timer.Dispose()
             SettingsHelper.GetSettings().accConnectionString = savedConnection
             AppInfo.CurrentData = savedData
             File.Delete(book)
         End Try
-        Return seen
     End Function
 
     ' Each report window opens from its caller: the home panel's menu buttons, and the settings button of
