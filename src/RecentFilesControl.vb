@@ -94,8 +94,8 @@ Public NotInheritable Class RecentFilesControl
             Dim p As Point = New Point(r.Left + e.X, r.Top + e.Y)
 
             Dim fileName As String = CStr(HistoryGrid.Rows(e.RowIndex).Cells(2).Value)
-            ' Cuts at the last backslash to open the file's folder, so "C:\a\b.acc" opens "C:\a".
-            OpenPath(fileName.Substring(0, fileName.LastIndexOf("\")))
+            ' Opens the file's folder, so "C:\a\b.acc" opens "C:\a".
+            OpenPath(System.IO.Path.GetDirectoryName(fileName))
         End If
     End Sub
 
