@@ -93,12 +93,16 @@ Public NotInheritable Class MainForm7
 
             If Not SettingsHelper.GetSettings().Authorized Then
                 MsgBox("此帐套还未被授权", MsgBoxStyle.Exclamation, AppInfo.AppTitle)
-                Application.Exit()
+                RemoveHandler FormClosing, AddressOf 主窗口_FormClosing
+                BeginInvoke(New MethodInvoker(AddressOf Close))
+                Return
             End If
 
             If SettingsHelper.GetSettings().UnconnectLogTimes > 180 Then
                 MsgBox("已经提交目的，系统启动时限180天，必须在线上传启动次数日志." & vbCrLf & "系统即将关闭...", MsgBoxStyle.Exclamation, AppInfo.AppTitle)
-                Application.Exit()
+                RemoveHandler FormClosing, AddressOf 主窗口_FormClosing
+                BeginInvoke(New MethodInvoker(AddressOf Close))
+                Return
             End If
             If My.Application.Info.Version.Revision > SettingsHelper.GetSettings().NotesVersion Then
                 With My.Forms.HelpBrowserForm

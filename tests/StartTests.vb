@@ -25,4 +25,30 @@ Public Class StartTests
         End Try
     End Sub
 
+    ' A failed licence or start-count check ends the start after its message: the window closes without its own
+    ' closing question (answered "No" here, which would keep it) and nothing after the check runs.
+    <Fact>
+    Public Sub FailedLicenceOrStartCountCheckEndsTheStartAfterItsMessage()
+        Dim settings = garlatec.My.MySettings.Default
+        Dim authorized = settings.Authorized, times = settings.UnconnectLogTimes
+        Try
+            For Each overCount In {False, True}
+                settings.Authorized = overCount
+                settings.UnconnectLogTimes = If(overCount, 181, 0)
+                garlatec.My.MyProject.Forms.DocumentForm = Nothing
+                Dim main As New MainForm7()
+                Dim seen = ModalAnswers.Answering(Sub()
+                                                      main.Show()
+                                                      Application.DoEvents()
+                                                  End Sub, "No")
+                Assert.StartsWith(If(overCount, "已经提交目的", "此帐套还未被授权"), Assert.Single(seen))
+                Assert.True(main.IsDisposed)
+                Assert.Null(garlatec.My.MyProject.Forms.m_DocumentForm)
+            Next
+        Finally
+            settings.Authorized = authorized
+            settings.UnconnectLogTimes = times
+        End Try
+    End Sub
+
 End Class
