@@ -27,7 +27,7 @@ Partial Class RecordsForm2
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.t_acc_base = New TempAccDataSet()
         Me.a_acc_baseBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.t_acc_baseTableAdapter = New AccountsTableAdapter8()
+        Me.t_acc_baseTableAdapter = New AccountsTableAdapter15()
         Me.TableAdapterManager = New Global.garlatec.TableAdapterManager()
         Me.BindingNavigator1 = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
@@ -85,7 +85,7 @@ Partial Class RecordsForm2
         '
         'a_acc_baseBindingSource
         '
-        Me.a_acc_baseBindingSource.DataMember = Me.t_acc_base.GetTable37().TableName
+        Me.a_acc_baseBindingSource.DataMember = "t_acc_base"
         Me.a_acc_baseBindingSource.DataSource = Me.t_acc_base
         '
         't_acc_baseTableAdapter
@@ -109,7 +109,7 @@ Partial Class RecordsForm2
         Me.TableAdapterManager.SetTableAdapter39(Nothing)
         Me.TableAdapterManager.SetTableAdapter12(Nothing)
         Me.TableAdapterManager.SetTableAdapter13(Nothing)
-        Me.TableAdapterManager.SetTableAdapter37(Me.t_acc_baseTableAdapter)
+        Me.TableAdapterManager.SetTableAdapter41(Me.t_acc_baseTableAdapter)
         Me.TableAdapterManager.SetTableAdapter14(Nothing)
         Me.TableAdapterManager.SetTableAdapter15(Nothing)
         Me.TableAdapterManager.SetTableAdapter17(Nothing)
@@ -497,7 +497,7 @@ Partial Class RecordsForm2
 
     Friend WithEvents t_acc_base As TempAccDataSet
     Friend WithEvents a_acc_baseBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents t_acc_baseTableAdapter As AccountsTableAdapter8
+    Friend WithEvents t_acc_baseTableAdapter As AccountsTableAdapter15
     Friend WithEvents TableAdapterManager As Global.garlatec.TableAdapterManager
     Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton

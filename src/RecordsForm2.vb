@@ -68,7 +68,7 @@ Public NotInheritable Class RecordsForm2
         ' resolve display names for the loaded values.
         Me.fenvelix_comboxitem.Fill26(Me.t_acc_base.GetTable11())
         Me.t_acc_baseTableAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
-        Me.t_acc_baseTableAdapter.FillTable(Me.t_acc_base.GetTable37())
+        Me.t_acc_baseTableAdapter.FillTable(Me.t_acc_base.GetTable41())
     End Sub
 
 
@@ -143,6 +143,13 @@ Public NotInheritable Class RecordsForm2
             Dim ssql As String = "select * from biaovcd where basehsfb = " & SqlNumber(drvcof.Item("basekm")) & " AND basevcllx in ( " & AppInfo.CurrentData.zituvc & "," & AppInfo.CurrentData.yinhvc & " ) " & " and (" & "baseqfcf= " & SqlNumber(drvcof.Item("basekm")) & ")"
             Dim dta As System.Data.DataTable = LedgerReports.QueryTable(ssql)
             Me.BindingNavigatorDeleteItem.Enabled = dta.Rows.Count <= 0
+        End If
+    End Sub
+
+    Private Sub a_acc_baseBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles a_acc_baseBindingSource.ListChanged
+        ' Mono's DataView reports a committed new row as added once more, and the grid then holds a row with no item.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Me.fenvelix_tawitems_acc_subject.Rows.Count > Me.a_acc_baseBindingSource.Count Then
+            Me.a_acc_baseBindingSource.ResetBindings(False)
         End If
     End Sub
 

@@ -48,6 +48,7 @@ Partial Public NotInheritable Class TableAdapterManager
     Private _tableAdapter38 As AccountsTableAdapter4
     Private _tableAdapter39 As RecordsTableAdapter
     Private _tableAdapter40 As RecordTableAdapter4
+    Private _tableAdapter41 As AccountsTableAdapter15
     Private _backupDataSetBeforeUpdate As Boolean
     Private _connection As Global.System.Data.IDbConnection
     
@@ -420,6 +421,15 @@ Partial Public NotInheritable Class TableAdapterManager
         Me._tableAdapter40 = value
     End Sub
     
+    Public Function GetTableAdapter41() As AccountsTableAdapter15
+        Dim result As AccountsTableAdapter15 = Me._tableAdapter41
+        Return result
+    End Function
+    
+    Public Sub SetTableAdapter41(ByVal value As AccountsTableAdapter15)
+        Me._tableAdapter41 = value
+    End Sub
+    
     Public Function GetUseDataSetBackup() As Boolean
         Dim result As Boolean = Me._backupDataSetBeforeUpdate
         Return result
@@ -553,6 +563,9 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter40) Is Nothing) AndAlso (Not (Me._tableAdapter40.GetConnection()) Is Nothing)) Then
             Return Me._tableAdapter40.GetConnection()
         End If
+        If ((Not (Me._tableAdapter41) Is Nothing) AndAlso (Not (Me._tableAdapter41.GetConnection()) Is Nothing)) Then
+            Return Me._tableAdapter41.GetConnection()
+        End If
         Return Nothing
     End Function
     
@@ -680,6 +693,9 @@ Partial Public NotInheritable Class TableAdapterManager
             count = (count + 1)
         End If
         If (Not (Me._tableAdapter40) Is Nothing) Then
+            count = (count + 1)
+        End If
+        If (Not (Me._tableAdapter41) Is Nothing) Then
             count = (count + 1)
         End If
         Return count
@@ -1010,6 +1026,14 @@ Partial Public NotInheritable Class TableAdapterManager
                 allChangedRows.AddRange(updatedRows)
             End If
         End If
+        If (Not (Me._tableAdapter41) Is Nothing) Then
+            updatedRows = dataSet.GetTable41().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+            updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
+            If ((Not (updatedRows) Is Nothing) AndAlso (0 < updatedRows.Length)) Then
+                result = (result + Me._tableAdapter41.UpdateRows(updatedRows))
+                allChangedRows.AddRange(updatedRows)
+            End If
+        End If
         Return result
     End Function
     
@@ -1298,6 +1322,13 @@ Partial Public NotInheritable Class TableAdapterManager
                 allAddedRows.AddRange(addedRows)
             End If
         End If
+        If (Not (Me._tableAdapter41) Is Nothing) Then
+            addedRows = dataSet.GetTable41().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
+            If ((Not (addedRows) Is Nothing) AndAlso (0 < addedRows.Length)) Then
+                result = (result + Me._tableAdapter41.UpdateRows(addedRows))
+                allAddedRows.AddRange(addedRows)
+            End If
+        End If
         Return result
     End Function
     
@@ -1306,6 +1337,13 @@ Partial Public NotInheritable Class TableAdapterManager
     Private Function UpdateDeletedRows(ByVal dataSet As TempAccDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
         Dim result As Integer = 0
         Dim deletedRows() As Global.System.Data.DataRow = Nothing
+        If (Not (Me._tableAdapter41) Is Nothing) Then
+            deletedRows = dataSet.GetTable41().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+            If ((Not (deletedRows) Is Nothing) AndAlso (0 < deletedRows.Length)) Then
+                result = (result + Me._tableAdapter41.UpdateRows(deletedRows))
+                allChangedRows.AddRange(deletedRows)
+            End If
+        End If
         If (Not (Me._tableAdapter40) Is Nothing) Then
             deletedRows = dataSet.GetTable40().Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
             If ((Not (deletedRows) Is Nothing) AndAlso (0 < deletedRows.Length)) Then
@@ -1739,6 +1777,9 @@ Partial Public NotInheritable Class TableAdapterManager
         If ((Not (Me._tableAdapter40) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter40.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
             Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
         End If
+        If ((Not (Me._tableAdapter41) Is Nothing) AndAlso (Me.ConnectionMatches(CType(Me._tableAdapter41.GetConnection(), Global.System.Data.IDbConnection)) = False)) Then
+            Throw New Global.System.ArgumentException("All the IDataAdapters in the IDataAdapterSet must use the same IDBConnection as the UpdateContext.")
+        End If
         Dim workConnection As Global.System.Data.IDbConnection = Me.GetActiveConnection()
         If (workConnection Is Nothing) Then
             Throw New Global.System.ApplicationException("Update requires a non-null IDbConnection.")
@@ -2129,6 +2170,15 @@ Partial Public NotInheritable Class TableAdapterManager
                     adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter40.GetAdapter())
                 End If
             End If
+            If (Not (Me._tableAdapter41) Is Nothing) Then
+                revertConnections.Add(Me._tableAdapter41, Me._tableAdapter41.GetConnection())
+                Me._tableAdapter41.SetConnection(CType(workConnection, Global.System.Data.OleDb.OleDbConnection))
+                Me._tableAdapter41.SetTransaction(CType(workTransaction, Global.System.Data.OleDb.OleDbTransaction))
+                If Me._tableAdapter41.EnsureAdapter().AcceptChangesDuringUpdate Then
+                    Me._tableAdapter41.EnsureAdapter().AcceptChangesDuringUpdate = False
+                    adaptersWithAcceptChangesDuringUpdate.Add(Me._tableAdapter41.EnsureAdapter())
+                End If
+            End If
             '
             '---- Perform updates -----------
             '
@@ -2347,6 +2397,10 @@ Partial Public NotInheritable Class TableAdapterManager
             If (Not (Me._tableAdapter40) Is Nothing) Then
                 Me._tableAdapter40.SetConnection(CType(revertConnections(Me._tableAdapter40), Global.System.Data.OleDb.OleDbConnection))
                 Me._tableAdapter40.SetTransaction(Nothing)
+            End If
+            If (Not (Me._tableAdapter41) Is Nothing) Then
+                Me._tableAdapter41.SetConnection(CType(revertConnections(Me._tableAdapter41), Global.System.Data.OleDb.OleDbConnection))
+                Me._tableAdapter41.SetTransaction(Nothing)
             End If
             If (0 < adaptersWithAcceptChangesDuringUpdate.Count) Then
                 Dim adapters((adaptersWithAcceptChangesDuringUpdate.Count) - 1) As Global.System.Data.Common.DataAdapter

@@ -247,6 +247,7 @@ Partial Public NotInheritable Class TempAccDataSet
                 Me._attachmentTable.InitVars
             End If
         End If
+        Me._accBaseTable = CType(Me.Tables.Item("t_acc_base"),AccBaseDataTable)
         Me._glRecurToChildRelation = Me.GetRelationCollection()(ResourceStrings.GetString(2145657935))
         Me._recurTypeToPeriodRelation = Me.GetRelationCollection()(ResourceStrings.GetString(2145661888))
         Me._projectToInvoiceRelation = Me.GetRelationCollection()(ResourceStrings.GetString(2145774275))
@@ -346,6 +347,8 @@ Partial Public NotInheritable Class TempAccDataSet
         Me.Tables.Add(Me._noteTable)
         Me._attachmentTable = New AttachmentDataTable()
         Me.Tables.Add(Me._attachmentTable)
+        Me._accBaseTable = New AccBaseDataTable()
+        Me.Tables.Add(Me._accBaseTable)
         Dim fkc As Global.System.Data.ForeignKeyConstraint
         fkc = New Global.System.Data.ForeignKeyConstraint(ResourceStrings.GetString(2145657935), New Global.System.Data.DataColumn() {Me._glRecurTable.GetRecurIdColumn()}, New Global.System.Data.DataColumn() {Me._childRecurTable.GetRecurIdColumn()})
         Me._childRecurTable.Constraints.Add(fkc)

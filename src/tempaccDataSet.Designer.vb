@@ -89,6 +89,8 @@ Partial Public NotInheritable Class TempAccDataSet
     
     Private _attachmentTable As AttachmentDataTable
     
+    Private _accBaseTable As AccBaseDataTable
+    
     Private _glRecurToChildRelation As Global.System.Data.DataRelation
     
     Private _recurTypeToPeriodRelation As Global.System.Data.DataRelation
@@ -431,6 +433,10 @@ Partial Public NotInheritable Class TempAccDataSet
     
     Public Function GetTable40() As AttachmentDataTable
         Return Me._attachmentTable
+    End Function
+    
+    Public Function GetTable41() As AccBaseDataTable
+        Return Me._accBaseTable
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -18,9 +18,45 @@ Public Class BoundFormsTests
     Public Sub AccountSubjectsFormBindsItsFilledTables()
         Dim form As New RecordsForm2()
         Answering(Sub() form.Show())
-        Assert.Same(form.t_acc_base.GetTable37(), CType(form.a_acc_baseBindingSource.List, DataView).Table)
+        Assert.Same(form.t_acc_base.GetTable41(), CType(form.a_acc_baseBindingSource.List, DataView).Table)
         Assert.Same(form.t_acc_base.GetTable11(), CType(form.Dvsource.List, DataView).Table)
         Assert.Equal("basevno", form.Dvsource.Sort)
+    End Sub
+
+    ' 科目设置: accounts entered in the grid are saved by 保存 and listed again when the form is reopened; a row
+    ' with an empty required field is marked and stops the save.
+    <Fact>
+    Public Sub AccountSubjectsFormSavesCompleteAccountsAndMarksIncompleteOnes()
+        Dim lookup As New TempAccDataSet()
+        Dim kind As DataRow = lookup.GetTable11().NewRow()
+        kind("basevno") = 1 : kind("basename") = "往来" : kind("baseskm") = 1
+        lookup.GetTable11().Rows.Add(kind)
+        Call New AccountTableAdapter14().UpdateRows(lookup.GetTable11().Select())
+
+        Dim form As New RecordsForm2()
+        Answering(Sub() form.Show())
+        Dim grid As DataGridView = form.fenvelix_tawitems_acc_subject
+        For Each account As String() In {({"1001", "现金", "2", "A1"}), ({"1002", "银行存款", "1", "A2"}), ({"1003", "备用金", "1", ""})}
+            form.BindingNavigatorAddNewItem.PerformClick()
+            Dim row As DataGridViewRow = grid.Rows(grid.Rows.Count - 1)
+            grid.CurrentCell = row.Cells("IDColumn")
+            row.Cells("IDColumn").Value = account(0)
+            row.Cells("fchColumn1").Value = account(1)
+            row.Cells("basetypeColumn").Value = account(2)
+            row.Cells("basenoColumn1").Value = account(3)
+            row.Cells("basehsfb").Value = 1
+            row.Cells("basemnoColumn1").Value = 1
+            If account(0) = "1002" Then Assert.Equal({"保存成功"}, Answering(Sub() form.BindingNavigatorSaveItem.PerformClick()))
+        Next
+        Assert.Equal({"有数据没有填写完整，请检查!"}, Answering(Sub() form.BindingNavigatorSaveItem.PerformClick()))
+        Assert.Equal({"", "", "数据不正确"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.ErrorText))
+        form.Close()
+
+        Dim saved As DataTable = LedgerReports.QueryTable("SELECT basekm, basemadta, baseskm, basehsfb FROM t_acc_base ORDER BY basekm")
+        Assert.Equal({"1001|现金|2|1", "1002|银行存款|1|1"}, saved.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)))
+        Dim again As New RecordsForm2()
+        Answering(Sub() again.Show())
+        Assert.Equal({"1001", "1002"}, again.fenvelix_tawitems_acc_subject.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("IDColumn").Value)))
     End Sub
 
     <Fact>
