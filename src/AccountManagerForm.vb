@@ -36,8 +36,8 @@ Public Class AccountManagerForm
         My.Forms.InputDialog.ToolStripTextBox1.Text = String.Empty '初始化数据不然，填入信息不会清空
         If My.Forms.InputDialog.ShowDialog = Windows.Forms.DialogResult.OK Then '弹出输入框，点击确定才添加
             If My.Forms.InputDialog.ToolStripTextBox1.Text.Length > 0 Then '如果输入信息非空格时
-                Me.AccountsSource.AddNew() '新增加一行记录
-                Dim Txsl2 As DataRowView = CType(Me.AccountsSource.Current, DataRowView)
+                ' The new row is written and ended itself: under Mono the filtered source's Current stays on the row before it.
+                Dim Txsl2 As DataRowView = CType(Me.AccountsSource.AddNew(), DataRowView) '新增加一行记录
                 Txsl2("columnName") = My.Forms.InputDialog.ToolStripTextBox1.Text '同时写入名称
                 Txsl2("columnPassword") = "FFO" '写入基本账户的账号
                 If Paylop = True Then
@@ -45,7 +45,7 @@ Public Class AccountManagerForm
                 Else
                     Txsl2("columnUserLevel") = 0 '所有人登记有关人为lop=0
                 End If
-                Me.AccountsSource.EndEdit()
+                Txsl2.EndEdit()
             End If
             My.Forms.InputDialog.Close()
         End If
