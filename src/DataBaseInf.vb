@@ -27,13 +27,27 @@ Module DataBaseInf
     End Function
     ''' <summary>
     ''' Creates an account-set database at path (an existing file there is replaced) with the
-    ''' program's tables (AccountSetSchema).
+    ''' program's tables (AccountSetSchema), its row of table 31 (named after the file, starting
+    ''' this month, as SetupWizardForm starts) and its administrator (password "FFO", as
+    ''' AccountManagerForm knows him; level 14 of the payment accounts it lists him with).
     ''' </summary>
     Public Sub CreateAccountSet(ByVal path As String)
         IO.File.WriteAllBytes(path, New Byte() {})
         Using con As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path)
             con.Open()
             AccountSetSchema.CreateTables(con)
+            Using cmd As New OleDbCommand("INSERT INTO [" & New TempAccDataSet.USysInformationDataTable().TableName & "] (wrp, biy, bdc, bhr) VALUES (?, ?, ?, ?)", con)
+                cmd.Parameters.AddWithValue("wrp", IO.Path.GetFileNameWithoutExtension(path))
+                cmd.Parameters.AddWithValue("biy", Today.Year)
+                cmd.Parameters.AddWithValue("bdc", Today.Year)
+                cmd.Parameters.AddWithValue("bhr", Today.Month)
+                cmd.ExecuteNonQuery()
+            End Using
+            Dim users As New TempAccDataSet.ContactDataTable()
+            users.Rows.Add(Nothing, "Administrator", HashUtilities.Md5Hex("FFO" & "#"), 14)
+            Dim adapter As New AccountTableAdapter11()
+            adapter.SetConnection(con)
+            adapter.UpdateRows(users.Select())
         End Using
     End Sub
 

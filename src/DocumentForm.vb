@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Opens an account set: the path box names the file (a missing one is created on request),
-''' Open points the connection string and the current data path at it and shows the ledger's first screen (MainForm4) in the main window.
+''' Open points the connection string and the current data path at it, loads the set's period, name and user, and shows the ledger's first screen (MainForm4) in the main window.
 ''' MainForm7 shows this form at start; a path given on the command line sets the mode label to
 ''' "自动打开", and MainForm7 then presses Open itself.
 ''' </summary>
@@ -59,6 +59,7 @@ Public NotInheritable Class DocumentForm
         SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path & ";Persist Security Info=False;"
         If AppInfo.CurrentData Is Nothing Then AppInfo.CurrentData = New AppInfo.ProgramConfig()
         AppInfo.CurrentData.Patch = path
+        LoadLedgerState()
         If SettingsHelper.GetSettings().UsedAccFile Is Nothing Then
             SettingsHelper.GetSettings().UsedAccFile = New System.Collections.Specialized.StringCollection()
         End If
@@ -69,4 +70,35 @@ Public NotInheritable Class DocumentForm
         SettingsHelper.GetSettings().Save()
         Return Nothing
     End Function
+
+    ''' <summary>
+    ''' Reads the open set's own facts (its row of table 31, as SetupWizardForm writes it; the last one written
+    ''' counts) into the current data, the current period starting at the start period, and signs in the set's
+    ''' administrator (the UsysUser row "Administrator"), who holds the import right.
+    ''' </summary>
+    Private Sub LoadLedgerState()
+        Dim data As New TempAccDataSet()
+        Dim information As New DataTableAdapter()
+        information.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        information.Fill(data.GetTable31())
+        Dim users As New AccountTableAdapter11()
+        users.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
+        users.Fill20(data.GetTable33())
+        With AppInfo.CurrentData
+            If data.GetTable31().Rows.Count > 0 Then
+                Dim row As DataRow = data.GetTable31().Rows(data.GetTable31().Rows.Count - 1)
+                .CompanyName = row("wrp").ToString()
+                .Code = row("old").ToString()
+                .StartYear = CInt(row("biy"))
+                .StartMonth = CInt(row("bhr"))
+                .CurrentYear = .StartYear
+                .CurrentMonth = .StartMonth
+            End If
+            For Each user As DataRow In data.GetTable33().Select("columnName = 'Administrator'")
+                .UserId = user("columnID")
+                .UserName = CStr(user("columnName"))
+                .CanImport = True
+            Next
+        End With
+    End Sub
 End Class

@@ -102,7 +102,8 @@ Public Class MainForm4
                 m.AddItem(t)
                 t = New ImageTile(btnSetting, Me.IconImages.Images(3), btnSetting)
                 m.AddItem(t)
-                LedgerReports.SetCaption(clientTitle & AppInfo.CurrentData.CompanyName & saoSeparator & AppInfo.CurrentData.UserName)
+                LedgerReports.SetCaption(clientTitle & AppInfo.CurrentData.CompanyName & saoSeparator & AppInfo.CurrentData.UserName _
+                      & clientTitleInfo & AppInfo.CurrentData.CurrentYear & clientTitleInfoTail & AppInfo.CurrentData.CurrentMonth & clientEnd)
             Case True
                 Dim t As New ImageTile(btnTest, Me.IconImages.Images(0), btnTest)
 

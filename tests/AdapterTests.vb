@@ -102,8 +102,8 @@ Public Class AdapterTests
         adapter.SetClearBeforeFill(False)
         ds.GetTable31().Rows.Add(ds.GetTable31().NewRow())
 
-        Assert.Equal(1, adapter.Fill(ds.GetTable31()))
-        Assert.Equal(2, ds.GetTable31().Rows.Count)
+        Assert.Equal(2, adapter.Fill(ds.GetTable31()))
+        Assert.Equal(3, ds.GetTable31().Rows.Count)
     End Sub
 
 End Class

@@ -271,7 +271,7 @@ Public Class DialogFormTests
             Assert.False(form.ProfileTab.Enabled)
             Assert.False(form.UserTab.Enabled)
             Assert.Empty(Answering(Sub() form.ActivateButton.PerformClick()))
-            Assert.Equal(0, form.AccountsSource.Count)
+            Assert.Equal(1, form.AccountsSource.Count)
         End Using
         AppInfo.CurrentData.UserName = "Administrator"
         Using form As New AccountManagerForm()

@@ -53,6 +53,22 @@ Public Class FormTests
         Assert.False(form.Visible)
     End Sub
 
+    ' Open loads the set's own facts from its USysInformation row (as the wizard writes it) and signs in the
+    ' Administrator that CreateAccountSet gave the set; the main window's title shows the set and its period.
+    <Fact>
+    Public Sub DocumentFormOpensTheSetWithItsPeriodAndItsAdministrator()
+        LedgerReports.ExecuteNonQuery("UPDATE USysInformation SET wrp = '甲公司', old = 'A01', biy = 2019, bdc = 2019, bhr = 3")
+        Dim main As MainForm7 = ShowMain()
+        Dim form As DocumentForm = garlatec.My.MyProject.Forms.DocumentForm
+        form.FilePathTextBox.Text = _path
+        Assert.Empty(Answering(Sub() form.OpenButton.PerformClick()))
+        Dim data As AppInfo.ProgramConfig = AppInfo.CurrentData
+        Assert.Equal({"甲公司", "A01", "Administrator"}, {data.CompanyName, data.Code, data.UserName})
+        Assert.Equal({2019, 3, 2019, 3, 1}, {data.StartYear, data.StartMonth, data.CurrentYear, data.CurrentMonth, CInt(data.UserId)})
+        Assert.True(data.CanImport)
+        Assert.StartsWith("garlatec - 甲公司 - Administrator (2019年3月)", main.Text)
+    End Sub
+
     ' DocumentForm refuses an empty path, and a missing file is created only when the user agrees.
     <Fact>
     Public Sub DocumentFormRefusesAnEmptyPathAndCreatesAMissingFileOnlyOnYes()
