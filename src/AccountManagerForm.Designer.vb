@@ -173,7 +173,7 @@ Partial Class AccountManagerForm
         Me.ProfileComboBox.Name = "ComboBox3"
         Me.ProfileComboBox.Size = New System.Drawing.Size(171, 20)
         Me.ProfileComboBox.TabIndex = 5
-        Me.ProfileComboBox.ValueMember = "columnPassword"
+        Me.ProfileComboBox.ValueMember = "columnID"
         '
         'AccountsSource
         '
@@ -214,7 +214,7 @@ Partial Class AccountManagerForm
         Me.StatusComboBox.Name = "StatusComboBox"
         Me.StatusComboBox.Size = New System.Drawing.Size(171, 20)
         Me.StatusComboBox.TabIndex = 2
-        Me.StatusComboBox.ValueMember = "columnPassword"
+        Me.StatusComboBox.ValueMember = "columnUserLevel"
         '
         'RolesSource
         '

@@ -37,6 +37,7 @@ Public Class AccountManagerForm
         If My.Forms.InputDialog.ShowDialog = Windows.Forms.DialogResult.OK Then '弹出输入框，点击确定才添加
             If My.Forms.InputDialog.ToolStripTextBox1.Text.Length > 0 Then '如果输入信息非空格时
                 Me.AccountsSource.AddNew() '新增加一行记录
+                Me.AccountsSource.Position = Me.AccountsSource.Count - 1 '新行成为当前行（Mono 的 AddNew 不移动位置）
                 Dim Txsl2 As DataRowView = CType(Me.AccountsSource.Current, DataRowView)
                 Txsl2("columnName") = My.Forms.InputDialog.ToolStripTextBox1.Text '同时写入名称
                 Txsl2("columnPassword") = "FFO" '写入基本账户的账号
@@ -46,6 +47,7 @@ Public Class AccountManagerForm
                     Txsl2("columnUserLevel") = 0 '所有人登记有关人为lop=0
                 End If
                 Me.AccountsSource.EndEdit()
+                Me.StatusComboBox.DataBindings(0).ReadValue() 'Mono 在列表变动后清空支付关系的选择，重读当前行的值，免得关闭时写回空值
             End If
             My.Forms.InputDialog.Close()
         End If

@@ -93,8 +93,8 @@ Public Class FormTests
         Assert.Equal(DialogResult.None, renewal.DialogResult)
     End Sub
 
-    ' InputDialog as AccountManagerForm's 新增 uses it: the typed name becomes a new payment account; an empty
-    ' name adds nothing.
+    ' InputDialog as AccountManagerForm's 新增 uses it: its empty name box is drawn wide enough to type in (issue 15),
+    ' the typed name becomes a new payment account; an empty name adds nothing.
     <Fact>
     Public Sub InputDialogAddsTheTypedAccountAndIgnoresAnEmptyName()
         AppInfo.CurrentData.UserId = 1
@@ -103,11 +103,14 @@ Public Class FormTests
         manager.Show()
         Dim users As DataTable = manager.Database.GetTable33()
         Dim before As Integer = users.Rows.Count
+        Dim boxWidth As Integer
         Answering(Sub() manager.AddButton.PerformClick(), fill:=Sub(f)
                                                                   Dim dialog As InputDialog = CType(f, InputDialog)
+                                                                  boxWidth = dialog.ToolStripTextBox1.TextBox.Width
                                                                   dialog.ToolStripTextBox1.Text = "工商银行"
                                                                   dialog.OK_Button.PerformClick()
                                                               End Sub)
+        Assert.Equal(160, boxWidth)
         Assert.Equal(before + 1, users.Rows.Count)
         Assert.Equal("工商银行", users.Rows(users.Rows.Count - 1)("columnName"))
         Answering(Sub() manager.AddButton.PerformClick(), fill:=Sub(f) CType(f, InputDialog).OK_Button.PerformClick())
@@ -266,6 +269,74 @@ Public Class FormTests
         Answering(Sub() ClickItem(main.帮助ToolStripMenuItem))
         Assert.True(garlatec.My.MyProject.Forms.HelpBrowserForm.Visible)
         Assert.Same(main, garlatec.My.MyProject.Forms.HelpBrowserForm.Owner)
+    End Sub
+
+    ' Issue 15: the screens that read the open ledger's state, with that state set as opening a set sets it.
+
+    ' 业务录入 › 付款登记 as the signed-in Administrator: AccountManagerForm opens without an error box, with its pages
+    ' enabled and the Administrator selected; a payment account added through InputDialog is saved when the form
+    ' closes and is listed beside the Administrator when it opens again.
+    <Fact>
+    Public Sub PaymentRegistrationSavesTheAddedAccount()
+        LedgerReports.ExecuteNonQuery("INSERT INTO UsysUser (columnName, columnPassword, columnUserLevel) VALUES ('Administrator', '" & HashUtilities.Md5Hex("FFO#") & "', 14)")
+        AppInfo.CurrentData.UserId = CInt(LedgerReports.ExecuteScalar("SELECT columnID FROM UsysUser"))
+        AppInfo.CurrentData.UserName = "Administrator"
+        Dim launcher As LauncherPanel = Hosted(Of LauncherPanel)()
+        ' The dialog's answer also meets the account manager, which stays modal under it.
+        Dim typeName As Action(Of Form) = Sub(d)
+                                              If Not TypeOf d Is InputDialog Then Return
+                                              CType(d, InputDialog).ToolStripTextBox1.Text = "工商银行"
+                                              CType(d, InputDialog).OK_Button.PerformClick()
+                                          End Sub
+        Dim state As String = ""
+        Dim seen = Answering(Sub() launcher.SecondButton.PerformClick(), fill:=Sub(f)
+                                                                               Dim manager As AccountManagerForm = CType(f, AccountManagerForm)
+                                                                               state = manager.ProfileTab.Enabled & "," & manager.UserTab.Enabled & "," & manager.ProfileComboBox.Text
+                                                                               Answering(Sub() manager.AddButton.PerformClick(), fill:=typeName)
+                                                                               manager.Close()
+                                                                               If manager.Visible Then manager.Hide() ' a close that validation cancels
+                                                                           End Sub)
+        Assert.Equal({"AccountManagerForm"}, seen.ToArray())
+        Assert.Equal("True,True,Administrator", state)
+        Dim reopened As New AccountManagerForm()
+        Assert.Empty(Answering(Sub() reopened.Show()))
+        Assert.Equal({"Administrator", "工商银行"}, reopened.AccountsSource.Cast(Of DataRowView)().Select(Function(r) CStr(r("columnName"))).ToArray())
+    End Sub
+
+    ' PeriodSelectionForm (系统管理 list) offers the years from the set's start year to its current year and proposes the
+    ' period before the current one.
+    <Fact>
+    Public Sub PeriodSelectionShowsTheSetsYears()
+        AppInfo.CurrentData.StartYear = 2023
+        AppInfo.CurrentData.StartMonth = 7
+        AppInfo.CurrentData.CurrentYear = 2025
+        AppInfo.CurrentData.CurrentMonth = 2
+        Dim system As New SystemManagementForm()
+        system.Show()
+        system.SelectNode(GetType(PeriodSelectionForm).Name)
+        Dim shown As String = ""
+        Answering(Sub() system.ApplyButton.PerformClick(), fill:=Sub(f)
+                                                                    Dim period As PeriodSelectionForm = CType(f, PeriodSelectionForm)
+                                                                    shown = period.yearUpDown.Minimum & "-" & period.yearUpDown.Maximum & ":" & period.yearUpDown.Value & "/" & period.monthUpDown.Value
+                                                                    period.Close()
+                                                                End Sub)
+        Assert.Equal("2023-2025:2025/1", shown)
+    End Sub
+
+    ' NavigationPanel 导入单据 with the import right runs AccessDataImporter on the open period: its first step reads the
+    ' zt rows of the month before (2026/4 for 2026/5), but that filter is hidden behind ResourceStrings, so the click
+    ' stops on it and no zt row is copied.
+    <Fact>
+    Public Sub ImportRunsTheImporterOnTheOpenPeriod()
+        LedgerReports.ExecuteNonQuery("INSERT INTO zt (sx, nd, yf) VALUES ('A', 2026, 4)")
+        AppInfo.CurrentData.Patch = _path
+        AppInfo.CurrentData.CurrentYear = 2026
+        AppInfo.CurrentData.CurrentMonth = 5
+        AppInfo.CurrentData.CanImport = True
+        Dim panel As NavigationPanel = Hosted(Of NavigationPanel)()
+        Dim stopped = Record.Exception(Sub() Answering(Sub() panel.ImportTile.PerformClick()))
+        Assert.Contains(ResourceStrings.ect(2145807613) & "4" & ResourceStrings.ect(2145702836) & "2026", stopped.Message)
+        Assert.Equal(1L, CLng(LedgerReports.ExecuteScalar("SELECT COUNT(*) FROM zt")))
     End Sub
 
 End Class
