@@ -36,8 +36,9 @@ Public Class AccountManagerForm
         My.Forms.InputDialog.ToolStripTextBox1.Text = String.Empty '初始化数据不然，填入信息不会清空
         If My.Forms.InputDialog.ShowDialog = Windows.Forms.DialogResult.OK Then '弹出输入框，点击确定才添加
             If My.Forms.InputDialog.ToolStripTextBox1.Text.Length > 0 Then '如果输入信息非空格时
-                ' The new row is written and ended itself: under Mono the filtered source's Current stays on the row before it.
-                Dim Txsl2 As DataRowView = CType(Me.AccountsSource.AddNew(), DataRowView) '新增加一行记录
+                Me.AccountsSource.AddNew() '新增加一行记录
+                Me.AccountsSource.Position = Me.AccountsSource.Count - 1 '新行成为当前行（Mono 的 AddNew 不移动位置）
+                Dim Txsl2 As DataRowView = CType(Me.AccountsSource.Current, DataRowView)
                 Txsl2("columnName") = My.Forms.InputDialog.ToolStripTextBox1.Text '同时写入名称
                 Txsl2("columnPassword") = "FFO" '写入基本账户的账号
                 If Paylop = True Then
@@ -45,7 +46,8 @@ Public Class AccountManagerForm
                 Else
                     Txsl2("columnUserLevel") = 0 '所有人登记有关人为lop=0
                 End If
-                Txsl2.EndEdit()
+                Me.AccountsSource.EndEdit()
+                Me.StatusComboBox.DataBindings(0).ReadValue() 'Mono 在列表变动后清空支付关系的选择，重读当前行的值，免得关闭时写回空值
             End If
             My.Forms.InputDialog.Close()
         End If
