@@ -285,9 +285,8 @@ Public Class DialogFormTests
     ' typed twice alike.
     <Fact>
     Public Sub AccountManagerChangesThePasswordOnlyWhenTheOldOneMatches()
-        Execute("INSERT INTO UsysUser (columnName, columnPassword, columnUserLevel) VALUES ('Administrator', '" & HashUtilities.Md5Hex("FFO#") & "', 14)")
         AppInfo.CurrentData.UserName = "Administrator"
-        AppInfo.CurrentData.UserId = HashUtilities.Md5Hex("FFO#")
+        AppInfo.CurrentData.UserId = 1
         Using form As New AccountManagerForm()
             Assert.Empty(Answering(Sub() form.Show()))
             form.MainTabs.SelectedIndex = 2

@@ -294,9 +294,7 @@ Public Class FormTests
     ' closes and is listed beside the Administrator when it opens again.
     <Fact>
     Public Sub PaymentRegistrationSavesTheAddedAccount()
-        LedgerReports.ExecuteNonQuery("INSERT INTO UsysUser (columnName, columnPassword, columnUserLevel) VALUES ('Administrator', '" & HashUtilities.Md5Hex("FFO#") & "', 14)")
-        AppInfo.CurrentData.UserId = CInt(LedgerReports.ExecuteScalar("SELECT columnID FROM UsysUser"))
-        AppInfo.CurrentData.UserName = "Administrator"
+        Assert.Null(New DocumentForm().OpenAccountSet(_path)) ' signs in the set's administrator
         Dim launcher As LauncherPanel = Hosted(Of LauncherPanel)()
         ' The dialog's answer also meets the account manager, which stays modal under it.
         Dim typeName As Action(Of Form) = Sub(d)
