@@ -192,7 +192,7 @@ Partial Class AccountManagerForm
         Me.ActivateButton.Name = "Button6"
         Me.ActivateButton.Size = New System.Drawing.Size(83, 24)
         Me.ActivateButton.TabIndex = 4
-        Me.ActivateButton.Text = "删除账户"
+        Me.ActivateButton.Text = "设置密码"
         Me.ActivateButton.UseVisualStyleBackColor = True
         '
         'DeleteButton
@@ -201,7 +201,7 @@ Partial Class AccountManagerForm
         Me.DeleteButton.Name = "Button5"
         Me.DeleteButton.Size = New System.Drawing.Size(85, 24)
         Me.DeleteButton.TabIndex = 3
-        Me.DeleteButton.Text = "新增账户"
+        Me.DeleteButton.Text = "删除账户"
         Me.DeleteButton.UseVisualStyleBackColor = True
         '
         'StatusComboBox
@@ -228,7 +228,7 @@ Partial Class AccountManagerForm
         Me.AddButton.Name = "Button4"
         Me.AddButton.Size = New System.Drawing.Size(84, 24)
         Me.AddButton.TabIndex = 2
-        Me.AddButton.Text = "设置密码"
+        Me.AddButton.Text = "新增账户"
         Me.AddButton.UseVisualStyleBackColor = True
         '
         'UserTab

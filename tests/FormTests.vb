@@ -290,7 +290,7 @@ Public Class FormTests
     ' Issue 15: the screens that read the open ledger's state, with that state set as opening a set sets it.
 
     ' 业务录入 › 付款登记 as the signed-in Administrator: AccountManagerForm opens without an error box, with its pages
-    ' enabled and the Administrator selected; a payment account added through InputDialog is saved when the form
+    ' enabled and the Administrator selected; a payment account added by 新增账户 through InputDialog is saved when the form
     ' closes and is listed beside the Administrator when it opens again.
     <Fact>
     Public Sub PaymentRegistrationSavesTheAddedAccount()
@@ -306,7 +306,7 @@ Public Class FormTests
         Dim seen = Answering(Sub() launcher.SecondButton.PerformClick(), fill:=Sub(f)
                                                                                Dim manager As AccountManagerForm = CType(f, AccountManagerForm)
                                                                                state = manager.ProfileTab.Enabled & "," & manager.UserTab.Enabled & "," & manager.ProfileComboBox.Text
-                                                                               Answering(Sub() manager.AddButton.PerformClick(), fill:=typeName)
+                                                                               Answering(Sub() manager.ProfileTab.Controls.OfType(Of Button)().Single(Function(b) b.Text = "新增账户").PerformClick(), fill:=typeName)
                                                                                manager.Close()
                                                                                If manager.Visible Then manager.Hide() ' a close that validation cancels
                                                                            End Sub)
