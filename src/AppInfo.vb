@@ -364,7 +364,7 @@ Module AppInfo
         Public BalanceField As String
         Public TaxRateText As String
         Public 科目代码H As String
-        Public bkmxsubshow As String
+        Public bkmxsubshow As String = "0"
         Public zituvc As Integer
         Public yinhvc As Integer
 

@@ -48,6 +48,15 @@ Module DataBaseInf
             Dim adapter As New AccountTableAdapter11()
             adapter.SetConnection(con)
             adapter.UpdateRows(users.Select())
+            Dim kinds As New TempAccDataSet.ChartOfAccountsDataTable()
+            Dim kind As DataRow = kinds.NewRow()
+            kind("basevno") = 0
+            kind("basename") = "无"
+            kind("baseskm") = 0
+            kinds.Rows.Add(kind)
+            Dim kindAdapter As New AccountTableAdapter14()
+            kindAdapter.SetConnection(con)
+            kindAdapter.UpdateRows(kinds.Select())
         End Using
     End Sub
 
