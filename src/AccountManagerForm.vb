@@ -9,6 +9,7 @@ Public Class AccountManagerForm
     Private Sub AccountManagerForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.UsersAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
         Me.UsersAdapter.Fill20(Me.Database.GetTable33())
+        Me.StatusComboBox.DataBindings(0).ReadValue() 'Mono 填表后清空支付关系的选择，重读当前行的值
         Me.ProfileComboBox.SelectedValue = AppInfo.CurrentData.UserId
         Dim f As Boolean = AppInfo.CurrentData.UserName = "Administrator" '只有管理员才能操作
         Me.ProfileTab.Enabled = f

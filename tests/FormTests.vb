@@ -291,7 +291,8 @@ Public Class FormTests
 
     ' 业务录入 › 付款登记 as the signed-in Administrator: AccountManagerForm opens without an error box, with its pages
     ' enabled and the Administrator selected; a payment account added by 新增账户 through InputDialog is saved when the form
-    ' closes and is listed beside the Administrator when it opens again.
+    ' closes and is listed beside the Administrator when it opens again; closing it untouched leaves both accounts' levels
+    ' in UsysUser, so both are listed again at the next opening (issue 20).
     <Fact>
     Public Sub PaymentRegistrationSavesTheAddedAccount()
         Assert.Null(New DocumentForm().OpenAccountSet(_path)) ' signs in the set's administrator
@@ -312,9 +313,13 @@ Public Class FormTests
                                                                            End Sub)
         Assert.Equal({"AccountManagerForm"}, seen.ToArray())
         Assert.Equal("True,True,Administrator", state)
-        Dim reopened As New AccountManagerForm()
-        Assert.Empty(Answering(Sub() reopened.Show()))
-        Assert.Equal({"Administrator", "工商银行"}, reopened.AccountsSource.Cast(Of DataRowView)().Select(Function(r) CStr(r("columnName"))).ToArray())
+        For round As Integer = 1 To 2
+            Dim reopened As New AccountManagerForm()
+            Assert.Empty(Answering(Sub() reopened.Show()))
+            Assert.Equal({"Administrator", "工商银行"}, reopened.AccountsSource.Cast(Of DataRowView)().Select(Function(r) CStr(r("columnName"))).ToArray())
+            Assert.Empty(Answering(Sub() reopened.Close()))
+            Assert.Equal({"14", "14"}, LedgerReports.QueryTable("SELECT columnUserLevel FROM UsysUser").Rows.Cast(Of DataRow)().Select(Function(r) r(0).ToString()).ToArray())
+        Next
     End Sub
 
     ' PeriodSelectionForm (系统管理 list) offers the years from the set's start year to its current year and proposes the
