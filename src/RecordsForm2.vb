@@ -44,9 +44,10 @@ Public NotInheritable Class RecordsForm2
 
     Private Sub SavetoalToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorSaveItem.Click
         Try
-            ' Validate and EndEdit must run before the check, or the cell still being edited is
-            ' not yet in the DataTable and escapes it.
+            ' The grid's and the binding's EndEdit must run before the check, or the cell still being
+            ' edited is not yet in the DataTable and escapes it (Mono's Validate does nothing).
             Me.Validate()
+            Me.fenvelix_tawitems_acc_subject.EndEdit()
             Me.a_acc_baseBindingSource.EndEdit()
             If chenckebule() = False Then
                 Me.TableAdapterManager.UpdateAll(Me.t_acc_base)
@@ -87,6 +88,17 @@ Public NotInheritable Class RecordsForm2
         ' Both combo columns share Dvsource, so the filter must be cleared or other rows' combo
         ' cells lose their display text.
         Me.Dvsource.Filter = String.Empty
+    End Sub
+
+    Private Sub fenvelix_tawitems_acc_subject_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles fenvelix_tawitems_acc_subject.EditingControlShowing
+        ' Mono's combo cell commits the picked item's shown name, which the number column refuses, and stays in
+        ' edit; a pick puts the item's value in the row and ends the edit.
+        If TypeOf e.Control Is ComboBox Then AddHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf ComboBoxPicked
+    End Sub
+
+    Private Sub ComboBoxPicked(ByVal sender As Object, ByVal e As System.EventArgs)
+        Me.fenvelix_tawitems_acc_subject.CurrentCell.Value = CType(sender, ComboBox).SelectedValue
+        Me.fenvelix_tawitems_acc_subject.CancelEdit()
     End Sub
 
     Private Sub fenvelix_tawitems_acc_subject_RowEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles fenvelix_tawitems_acc_subject.RowEnter
@@ -146,11 +158,10 @@ Public NotInheritable Class RecordsForm2
         End If
     End Sub
 
-    Private Sub a_acc_baseBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles a_acc_baseBindingSource.ListChanged
-        ' Mono's DataView reports a committed new row as added once more, and the grid then holds a row with no item.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Me.fenvelix_tawitems_acc_subject.Rows.Count > Me.a_acc_baseBindingSource.Count Then
-            Me.a_acc_baseBindingSource.ResetBindings(False)
-        End If
+    Private Sub BindingNavigatorAddNewItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorAddNewItem.Click
+        ' The new row goes straight into the table (the navigator's own AddNew is not hooked up): Mono's DataView
+        ' reports a row added through AddNew once more when it is committed, and the grid then holds a row with no item.
+        Me.t_acc_base.GetTable41().Rows.Add(Me.t_acc_base.GetTable41().NewRow())
     End Sub
 
     Private Sub BindingNavigatorPositionItem_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripbtwzje.TextChanged

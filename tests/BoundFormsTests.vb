@@ -23,37 +23,46 @@ Public Class BoundFormsTests
         Assert.Equal("basevno", form.Dvsource.Sort)
     End Sub
 
-    ' 科目设置: accounts entered in the grid are saved by 保存 and listed again when the form is reopened; a row
-    ' with an empty required field is marked and stops the save.
+    ' 科目设置: accounts entered in the grid, 辅助账类 and 横向辅助核算 picked from their lists (the set's own 无), are
+    ' saved by 保存 and listed again when the form is reopened; 保存 writes a cell still being edited; a row with an
+    ' empty required field is marked and stops the save.
     <Fact>
     Public Sub AccountSubjectsFormSavesCompleteAccountsAndMarksIncompleteOnes()
-        Dim lookup As New TempAccDataSet()
-        Dim kind As DataRow = lookup.GetTable11().NewRow()
-        kind("basevno") = 1 : kind("basename") = "往来" : kind("baseskm") = 1
-        lookup.GetTable11().Rows.Add(kind)
-        Call New AccountTableAdapter14().UpdateRows(lookup.GetTable11().Select())
-
         Dim form As New RecordsForm2()
         Answering(Sub() form.Show())
         Dim grid As DataGridView = form.fenvelix_tawitems_acc_subject
+        Dim edit = Function(cell As DataGridViewCell) As Control
+                       grid.CurrentCell = cell
+                       grid.BeginEdit(True)
+                       Return grid.EditingControl
+                   End Function
+        ' A pick from the list: the item is selected and SelectionChangeCommitted raised, as the list does.
+        Dim pick = Sub(cell As DataGridViewCell)
+                       Dim combo As ComboBox = CType(edit(cell), ComboBox)
+                       combo.SelectedValue = 0
+                       GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(combo, {EventArgs.Empty})
+                   End Sub
         For Each account As String() In {({"1001", "现金", "2", "A1"}), ({"1002", "银行存款", "1", "A2"}), ({"1003", "备用金", "1", ""})}
             form.BindingNavigatorAddNewItem.PerformClick()
             Dim row As DataGridViewRow = grid.Rows(grid.Rows.Count - 1)
-            grid.CurrentCell = row.Cells("IDColumn")
             row.Cells("IDColumn").Value = account(0)
             row.Cells("fchColumn1").Value = account(1)
             row.Cells("basetypeColumn").Value = account(2)
             row.Cells("basenoColumn1").Value = account(3)
-            row.Cells("basehsfb").Value = 1
-            row.Cells("basemnoColumn1").Value = 1
-            If account(0) = "1002" Then Assert.Equal({"保存成功"}, Answering(Sub() form.BindingNavigatorSaveItem.PerformClick()))
+            pick(row.Cells("basehsfb"))
+            pick(row.Cells("basemnoColumn1"))
+            If account(0) = "1002" Then
+                Assert.Equal({"保存成功"}, Answering(Sub() form.BindingNavigatorSaveItem.PerformClick()))
+                edit(grid.Rows(0).Cells("fchColumn1")).Text = "库存现金"
+                Assert.Equal({"保存成功"}, Answering(Sub() form.BindingNavigatorSaveItem.PerformClick()))
+            End If
         Next
         Assert.Equal({"有数据没有填写完整，请检查!"}, Answering(Sub() form.BindingNavigatorSaveItem.PerformClick()))
         Assert.Equal({"", "", "数据不正确"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.ErrorText))
         form.Close()
 
-        Dim saved As DataTable = LedgerReports.QueryTable("SELECT basekm, basemadta, baseskm, basehsfb FROM t_acc_base ORDER BY basekm")
-        Assert.Equal({"1001|现金|2|1", "1002|银行存款|1|1"}, saved.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)))
+        Dim saved As DataTable = LedgerReports.QueryTable("SELECT basekm, basemadta, baseskm, basehsfb, basecxhsfb FROM t_acc_base ORDER BY basekm")
+        Assert.Equal({"1001|库存现金|2|0|0", "1002|银行存款|1|0|0"}, saved.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)))
         Dim again As New RecordsForm2()
         Answering(Sub() again.Show())
         Assert.Equal({"1001", "1002"}, again.fenvelix_tawitems_acc_subject.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("IDColumn").Value)))
