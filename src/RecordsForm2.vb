@@ -92,8 +92,12 @@ Public NotInheritable Class RecordsForm2
 
     Private Sub fenvelix_tawitems_acc_subject_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles fenvelix_tawitems_acc_subject.EditingControlShowing
         ' Mono's combo cell commits the picked item's shown name, which the number column refuses, and stays in
-        ' edit; a pick puts the item's value in the row and ends the edit.
-        If TypeOf e.Control Is ComboBox Then AddHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf ComboBoxPicked
+        ' edit; a pick puts the item's value in the row and ends the edit. The grid reuses its editing combo, so the
+        ' handler is taken off before it is added.
+        If TypeOf e.Control Is ComboBox Then
+            RemoveHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf ComboBoxPicked
+            AddHandler CType(e.Control, ComboBox).SelectionChangeCommitted, AddressOf ComboBoxPicked
+        End If
     End Sub
 
     Private Sub ComboBoxPicked(ByVal sender As Object, ByVal e As System.EventArgs)
