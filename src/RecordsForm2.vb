@@ -107,7 +107,8 @@ Public NotInheritable Class RecordsForm2
 
     Private Sub fenvelix_tawitems_acc_subject_RowEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles fenvelix_tawitems_acc_subject.RowEnter
         Dim thisrow As DataGridViewRow = fenvelix_tawitems_acc_subject.Rows(e.RowIndex)
-        If Not thisrow Is Nothing AndAlso Not thisrow.IsNewRow Then
+        ' While Mono's grid removes a row it enters a row whose bound item is already gone.
+        If Not thisrow Is Nothing AndAlso Not thisrow.IsNewRow AndAlso thisrow.DataBoundItem IsNot Nothing Then
             Dim thisrowd As DataRowView = CType(thisrow.DataBoundItem, DataRowView)
             ' Only rows with nuber above 0 are checked against vouchers.
             If thisrowd.Item("nuber") > 0 Then

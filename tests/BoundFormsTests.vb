@@ -25,7 +25,7 @@ Public Class BoundFormsTests
 
     ' 科目设置: accounts entered in the grid, 辅助账类 and 横向辅助核算 picked from their lists (the set's own 无), are
     ' saved by 保存 and listed again when the form is reopened; 保存 writes a cell still being edited; a row with an
-    ' empty required field is marked and stops the save.
+    ' empty required field is marked and stops the save; a middle account deleted by 删除 is gone after 保存.
     <Fact>
     Public Sub AccountSubjectsFormSavesCompleteAccountsAndMarksIncompleteOnes()
         Dim form As New RecordsForm2()
@@ -59,13 +59,19 @@ Public Class BoundFormsTests
         Next
         Assert.Equal({"有数据没有填写完整，请检查!"}, Answering(Sub() form.BindingNavigatorSaveItem.PerformClick()))
         Assert.Equal({"", "", "数据不正确"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.ErrorText))
+        ' Completed, 1003 is saved; then the middle account is deleted (a cell of it selected, 删除, 保存).
+        grid.Rows(2).Cells("basenoColumn1").Value = "A3"
+        Assert.Equal({"保存成功"}, Answering(Sub() form.BindingNavigatorSaveItem.PerformClick()))
+        grid.CurrentCell = grid.Rows(1).Cells("fchColumn1")
+        form.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Equal({"保存成功"}, Answering(Sub() form.BindingNavigatorSaveItem.PerformClick()))
         form.Close()
 
         Dim saved As DataTable = LedgerReports.QueryTable("SELECT basekm, basemadta, baseskm, basehsfb, basecxhsfb FROM t_acc_base ORDER BY basekm")
-        Assert.Equal({"1001|库存现金|2|0|0", "1002|银行存款|1|0|0"}, saved.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)))
+        Assert.Equal({"1001|库存现金|2|0|0", "1003|备用金|1|0|0"}, saved.Rows.Cast(Of DataRow)().Select(Function(r) String.Join("|", r.ItemArray)))
         Dim again As New RecordsForm2()
         Answering(Sub() again.Show())
-        Assert.Equal({"1001", "1002"}, again.fenvelix_tawitems_acc_subject.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("IDColumn").Value)))
+        Assert.Equal({"1001", "1003"}, again.fenvelix_tawitems_acc_subject.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("IDColumn").Value)))
     End Sub
 
     <Fact>
