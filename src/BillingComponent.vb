@@ -28,9 +28,9 @@ Partial Public NotInheritable Class BillingComponent
             ' where it was), so Current is the row just added.
             Me.InvoiceBindingSource.Position = Me.InvoiceBindingSource.IndexOf(Me.InvoiceBindingSource.AddNew())
 
-            ' Parsed with the current culture, so the text must read as month first: month 3 of
-            ' 2024 gives "3/1/2024", the first of March.
-            Dim NDate As Date = Convert.ToDateTime(传入月 & "/1/" & 传入年)
+            ' Built from the year and month directly, whatever the current culture: month 3 of
+            ' 2024 gives the first of March.
+            Dim NDate As New Date(CInt(传入年), CInt(传入月), 1)
 
             Dim DaysInMonth As Integer = System.DateTime.DaysInMonth(NDate.Year, NDate.Month)
             ' The posting date is the month's last day: month 2 of 2024 has 29 days, giving

@@ -155,6 +155,22 @@ Public Class ComponentTests
         Assert.Empty(billing.BillingDataSet.GetTable28().Rows)
     End Sub
 
+    ' The posting date is built from the year and month, so a day-first culture dates it the same.
+    <Fact>
+    Public Sub BillingDatesTheVoucherTheMonthsLastDayInADayFirstCulture()
+        AppInfo.CurrentData = New AppInfo.ProgramConfig()
+        Dim saved As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Dim billing As New BillingComponent()
+            billing.ApplyColumnDefaults()
+            billing.GenerateMonthlyInvoices(New DataTable(), New DataTable(), New DataTable(), New Hashtable(), 2024, 2)
+            Assert.Equal(New Date(2024, 2, 29), CDate(billing.BillingDataSet.GetTable26().Rows(0)(dj.JJ_JZR)))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = saved
+        End Try
+    End Sub
+
     ' A month's bills are copied from the given headers: the copy gets the month, its date, the user and a new
     ' key, and the header's lines come along under it.
     <Fact>
