@@ -35,8 +35,8 @@ Friend NotInheritable Class BinaryExpression : Inherits Expression2
             Case BinaryOperator.减法 : Return 数值1 - 数值2
             Case BinaryOperator.乘法 : Return 数值1 * 数值2
             Case BinaryOperator.除法 : Return 数值1 / 数值2
-            ' CInt rounds half to even, so 7 / 2 = 3.5 gives 4 and 5 / 2 = 2.5 gives 2.
-            Case BinaryOperator.整除 : Return CDbl(CInt(数值1 / 数值2))
+            ' Truncate drops the fraction, so 7 / 2 = 3.5 gives 3 and 5 / 2 = 2.5 gives 2.
+            Case BinaryOperator.整除 : Return Truncate(数值1 / 数值2)
             ' Mod on Double keeps the dividend's sign: -7 Mod 3 gives -1.
             Case BinaryOperator.取余 : Return CDbl(CInt(数值1 Mod 数值2))
             Case BinaryOperator.乘幂
@@ -64,7 +64,7 @@ Friend NotInheritable Class BinaryExpression : Inherits Expression2
     Public Overrides Function 执行优化() As Expression2
         值1 = 值1.执行优化()
         值2 = 值2.执行优化()
-        Return CType(IIf(值1.上下文.Descriptor = ExpressionKind.常量 AndAlso 值2.上下文.Descriptor = ExpressionKind.常量,
+        Return CType(If(值1.上下文.Descriptor = ExpressionKind.常量 AndAlso 值2.上下文.Descriptor = ExpressionKind.常量,
                    New Expression2(求值()), Me), Expression2)
     End Function
 #End Region

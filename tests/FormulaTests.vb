@@ -26,6 +26,12 @@ Public Class FormulaTests
     End Sub
 
     <Fact>
+    Public Sub IntegerDivisionDropsTheFraction()
+        Assert.Equal(3.0, Calc("=7\2"))
+        Assert.Equal(5000000000.0, Calc("=10000000000\2"))
+    End Sub
+
+    <Fact>
     Public Sub RegisteredFunctionsAreCalledWithTheirArguments()
         ' FunctionLibrary's sum and StringFunctions' length, under their registered names.
         Assert.Equal(6.0, Calc("=" & ResourceStrings.GetString(2145796647) & "(1,2,3)"))
