@@ -7,9 +7,9 @@ Friend Module ChildRowLookup
         If childSource.Current IsNot Nothing Then
             Dim position As Integer = childSource.Position
             Dim childRows As DataRow() = CType(parentSource.Current, DataRowView).Row.GetChildRows(relationName)
-            ' Indexing by position requires the detail list to show the relation's child rows
-            ' unsorted and unfiltered.
-            toReturn = childRows(position)
+            ' The row is taken from the detail list's current row view, so sorting,
+            ' filtering and a pending new row do not matter.
+            toReturn = CType(childSource.Current, DataRowView).Row
         End If
         Return toReturn
     End Function
