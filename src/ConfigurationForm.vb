@@ -146,10 +146,15 @@ Public Class ConfigurationForm
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub saveButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles saveButton.Click
+        Dim caption As String = saveButton.Text
         saveButton.Text = "更新中，请稍候"
         ' Disabled so a second click cannot start another save.
         saveButton.Enabled = False
         SaveSettings()
+        If Not IsDisposed Then
+            saveButton.Text = caption
+            saveButton.Enabled = True
+        End If
 
     End Sub
 End Class

@@ -158,8 +158,8 @@ Public Class DialogFormTests
         End Using
     End Sub
 
-    ' ConfigurationForm (核算精度): a book without its settings row cannot be saved; the error is shown and the program
-    ' keeps its counts.
+    ' ConfigurationForm (核算精度): a book without its settings row cannot be saved; the error is shown, the program
+    ' keeps its counts and 保存 can be clicked again.
     <Fact>
     Public Sub ConfigurationSaveWithoutASettingsRowShowsTheErrorAndKeepsTheCounts()
         Dim before As AppInfo.CountRecord = AppInfo.CurrentData.SavedCounts
@@ -170,6 +170,7 @@ Public Class DialogFormTests
             Assert.Single(messages)
             Assert.NotEqual("核算精度已更改", messages(0))
             Assert.True(form.Visible)
+            Assert.True(form.saveButton.Enabled)
             Assert.Same(before, AppInfo.CurrentData.SavedCounts)
         End Using
     End Sub
