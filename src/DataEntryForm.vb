@@ -239,7 +239,7 @@ Public NotInheritable Class DataEntryForm
             ' Three row totals, with DBNull cells counted as 0. RemarkColumn = Credit - Fee +
             ' Subtotal. SummaryColumn = Debit - Hours + Cost. GrandTotalColumn = Amount - Price +
             ' Tax. For example, Credit 120, Fee 20 and Subtotal 5 give 105.
-            Case ResourceStrings.GetString(2145694176), ResourceStrings.GetString(2145763575), ResourceStrings.GetString(2145890778), ResourceStrings.GetString(2145892788), ResourceStrings.GetString(2145763538), ResourceStrings.GetString(2145890810), ResourceStrings.GetString(2145892772), ResourceStrings.GetString(2145763520)
+            Case ResourceStrings.GetString(2145694176), ResourceStrings.GetString(2145763575), ResourceStrings.GetString(2145892025), ResourceStrings.GetString(2145890778), ResourceStrings.GetString(2145892788), ResourceStrings.GetString(2145763538), ResourceStrings.GetString(2145890810), ResourceStrings.GetString(2145892772), ResourceStrings.GetString(2145763520)
 
                 Dim trafficFees1 As Decimal = IIf(IsDBNull(EntryGrid.Rows(e.RowIndex).Cells(ResourceStrings.GetString(2145694176)).Value), 0, EntryGrid.Rows(e.RowIndex).Cells(ResourceStrings.GetString(2145694176)).Value)
                 Dim trafficFees2 As Decimal = IIf(IsDBNull(EntryGrid.Rows(e.RowIndex).Cells(ResourceStrings.GetString(2145763575)).Value), 0, EntryGrid.Rows(e.RowIndex).Cells(ResourceStrings.GetString(2145763575)).Value)
