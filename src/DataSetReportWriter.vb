@@ -55,10 +55,11 @@ Public NotInheritable Class DataSetReportWriter
         sw.WriteLine(ResourceStrings.ect(2145814832))
 
         ' The time parts are not zero-padded, so 9:05:07 gives the parts "9", "5" and "7".
-        sw.WriteLine(ResourceStrings.ect(2145814822) & CStr(Now.Date) _
-                     & ResourceStrings.ect(2145816303) & CStr(Now.Hour) _
-                     & ResourceStrings.ect(2145779059) & CStr(Now.Minute) _
-                     & ResourceStrings.ect(2145779059) & CStr(Now.Second) _
+        Dim dtNow As DateTime = Now
+        sw.WriteLine(ResourceStrings.ect(2145814822) & CStr(dtNow.Date) _
+                     & ResourceStrings.ect(2145816303) & CStr(dtNow.Hour) _
+                     & ResourceStrings.ect(2145779059) & CStr(dtNow.Minute) _
+                     & ResourceStrings.ect(2145779059) & CStr(dtNow.Second) _
                      & ResourceStrings.ect(2145816090))
 
         sw.WriteLine(ResourceStrings.ect(2145816127))
