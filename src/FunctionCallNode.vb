@@ -62,7 +62,7 @@ Friend NotInheritable Class FunctionCallNode
                 End If
             Next
         End If
-        Return IIf(constEd, New Expression2(Evaluate()), Me)
+        Return If(constEd, New Expression2(Evaluate()), Me)
     End Function
 #End Region
 End Class
