@@ -99,7 +99,7 @@ Public NotInheritable Class GridSearchControl
                     averageValue = GridView.EvaluateFormula($"Average({rangeName})")
                     countValue = GridView.EvaluateFormula($"Count({rangeName})")
                     '如果有数
-                    If CDbl(averageValue) > 0 Then
+                    If CDbl(countValue) > 0 Then
                         statusText =
                             $"总和={sumValue}; 平均值={averageValue}; 计数={countValue}"
                     End If
