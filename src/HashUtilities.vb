@@ -22,6 +22,8 @@ Module HashUtilities
             ' Any failure, including a Nothing source in GetBytes, returns Nothing instead of
             ' raising an error.
             Return Nothing
+        Finally
+            hasher.Dispose()
         End Try
     End Function
 
