@@ -34,6 +34,8 @@ Module HttpHelper
         Else
             reader = New StreamReader(response.GetResponseStream())
             result = reader.ReadToEnd().Trim()
+            reader.Close()
+            response.Close()
         End If
         PostRequest = result
     End Function
@@ -43,7 +45,7 @@ Module HttpHelper
         Dim request As HttpWebRequest
         Dim content As String
         Dim webRequest As HttpWebRequest
-        Dim responseStream As Stream
+        Dim responseStream As Stream = Nothing
         Dim result As String
         Try
             webRequest = DirectCast(System.Net.WebRequest.Create(url), HttpWebRequest)
@@ -62,6 +64,10 @@ Module HttpHelper
             ' Failures, including non-success HTTP statuses, come back as ordinary text, so
             ' callers must check for this prefix.
             content = ResourceStrings.ect(2145772678) + err.Message
+        Finally
+            If responseStream IsNot Nothing Then
+                responseStream.Close()
+            End If
         End Try
 
         result = content
