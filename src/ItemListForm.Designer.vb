@@ -79,19 +79,19 @@ Partial Class ItemListForm
         'DeleteButton
         '
         Me.DeleteButton.Location = New System.Drawing.Point(220, 94)
-        Me.DeleteButton.Name = "修改"
+        Me.DeleteButton.Name = "删除"
         Me.DeleteButton.Size = New System.Drawing.Size(75, 28)
         Me.DeleteButton.TabIndex = 2
-        Me.DeleteButton.Text = "改名(&M)"
+        Me.DeleteButton.Text = "删除(&D)"
         Me.DeleteButton.UseVisualStyleBackColor = True
         '
         'EditButton
         '
         Me.EditButton.Location = New System.Drawing.Point(220, 57)
-        Me.EditButton.Name = "删除"
+        Me.EditButton.Name = "修改"
         Me.EditButton.Size = New System.Drawing.Size(75, 28)
         Me.EditButton.TabIndex = 3
-        Me.EditButton.Text = "删除(&D)"
+        Me.EditButton.Text = "改名(&M)"
         Me.EditButton.UseVisualStyleBackColor = True
         '
         '关闭

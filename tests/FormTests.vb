@@ -154,6 +154,29 @@ Public Class FormTests
         Assert.Equal(before + 1, list.ItemsBindingSource.Count)
     End Sub
 
+    ' ItemListForm: the button shown as 删除 removes the selected account set, the one shown as 改名 opens the edit
+    ' dialog and removes nothing.
+    <Fact>
+    Public Sub ItemListButtonsDoWhatTheyShow()
+        Dim list As New ItemListForm()
+        list.Show()
+        Dim table As DataTable = list.ItemsDataSet.GetTable22()
+        table.Rows.Clear()
+        For Each id As String In {"10", "11"}
+            Dim row As DataRow = table.NewRow()
+            row("账套ID") = id
+            row("账套名称") = "账套" & id
+            row("期间开始") = New Date(2024, 1, 1)
+            table.Rows.Add(row)
+        Next
+        Dim deleteButton As Button = list.Controls.OfType(Of Button)().Single(Function(b) b.Text = "删除(&D)")
+        Dim renameButton As Button = list.Controls.OfType(Of Button)().Single(Function(b) b.Text = "改名(&M)")
+        Assert.DoesNotContain("账套属性窗口", Answering(Sub() deleteButton.PerformClick()))
+        Assert.Equal(1, list.ItemsBindingSource.Count)
+        Assert.Contains("账套属性窗口", Answering(Sub() renameButton.PerformClick()))
+        Assert.Equal(1, list.ItemsBindingSource.Count)
+    End Sub
+
     ' SystemManagementForm (NavigationPanel2 系统管理): a picked window opens from ApplyButton; an unknown key picks
     ' nothing and Apply opens nothing.
     <Fact>
