@@ -47,9 +47,15 @@ Public NotInheritable Class ItemListForm
                 Item.Item("期间开始") = My.Forms.账套属性窗口.期间开始.Value
                 Item.Item("模板ID") = My.Forms.账套属性窗口.模板ID.SelectedValue
                 Item.Item("核算口径") = My.Forms.账套属性窗口.科目代码.Text
-                ' AddNew has already put the new row in the list, so Count - 1 places it last;
+                ' One more than the highest stored order places it last, even after deletions;
                 ' with rows at 0 to 4, the new row gets 5.
-                Item.Item("账套顺序") = 往来单位窗口.Items.Count - 1
+                Dim 最大顺序 As Integer = -1
+                For Each 行 As DataRowView In 往来单位窗口.Items
+                    If Not 行.IsNew AndAlso Not IsDBNull(行.Item("账套顺序")) AndAlso CInt(行.Item("账套顺序")) > 最大顺序 Then
+                        最大顺序 = CInt(行.Item("账套顺序"))
+                    End If
+                Next
+                Item.Item("账套顺序") = 最大顺序 + 1
                 Me.ItemsBindingSource.EndEdit()
             End If
             ' When the name is empty, nothing is saved, but the dialog is still closed.
