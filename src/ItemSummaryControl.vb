@@ -10,7 +10,7 @@ Public NotInheritable Class ItemSummaryControl
 
     Private Sub DataGrid_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles DataGrid.CellFormatting
 
-        If (e.ColumnIndex >= 0) Then
+        If (e.ColumnIndex >= 0 AndAlso e.RowIndex >= 0) Then
 
             ' The null check must come first, so AndAlso never compares DBNull with zero.
             If Not IsDBNull(DataGrid.Rows(e.RowIndex).Cells(ResourceStrings.ect(2145776978)).Value) AndAlso DataGrid.Rows(e.RowIndex).Cells(ResourceStrings.ect(2145776978)).Value <= 0 Then
@@ -44,8 +44,8 @@ Public NotInheritable Class ItemSummaryControl
 
                 End If
             End If
-        Catch
-
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
 
     End Sub
