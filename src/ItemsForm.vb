@@ -7,7 +7,8 @@ Public NotInheritable Class ItemsForm
       TableAdapterManager.UpdateAll(DataSet)
       DataSet.AcceptChanges()
       MsgBox("更改成功！", vbInformation, AppInfo.AppTitle)
-    Catch
+    Catch ex As Exception
+      MsgBox(ex.Message, vbCritical, AppInfo.AppTitle)
     End Try
   End Sub
 
