@@ -8,51 +8,52 @@ Partial Module LedgerReports
             ' 原生SQL
             Dim prior As AppInfo.PreviousPeriod = New AppInfo.PreviousPeriod(year)
             Dim codeLength As Integer = accountCode.Length
+            Dim sqlCode As String = accountCode.Replace("'", "''")
             Dim sql As String
             If onlyPosted = True Then
                 If detailed = True Then
                     If Not prior.Month = 12 Then
-                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145694820) & accountCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
-                            codeLength & ResourceStrings.ect(2145684285) & accountCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145684297) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
+                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145694820) & sqlCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
+                            codeLength & ResourceStrings.ect(2145684285) & sqlCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145684297) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
                             month & ResourceStrings.ect(2145683535)
                     Else
-                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145683867) & accountCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
-                            codeLength & ResourceStrings.ect(2145684285) & accountCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145684297) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
+                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145683867) & sqlCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
+                            codeLength & ResourceStrings.ect(2145684285) & sqlCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145684297) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
                             month & ResourceStrings.ect(2145683535)
                     End If
                 Else
                     If Not prior.Month = 12 Then
-                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145694820) & accountCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
-                            codeLength & ResourceStrings.ect(2145684285) & accountCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145685130) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
+                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145694820) & sqlCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
+                            codeLength & ResourceStrings.ect(2145684285) & sqlCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145685130) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
                             month & ResourceStrings.ect(2145683535)
                     Else
-                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145683867) & accountCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
-                            codeLength & ResourceStrings.ect(2145684285) & accountCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145685130) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
+                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145683867) & sqlCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
+                            codeLength & ResourceStrings.ect(2145684285) & sqlCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145685130) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
                             month & ResourceStrings.ect(2145683535)
                     End If
                 End If
             Else
                 If detailed = True Then
                     If Not prior.Month = 12 Then
-                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145694820) & accountCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
-                            codeLength & ResourceStrings.ect(2145684285) & accountCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145690223) & (Not onlyPosted) & _
+                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145694820) & sqlCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
+                            codeLength & ResourceStrings.ect(2145684285) & sqlCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145690223) & (Not onlyPosted) & _
                             ResourceStrings.ect(2145684297) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
                             month & ResourceStrings.ect(2145683535)
                     Else
-                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145683867) & accountCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
-                            codeLength & ResourceStrings.ect(2145684285) & accountCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145690223) & (Not onlyPosted) & _
+                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145683867) & sqlCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
+                            codeLength & ResourceStrings.ect(2145684285) & sqlCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145690223) & (Not onlyPosted) & _
                             ResourceStrings.ect(2145684297) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
                             month & ResourceStrings.ect(2145683535)
                     End If
                 Else
                     If Not prior.Month = 12 Then
-                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145694820) & accountCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
-                            codeLength & ResourceStrings.ect(2145684285) & accountCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145685071) & (Not onlyPosted) & _
+                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145694820) & sqlCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
+                            codeLength & ResourceStrings.ect(2145684285) & sqlCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145685071) & (Not onlyPosted) & _
                             ResourceStrings.ect(2145684297) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
                             month & ResourceStrings.ect(2145683535)
                     Else
-                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145683867) & accountCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
-                            codeLength & ResourceStrings.ect(2145684285) & accountCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145685071) & (Not onlyPosted) & _
+                        sql = ResourceStrings.ect(2145695560) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145695603) & month & ResourceStrings.ect(2145683867) & sqlCode & ResourceStrings.ect(2145695077) & prior.Year & ResourceStrings.ect(2145684158) & prior.Month & ResourceStrings.ect(2145684176) & codeLength & ResourceStrings.ect(2145684086) & _
+                            codeLength & ResourceStrings.ect(2145684285) & sqlCode & ResourceStrings.ect(2145684267) & month & ResourceStrings.ect(2145692959) & year & ResourceStrings.ect(2145685071) & (Not onlyPosted) & _
                             ResourceStrings.ect(2145684297) & Convert.ToDateTime(year & ResourceStrings.ect(2145768153) & month & ResourceStrings.ect(2145704542)).Date & ResourceStrings.ect(2145683652) & _
                             month & ResourceStrings.ect(2145683535)
                     End If
@@ -100,16 +101,16 @@ Partial Module LedgerReports
             Dim detailSql As String
             If onlyPosted = True Then
                 If detailed = True Then
-                    detailSql = ResourceStrings.ect(2145693970) & accountCode & ResourceStrings.ect(2145695311) & month & ResourceStrings.ect(2145695341) & endMonth & ResourceStrings.ect(2145695631) & year & ResourceStrings.ect(2145695663)
+                    detailSql = ResourceStrings.ect(2145693970) & sqlCode & ResourceStrings.ect(2145695311) & month & ResourceStrings.ect(2145695341) & endMonth & ResourceStrings.ect(2145695631) & year & ResourceStrings.ect(2145695663)
                 Else
-                    detailSql = ResourceStrings.ect(2145693970) & accountCode & ResourceStrings.ect(2145695311) & month & ResourceStrings.ect(2145695341) & endMonth & ResourceStrings.ect(2145695631) & year & ResourceStrings.ect(2145695739)
+                    detailSql = ResourceStrings.ect(2145693970) & sqlCode & ResourceStrings.ect(2145695311) & month & ResourceStrings.ect(2145695341) & endMonth & ResourceStrings.ect(2145695631) & year & ResourceStrings.ect(2145695739)
                 End If
             Else
                 If detailed = True Then
-                    detailSql = ResourceStrings.ect(2145693970) & accountCode & ResourceStrings.ect(2145695311) & month & ResourceStrings.ect(2145695341) & endMonth & ResourceStrings.ect(2145695631) & year & ResourceStrings.ect(2145690223) & (Not onlyPosted) & _
+                    detailSql = ResourceStrings.ect(2145693970) & sqlCode & ResourceStrings.ect(2145695311) & month & ResourceStrings.ect(2145695341) & endMonth & ResourceStrings.ect(2145695631) & year & ResourceStrings.ect(2145690223) & (Not onlyPosted) & _
                     ResourceStrings.ect(2145695663)
                 Else
-                    detailSql = ResourceStrings.ect(2145693970) & accountCode & ResourceStrings.ect(2145695311) & month & ResourceStrings.ect(2145695341) & endMonth & ResourceStrings.ect(2145695631) & year & ResourceStrings.ect(2145690223) & (Not onlyPosted) & _
+                    detailSql = ResourceStrings.ect(2145693970) & sqlCode & ResourceStrings.ect(2145695311) & month & ResourceStrings.ect(2145695341) & endMonth & ResourceStrings.ect(2145695631) & year & ResourceStrings.ect(2145690223) & (Not onlyPosted) & _
                     ResourceStrings.ect(2145695739)
                 End If
             End If
@@ -158,7 +159,7 @@ Partial Module LedgerReports
                     newRow(ResourceStrings.ect(2145774702)) = lastRow(ResourceStrings.ect(2145774702))
                     result.Rows.Add(newRow)
                     currentMonth = row(ResourceStrings.ect(2145703386))
-                    lastRow = row
+                    lastRow = newRow
                 Next
                 result.Rows.Add(-1, System.DBNull.Value, String.Empty, currentMonth & ResourceStrings.ect(2145703383), accountCode,
                             monthDebit, monthCredit, lastRow(ResourceStrings.ect(2145699461)), lastRow(ResourceStrings.ect(2145694176)),
