@@ -137,7 +137,7 @@ Partial Module LedgerReports
                     ' iteration compares against this row.
                     TSQ = CallByName(Row, ResourceStrings.ect(2145775266), CallType.Get, ResourceStrings.ect(2145703386))
                     ThangGi = CallByName(Row, ResourceStrings.ect(2145775266), CallType.Get, ResourceStrings.ect(2145774130))
-                    RowTHD = Row
+                    RowTHD = NewRow
                 Next
                 ''Them dong Tong So Quy
                 DtOut.Rows.Add(-3, DBNull.Value, String.Empty, ThangGi.Day & ResourceStrings.ect(2145686060), account, D10, M10, RowTHD(ResourceStrings.ect(2145699461)), RowTHD(ResourceStrings.ect(2145694176)), RowTHD(ResourceStrings.ect(2145703386)), RowTHD(ResourceStrings.ect(2145773903)), RowTHD(ResourceStrings.ect(2145774702)))
