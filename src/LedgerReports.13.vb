@@ -201,6 +201,7 @@ Partial Module LedgerReports
     Public Function LoadAccountBalances(ByVal reportDate As Date, ByVal accountCode As String, ByVal allEntries As Boolean) As DataTable
         Dim reportYear As Integer
         reportYear = reportDate.Year
+        If accountCode IsNot Nothing Then accountCode = accountCode.Replace("'", "''")
 
         Dim sql As String
         Dim startDate As Date
