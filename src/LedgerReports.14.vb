@@ -12,7 +12,7 @@ Partial Module LedgerReports
             If Not period.Month = 12 Then
                 sql = "Select * from Валюта k where НомерДока=" & period.Month & " and ГодУчёта=" & period.Year & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " ORDER BY Счет;"
             Else
-                sql = "Select * from Валюта k where НомерДока=" & period.Month & " and ГодУчёта=" & period.Year & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " ORDER BY Счет;"
+                sql = "Select * from Валюта k where НомерДока=" & period.Month & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " ORDER BY Счет;"
             End If
         Else
             If Not period.Month = 12 Then
@@ -20,7 +20,7 @@ Partial Module LedgerReports
                 ' which is concatenated into the text as True.
                 sql = "Select * from Валюта k where НомерДока=" & period.Month & " and ГодУчёта=" & period.Year & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " ORDER BY Счет;"
             Else
-                sql = "Select * from Валюта k where НомерДока=" & period.Month & " and ГодУчёта=" & period.Year & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " ORDER BY Счет;"
+                sql = "Select * from Валюта k where НомерДока=" & period.Month & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " ORDER BY Счет;"
             End If
         End If
         Dim table As DataTable
@@ -70,9 +70,12 @@ Partial Module LedgerReports
                     row.Item("ОстИтог") = total
                     row.Item("ПризнакОтроженияИтог") = "n"
             End Select
-            ' Roll-up reads the markers and absolute amounts written just above, so this row must
-            ' be normalized before AccumulateBalances runs.
-            If Not IsDBNull(row.Item("Счет")) Then
+        Next
+        ' Roll-up reads the markers and absolute amounts written above, so every row must
+        ' be normalized before AccumulateBalances runs, and each account is rolled up once.
+        Dim rolledUp As New HashSet(Of String)
+        For Each row As DataRow In table.Rows
+            If Not IsDBNull(row.Item("Счет")) AndAlso rolledUp.Add(row.Item("Счет")) Then
                 AccumulateBalances(row.Item("Счет"), table)
             End If
         Next
@@ -90,13 +93,13 @@ Partial Module LedgerReports
             If Not period.Month = 12 Then
                 sql = "Select * from Счета l where НомерДока=" & period.Month & " and ГодУчёта=" & period.Year & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " ORDER BY НомСчета;"
             Else
-                sql = "Select * from Счета l where НомерДока=" & period.Month & " and ГодУчёта=" & period.Year & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " ORDER BY НомСчета;"
+                sql = "Select * from Счета l where НомерДока=" & period.Month & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " ORDER BY НомСчета;"
             End If
         Else
             If Not period.Month = 12 Then
                 sql = "Select * from Счета l where НомерДока=" & period.Month & " and ГодУчёта=" & period.Year & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " ORDER BY НомСчета;"
             Else
-                sql = "Select * from Счета l where НомерДока=" & period.Month & " and ГодУчёта=" & period.Year & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " ORDER BY НомСчета;"
+                sql = "Select * from Счета l where НомерДока=" & period.Month & " and  МесяцУчёта=" & accountingMonth & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " and  МесяцУчёта=" & accountingMonth & " and ГодУчёта=" & accountingYear & " and КодПодразделения=" & unitId & " and ОстПроц=" & (Not balanceFlag) & " ORDER BY НомСчета;"
             End If
         End If
         Dim table As DataTable
@@ -140,7 +143,10 @@ Partial Module LedgerReports
                     row.Item("ОстИтог") = total
                     row.Item("ПризнакОтроженияИтог") = "n"
             End Select
-            If Not IsDBNull(row.Item("Счет")) Then
+        Next
+        Dim rolledUp As New HashSet(Of String)
+        For Each row As DataRow In table.Rows
+            If Not IsDBNull(row.Item("Счет")) AndAlso rolledUp.Add(row.Item("Счет")) Then
                 AccumulateBalances(row.Item("Счет"), table)
             End If
         Next
@@ -188,7 +194,7 @@ Partial Module LedgerReports
         For Each parentRow As DataRow In table.Rows
             ' The lower-case name still finds the Счет column, because DataRow column lookup
             ' ignores case when no other column differs only by case.
-            If (parentRow.Item("счет") = account) Then
+            If Not IsDBNull(parentRow.Item("счет")) AndAlso (parentRow.Item("счет") = account) Then
                 parentRow.Item("ОбДт") = turnoverDebit
                 parentRow.Item("ОбКт") = turnoverCredit
                 parentRow.Item("ОборотВалДт") = currencyDebit
@@ -229,9 +235,6 @@ Partial Module LedgerReports
                         parentRow.Item("ОстИтог") = totalBalance
                         parentRow.Item("ПризнакОтроженияИтог") = "n"
                 End Select
-                If Not IsDBNull(parentRow.Item("Счет")) Then
-                    AccumulateBalances(parentRow.Item("Счет"), table)
-                End If
                 ' Only the first matching row receives the summed values.
                 Exit For
             End If

@@ -99,6 +99,31 @@ Public Class LedgerTests
         Assert.Equal("B1", RowPainter.GenerateKey("B"))
     End Sub
 
+    ' Two Валюта rows of one account are rolled up once into the first, in a plain month and in January
+    ' (whose query reads the December period).
+    <Theory>
+    <InlineData(5)>
+    <InlineData(1)>
+    Public Sub LedgerTableRollsUpTheRowsOfAnAccountOnce(ByVal month As Integer)
+        DataBaseInf.CreateAccountSet(_path)
+        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & _path & ";Persist Security Info=False;"
+        AppInfo.CurrentData.CurrentYear = 2024
+        AppInfo.CurrentData.CurrentMonth = month
+        Dim p As New AppInfo.PreviousPeriod(2024)
+        For Each column As String In {"ОстДт", "ОстКт", "ОбДт", "ОбКт", "ОборотВалДт", "ОборотВалКт", "ОстИтог"}
+            LedgerReports.ExecuteNonQuery("ALTER TABLE Валюта ADD COLUMN " & column & " CURRENCY")
+        Next
+        For Each column As String In {"ПризнакОтроженияДт", "ПризнакОтроженияКт", "ПризнакОтроженияИтог"}
+            LedgerReports.ExecuteNonQuery("ALTER TABLE Валюта ADD COLUMN " & column & " VARCHAR(1)")
+        Next
+        For Each amounts As String In {"100, 0, 40, 10", "30, 20, 5, 0"}
+            LedgerReports.ExecuteNonQuery("INSERT INTO Валюта (НомерДока, ГодУчёта, МесяцУчёта, КодПодразделения, Счет, ОстДт, ОстКт, ОбДт, ОбКт) VALUES (" & p.Month & ", 2024, " & month & ", 2024, '50', " & amounts & ")")
+        Next
+        Dim first As DataRow = LedgerReports.BuildLedgerTable(2024, month, 2024, True).Rows(0)
+        Assert.Equal({130D, 20D, 45D, 10D, 55D}, {first("ОстДт"), first("ОстКт"), first("ОбДт"), first("ОбКт"), first("ОстИтог")}.Select(Function(v) CDec(v)).ToArray())
+        Assert.Equal("d", first("ПризнакОтроженияИтог"))
+    End Sub
+
     <Fact>
     Public Sub CapitalAmountWritesZerosAndWholeAmounts()
         Assert.Equal("壹佰贰拾叁元肆角伍分", RowPainter.bgs("123.45"))
