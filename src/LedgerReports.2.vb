@@ -43,7 +43,7 @@ Partial Module LedgerReports
 
             If Not njInfo.IsEnabled Then jggh.IsEnabled = False : jggh.Owner = njInfo.Owner : Return jggh
 
-            Dim sg As String = ResourceStrings.GetString(2145762088) & CStr(njInfo.Amount) & ResourceStrings.GetString(2145761501) & label & ResourceStrings.GetString(2145761518)
+            Dim sg As String = ResourceStrings.GetString(2145762088) & CStr(njInfo.Amount) & ResourceStrings.GetString(2145761501) & label.Replace("'", "''") & ResourceStrings.GetString(2145761518)
 
             Dim dtjy As DataTable = QueryTable(sg)
 
@@ -111,6 +111,7 @@ Partial Module LedgerReports
 
 
                 Dim Changes = data.GetChanges()
+                If Changes Is Nothing Then Return 0
 
                 ' INSERT SQL statement
 
@@ -193,7 +194,7 @@ Partial Module LedgerReports
                 Adapter.UpdateCommand = SqlBuilder.GetUpdateCommand()
 
                 REM finally, updating the db 
-                Adapter.Update(Changes)
+                If Changes IsNot Nothing Then Adapter.Update(Changes)
 
             End Using
 
@@ -246,7 +247,7 @@ Partial Module LedgerReports
                 Next
                 Dim Changes = dtAcc.GetChanges()
                 Adapter.UpdateCommand = adpt
-                Adapter.Update(Changes)
+                If Changes IsNot Nothing Then Adapter.Update(Changes)
 
 
             End Using
@@ -359,7 +360,7 @@ Partial Module LedgerReports
                 End If
 
                 If gljg.IsActive Then
-                    If String.IsNullOrEmpty(CStr(e(ResourceStrings.GetString(2145774174)))) Then
+                    If String.IsNullOrEmpty(e(ResourceStrings.GetString(2145774174)).ToString) Then
                         gl += ResourceStrings.GetString(2145759659)
                     Else
                         With e
@@ -416,6 +417,8 @@ Partial Module LedgerReports
                         Dim ratio As Decimal
                         If e(ResourceStrings.GetString(2145774174)) = ResourceStrings.GetString(2145774154) Then
                             ratio = 1
+                        ElseIf IsDBNull(e(ResourceStrings.GetString(2145774192))) OrElse e(ResourceStrings.GetString(2145774192)) = 0 Then
+                            ratio = 0
                         Else
                             ratio = total / e(ResourceStrings.GetString(2145774192))
                         End If
