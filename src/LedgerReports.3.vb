@@ -253,7 +253,7 @@ Partial Module LedgerReports
     Public Sub PasteFromClipboard(ByVal dg As DataGridView)
         Try
             Dim clipboardText As String = Clipboard.GetText
-            Dim rowTexts As String() = clipboardText.Split(Chr(10))
+            Dim rowTexts As String() = clipboardText.Replace(vbCrLf, vbLf).Split(Chr(10))
             Dim iCurrentRow As Integer = dg.CurrentCell.RowIndex
             Dim iCurrentColumn As Integer = dg.CurrentCell.ColumnIndex
             For Each row As String In rowTexts
@@ -301,7 +301,7 @@ Partial Module LedgerReports
         Dim errCount As Integer = 0
         Try
             Dim txt As String = Clipboard.GetText()
-            Dim rows As String() = txt.Split(Chr(10))
+            Dim rows As String() = txt.Replace(vbCrLf, vbLf).Split(Chr(10))
             Dim icurrent As Integer = dg.CurrentCell.RowIndex
             Dim index = dg.CurrentCell.ColumnIndex
             For Each row As String In rows
@@ -327,8 +327,8 @@ Partial Module LedgerReports
                 Next
                 dg.EndEdit()
                 icurrent += 1
-                If errCount > 0 Then MessageBox.Show(String.Format(ResourceStrings.ect(2145749699), errCount))
             Next
+            If errCount > 0 Then MessageBox.Show(String.Format(ResourceStrings.ect(2145749699), errCount))
         Catch ex As System.FormatException
             MessageBox.Show(ResourceStrings.ect(2145749512))
         End Try

@@ -124,6 +124,30 @@ Public Class LedgerTests
         Assert.Equal("d", first("ПризнакОтроженияИтог"))
     End Sub
 
+    ' Rows copied from a spreadsheet end in CR LF; a read-only cell is counted and reported once.
+    <Fact>
+    Public Sub PasteWritesTheCopiedRowsAndReportsReadOnlyCellsOnce()
+        Dim grid As New DataGridView With {.AllowUserToAddRows = False}
+        Dim form As New Form
+        form.Controls.Add(grid)
+        grid.Columns.Add("locked", "locked")
+        grid.Columns.Add("text", "text")
+        grid.Columns(0).ReadOnly = True
+        grid.Columns(1).ValueType = GetType(String)
+        grid.Rows.Add("x", "x")
+        grid.Rows.Add("x", "x")
+        Try
+            form.Show()
+            grid.CurrentCell = grid(0, 0)
+            Clipboard.SetText("a" & vbTab & "b" & vbCrLf & "c" & vbTab & "d" & vbCrLf)
+            Dim messages As List(Of String) = Answering(Sub() LedgerReports.PasteClipboardIfChanged(grid))
+            Assert.Equal({"b", "d"}, {grid(1, 0).Value, grid(1, 1).Value})
+            Assert.Single(messages)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub CapitalAmountWritesZerosAndWholeAmounts()
         Assert.Equal("壹佰贰拾叁元肆角伍分", RowPainter.bgs("123.45"))
