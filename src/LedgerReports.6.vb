@@ -122,7 +122,7 @@ Partial Module LedgerReports
                     ' For a bumen starting with 5, a posting whose dshr starts with "#" has every
                     ' Decimal column except 借方 and 贷方 zeroed. This is done in the source row,
                     ' before it is copied and added to the totals.
-                    If jilu.Item("dshr").ToString.Substring(0, 1) = "#" And bumen.Substring(0, 1) = 5 Then
+                    If jilu.Item("dshr").ToString.StartsWith("#") And bumen.Substring(0, 1) = 5 Then
                         If ns.DataType = Type.GetType("System.Decimal") And ns.ColumnName <> "借方" And ns.ColumnName <> "贷方" Then
                             jilu.Item(ns.ColumnName) = 0
                         End If
