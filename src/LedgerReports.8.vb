@@ -100,9 +100,9 @@ Partial Module LedgerReports
                 ' 本月累计 is False in this branch, so Not 本月累计 is always written into the query text
                 ' as True.
                 If 可可.IsLocked Then
-                    Sql = ResourceStrings.GetString(2145695973) & m & ResourceStrings.GetString(2145697738) & 年 & ResourceStrings.GetString(2145703917) & 月 & ResourceStrings.GetString(2145703683) & 日 & ResourceStrings.GetString(2145696809) & Replace(个人, "'", "''") & ResourceStrings.GetString(2145702943) & Not 本月累计 & ResourceStrings.GetString(2145766860) & Replace(状态, "'", "''") & ResourceStrings.GetString(2145696885)
+                    Sql = ResourceStrings.GetString(2145695973) & m & ResourceStrings.GetString(2145697738) & 年 & ResourceStrings.GetString(2145703917) & 月 & ResourceStrings.GetString(2145703683) & 日 & ResourceStrings.GetString(2145696809) & Replace(个人, "'", "''") & ResourceStrings.GetString(2145702943) & (Not 本月累计) & ResourceStrings.GetString(2145766860) & Replace(状态, "'", "''") & ResourceStrings.GetString(2145696885)
                 Else
-                    Sql = ResourceStrings.GetString(2145695973) & m & ResourceStrings.GetString(2145697738) & 年 & ResourceStrings.GetString(2145703917) & 月 & ResourceStrings.GetString(2145703683) & 日 & ResourceStrings.GetString(2145703715) & Replace(个人, "'", "''") & ResourceStrings.GetString(2145702943) & Not 本月累计 & ResourceStrings.GetString(2145766860) & Replace(状态, "'", "''") & ResourceStrings.GetString(2145696885)
+                    Sql = ResourceStrings.GetString(2145695973) & m & ResourceStrings.GetString(2145697738) & 年 & ResourceStrings.GetString(2145703917) & 月 & ResourceStrings.GetString(2145703683) & 日 & ResourceStrings.GetString(2145703715) & Replace(个人, "'", "''") & ResourceStrings.GetString(2145702943) & (Not 本月累计) & ResourceStrings.GetString(2145766860) & Replace(状态, "'", "''") & ResourceStrings.GetString(2145696885)
                 End If
             End If
             Dim dd As DataTable
@@ -158,9 +158,9 @@ Partial Module LedgerReports
                 ts = 汇总表.NewRow
                 For Each c As DataColumn In dd.Columns
                     If 汇总表.Columns.Contains(c.ColumnName) Then
-                        ' Substring(0, 1) throws on an empty field or code, and CDbl throws if the
+                        ' 个人.Substring(0, 1) throws on an empty code, and CDbl throws if the
                         ' first character of 个人 is not numeric. Either ends in the message box.
-                        If dr(ResourceStrings.GetString(2145774356)).ToString.Substring(0, 1) = ResourceStrings.GetString(2145773853) And CDbl(个人.Substring(0, 1)) = 5 Then
+                        If Left(dr(ResourceStrings.GetString(2145774356)).ToString, 1) = ResourceStrings.GetString(2145773853) And CDbl(个人.Substring(0, 1)) = 5 Then
                             ' The two amount columns are kept; the other columns of that type are
                             ' zeroed before being copied and summed.
                             If c.DataType = Type.GetType(ResourceStrings.GetString(2145760543)) And (c.ColumnName <> ResourceStrings.GetString(2145702684) And c.ColumnName <> ResourceStrings.GetString(2145702670)) Then
