@@ -10,10 +10,10 @@ Partial Friend Module LedgerReports
             ' concatenated queries.
             Dim safeKhch As String = Replace(gznnzkhch, "'", "''")
             Dim gnigu As String
-            ' January takes its opening balance from rows dated before the prior year's December.
+            ' January takes its opening balance from the prior year's December row.
             ' Other months read the previous month's row. Either way fdate is replaced by the
             ' first day of the requested month.
-            If gznnzyf = 1 Then gnigu = "SELECT '" & Convert.ToDateTime(gznnznd & "-" & gznnzyf & "-" & "1").Date & "' AS fdate,*  FROM fyed WHERE fdate<'" & gznnznd - 1 & "-12 -1' AND fkhch= '" & safeKhch & "' ORDER BY fdate ASC" Else gnigu = "SELECT '" & Convert.ToDateTime(gznnznd & "-" & gznnzyf & "-" & "1").Date & "' AS fdate,*  FROM fyed WHERE (fyr='" & gznnznd & "' AND fyf='" & gznnzyf - 1 & "') AND fkhch= '" & safeKhch & "' ORDER BY fdate ASC"
+            If gznnzyf = 1 Then gnigu = "SELECT '" & Convert.ToDateTime(gznnznd & "-" & gznnzyf & "-" & "1").Date & "' AS fdate,*  FROM fyed WHERE (fyr='" & gznnznd - 1 & "' AND fyf='12') AND fkhch= '" & safeKhch & "' ORDER BY fdate ASC" Else gnigu = "SELECT '" & Convert.ToDateTime(gznnznd & "-" & gznnzyf & "-" & "1").Date & "' AS fdate,*  FROM fyed WHERE (fyr='" & gznnznd & "' AND fyf='" & gznnzyf - 1 & "') AND fkhch= '" & safeKhch & "' ORDER BY fdate ASC"
             Dim tbl As DataTable = QueryTable(gnigu)
             Dim dgv As New DataTable
             For Each col As DataColumn In tbl.Columns
