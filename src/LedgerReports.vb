@@ -40,6 +40,7 @@ Partial Module LedgerReports
             If e < 4 Then
                 MsgBox(ResourceStrings.ect(2145764184), MsgBoxStyle.Information, AppInfo.AppTitle)
                 Application.Exit()
+                Return
             End If
 
             If e = 4 Then
