@@ -41,7 +41,7 @@ Public NotInheritable Class LinedDataGridView
         If ([as] = Keys.Down Or [as] = Keys.Up) AndAlso GetArrowKeyNavigation() Then '只读状态，上下键，强制跳行
             ' The key's WParam is replaced and the message goes to ProcessKeyPreview, so Up and
             ' Down move rows even while a cell is being edited.
-            e.WParam = New IntPtr(135)
+            e.WParam = New IntPtr(CInt([as]))
             Return MyBase.ProcessKeyPreview(e)
 
         ElseIf [as] = Keys.Enter And enterTabsNext Then
@@ -103,10 +103,11 @@ Public NotInheritable Class LinedDataGridView
         End If
 
         If GetColumnLinesEnabled() Then
-            e.DrawLine(New Pen(Color.Gray, 1), New Point(RowHeadersWidth - 1, 0), New Point(RowHeadersWidth - 1, Height))
+            Using linePen As New Pen(Color.Gray, 1)
+            e.DrawLine(linePen, New Point(RowHeadersWidth - 1, 0), New Point(RowHeadersWidth - 1, Height))
             For Each dataGridViewColumn As DataGridViewColumn In Columns
                 If dataGridViewColumn.Visible Then
-                    e.DrawLine(New Pen(Color.Gray, 1), New Point((GetCellDisplayRectangle(dataGridViewColumn.Index, -1, True).X - 1 + dataGridViewColumn.Width), 0), New Point(GetCellDisplayRectangle(dataGridViewColumn.Index, -1, True).X - 1 + dataGridViewColumn.Width, Height))
+                    e.DrawLine(linePen, New Point((GetCellDisplayRectangle(dataGridViewColumn.Index, -1, True).X - 1 + dataGridViewColumn.Width), 0), New Point(GetCellDisplayRectangle(dataGridViewColumn.Index, -1, True).X - 1 + dataGridViewColumn.Width, Height))
                 End If
             Next
             ' Row lines use the template height, not actual row heights. Example: height 230,
@@ -114,8 +115,9 @@ Public NotInheritable Class LinedDataGridView
             Dim i As Integer = CInt(by.Height / RowTemplate.Height)
             Dim oy As Integer = CInt(IIf(ColumnHeadersVisible, ColumnHeadersHeight, 0))
             For j As Integer = 1 To i
-                e.DrawLine(New Pen(Color.Gray, 1), New Point(0, oy + j * RowTemplate.Height), New Point(by.Width, oy + j * RowTemplate.Height))
+                e.DrawLine(linePen, New Point(0, oy + j * RowTemplate.Height), New Point(by.Width, oy + j * RowTemplate.Height))
             Next
+            End Using
         End If
     End Sub
 

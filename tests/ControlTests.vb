@@ -124,6 +124,31 @@ Public Class ControlTests
         End Using
     End Sub
 
+    ' With arrow navigation on, Down and Up move the current row down and up while a cell is being edited.
+    <Fact>
+    Public Sub ArrowKeysMoveRowsWhileEditing()
+        Using form As New Form()
+            Dim grid As New LinedDataGridView With {.AllowUserToAddRows = False}
+            grid.Columns.Add(Column("A"))
+            grid.SetArrowKeyNavigation(True)
+            form.Controls.Add(grid)
+            form.Show()
+            grid.Rows.Add("1")
+            grid.Rows.Add("2")
+            grid.Rows.Add("3")
+            grid.CurrentCell = grid.Rows(1).Cells(0)
+            Dim press = Sub(key As Keys)
+                            grid.BeginEdit(True)
+                            Dim m As Message = Message.Create(grid.EditingControl.Handle, &H100, New IntPtr(CInt(key)), IntPtr.Zero)
+                            GetType(LinedDataGridView).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {m, key})
+                        End Sub
+            press(Keys.Down)
+            Assert.Equal(2, grid.CurrentCell.RowIndex)
+            press(Keys.Up)
+            Assert.Equal(1, grid.CurrentCell.RowIndex)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub AccountCellShowsItsOwnNameUnlessFullNameIsOn()
         Dim column As New ContractTextBoxColumn With {.Name = "Account"}
