@@ -91,6 +91,10 @@ Public NotInheritable Class MainForm2
             Dim sqlTypeYueFenZhengEr As String = ResourceStrings.ect(2145652122) + ProjectCode
 
             ' Clearing first stops tabs piling up on each reload.
+            For ci As Integer = PopupPanel.Controls.Count - 1 To 0 Step -1
+                PopupPanel.Controls(ci).Dispose()
+            Next
+            PopupPanel._grids.Clear()
             PopupPanel.Controls.Clear()
             PopupPanel.AddTabForTable(LedgerReports.QueryTable(sqlTypeYueFenZhengEr), ResourceStrings.ect(2145649155))
 
@@ -357,7 +361,8 @@ Public NotInheritable Class MainForm2
                 If sd = MsgBoxResult.Yes Then
                     Dim cx As String = ResourceStrings.ect(2145649632) + String.Format(ResourceStrings.ect(2145649412), sqlAnnualType)
                     Try
-                        For Each rv As DataGridViewRow In RecordGrid.Rows
+                        For rowPos As Integer = RecordGrid.Rows.Count - 1 To 0 Step -1
+                            Dim rv As DataGridViewRow = RecordGrid.Rows(rowPos)
                             ' Grid rows are removed from the binding source before the database
                             ' delete runs.
                             If CBool(rv.Cells(ResourceStrings.ect(2145650845)).Value) = True AndAlso sqlAnnualType.Contains(CStr(rv.Cells(ResourceStrings.ect(2145650853)).Value)) Then
@@ -551,6 +556,17 @@ Public NotInheritable Class MainForm2
         i = 1
         For Each abaa As DataGridViewRow In bba.Values
             cunxing = CStr(abaa.Cells(ResourceStrings.ect(2145650853)).Value)
+            sqlsqlTypedddd = cunxing
+
+            ' The first letter chooses the prefix. The last three characters go through
+            ' Int16 to drop leading zeros, so a code ending in 007 shows 7. Any other
+            ' first letter keeps the raw code.
+            Select Case sqlsqlTypedddd.Substring(0, 1).ToLower
+                Case ResourceStrings.ect(2145649523)
+                    sqlsqlTypedddd = ResourceStrings.ect(2145760759) + CStr(CInt(Convert.ToInt16(sqlsqlTypedddd.Substring(sqlsqlTypedddd.Length - 3))))
+                Case ResourceStrings.ect(2145760704)
+                    sqlsqlTypedddd = ResourceStrings.ect(2145760760) + CStr(CInt(Convert.ToInt16(sqlsqlTypedddd.Substring(sqlsqlTypedddd.Length - 3))))
+            End Select
             Dim sqlText As String = ResourceStrings.ect(2145649105) + cunxing + ResourceStrings.ect(2145650411)
             sqlType3 = New DataTable()
             Dim myOleDbDataAdapter As New OleDb.OleDbDataAdapter(sqlText, dough)
@@ -589,18 +605,6 @@ Public NotInheritable Class MainForm2
 
                 With daoqi
                     sqlType5 = .NewRow
-
-                    sqlsqlTypedddd = cunxing
-
-                    ' The first letter chooses the prefix. The last three characters go through
-                    ' Int16 to drop leading zeros, so a code ending in 007 shows 7. Any other
-                    ' first letter keeps the raw code.
-                    Select Case sqlsqlTypedddd.Substring(0, 1).ToLower
-                        Case ResourceStrings.ect(2145649523)
-                            sqlsqlTypedddd = ResourceStrings.ect(2145760759) + CStr(CInt(Convert.ToInt16(sqlsqlTypedddd.Substring(sqlsqlTypedddd.Length - 3))))
-                        Case ResourceStrings.ect(2145760704)
-                            sqlsqlTypedddd = ResourceStrings.ect(2145760760) + CStr(CInt(Convert.ToInt16(sqlsqlTypedddd.Substring(sqlsqlTypedddd.Length - 3))))
-                    End Select
 
                     sqlTypeyu = String.Empty
 
@@ -910,7 +914,7 @@ Public NotInheritable Class MainForm2
                 ' Only new rows are added, so only an insert command is built.
                 da.InsertCommand = sqlTypegg.GetInsertCommand
 
-                da.Update(ol2)
+                da.Update(ol2, ResourceStrings.ect(2145779550))
 
                 MsgBox(ResourceStrings.ect(2145653408), MsgBoxStyle.Information, AppInfo.AppTitle)
             End If
