@@ -175,10 +175,13 @@ Public Class MainForm4
         Else
             With Me.ContentPanel
                 .SuspendLayout()
+                Dim oldPage As Control = Nothing
+                If .Controls.Count > 0 Then oldPage = .Controls(0)
                 .Controls.Clear()
                 .Controls.Add(c)
                 c.Dock = DockStyle.Fill
                 .ResumeLayout()
+                If oldPage IsNot Nothing Then oldPage.Dispose()
             End With
         End If
     End Sub
@@ -228,5 +231,14 @@ Public Class MainForm4
 
     Private Sub UserPanel_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserPanel.MouseLeave
         Me.Controls.Remove(popupPanel)
+        If popupPanel IsNot Nothing Then
+            Dim tipFont As Font = Nothing
+            For Each ctl As Control In popupPanel.Controls
+                If TypeOf ctl Is Label Then tipFont = ctl.Font
+            Next
+            popupPanel.Dispose()
+            If tipFont IsNot Nothing Then tipFont.Dispose()
+            popupPanel = Nothing
+        End If
     End Sub
 End Class
