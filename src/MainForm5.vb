@@ -8,6 +8,7 @@ Public NotInheritable Class MainForm5
             Me.AppDataSet.AcceptChanges()
             MsgBox("保存成功！", MsgBoxStyle.Information, AppInfo.AppTitle)
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
     End Sub
 
@@ -45,7 +46,7 @@ Public NotInheritable Class MainForm5
     End Sub
 
     Private Sub RecordGrid_UserDeletingRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles RecordGrid.UserDeletingRow
-        Dim bindingCurrentRowView As DataRowView = Me.TableBindingSource.CurrencyManager.Current
+        Dim bindingCurrentRowView As DataRowView = e.Row.DataBoundItem
         Dim sql As String = "select * from unitandpro where Sid='" & bindingCurrentRowView("fullname").ToString().Replace("'", "''") & "'" & " or " & "Sid='" & bindingCurrentRowView("fullname").ToString().Replace("'", "''") & "'"
         Dim dt As DataTable = LedgerReports.QueryTable(sql)
         If dt.Rows.Count > 0 Then
