@@ -9,6 +9,7 @@ Public NotInheritable Class MainForm6
         Dim bl As Boolean
         Dim dr As DataRow
         For Each row As DataGridViewRow In RecordGrid.Rows
+            If row.IsNewRow Then Continue For
             ' Clears the mark on every row first so a row fixed since the last save loses its old
             ' error.
             row.ErrorText = String.Empty
@@ -42,7 +43,8 @@ Public NotInheritable Class MainForm6
             Else
                 MsgBox("有重复的账套编号或账套名称。", MsgBoxStyle.Information, AppInfo.AppTitle)
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
     End Sub
 
@@ -59,6 +61,10 @@ Public NotInheritable Class MainForm6
     Private Sub BindingSource_CurrentChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingSource.CurrentChanged
         If BindingSource.Position >= 0 Then
             Dim c As DataRowView = BindingSource.CurrencyManager.Current
+            If IsDBNull(c!ID) Then
+                DeleteButton.Enabled = True
+                Exit Sub
+            End If
             ' Returns a row if the set has entries in 账套数据 or accounts in 科目表; either one blocks
             ' deleting it.
             Dim sql As String = "select top 1 [账套数据].[账套ID] from [账套数据] where [账套数据].[账套ID] = " & c!ID & vbCrLf & " union all " & "select top 1 [科目表].[帐套ID] from [科目表] where [科目表].[帐套ID] = " & c!ID & vbCrLf
@@ -73,7 +79,7 @@ Public NotInheritable Class MainForm6
             Dim vrow As DataRowView = CType(row.DataBoundItem, DataRowView)
             ' The ID cell is locked only for rows already used; new rows with no positive ID stay
             ' editable.
-            If vrow!ID > 0 Then
+            If Not IsDBNull(vrow!ID) AndAlso vrow!ID > 0 Then
                 Dim sql As String = "select top 1 [账套数据].[账套ID] from [账套数据] where [账套数据].[账套ID] = " & vrow!ID & vbCrLf & " union all " & "select top 1 [科目表].[帐套ID] from [科目表] where [科目表].[帐套ID] = " & vrow!ID & vbCrLf
                 Dim tab As DataTable = LedgerReports.QueryTable(sql)
                 row.Cells("ID").ReadOnly = tab.Rows.Count > 0
@@ -83,7 +89,8 @@ Public NotInheritable Class MainForm6
     End Sub
 
     Private Sub RecordGrid_UserDeletingRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles RecordGrid.UserDeletingRow
-        Dim vrow As DataRowView = CType(BindingSource.CurrencyManager.Current, DataRowView)
+        Dim vrow As DataRowView = CType(e.Row.DataBoundItem, DataRowView)
+        If IsDBNull(vrow!ID) Then Exit Sub
         Dim sql As String = "select top 1 [账套数据].[账套ID] from [账套数据] where [账套数据].[账套ID] = " & vrow!ID & vbCrLf & " union all " & "select top 1 [科目表].[帐套ID] from [科目表] where [科目表].[帐套ID] = " & vrow!ID & vbCrLf
         Dim tab As DataTable = LedgerReports.QueryTable(sql)
         If tab.Rows.Count > 0 Then
