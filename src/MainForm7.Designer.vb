@@ -96,7 +96,7 @@ Partial Class MainForm7
         '
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.文件ToolStripMenuItem, Me.编辑ToolStripMenuItem, Me.税务ToolStripMenuItem, Me.数据ToolStripMenuItem, Me.系统管理ToolStripMenuItem, Me.查修记账文件ToolStripMenuItem, Me.窗口ToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
-        Me.MenuStrip1.MdiWindowListItem = Me.系统管理ToolStripMenuItem
+        Me.MenuStrip1.MdiWindowListItem = Me.窗口ToolStripMenuItem
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(857, 25)
         Me.MenuStrip1.TabIndex = 5
