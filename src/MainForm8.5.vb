@@ -50,6 +50,7 @@ Partial Public NotInheritable Class MainForm8
                             Me.EntryGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Val
 
                         Catch ex As Exception
+                            e.Cancel = True
                             Throw New Exception(ResourceStrings.GetString(2145897935))
                         End Try
                     Else
@@ -58,6 +59,7 @@ Partial Public NotInheritable Class MainForm8
                             Val = Convert.ToDouble(Val.ToString(ResourceStrings.GetString(2145897942)))
                             Me.EntryGrid.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Val
                         Catch ex As Exception
+                            e.Cancel = True
                             Throw New Exception(ResourceStrings.GetString(2145897954))
                         End Try
                     End If
@@ -65,7 +67,7 @@ Partial Public NotInheritable Class MainForm8
             End Select
 
         Catch ex As Exception
-
+            If e.Cancel Then MsgBox(ex.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         End Try
     End Sub
 
@@ -133,7 +135,7 @@ Partial Public NotInheritable Class MainForm8
                                     ' value, rounded to 4 places. For example, 700 / 100 gives 7.
                                     RateTextBox.Text = Math.Round((totalMoney / _DataRowView.Item(ResourceStrings.GetString(2145774192))), 4)
 
-                                Else
+                                ElseIf totalMoney <> 0 Then
                                     ' Otherwise the division is inverted. For example, 100 / 700
                                     ' gives 0.1429.
                                     RateTextBox.Text = Math.Round((_DataRowView.Item(ResourceStrings.GetString(2145774192)) / totalMoney), 4)
