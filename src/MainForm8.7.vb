@@ -79,7 +79,7 @@ Partial Public NotInheritable Class MainForm8
 
     Private Sub OnMoveDownClick(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            If EntryGrid.CurrentRow IsNot Nothing AndAlso EntryGrid.CurrentRow.Index < EntryGrid.RowCount - 1 Then
+            If EntryGrid.CurrentRow IsNot Nothing AndAlso EntryGrid.CurrentRow.Index < EntryGrid.RowCount - 1 AndAlso Not EntryGrid.Rows(EntryGrid.CurrentRow.Index + 1).IsNewRow Then
                 EntryGrid.CurrentRow.Cells(ResourceStrings.GetText(2145910558)).Value = EntryGrid.CurrentRow.Index + 1
                 EntryGrid.Rows(EntryGrid.CurrentRow.Index + 1).Cells(ResourceStrings.GetText(2145910558)).Value = EntryGrid.CurrentRow.Index
                 EntryGrid.RefreshEdit()
