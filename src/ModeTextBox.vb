@@ -21,6 +21,12 @@ Public NotInheritable Class ModeTextBox
     Dim mode As TextMode = TextMode.普通文本千分位
 
     ''' <summary>
+    ''' 格式化失败前的背景色
+    ''' </summary>
+    Dim normalBackColor As Color
+    Dim failColorSet As Boolean = False
+
+    ''' <summary>
     ''' 文本框类型
     ''' </summary>
     Public Function GetMode() As TextMode
@@ -63,16 +69,24 @@ Public NotInheritable Class ModeTextBox
                     s = RowPainter.bgs(s)
             End Select
             ' The formatter returns this marker on failure; the raw text is then drawn instead and
-            ' the background is turned red.
+            ' the background is turned red until formatting succeeds again.
             If s = ResourceStrings.ect(2145773093) Then
                 s = Me.Text
+                If Not failColorSet Then
+                    normalBackColor = Me.BackColor
+                    failColorSet = True
+                End If
                 Me.BackColor = Color.Red
+            ElseIf failColorSet Then
+                failColorSet = False
+                Me.BackColor = normalBackColor
             End If
-            Dim sr As New StringFormat
-            sr.Alignment = StringAlignment.Near
-            sr.LineAlignment = StringAlignment.Center
-            Using brush As New SolidBrush(Me.ForeColor)
-                e.Graphics.DrawString(s, Me.Font, brush, r, sr)
+            Using sr As New StringFormat
+                sr.Alignment = StringAlignment.Near
+                sr.LineAlignment = StringAlignment.Center
+                Using brush As New SolidBrush(Me.ForeColor)
+                    e.Graphics.DrawString(s, Me.Font, brush, r, sr)
+                End Using
             End Using
         End If
     End Sub
