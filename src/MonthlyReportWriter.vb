@@ -133,9 +133,8 @@ Public NotInheritable Class MonthlyReportWriter
             writer.WriteLine(ResourceStrings.GetString(2145826915))
             writer.WriteLine(ResourceStrings.GetString(2145827236))
             writer.WriteLine(ResourceStrings.GetString(2145820779))
-            ' Starts at index 1, so row 0 is never written, and a one-row table writes only the
-            ' surrounding section lines.
-            For rowCount = 1 To GetMainTable().Rows.Count - 1
+            ' Starts at index 0, so every row of the main table is written.
+            For rowCount = 0 To GetMainTable().Rows.Count - 1
                 row = GetMainTable().Rows(CInt(rowCount))
                 ' newTable is read at the same position as the main table, so it needs at least as
                 ' many rows.
