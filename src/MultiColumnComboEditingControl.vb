@@ -35,7 +35,7 @@ Public NotInheritable Class MultiColumnComboEditingControl
                         ' whose top equals Margin.Top, the plain item text is shown.
                         If Me.DroppedDown AndAlso Me.Margin.Top <> rect.Top Then
                             x = rect.Left
-                            Dim sb As New SolidBrush(Color.FromKnownColor(KnownColor.Highlight))
+                            Using sb As New SolidBrush(Color.FromKnownColor(KnownColor.Highlight))
                             If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
                                 e.Graphics.FillRectangle(sb, rect)
                             End If
@@ -44,7 +44,7 @@ Public NotInheritable Class MultiColumnComboEditingControl
                             For Each column As String In Me.ColumnNames
                                 ' Every entry in ColumnNames must name a column of the row's
                                 ' table.
-                                cust = CStr(row(row.Table.Columns.IndexOf(column)))
+                                cust = Convert.ToString(row(row.Table.Columns.IndexOf(column)))
                                 Dim sbGray As SolidBrush
                                 If bFirst Then
                                     sbGray = New SolidBrush(Color.FromKnownColor(KnownColor.Gray))
@@ -54,9 +54,12 @@ Public NotInheritable Class MultiColumnComboEditingControl
                                         i -= 1
                                         Dim p1 As New Point(rect.Left + x, rect.Top)
                                         Dim p2 As New Point(rect.Left + x, rect.Bottom)
-                                        e.Graphics.DrawLine(New Pen(sbGray), p1, p2)
+                                        Using pn As New Pen(sbGray)
+                                            e.Graphics.DrawLine(pn, p1, p2)
+                                        End Using
                                         x = x + 1
                                     Loop
+                                    sbGray.Dispose()
                                 Else
                                     bFirst = True
                                 End If
@@ -66,10 +69,11 @@ Public NotInheritable Class MultiColumnComboEditingControl
                                 ' The measured width is rounded up, so 37.2 becomes 38 pixels.
                                 Dim theRectangle As Rectangle = New Rectangle(x, rect.Y, Convert.ToInt32(Math.Truncate(Decimal.Ceiling(width))), rect.Height)
                                 If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
-                                    Dim sbWhite As New SolidBrush(Color.FromKnownColor(KnownColor.HighlightText))
+                                    Using sbWhite As New SolidBrush(Color.FromKnownColor(KnownColor.HighlightText))
 
                                     e.Graphics.FillRectangle(sb, x, rect.Y, 100, colamt.Height)
                                     e.Graphics.DrawString(cust, e.Font, sbWhite, theRectangle)
+                                    End Using
                                 Else
                                     e.Graphics.FillRectangle(b, x, rect.Y, 100, colamt.Height)
                                     e.Graphics.DrawString(cust, e.Font, fg, theRectangle)
@@ -78,6 +82,7 @@ Public NotInheritable Class MultiColumnComboEditingControl
                                 ' third column starts 202 pixels after the first.
                                 x = x + 100
                             Next
+                            End Using
                         Else
                             e.Graphics.DrawString(myText, e.Font, fg, rect)
                         End If
