@@ -159,7 +159,9 @@ Public NotInheritable Class PageSetupForm
                 Dim xmlDocument As XmlDocument = New XmlDocument()
                 ' The name must match the embedded resource exactly; otherwise the stream is
                 ' Nothing and the load fails into the Catch.
-                xmlDocument.Load(Assembly.GetExecutingAssembly().GetManifestResourceStream("PrinterConfig.xml"))
+                Using configStream As System.IO.Stream = Assembly.GetExecutingAssembly().GetManifestResourceStream("PrinterConfig.xml")
+                    xmlDocument.Load(configStream)
+                End Using
                 ' Export also writes the boxes into the live PrintSetup, with ShowLegend True and
                 ' Title empty, even if OK is never pressed.
                 With AppInfo.CurrentData.Display
@@ -179,9 +181,10 @@ Public NotInheritable Class PageSetupForm
                 ' declaration.
                 Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(System.Xml.Linq.XElement.Parse(resultDocument.InnerXml).ToString())
                 ' FileMode.Create replaces any existing file of that name.
-                Dim fs As New System.IO.FileStream(file, IO.FileMode.Create)
-                fs.Write(bytes, 0, bytes.Length)
-                fs.Close()
+                Using fs As New System.IO.FileStream(file, IO.FileMode.Create)
+                    fs.Write(bytes, 0, bytes.Length)
+                    fs.Close()
+                End Using
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
