@@ -23,9 +23,9 @@ Public NotInheritable Class PeriodDeleteForm
         For Each dr As DataRow In dt.Rows
             '不得重复建置，否则不同期号的数据会有重复平衡，没有价值。
             newbalancecode = RowPainter.AdjustCode(newbalancecode)
-            ' The first row whose Code differs from the adjusted code stops the check. An empty
+            ' The first row whose Code matches the adjusted code stops the check. An empty
             ' result skips the loop and passes.
-            If newbalancecode <> dr.Item("Code") Then
+            If newbalancecode = dr.Item("Code") Then
 
                 MsgBox("已存在[" & LedgerReports.FormatCode(newbalancecode, False) & "]余额，不能倒也。", vbInformation, AppInfo.AppTitle)
                 Return New PeriodCheckResult With {._canProceed = False, ._reason = newbalancecode}

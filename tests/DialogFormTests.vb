@@ -175,6 +175,22 @@ Public Class DialogFormTests
         End Using
     End Sub
 
+    ' PeriodDeleteForm (建立余额): a balance already built for the chosen period (code yyyymm00) stops the build; a row
+    ' of another code in that period does not, it only brings the question whether to delete it too.
+    <Fact>
+    Public Sub PeriodBalanceIsRefusedOnlyWhenItsCodeIsAlreadyBuilt()
+        AppInfo.CurrentData.StartYear = 2019
+        AppInfo.CurrentData.StartMonth = 3
+        Execute("INSERT INTO 金额表 (period, periodYear, TypeCode, Code) VALUES (3, 2019, 6, '1001')")
+        Using form As New PeriodDeleteForm()
+            form.Show()
+            Assert.Equal({"已存在其余额信息数据1条，是否一并删除？"}, Answering(Sub() form.okButton.PerformClick(), "No").ToArray())
+            Execute("INSERT INTO 金额表 (period, periodYear, TypeCode, Code) VALUES (3, 2019, 6, '20190300')")
+            Assert.Equal({"已存在[" & LedgerReports.FormatCode("20190300", False) & "]余额，不能倒也。"}, Answering(Sub() form.okButton.PerformClick(), "No").ToArray())
+        End Using
+        Assert.Equal(2L, CLng(Scalar("SELECT count(*) FROM 金额表")))
+    End Sub
+
     ' DateRangeForm and ReportOptionsForm (余额表期间): OK hands the chosen year, months and options to the ledger window
     ' (MainForm3) before it rebuilds its table; the from month never falls before the book's first month.
     <Fact>
