@@ -65,7 +65,9 @@ Public NotInheritable Class RecentFilesControl
 
     Private Sub FileTip_Popup(ByVal sender As Object, ByVal e As System.Windows.Forms.PopupEventArgs)
         'Implements new size for the tooltip because usually it's too small
-        e.ToolTipSize = System.Windows.Forms.TextRenderer.MeasureText(tipText, New Font("宋体", 10, FontStyle.Bold))
+        Using tipFont As New Font("宋体", 10, FontStyle.Bold)
+            e.ToolTipSize = System.Windows.Forms.TextRenderer.MeasureText(tipText, tipFont)
+        End Using
         e.ToolTipSize = New Size(e.ToolTipSize.Width + offsetX, e.ToolTipSize.Height + offsetY)
     End Sub
 
@@ -76,13 +78,15 @@ Public NotInheritable Class RecentFilesControl
         Dim newToolTipBounds As System.Drawing.Rectangle = e.Bounds
         newToolTipBounds.Offset(offsetX, offsetY)
         ' Uses the same font that Popup measured with, so the text fits the computed size.
-        Dim tooltipargs As New System.Windows.Forms.DrawToolTipEventArgs(e.Graphics, e.AssociatedWindow, e.AssociatedControl, newToolTipBounds, e.ToolTipText, fileTip.BackColor, fileTip.ForeColor, New Font("宋体", 10, FontStyle.Bold))
+        Dim tipFont As New Font("宋体", 10, FontStyle.Bold)
+        Dim tooltipargs As New System.Windows.Forms.DrawToolTipEventArgs(e.Graphics, e.AssociatedWindow, e.AssociatedControl, newToolTipBounds, e.ToolTipText, fileTip.BackColor, fileTip.ForeColor, tipFont)
         'Draws the background (necessary for pre-Vista controls, otherwise you only get a black background with transparent text
         tooltipargs.DrawBackground()
         'Draws the border, if you checked IsBalloon it will draw a nice callout ToolTip
         tooltipargs.DrawBorder()
         'Draws the text.
         tooltipargs.DrawText(System.Windows.Forms.TextFormatFlags.TextBoxControl)
+        tipFont.Dispose()
     End Sub
 
     Private Sub HistoryGrid_CellMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles HistoryGrid.CellMouseClick
@@ -110,7 +114,7 @@ Public NotInheritable Class RecentFilesControl
             fileTip.Hide(HistoryGrid)
             '显示时需要耗时。
             If e.ColumnIndex >= 0 AndAlso Not e.RowIndex < 0 Then
-                Dim MousePT As Point = PointToClient(System.Windows.Forms.Control.MousePosition)
+                Dim MousePT As Point = HistoryGrid.PointToClient(System.Windows.Forms.Control.MousePosition)
                 Dim str As String = "文件名：" & HistoryGrid.Item(1, e.RowIndex).Value.ToString & "。" + Chr(13)
                 Dim address As String = HistoryGrid.Item(2, e.RowIndex).Value.ToString
                 If address.Length > 27 Then
