@@ -20,6 +20,7 @@ Public NotInheritable Class RecordCursor
     Private records As DataSet
     Private table As DataTable
     Private workRow As DataRow
+    Private selectedRow As DataRow
 
     ' 私有变量
     Private position As Long
@@ -237,7 +238,7 @@ Public NotInheritable Class RecordCursor
     Public Sub LoadCurrentRow()
         Try
             ' Setting rowSelected means the next CommitPending deletes this row.
-            Me.workRow = Me.records.Tables(0).Rows(CInt(Me.position))
+            Me.selectedRow = Me.records.Tables(0).Rows(CInt(Me.position))
             Me.rowSelected = True
         Catch e As Exception
             Throw (New Exception(e.Message))
@@ -287,7 +288,7 @@ Public NotInheritable Class RecordCursor
                 Me.adding = False
             End If
             If Me.rowSelected = True Then
-                Me.workRow.Delete()
+                Me.selectedRow.Delete()
                 Me.position -= 1
                 Me.rowSelected = False
             End If
@@ -318,7 +319,7 @@ Public NotInheritable Class RecordCursor
             While Me.found = False And Me.position < Me.records.Tables(0).Rows.Count
                 ' A Nothing value searches for DBNull fields. A value that is not Nothing never
                 ' matches a DBNull field.
-                If value = Nothing Then
+                If value Is Nothing Then
                     If IsDBNull(Me.records.Tables(0).Rows(CInt(Me.position))(fieldName)) Then
                         Me.found = True
                     Else
@@ -364,7 +365,7 @@ Public NotInheritable Class RecordCursor
             Me.found = False
             Me.position = Me.records.Tables(0).Rows.Count - 1
             While Me.found = False And Me.position > -1
-                If value = Nothing Then
+                If value Is Nothing Then
                     If IsDBNull(Me.records.Tables(0).Rows(CInt(Me.position))(fieldName)) Then
                         Me.found = True
                     Else
@@ -407,7 +408,7 @@ Public NotInheritable Class RecordCursor
             Me.position -= 1
             Me.found = False
             While Me.found = False And Me.position > -1
-                If value = Nothing Then
+                If value Is Nothing Then
                     If IsDBNull(Me.records.Tables(0).Rows(CInt(Me.position))(fieldName)) Then
                         Me.found = True
                     Else
@@ -436,7 +437,7 @@ Public NotInheritable Class RecordCursor
             Me.position += 1
             Me.found = False
             While Me.found = False And Me.position < Me.records.Tables(0).Rows.Count
-                If value = Nothing Then
+                If value Is Nothing Then
                     If IsDBNull(Me.records.Tables(0).Rows(CInt(Me.position))(fieldName)) Then
                         Me.found = True
                     Else
