@@ -30,7 +30,8 @@ Public Class RecordEditorForm
                 Records.AcceptChanges()
                 MsgBox("保存成功!", MsgBoxStyle.Information, AppInfo.AppTitle)
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
     End Sub
     Private Sub 办帐科目表浏览_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -64,7 +65,7 @@ Public Class RecordEditorForm
         End If
     End Sub
     Private Sub Grid_UserDeletingRow(ByVal sender As Object, ByVal e As DataGridViewRowCancelEventArgs) Handles Grid.UserDeletingRow
-        Dim drv As DataRowView = CType(RecordBinding.CurrencyManager.Current, DataRowView)
+        Dim drv As DataRowView = CType(e.Row.DataBoundItem, DataRowView)
         Dim sql As String = "select * from 帐证汇总摘要 where 科目码='" & drv("科目码").ToString.Replace("'", "''") & "'" & " and " & "科目码 like '" & drv("科目码").ToString.Replace("'", "''") & "'"
         Dim dt As DataTable = LedgerReports.QueryTable(sql)
         If dt.Rows.Count > 0 Then
@@ -74,9 +75,8 @@ Public Class RecordEditorForm
     End Sub
     Private Sub SearchBox_TextChanged(sender As Object, e As System.EventArgs) Handles SearchBox.TextChanged
         Try
-            ' A typed quote or bracket makes the filter expression invalid. The exception is
-            ' ignored, and the previous filter stays in place.
-            RecordBinding.Filter = "科目码 like '" & sender.Text & "%'"
+            ' Quotes, brackets and wildcards in the text are escaped, so it is matched as typed.
+            RecordBinding.Filter = "科目码 like '" & System.Text.RegularExpressions.Regex.Replace(sender.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
         Catch
         End Try
     End Sub

@@ -360,4 +360,20 @@ Public Class DialogFormTests
         Assert.Equal("现金", CStr(Scalar("SELECT 科目名称 FROM tblproducts WHERE 科目码 = '1001'")))
     End Sub
 
+    ' RecordEditorForm (办帐科目表): a save that the book refuses is reported, not passed over in silence.
+    <Fact>
+    Public Sub AccountListReportsASaveTheBookRefuses()
+        Using form As New RecordEditorForm()
+            Assert.Empty(Answering(Sub() form.Show()))
+            Execute("DROP TABLE tblproducts")
+            Dim added As DataRowView = CType(form.RecordBinding.AddNew(), DataRowView)
+            added("科目码") = "1001"
+            added("科目名称") = "现金"
+            form.RecordBinding.EndEdit()
+            Dim messages As List(Of String) = Answering(Sub() form.SaveButton.PerformClick())
+            Assert.Single(messages)
+            Assert.NotEqual("保存成功!", messages(0))
+        End Using
+    End Sub
+
 End Class
