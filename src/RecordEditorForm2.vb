@@ -3,6 +3,10 @@ Public NotInheritable Class RecordEditorForm2
 
     Dim lHash As New Dictionary(Of String, StringJoiner.DataRecord)
 
+    Private Shared Function SqlText(ByVal value As Object) As String
+        Return Convert.ToString(value).Replace("'", "''")
+    End Function
+
     Private Sub jhd_Save(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
         Try
             Me.Validate()
@@ -43,7 +47,10 @@ Public NotInheritable Class RecordEditorForm2
                 If row.ErrorText.ToString().Trim().Length <> 0 Then
                     Throw New Exception(ResourceStrings.GetString(2145860667) & row.ErrorText)
                 End If
-                sql = ResourceStrings.GetString(2145860702) & record.Amount & ResourceStrings.GetString(2145860906) & record.Caption & ResourceStrings.GetString(2145860896) & record.Code & ResourceStrings.GetString(2145860896) & record.Label & ResourceStrings.GetString(2145860896) & record.Note & ResourceStrings.GetString(2145860959) & record.Rank & ResourceStrings.GetString(2145693348) _
+                If lHash.ContainsKey(record.Code) Then
+                    Throw New Exception("记录编号重复：" & record.Code)
+                End If
+                sql = ResourceStrings.GetString(2145860702) & record.Amount & ResourceStrings.GetString(2145860906) & SqlText(record.Caption) & ResourceStrings.GetString(2145860896) & SqlText(record.Code) & ResourceStrings.GetString(2145860896) & SqlText(record.Label) & ResourceStrings.GetString(2145860896) & SqlText(record.Note) & ResourceStrings.GetString(2145860959) & record.Rank & ResourceStrings.GetString(2145693348) _
                     & rowView("推出") & ResourceStrings.GetString(2145693348) _
                     & rowView("自动") & ResourceStrings.GetString(2145693348) _
                     & rowView("计入") & ResourceStrings.GetString(2145693348) _
@@ -61,9 +68,9 @@ Public NotInheritable Class RecordEditorForm2
                     If missing Then
                         Throw New Exception(record.Code & ResourceStrings.GetString(2145860933))
                     End If
-                    sql = ResourceStrings.GetString(2145858188) & record.Code & ResourceStrings.GetString(2145858252) & record.Reference & ResourceStrings.GetString(2145761518)
+                    sql = ResourceStrings.GetString(2145858188) & SqlText(record.Code) & ResourceStrings.GetString(2145858252) & SqlText(record.Reference) & ResourceStrings.GetString(2145761518)
                     LedgerReports.ExecuteNonQuery(sql)
-                    sql = ResourceStrings.GetString(2145858078) & record.Code & ResourceStrings.GetString(2145858129) & record.Reference & ResourceStrings.GetString(2145761518)
+                    sql = ResourceStrings.GetString(2145858078) & SqlText(record.Code) & ResourceStrings.GetString(2145858129) & SqlText(record.Reference) & ResourceStrings.GetString(2145761518)
                     LedgerReports.ExecuteNonQuery(sql)
                 End If
                 lHash.Add(record.Code, record)
