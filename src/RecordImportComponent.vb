@@ -216,9 +216,9 @@ Public Class RecordImportComponent
                 Next
                 j += 1S
             Next
-            ' With fewer than two copied entries the second save is skipped and only a message is
+            ' With no copied entries the second save is skipped and only a message is
             ' shown.
-            If HistorySource.Count < 2 Then
+            If ReportData.GetTable23().Rows.Count < 1 Then
                 MsgBox("没有可导入的帐目。", MsgBoxStyle.Information, AppInfo.AppTitle)
             Else
                 LookupAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
