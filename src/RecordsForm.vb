@@ -8,7 +8,8 @@ Public NotInheritable Class RecordsForm
             Me.RecordsBindingSource.EndEdit()
             Me.RecordsAdapter.UpdateAll(Me.RecordsDataSet) : Me.RecordsDataSet.AcceptChanges()
             MsgBox("修改成功啦~!", MsgBoxStyle.Information, AppInfo.AppTitle)
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
     End Sub
 
@@ -43,7 +44,7 @@ Public NotInheritable Class RecordsForm
     End Sub
 
     Private Sub 不允许修改编号(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles Grid.UserDeletingRow
-        Dim 真 As DataRowView = RecordsBindingSource.CurrencyManager.Current
+        Dim 真 As DataRowView = e.Row.DataBoundItem
         Dim ws As DataTable = LedgerReports.QueryTable("select * from 账单 where 客户编号='" & SqlText(真.Item("客户编号")) & "' and 客户编号<>'' or 客户名称='" & SqlText(真.Item("客户编号")) & "'")
         ' Grid delete key path: the delete is cancelled when bills exist.
         If ws.Rows.Count > 0 Then : MsgBox(真.Item("客户编号") & "已存在分销单，不能删除", MsgBoxStyle.Exclamation, AppInfo.AppTitle) : e.Cancel = True
@@ -52,8 +53,8 @@ Public NotInheritable Class RecordsForm
 
     Private Sub 快速搜索(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBox.TextChanged
         Try
-            ' A quote in the text can make the filter invalid; the exception is ignored.
-            RecordsBindingSource.Filter = "客户名称 like '%" & sender.Text & "%'"
+            ' Quotes, brackets and wildcards in the text are escaped, so it is matched as typed.
+            RecordsBindingSource.Filter = "客户名称 like '%" & SqlText(System.Text.RegularExpressions.Regex.Replace(sender.Text, "[\[\]*%]", "[$0]")) & "%'"
         Catch
         End Try
     End Sub

@@ -342,6 +342,22 @@ Public Class DialogFormTests
         Assert.Equal("丙", CStr(Scalar("SELECT 客户名称 FROM tblEmployees WHERE 客户编号 = 'C2'")))
     End Sub
 
+    ' RecordsForm (客户资料): the Delete key on a billed customer's row is refused, though the current row is another.
+    <Fact>
+    Public Sub CustomerListRefusesDeletingTheBilledRowTheDeleteKeyHits()
+        Execute("INSERT INTO tblEmployees (ID, 客户编号, 客户名称) VALUES (1, 'C1', '甲')")
+        Execute("INSERT INTO tblEmployees (ID, 客户编号, 客户名称) VALUES (2, 'C2', '乙')")
+        Execute("INSERT INTO 账单 (客户编号, 客户名称) VALUES ('C1', '甲')")
+        Using form As New RecordsForm()
+            Assert.Empty(Answering(Sub() form.Show()))
+            Dim billed As DataGridViewRow = form.Grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("客户编号").Value) = "C1")
+            form.RecordsBindingSource.Position = form.RecordsBindingSource.Find("客户编号", "C2")
+            Dim e As New DataGridViewRowCancelEventArgs(billed)
+            Assert.Equal({"C1已存在分销单，不能删除"}, Answering(Sub() GetType(DataGridView).GetMethod("OnUserDeletingRow", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.Grid, {e})))
+            Assert.True(e.Cancel)
+        End Using
+    End Sub
+
     ' RecordEditorForm (办帐科目表): a new account without its name is marked and not saved; once complete it is written.
     <Fact>
     Public Sub AccountListSavesOnlyCompleteRows()
