@@ -58,7 +58,7 @@ Public NotInheritable Class RecordsForm2
                 MsgBox("有数据没有填写完整，请检查!", MsgBoxStyle.Information, AppInfo.AppTitle)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
     End Sub
 
@@ -143,7 +143,7 @@ Public NotInheritable Class RecordsForm2
     End Sub
 
     Private Sub fenvelix_tawitems_acc_subject_UserDeletingRow(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles fenvelix_tawitems_acc_subject.UserDeletingRow
-        Dim drvcof As System.Data.DataRowView = CType(Me.a_acc_baseBindingSource.CurrencyManager.Current, System.Data.DataRowView)
+        Dim drvcof As System.Data.DataRowView = CType(e.Row.DataBoundItem, System.Data.DataRowView)
         Dim ssql As String = "select * from biaovcd where basehsfb = " & SqlNumber(drvcof.Item("basekm")) & " AND basevcllx in ( " & AppInfo.CurrentData.zituvc & "," & AppInfo.CurrentData.yinhvc & " ) " & " and (" & "baseqfcf= " & SqlNumber(drvcof.Item("basekm")) & ")"
         Dim dta As System.Data.DataTable = LedgerReports.QueryTable(ssql)
 
