@@ -32,7 +32,7 @@ Public NotInheritable Class RecordsForm4
                 MsgBox("编号和名称为必输内容", MsgBoxStyle.Information, AppInfo.AppTitle)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
 
 
@@ -49,6 +49,20 @@ Public NotInheritable Class RecordsForm4
     ''' </summary>
     Private Shared Function SqlText(value As Object) As String
         Return Replace(Convert.ToString(value), "'", "''")
+    End Function
+
+    Private Shared Function LikeText(value As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
+                sb.Append("[").Append(c).Append("]")
+            ElseIf c = "'"c Then
+                sb.Append("''")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
     End Function
 
     Private Sub BindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles BindingSource.CurrentChanged
@@ -76,7 +90,7 @@ Public NotInheritable Class RecordsForm4
     End Sub
 
     Private Sub RecordsGrid_UserDeletingRow(sender As Object, e As DataGridViewRowCancelEventArgs) Handles RecordsGrid.UserDeletingRow
-        Dim row As DataRowView = Me.BindingSource.CurrencyManager.Current
+        Dim row As DataRowView = DirectCast(e.Row.DataBoundItem, DataRowView)
         ' The grid's Delete key bypasses the navigator button, so the usage check runs again here;
         ' cancelling keeps the row.
         Dim Sql As String = ResourceStrings.ect(2145857830) & SqlText(row("Code")) & ResourceStrings.ect(2145855830) & ResourceStrings.ect(2145855820) & ResourceStrings.ect(2145859252) & SqlText(row("Code")) & ResourceStrings.ect(2145855830)
@@ -90,7 +104,7 @@ Public NotInheritable Class RecordsForm4
     Private Sub SearchBox_TextChanged(sender As Object, e As EventArgs) Handles SearchBox.TextChanged
         Try
             ' Substring match on Code only; typing 12 keeps A120 and 312.
-            Me.BindingSource.Filter = "[Code] like '%" & sender.Text & "%'"
+            Me.BindingSource.Filter = "[Code] like '%" & LikeText(Convert.ToString(sender.Text)) & "%'"
         Catch
         End Try
     End Sub
