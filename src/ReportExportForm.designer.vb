@@ -43,7 +43,7 @@ Partial Class ReportExportForm
         'labelEnglishName
         '
         labelEnglishName.AutoSize = True
-        labelEnglishName.Location = New System.Drawing.Point(142, 22)
+        labelEnglishName.Location = New System.Drawing.Point(212, 22)
         labelEnglishName.Name = "labelEnglishName"
         labelEnglishName.Size = New System.Drawing.Size(17, 12)
         labelEnglishName.TabIndex = 19
@@ -87,7 +87,7 @@ Partial Class ReportExportForm
         '年
         '
         Me.年.AutoSize = True
-        Me.年.Location = New System.Drawing.Point(212, 22)
+        Me.年.Location = New System.Drawing.Point(142, 22)
         Me.年.Name = "年"
         Me.年.Size = New System.Drawing.Size(17, 12)
         Me.年.TabIndex = 20
