@@ -182,7 +182,12 @@ Public NotInheritable Class ReportExportForm
                 ' Each Run commits on its own connection, so steps finished before a failure stay
                 ' in the copied file. No transaction spans them.
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
+                导入按钮.Enabled = True
+                导入按钮.Text = "开始导入..."
             End Try
+        Else
+            导入按钮.Enabled = True
+            导入按钮.Text = "开始导入..."
         End If
 
     End Sub
@@ -212,7 +217,7 @@ Public NotInheritable Class ReportExportForm
         Dim 次期 As AppInfo.YearMonth = New AppInfo.YearMonth(年度, 月份)
 
         Dim SQL As String = ResourceStrings.GetString(2145877265) & 年度 & ResourceStrings.GetString(2145662244)
-        LedgerReports.ExecuteNonQuery(SQL)
+        Run(SQL)
         账薄导入进度条.PerformStep()
         Dim 余额表 As DataTable
         ' The two statements differ only in the fragment placed before 上期.Month, chosen by whether
@@ -246,9 +251,8 @@ Public NotInheritable Class ReportExportForm
                 ' below.
                 Dim 当前科目 As StringJoiner.DataRecord = 科目映射表(余额行(ResourceStrings.GetString(2145774178)))
                 Dim 已存在 As Boolean = False
-                For Each 期初行 As Object In 期初表.Rows
-                    ' The zeroing only runs inside the inner loop. When 期初表 has no rows, these
-                    ' columns of 余额行 keep their DBNull values.
+                    ' The zeroing runs before the inner loop, so these columns of 余额行 are set
+                    ' to 0 even when 期初表 has no rows.
                     If IsDBNull(余额行(ResourceStrings.GetString(2145890741))) Then 余额行(ResourceStrings.GetString(2145890741)) = 0
                     If IsDBNull(余额行(ResourceStrings.GetString(2145890778))) Then 余额行(ResourceStrings.GetString(2145890778)) = 0
                     If IsDBNull(余额行(ResourceStrings.GetString(2145890773))) Then 余额行(ResourceStrings.GetString(2145890773)) = 0
@@ -265,6 +269,7 @@ Public NotInheritable Class ReportExportForm
                     If IsDBNull(余额行(ResourceStrings.GetString(2145673596))) Then 余额行(ResourceStrings.GetString(2145673596)) = 0
                     If IsDBNull(余额行(ResourceStrings.GetString(2145890655))) Then 余额行(ResourceStrings.GetString(2145890655)) = 0
                     If IsDBNull(余额行(ResourceStrings.GetString(2145890627))) Then 余额行(ResourceStrings.GetString(2145890627)) = 0
+                For Each 期初行 As Object In 期初表.Rows
 
                     ' Apart from the first two pairs, columns are compared as strings, so DBNull
                     ' and "" count as equal.
@@ -371,9 +376,9 @@ Public NotInheritable Class ReportExportForm
                     期初行(ResourceStrings.GetString(2145694176)) = IIf(IsDBNull(期初行(ResourceStrings.GetString(2145673564))), 0, 期初行(ResourceStrings.GetString(2145673564))) + IIf(IsDBNull(期初行(ResourceStrings.GetString(2145773722))), 0, 期初行(ResourceStrings.GetString(2145773722))) - IIf(IsDBNull(期初行(ResourceStrings.GetString(2145773748))), 0, 期初行(ResourceStrings.GetString(2145773748)))
                     期初行(ResourceStrings.GetString(2145763575)) = IIf(IsDBNull(期初行(ResourceStrings.GetString(2145763459))), 0, 期初行(ResourceStrings.GetString(2145763459))) + IIf(IsDBNull(期初行(ResourceStrings.GetString(2145763507))), 0, 期初行(ResourceStrings.GetString(2145763507))) - IIf(IsDBNull(期初行(ResourceStrings.GetString(2145763490))), 0, 期初行(ResourceStrings.GetString(2145763490)))
                 Else
-                    期初行(ResourceStrings.GetString(2145892025)) = IIf(IsDBNull(期初行(ResourceStrings.GetString(2145892021))), 0, 期初行(ResourceStrings.GetString(2145892021))) - IIf(IsDBNull(期初行(ResourceStrings.GetString(2145890659))), 0, 期初行(ResourceStrings.GetString(2145890659))) + IIf(IsDBNull(期初行(ResourceStrings.GetString(2145890679))), 0, 期初行(ResourceStrings.GetString(2145890679)))
-                    期初行(ResourceStrings.GetString(2145694176)) = IIf(IsDBNull(期初行(ResourceStrings.GetString(2145673564))), 0, 期初行(ResourceStrings.GetString(2145673564))) - IIf(IsDBNull(期初行(ResourceStrings.GetString(2145773748))), 0, 期初行(ResourceStrings.GetString(2145773748))) + IIf(IsDBNull(期初行(ResourceStrings.GetString(2145773722))), 0, 期初行(ResourceStrings.GetString(2145773722)))
-                    期初行(ResourceStrings.GetString(2145763575)) = IIf(IsDBNull(期初行(ResourceStrings.GetString(2145763459))), 0, 期初行(ResourceStrings.GetString(2145763459))) - IIf(IsDBNull(期初行(ResourceStrings.GetString(2145763490))), 0, 期初行(ResourceStrings.GetString(2145763490))) + IIf(IsDBNull(期初行(ResourceStrings.GetString(2145763507))), 0, 期初行(ResourceStrings.GetString(2145763507)))
+                    期初行(ResourceStrings.GetString(2145892025)) = IIf(IsDBNull(期初行(ResourceStrings.GetString(2145892021))), 0, 期初行(ResourceStrings.GetString(2145892021))) - IIf(IsDBNull(期初行(ResourceStrings.GetString(2145890679))), 0, 期初行(ResourceStrings.GetString(2145890679))) + IIf(IsDBNull(期初行(ResourceStrings.GetString(2145890659))), 0, 期初行(ResourceStrings.GetString(2145890659)))
+                    期初行(ResourceStrings.GetString(2145694176)) = IIf(IsDBNull(期初行(ResourceStrings.GetString(2145673564))), 0, 期初行(ResourceStrings.GetString(2145673564))) - IIf(IsDBNull(期初行(ResourceStrings.GetString(2145773722))), 0, 期初行(ResourceStrings.GetString(2145773722))) + IIf(IsDBNull(期初行(ResourceStrings.GetString(2145773748))), 0, 期初行(ResourceStrings.GetString(2145773748)))
+                    期初行(ResourceStrings.GetString(2145763575)) = IIf(IsDBNull(期初行(ResourceStrings.GetString(2145763459))), 0, 期初行(ResourceStrings.GetString(2145763459))) - IIf(IsDBNull(期初行(ResourceStrings.GetString(2145763507))), 0, 期初行(ResourceStrings.GetString(2145763507))) + IIf(IsDBNull(期初行(ResourceStrings.GetString(2145763490))), 0, 期初行(ResourceStrings.GetString(2145763490)))
                 End If
                 ' Every row of 期初表, including ones matched above, is added to 数据表 as a new row, so
                 ' Update issues inserts for them.
