@@ -80,7 +80,7 @@ Public Class ReportFilterForm
         ' string is passed on.
         If setstr.Length < 10 Then
             setstr = String.Empty
-        ElseIf setstr.Substring(0, 13) = "" Then
+        ElseIf setstr.Length >= 14 AndAlso setstr.Substring(0, 13) = "" Then
             setstr = "" & setstr.Substring(14) & ""
         End If
 
