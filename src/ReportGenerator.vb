@@ -74,7 +74,7 @@ Public MustInherit Class ReportGenerator
     Public Sub OpenOutput(ByRef stream As System.IO.FileStream)
         If stream Is Nothing Then
             Dim filePath As String = Path.Combine(GetDirectory(), GetFileName())
-            _outputStream = File.Open(filePath, FileMode.OpenOrCreate, FileAccess.Write, FileShare.None)
+            _outputStream = File.Open(filePath, FileMode.Create, FileAccess.Write, FileShare.None)
         Else
             _sectionTitle = ResourceStrings.GetString(2145822287)
             _externalStream = True

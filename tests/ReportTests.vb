@@ -97,6 +97,20 @@ Public Class ReportTests
         Assert.EndsWith("</html>", html.TrimEnd())
     End Sub
 
+    ' A report written over an earlier, longer file of the same name leaves none of the old text behind.
+    <Fact>
+    Public Sub SheetReplacesAnEarlierLongerFile()
+        Dim folder As String = NewFolder()
+        File.WriteAllText(Path.Combine(folder, "sheet.htm"), New String("x"c, 100000))
+        Dim writer As New ReportWriter4
+        writer.SetFileName("sheet.htm")
+        writer.SetDirectory(folder)
+        writer.OpenOutput(Nothing)
+        writer.Generate(Nothing, "客户甲", RunSettings(), 0, 0, 0)
+        writer.CloseStream()
+        Assert.EndsWith("</html>", File.ReadAllText(Path.Combine(folder, "sheet.htm"), Encoding.Default).TrimEnd())
+    End Sub
+
     <Fact>
     Public Sub StoreSheetListsEveryStoreAndPlace()
         Dim stores As New DataTable
