@@ -98,7 +98,7 @@ Public NotInheritable Class ReportWriter2
         sr.WriteLine("""acc_key"":"" "",")
         sr.WriteLine("""acc_map"":[")
         sr.WriteLine("{")
-        sr.WriteLine("""key"":" + acc_name)
+        sr.WriteLine("""key"":""" + acc_name + """")
         sr.WriteLine("}")
 
         ' The second acc_map entry and the sections block are written only when details exist and
@@ -107,7 +107,7 @@ Public NotInheritable Class ReportWriter2
 
             sr.WriteLine(",")
             sr.WriteLine("{")
-            sr.WriteLine("""key"":" + d_title)
+            sr.WriteLine("""key"":""" + d_title + """")
             sr.WriteLine("}")
             sr.WriteLine("]},")
             sr.WriteLine("""sections"": [")
@@ -118,14 +118,13 @@ Public NotInheritable Class ReportWriter2
             sr.WriteLine("""c0"": ""类型"",""c1"": ""时间"",""c2"": ""人"",""c3"": ""事"",""c4"": ""物""")
             sr.WriteLine("},")
 
-            ' Index 0 is never written. A table of 5 rows gives 4 entries, and a table of 1 row
-            ' gives none.
-            For i As Long = 1 To GetDetails().Rows.Count - 1 Step 1
+            ' Every row is written. A table of 5 rows gives 5 entries, and a table of 1 row
+            ' gives one.
+            For i As Long = 0 To GetDetails().Rows.Count - 1 Step 1
 
                 Dim remark_row As DataRow = GetDetails().Rows(i)
-                ' Rows of __table are read by the detail index, so it needs at least as many rows
-                ' as the details table.
-                Dim remark_account As DataRow = __table.Rows(i)
+                ' The single row of __table is read for every detail row.
+                Dim remark_account As DataRow = __table.Rows(0)
                 Dim objt As String = Me._sectionTitle
                 Dim flag As String = CStr(IIf(IsDBNull(remark_row("fid")), String.Empty, remark_row("fid")))
                 sr.WriteLine("{")
@@ -136,7 +135,7 @@ Public NotInheritable Class ReportWriter2
 
                     ' Or is not short-circuit, so all three operands are evaluated every time.
                     If remark_row("acc_rid") <> "19700101" Or remark_row("acc_sid") <> "19700101" Or Not GetConnection().IsEnabled Then
-                        sr.WriteLine("""c0"": """ + objt + " - " + FormatTriple(objz, "yyyy", " =>") + """," + flag + """,")
+                        sr.WriteLine("""c0"": """ + objt + " - " + FormatTriple(objz, "yyyy", " =>") + " - " + flag + """,")
                     Else
                         sr.WriteLine("""c0"": """ + objt + " - " + flag + """,")
                     End If
@@ -146,7 +145,7 @@ Public NotInheritable Class ReportWriter2
 
                 sr.WriteLine("""c1"": """ & remark_row("cdate") & """,")
                 sr.WriteLine("""c2"": """ & remark_row("acc_rid") & """,")
-                sr.WriteLine("""c2"": """ & remark_row("acc_sid") & """,")
+                sr.WriteLine("""c3"": """ & remark_row("acc_sid") & """")
 
                 sr.WriteLine("},")
             Next
