@@ -246,11 +246,12 @@ Public NotInheritable Class ReportWriter3
             startInfo.WorkingDirectory = Path.GetDirectoryName(Process.GetCurrentProcess().MainModule.FileName)
             startInfo.WindowStyle = ProcessWindowStyle.Hidden
             viewer.StartInfo = startInfo
-            ' A failed start is caught here and never reaches the caller.
+            ' A failed start is caught here and shown in a message box; the caller goes on, since the
+            ' report files are already written.
             Try
                 viewer.Start()
             Catch ex As Exception
-                Call String.Format(ResourceStrings.GetString(2145806774), toolPath)
+                MsgBox(String.Format(ResourceStrings.GetString(2145806774), toolPath), MsgBoxStyle.Exclamation, AppInfo.AppTitle)
             End Try
         Finally
             ' Close only releases this Process object. It neither waits for the viewer nor stops

@@ -186,6 +186,14 @@ Public Class ReportTests
         Assert.Contains("""11""", list)
     End Sub
 
+    ' A viewer that fails to start is reported in a message, and the job goes on.
+    <Fact>
+    Public Sub JobReportsAViewerThatFailsToStart()
+        Dim folder As String = NewFolder()
+        Dim writer As New ReportWriter3(folder, Path.Combine(folder, "source.htm"), Path.Combine(folder, "viewer.exe"), RunSettings())
+        Assert.Single(Answering(Sub() writer.RunViewerProcess()))
+    End Sub
+
     <Fact>
     Public Sub GridReportExportWritesThePdfNamedAfterTheCaptionAndAddsThePrintButton()
         Dim folder As String = NewFolder()
