@@ -42,6 +42,10 @@ Public NotInheritable Class ReportWriter4
     Public Sub SetTotalTable(ByVal value As DataTable)
         _totalTable = value
     End Sub
+    ' Only the markup characters are replaced; other text, Chinese included, is written as is.
+    Private Shared Function HtmlText(ByVal value As Object) As String
+        Return (value & "").Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;").Replace("""", "&quot;")
+    End Function
     Public Overrides Sub Generate()
         ' The writer uses the system default code page. The meta tag below declares the same code
         ' page, so the declared charset matches the bytes written. If one changes, change the
@@ -82,7 +86,7 @@ Public NotInheritable Class ReportWriter4
         _sw.WriteLine(" <tr>")
         ' colspan=9 must equal the number of header cells and the number of cells in each item
         ' row. The column widths add up to 15+15+7×10 = 100%.
-        _sw.WriteLine("  <td width=""100%"" colspan=9 valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal>" & _customerName)
+        _sw.WriteLine("  <td width=""100%"" colspan=9 valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal>" & HtmlText(_customerName))
         _sw.WriteLine("</p></td>")
         _sw.WriteLine(" </tr>")
         _sw.WriteLine(" <tr>")
@@ -114,8 +118,8 @@ Public NotInheritable Class ReportWriter4
                 Dim _model As String = _dr("款号")
                 Dim _code As String = _dr("编号")
                 _sw.WriteLine("<tr>")
-                _sw.WriteLine("   <td width=""15%"" valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal><b>" & _type & "</b><span title=""" & FormatPair(_code, " ") & """>" & _model & "</span></p></td>")
-                _sw.WriteLine("   <td width=""15%"" valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal>" & _dr("货名") & "</p></td>")
+                _sw.WriteLine("   <td width=""15%"" valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal><b>" & _type & "</b><span title=""" & HtmlText(FormatPair(_code, " ")) & """>" & HtmlText(_model) & "</span></p></td>")
+                _sw.WriteLine("   <td width=""15%"" valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal>" & HtmlText(_dr("货名")) & "</p></td>")
                 ' Numeric columns are written with two decimals in the current culture. For
                 ' example, 12.5 is written as "12.50".
                 _sw.WriteLine("   <td width=""10%"" valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal>" & String.Format("{0:0.00}", _dr("数量")) & "</p></td>")
@@ -125,7 +129,7 @@ Public NotInheritable Class ReportWriter4
                 _sw.WriteLine("   <td width=""10%"" valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal>" & String.Format("{0:0.00}", _dr("折扣")) & "</p></td>")
                 _sw.WriteLine("   <td width=""10%"" valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal>" & String.Format("{0:0.00}", _dr("实价")) & "</p></td>")
                 _sw.WriteLine("   <td width=""10%"" valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal>" & String.Format("{0:0.00}", _dr("金额")) & "</p></td>")
-                _sw.WriteLine("   <td width=""10%"" valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal>" & _dr("单位") & "</p></td>")
+                _sw.WriteLine("   <td width=""10%"" valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal>" & HtmlText(_dr("单位")) & "</p></td>")
                 _sw.WriteLine("   <td width=""10%"" valign=top style='border:solid black 1.0pt;padding:0cm 5.4pt 0cm 5.4pt'><p class=MsoNormal>" & String.Format("{0:0.00}", _dr("成本")) & "</p></td>")
                 _sw.WriteLine(" </tr>")
             Next

@@ -97,6 +97,20 @@ Public Class ReportTests
         Assert.EndsWith("</html>", html.TrimEnd())
     End Sub
 
+    ' A firm or item name with "&" or "<" is written escaped; other text, Chinese too, as it is.
+    <Fact>
+    Public Sub ItemReportEscapesMarkupCharactersInNames()
+        Dim items As New DataTable
+        For Each name As String In {"款号", "编号", "货名", "单位", "数量", "单价", "折扣", "实价", "金额", "成本"}
+            items.Columns.Add(name)
+        Next
+        items.Rows.Add("K-01", "B7", "球杆<加长>", "支", 1, 1, 0, 1, 1, 1)
+        Dim writer As New ReportWriter4
+        Dim html As String = WriteSheet(writer, Sub() writer.Generate(items, "张&李商行", RunSettings(), 0, 0, 0))
+        Assert.Contains("张&amp;李商行", html)
+        Assert.Contains(">球杆&lt;加长&gt;<", html)
+    End Sub
+
     ' A report written over an earlier, longer file of the same name leaves none of the old text behind.
     <Fact>
     Public Sub SheetReplacesAnEarlierLongerFile()
