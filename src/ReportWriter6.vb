@@ -135,7 +135,7 @@ Public NotInheritable Class ReportWriter6
         tsw.WriteLine(ResourceStrings.GetString(2145819285))
         tsw.WriteLine(ResourceStrings.GetString(2145819298))
         ' Line breaks in the notes are replaced with a fixed string before writing.
-        tsw.WriteLine(ResourceStrings.GetString(2145819344) & CStr(GetRow().Item(ResourceStrings.GetString(2145818019))).Replace(Environment.NewLine, ResourceStrings.GetString(2145819371)))
+        tsw.WriteLine(ResourceStrings.GetString(2145819344) & CStr(IIf(GetRow().Item(ResourceStrings.GetString(2145818019)) Is DBNull.Value, String.Empty, GetRow().Item(ResourceStrings.GetString(2145818019)))).Replace(Environment.NewLine, ResourceStrings.GetString(2145819371)))
         tsw.WriteLine(ResourceStrings.GetString(2145819366))
         tsw.WriteLine(ResourceStrings.GetString(2145822484))
         tsw.WriteLine(ResourceStrings.GetString(2145821380))

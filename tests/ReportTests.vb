@@ -183,6 +183,17 @@ Public Class ReportTests
         Assert.Contains("Text" & ResourceStrings.ect(2145667047) & "20" & ResourceStrings.ect(2145766860), page)
     End Sub
 
+    ' An account without notes still gets its whole sheet.
+    <Fact>
+    Public Sub AccountRowSheetWritesAnAccountWithoutNotes()
+        Dim account As DataTable = Table(2145774390, 2145818015, 2145818019)
+        account.Rows.Add("人民币", "应收账款", DBNull.Value)
+        Dim lines As DataTable = Table(2145819508, 2145813948, 2145813983, 2145818773, 2145813655)
+        Dim writer As New ReportWriter6
+        Dim page As String = WriteSheet(writer, Sub() writer.Initialize(account.Rows(0), lines, RunSettings(), 0, 0, 0))
+        Assert.Contains("应收账款", page)
+    End Sub
+
     <Fact>
     Public Sub JobSourceListNamesEachSheetFile()
         Dim folder As String = NewFolder()
