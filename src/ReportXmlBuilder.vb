@@ -6,7 +6,9 @@ Public NotInheritable Class ReportXmlBuilder
     Public Function CreateXmlFromDictionary(ByVal sheetName As String, ByVal detailCount As Integer, ByVal dic As Dictionary(Of String, String)) As XmlDocument
         Dim xd As New XmlDocument()
         ' Each call loads a fresh template, so the edits below never touch other documents.
-        xd.Load(Assembly.GetExecutingAssembly.GetManifestResourceStream("GoodAccounting.Templet.xml"))
+        Using templateStream As System.IO.Stream = Assembly.GetExecutingAssembly.GetManifestResourceStream("GoodAccounting.Templet.xml")
+            xd.Load(templateStream)
+        End Using
 
         Dim xmlNsmgr As New XmlNamespaceManager(xd.NameTable)
         ' Template elements sit in the spreadsheet namespace, so XPath needs this bound prefix or
@@ -59,7 +61,9 @@ Public NotInheritable Class ReportXmlBuilder
 
     Public Function CreateXmlFromDataColumns(ByVal sheetName As String, ByVal dt As DataTable, ByVal dcc As DataColumnCollection) As XmlDocument
         Dim xd As New XmlDocument()
-        xd.Load(Assembly.GetExecutingAssembly.GetManifestResourceStream("GoodAccounting.Templet.xml"))
+        Using templateStream As System.IO.Stream = Assembly.GetExecutingAssembly.GetManifestResourceStream("GoodAccounting.Templet.xml")
+            xd.Load(templateStream)
+        End Using
 
         Dim xmlNsmgr As New XmlNamespaceManager(xd.NameTable)
         xmlNsmgr.AddNamespace("ns", "urn:schemas-microsoft-com:office:spreadsheet")
