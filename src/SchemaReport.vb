@@ -65,7 +65,7 @@ Public NotInheritable Class SchemaReport
         Dim tableComment As String = String.Empty
         ' A missing or empty comment falls back to the same filler text used for empty column
         ' cells below.
-        If GetTableRow()(ResourceStrings.ect(2145774390)) Is DBNull.Value OrElse CStr(GetTableRow()(ResourceStrings.ect(2145813655))).Length = 0 Then
+        If GetTableRow()(ResourceStrings.ect(2145813655)) Is DBNull.Value OrElse CStr(GetTableRow()(ResourceStrings.ect(2145813655))).Length = 0 Then
             tableComment = ResourceStrings.ect(2145827361)
         Else
             tableComment = CStr(GetTableRow()(ResourceStrings.ect(2145813655)))
@@ -262,7 +262,9 @@ Public NotInheritable Class SchemaReport
             writer.WriteLine(ResourceStrings.ect(2145822511) & GetIndexClause() & ResourceStrings.ect(2145822584))
         End If
         If GetUniqueCount() > 0 Then
-            writer.WriteLine(ResourceStrings.ect(2145822530))
+            If GetPrimaryKeyCount() > 0 OrElse GetIndexCount() > 0 Then
+                writer.WriteLine(ResourceStrings.ect(2145822530))
+            End If
             writer.WriteLine(ResourceStrings.ect(2145822511) & GetUniqueClause() & ResourceStrings.ect(2145819146))
         End If
         writer.WriteLine(ResourceStrings.ect(2145821888))
