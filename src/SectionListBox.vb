@@ -59,6 +59,7 @@ Public NotInheritable Class SectionListBox
     End Function
     Public Sub SetBorderColor(ByVal value As Color)
         borderColor = value
+        borderPen.Dispose()
         borderPen = New Pen(borderColor)
         Me.Invalidate()
     End Sub
@@ -67,6 +68,7 @@ Public NotInheritable Class SectionListBox
     End Function
     Public Sub SetFillColor(ByVal value As Color)
         fillColor = value
+        fillBrush.Dispose()
         fillBrush = New SolidBrush(fillColor)
         Me.Invalidate()
     End Sub
@@ -108,11 +110,14 @@ Public NotInheritable Class SectionListBox
     End Sub
     Public Sub Clear()
         items.Clear()
+        SelectedIndex = -1
+        RecalculateLayout()
+        Me.Invalidate()
         Exit Sub
     End Sub
     ''' <summary>
-    ''' While updateState is not Complete, RecalculateLayout returns at once. EndUpdate does not lay
-    ''' out itself; the next add, set or resize does.
+    ''' While updateState is not Complete, RecalculateLayout returns at once. EndUpdate lays out
+    ''' once and repaints.
     ''' </summary>
     Public Sub BeginUpdate()
         '开始添加
@@ -122,6 +127,8 @@ Public NotInheritable Class SectionListBox
     Public Sub EndUpdate()
         '添加完成
         updateState = LayoutState.Complete
+        RecalculateLayout()
+        Me.Invalidate()
     End Sub
 
     Public Sub AddItem(ByVal item As ItemInfo)
@@ -187,8 +194,12 @@ Public NotInheritable Class SectionListBox
                     '遍历消息数组
                     format = New StringFormat(StringFormatFlags.FitBlackBox)
                     With CType(Me.items.GetValueList()(index), ItemInfo)
-                        Dim descriptionSize As SizeF = Me.CreateGraphics().MeasureString(.Description, Me.Font, availableWidth, format)
-                        Dim titleSize As SizeF = Me.CreateGraphics().MeasureString(.Title, New Font(Me.Font.Name, Me.Font.Size, FontStyle.Bold), availableWidth, format)
+                        Dim descriptionSize As SizeF
+                        Dim titleSize As SizeF
+                        Using measureGraphics As Graphics = Me.CreateGraphics(), boldFont As New Font(Me.Font.Name, Me.Font.Size, FontStyle.Bold)
+                            descriptionSize = measureGraphics.MeasureString(.Description, Me.Font, availableWidth, format)
+                            titleSize = measureGraphics.MeasureString(.Title, boldFont, availableWidth, format)
+                        End Using
                         ' Row height is the wrapped title plus the wrapped description, without
                         ' spacing, so the highlight covers only the text block.
                         itemHeights(index) = CInt(descriptionSize.Height + titleSize.Height)
@@ -246,7 +257,10 @@ Public NotInheritable Class SectionListBox
             ' DrawRectangle strokes one pixel past the given width and height, so the border is
             ' one smaller to stay inside the row, and the selected fill is inset by one.
             Dim borderBounds As New Rectangle(0, itemTops(index) - Me.VScrollBar1.Value, width - 1, itemHeights(index) - 1)
-            Dim titleSize As SizeF = g.MeasureString(item.Title, New Font(Me.Font.Name, Me.Font.Size, FontStyle.Bold), width, format)
+            Dim titleSize As SizeF
+            Using measureFont As New Font(Me.Font.Name, Me.Font.Size, FontStyle.Bold)
+                titleSize = g.MeasureString(item.Title, measureFont, width, format)
+            End Using
             Dim layOut As New RectangleF(0.0F, itemTops(index) + titleSize.Height - Me.VScrollBar1.Value, width, itemHeights(index) - titleSize.Height)
             Dim baseLayOut As New RectangleF(0.0F, itemTops(index) - Me.VScrollBar1.Value, width, titleSize.Height)
             If SelectedIndex = index Then
@@ -275,9 +289,12 @@ Public NotInheritable Class SectionListBox
                 g.DrawRectangle(borderPen, borderBounds)
             Else
                 g.FillRectangle(backBrush, itemBounds)
+                If alternateShading AndAlso (index And 1) = 0 Then backBrush.Dispose()
             End If
-            g.DrawString(item.Description, New Font(Me.Font.Name, Me.Font.Size, style), textBrush, layOut, format)
-            g.DrawString(item.Title, New Font(Me.Font.Name, Me.Font.Size, FontStyle.Bold), textBrush, baseLayOut, New StringFormat() With {.Alignment = System.Drawing.StringAlignment.Center})
+            Using textFont As New Font(Me.Font.Name, Me.Font.Size, style), titleFont As New Font(Me.Font.Name, Me.Font.Size, FontStyle.Bold)
+                g.DrawString(item.Description, textFont, textBrush, layOut, format)
+                g.DrawString(item.Title, titleFont, textBrush, baseLayOut, New StringFormat() With {.Alignment = System.Drawing.StringAlignment.Center})
+            End Using
             backBrush = Nothing
             selectedBounds = Nothing
             borderBounds = Nothing
@@ -371,6 +388,10 @@ Public NotInheritable Class SectionListBox
 
     Private Sub SectionListBox_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
         ' Width changes text wrapping, so row heights and the scroll range are recomputed.
+        Me.RecalculateLayout()
+    End Sub
+
+    Private Sub SectionListBox_VisibleChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.VisibleChanged
         Me.RecalculateLayout()
     End Sub
 End Class

@@ -183,4 +183,20 @@ Public Class ControlTests
         other.Dispose()
     End Sub
 
+    ' Rows added between BeginUpdate and EndUpdate answer a click at once.
+    <Fact>
+    Public Sub SectionListRowsAddedInOneUpdateAnswerClicks()
+        Using form As New Form()
+            Dim list As New SectionListBox() With {.Dock = DockStyle.Fill}
+            form.Controls.Add(list)
+            form.Show()
+            list.BeginUpdate()
+            list.AddItemFromText("甲", "一", "1")
+            list.AddItemFromText("乙", "二", "2")
+            list.EndUpdate()
+            GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list, New Object() {New MouseEventArgs(MouseButtons.Left, 1, 5, 2, 0)})
+            Assert.Equal(0, list.SelectedIndex)
+        End Using
+    End Sub
+
 End Class
