@@ -42,9 +42,9 @@ Public NotInheritable Class ServerInfo
     ''' </summary>
     Public Overrides Function DBConnectionString() As String
         Dim sb As New System.Text.StringBuilder(ResourceStrings.ect(2145811278))
-        ' Label must not be Nothing here, or reading Length throws; an empty label leaves its
+        ' A label that is Nothing or empty leaves its
         ' entry out entirely.
-        If (Label().Length > 0) Then sb.Append(ResourceStrings.ect(2145811316) + Label() + ResourceStrings.ect(2145763727))
+        If (Not String.IsNullOrEmpty(Label())) Then sb.Append(ResourceStrings.ect(2145811316) + Label() + ResourceStrings.ect(2145763727))
         ' Host, path and query are always written, and an unset value is concatenated as empty
         ' text.
         sb.Append(ResourceStrings.ect(2145811300) + Host() + ResourceStrings.ect(2145763727))
