@@ -43,7 +43,7 @@ Friend NotInheritable Class StringFunctions
 
     Private Shared Function FnVal(ByVal args As List(Of Expression2)) As Object
         Dim text As String = CStr(args(0))
-        Return Val(text(0))
+        Return Val(text)
     End Function
 
     Private Shared Function FnConcat(ByVal args As List(Of Expression2)) As Object

@@ -32,6 +32,11 @@ Public Class FormulaTests
     End Sub
 
     <Fact>
+    Public Sub ValReadsTheWholeNumber()
+        Assert.Equal(123.0, Calc("=" & ResourceStrings.GetString(2145797098) & "(""123"")"))
+    End Sub
+
+    <Fact>
     Public Sub RegisteredFunctionsAreCalledWithTheirArguments()
         ' FunctionLibrary's sum and StringFunctions' length, under their registered names.
         Assert.Equal(6.0, Calc("=" & ResourceStrings.GetString(2145796647) & "(1,2,3)"))
