@@ -16,7 +16,7 @@ Public NotInheritable Class SummaryGridControl
     End Sub
 
     Private Sub ResultsGrid_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles ResultsGrid.CellFormatting
-        If e.ColumnIndex >= 0 Then
+        If e.ColumnIndex >= 0 AndAlso e.RowIndex >= 0 Then
             ' Rows whose 类型 is zero or below are tinted lavender; a DBNull 类型 leaves the row
             ' untouched.
             If Not IsDBNull(ResultsGrid.Rows(e.RowIndex).Cells("类型").Value) AndAlso ResultsGrid.Rows(e.RowIndex).Cells("类型").Value <= 0 Then
