@@ -90,12 +90,12 @@ Public NotInheritable Class SummaryPanel
     End Sub
     Private Sub OnSourceCellValueChanged(ByVal sender As System.Object, ByVal e As DataGridViewCellEventArgs)
         If e.RowIndex >= 0 Then
-            If sourceGrid.GetSearchTerms().Contains(sourceGrid.CurrentCell.OwningColumn.DataPropertyName) Then RecalculateTotals()
+            If e.ColumnIndex >= 0 AndAlso sourceGrid.GetSearchTerms() IsNot Nothing AndAlso sourceGrid.GetSearchTerms().Contains(sourceGrid.Columns(e.ColumnIndex).DataPropertyName) Then RecalculateTotals()
         End If
 
     End Sub
     Private Sub OnSourceRowsAdded(ByVal sender As System.Object, ByVal e As DataGridViewRowsAddedEventArgs)
-        If e.RowIndex > 0 Then RecalculateTotals()
+        If e.RowIndex >= 0 Then RecalculateTotals()
     End Sub
     Private Sub OnSourceRowsRemoved(ByVal sender As System.Object, ByVal e As DataGridViewRowsRemovedEventArgs)
         RecalculateTotals()
@@ -128,12 +128,15 @@ Public NotInheritable Class SummaryPanel
     Private Sub OnSummaryGridPaint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
         ' This needs at least one row in the summary grid. It paints over the row header cell with
         ' the panel colour before drawing the caption.
+        If summaryGrid.Rows.Count = 0 Then Return
         Dim headerRect As New Rectangle(0, 1, summaryGrid.RowHeadersWidth - 1, summaryGrid.Rows(0).Height)
-        e.Graphics.FillRectangle(New SolidBrush(Me.BackColor), headerRect)
-        ' The caption sits a quarter of the row height down. A 22 px row gives 5.5, and
-        ' Convert.ToInt16 rounds that to 6.
-        e.Graphics.DrawString("汇总", New Font(sourceGrid.ColumnHeadersDefaultCellStyle.Font.Name, 10), New System.Drawing.SolidBrush(Color.Black), New Point With {.X = headerRect.Left, .Y =
-                                System.Convert.ToInt16(headerRect.Height / 4)}, New StringFormat With {.Alignment = StringAlignment.Near})
+        Using backBrush As New SolidBrush(Me.BackColor), textBrush As New System.Drawing.SolidBrush(Color.Black), captionFont As New Font(sourceGrid.ColumnHeadersDefaultCellStyle.Font.Name, 10), captionFormat As New StringFormat With {.Alignment = StringAlignment.Near}
+            e.Graphics.FillRectangle(backBrush, headerRect)
+            ' The caption sits a quarter of the row height down. A 22 px row gives 5.5, and
+            ' Convert.ToInt16 rounds that to 6.
+            e.Graphics.DrawString("汇总", captionFont, textBrush, New Point With {.X = headerRect.Left, .Y =
+                                    System.Convert.ToInt16(headerRect.Height / 4)}, captionFormat)
+        End Using
     End Sub
     Private Sub OnSourceColumnWidthChanged(ByVal sender As System.Object, ByVal e As DataGridViewColumnEventArgs)
         SyncColumns()
@@ -240,6 +243,7 @@ Public NotInheritable Class SummaryPanel
                 summaryGrid.DataSource = summaryTable
                 summaryTable.Rows.Add()
             End If
+            If summaryTable.Rows.Count = 0 Then summaryTable.Rows.Add()
             summaryGrid.AllowUserToAddRows = False
             ' Selection colours match the normal background so a selected total cell does not look
             ' highlighted.
@@ -263,16 +267,18 @@ Public NotInheritable Class SummaryPanel
     Private Sub SyncColumns()
         Try
             For Each column As DataGridViewColumn In summaryGrid.Columns
-                If sourceGrid.GetSearchTerms().Contains(column.DataPropertyName) Then column.DefaultCellStyle = RowPainter.bgl
+                If sourceGrid.GetSearchTerms() IsNot Nothing AndAlso sourceGrid.GetSearchTerms().Contains(column.DataPropertyName) Then column.DefaultCellStyle = RowPainter.bgl
                 ' Summary and source columns are paired by index, so both grids must keep the same
                 ' column order and count.
-                column.Visible = sourceGrid.Columns(column.Index).Visible
-                column.Frozen = sourceGrid.Columns(column.Index).Frozen
+                If column.Index < sourceGrid.Columns.Count Then
+                    column.Visible = sourceGrid.Columns(column.Index).Visible
+                    column.Frozen = sourceGrid.Columns(column.Index).Frozen
+                End If
             Next
             summaryGrid.RowHeadersWidth = sourceGrid.RowHeadersWidth
             If summaryGrid.Columns.Count > 0 Then
                 For Each column As DataGridViewColumn In sourceGrid.Columns
-                    summaryGrid.Columns(column.Index).Width = column.Width
+                    If column.Index < summaryGrid.Columns.Count Then summaryGrid.Columns(column.Index).Width = column.Width
                 Next
             End If
             ' The offset is copied after the widths so it applies to the new column layout.

@@ -31,6 +31,27 @@ Public Class ControlTests
         End Using
     End Sub
 
+    ' The footer follows an added row and a value changed in a summed cell that is not the current cell.
+    <Fact>
+    Public Sub FooterFollowsAddedRowsAndChangedValues()
+        Using form As New Form()
+            Dim grid As New EntryGrid()
+            grid.BeginInit()
+            grid.Columns.AddRange(Column("Code"), Column("Amount"))
+            grid.SetSearchTerms(New String() {"Amount"})
+            form.Controls.Add(grid)
+            grid.EndInit()
+            form.Show()
+            grid.RaiseFooterStateChanged()
+            Dim totals As DataGridView = grid.Parent.Controls.OfType(Of SummaryPanel)().Single().Controls.OfType(Of DataGridView)().Single()
+            grid.Rows.Add("a", 5)
+            Assert.Equal(String.Format("{0:n}", 5L), CStr(totals.Rows(0).Cells(1).Value))
+            grid.CurrentCell = grid.Rows(0).Cells(0)
+            grid.Rows(0).Cells(1).Value = 7
+            Assert.Equal(String.Format("{0:n}", 7L), CStr(totals.Rows(0).Cells(1).Value))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub MergedHeaderGivesTheHeaderTwoLevels()
         Using form As New Form()
