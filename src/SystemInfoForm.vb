@@ -31,12 +31,12 @@ End Sub
             ' Rows are addressed by fixed index, so a second instance would append new rows while
             ' adding its values to the first ones.
             For Each myManagementOS In myManagementClass.Get
-                OsList.Items.Add("InstallDate")
+                OsList.Items.Add("版本")
                 ' The value joins the framework's OS version text with the Version and BuildNumber
                 ' properties of this instance.
                 OsList.Items(1).SubItems.Add(My.Computer.Info.OSVersion & "：版本" & myManagementOS.Item("Version").ToString & "  构件号:" & myManagementOS.Item("BuildNumber").ToString)
                 OsList.Items.Add("安装路径")
-                OsList.Items(2).SubItems.Add(myManagementOS.Item("Status").ToString)
+                OsList.Items(2).SubItems.Add(myManagementOS.Item("WindowsDirectory").ToString)
             Next
             '添加硬件信息
             Dim myManagementHardware As ManagementObject
@@ -55,7 +55,7 @@ End Sub
                 SystemList.Items.Add("域")
                 SystemList.Items(4).SubItems.Add(myManagementHardware.Item("Domain").ToString)
                 SystemList.Items.Add("出厂年月")
-                SystemList.Items(5).SubItems.Add(myManagementHardware.Item("InstallDate").ToString)
+                SystemList.Items(5).SubItems.Add(Convert.ToString(myManagementHardware.Item("InstallDate")))
                 SystemList.Items.Add("Manufacturer")
                 SystemList.Items(6).SubItems.Add(myManagementHardware.Item("Manufacturer").ToString)
                 SystemList.Items.Add("机箱类型")
@@ -64,8 +64,8 @@ End Sub
                 SystemList.Items(8).SubItems.Add(myManagementHardware.Item("SystemSKUNumber").ToString)
                 SystemList.Items.Add("SystemLanguage")
                 SystemList.Items(9).SubItems.Add(myManagementHardware.Item("SystemLanguage").ToString)
-                SystemList.Items.Add("语言类型")
-                SystemList.Items(10).SubItems.Add(myManagementHardware.Item("SystemStartupOptions").ToString)
+                SystemList.Items.Add("启动选项")
+                SystemList.Items(10).SubItems.Add(String.Join(", ", If(TryCast(myManagementHardware.Item("SystemStartupOptions"), String()), New String() {})))
                 SystemList.Items.Add("Status")
                 SystemList.Items(11).SubItems.Add(myManagementHardware.Item("Status").ToString)
                 SystemList.Items.Add("SystemType")
@@ -74,13 +74,13 @@ End Sub
                 SystemList.Items.Add("说明")
                 SystemList.Items(13).SubItems.Add(myManagementHardware.Item("Caption").ToString)
                 SystemList.Items.Add("用户所在地")
-                SystemList.Items(14).SubItems.Add(myManagementHardware.Item("CountryCode").ToString)
+                SystemList.Items(14).SubItems.Add(System.Globalization.RegionInfo.CurrentRegion.DisplayName)
                 SystemList.Items.Add("所处时区")
                 SystemList.Items(15).SubItems.Add(myManagementHardware.Item("CurrentTimeZone").ToString)
                 SystemList.Items.Add("状态")
-                SystemList.Items(16).SubItems.Add(myManagementHardware.Item("CurrentTimeZone").ToString)
+                SystemList.Items(16).SubItems.Add(myManagementHardware.Item("Status").ToString)
                 SystemList.Items.Add("InstallDate")
-                SystemList.Items(17).SubItems.Add(myManagementHardware.Item("InstallDate").ToString)
+                SystemList.Items(17).SubItems.Add(Convert.ToString(myManagementHardware.Item("InstallDate")))
             Next
             '添加计算机信息
             Dim myManagementComputer As ManagementObject
@@ -94,14 +94,15 @@ End Sub
                 BiosList.Items(1).SubItems.Add(myManagementComputer.Item("Name").ToString)
                 BiosList.Items.Add("Status")
                 BiosList.Items(2).SubItems.Add(myManagementComputer.Item("Status").ToString)
-                BiosList.Items.Add("SystemType")
-                BiosList.Items(3).SubItems.Add(myManagementComputer.Item("SystemType").ToString)
+                BiosList.Items.Add("Architecture")
+                BiosList.Items(3).SubItems.Add(myManagementComputer.Item("Architecture").ToString)
                 BiosList.Items.Add("系列")
                 BiosList.Items(4).SubItems.Add(myManagementComputer.Item("Family").ToString)
                 BiosList.Items.Add("ProcessorId")
                 BiosList.Items(5).SubItems.Add(myManagementComputer.Item("ProcessorId").ToString)
                 BiosList.Items.Add("版本")
                 BiosList.Items(6).SubItems.Add(myManagementComputer.Item("Revision").ToString)
+                Exit For
             Next
         Catch
         End Try
