@@ -39,6 +39,7 @@ Public NotInheritable Class TabbedDataView
             ' A grid is kept in _grids only when every step above succeeded.
             _grids.Add(DataGridView1)
         Catch
+            Throw
         End Try
     End Sub
 
