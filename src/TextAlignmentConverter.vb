@@ -8,7 +8,8 @@ Public Module TextAlignmentConverter
     Public Function ToHorizontalAlignment(ByVal halign As DataGridViewContentAlignment) As HorizontalAlignment
         If halign = DataGridViewContentAlignment.BottomLeft OrElse halign = DataGridViewContentAlignment.MiddleLeft OrElse halign = DataGridViewContentAlignment.TopLeft Then Return HorizontalAlignment.Left
         If halign = DataGridViewContentAlignment.BottomRight OrElse halign = DataGridViewContentAlignment.MiddleRight OrElse halign = DataGridViewContentAlignment.TopRight Then Return HorizontalAlignment.Right
-        ' Center alignments and NotSet fall back to Left, so this never returns Center.
+        If halign = DataGridViewContentAlignment.BottomCenter OrElse halign = DataGridViewContentAlignment.MiddleCenter OrElse halign = DataGridViewContentAlignment.TopCenter Then Return HorizontalAlignment.Center
+        ' NotSet falls back to Left.
         Return HorizontalAlignment.Left
     End Function
     Public Function ToTextFormatFlags(ByVal halign As HorizontalAlignment) As TextFormatFlags
