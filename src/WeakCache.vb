@@ -33,11 +33,12 @@ Friend NotInheritable Class WeakCache
 
     Default Public ReadOnly Property Item(formula As String) As Expression2
         Get
-            Dim result As Expression2
+            Dim result As Expression2 = Nothing
             Dim reference As WeakReference = Nothing
-            If (cache.TryGetValue(formula, reference) AndAlso reference.IsAlive) Then
+            If cache.TryGetValue(formula, reference) Then
                 result = TryCast(reference.Target, Expression2)
-            Else
+            End If
+            If result Is Nothing Then
                 ' Only misses on a dead entry count, and only while the cache holds over 100
                 ' entries; the 101st such miss triggers a purge.
                 If (reference IsNot Nothing AndAlso cache.Count > 100) Then
