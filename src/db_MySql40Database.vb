@@ -109,9 +109,9 @@ Public NotInheritable Class db_MySql40Database
                 row("TABLE_NAME") = schemarow("TABLE_NAME")
                 row("NUMERIC_PRECISION") = schemarow("NUMERIC_PRECISION")
                 row("NUMERIC_SCALE") = schemarow("NUMERIC_SCALE")
-                ' Only the exact text "FALSE" becomes "False"; any other value becomes "True". A
+                ' Only the text "FALSE", in any letter case, becomes "False"; any other value becomes "True". A
                 ' DBNull here makes CStr throw, so the whole call returns Nothing.
-                row("IS_NULLABLE") = IIf(CStr(schemarow("IS_NULLABLE")) = "FALSE", "False", "True")
+                row("IS_NULLABLE") = IIf(UCase(CStr(schemarow("IS_NULLABLE"))) = "FALSE", "False", "True")
                 row("CHARACTER_MAXIMUM_LENGTH") = schemarow("CHARACTER_MAXIMUM_LENGTH")
                 row("COLUMN_DEFAULT") = schemarow("COLUMN_DEFAULT")
                 row("DESCRIPTION") = schemarow("DESCRIPTION")
