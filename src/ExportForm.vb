@@ -115,7 +115,7 @@ Public NotInheritable Class ExportForm
         If FsSqlCondition.Length < 10 Then
             FsSqlCondition = String.Empty
         Else
-            If FsSqlCondition.Substring(0, 13) = "" Then
+            If FsSqlCondition.Length >= 14 AndAlso FsSqlCondition.Substring(0, 13) = "" Then
                 FsSqlCondition = "" & FsSqlCondition.Substring(14) & ""
             End If
         End If

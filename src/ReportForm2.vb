@@ -268,7 +268,7 @@ Public NotInheritable Class ReportForm2
         SelectionTitle = ResourceStrings.ect(2145838016) & dgr.Cells(ResourceStrings.ect(2145851904)).Value & ResourceStrings.ect(2145855830)
         SelectionSubtitle = String.Empty
       Else
-        If SelectionTitle.Substring(0, 13) = ResourceStrings.ect(2145837849) Then
+        If SelectionTitle.Length >= 14 AndAlso SelectionTitle.Substring(0, 13) = ResourceStrings.ect(2145837849) Then
           SelectionTitle = ResourceStrings.ect(2145837837) & SelectionTitle.Substring(14) & ResourceStrings.ect(2145837874) & dgr.Cells(ResourceStrings.ect(2145851904)).Value & ResourceStrings.ect(2145855830)
           SelectionSubtitle = ResourceStrings.ect(2145837911) & SelectionSubtitle.Substring(8)
         End If

@@ -409,7 +409,7 @@ Public NotInheritable Class ReportForm5
             If _filterText.Length < 10 Then
                 _filterText = CStr("" & odgvrow.Cells("ItemKeyColumn").Value & "")
                 _summaryText = String.Empty
-            ElseIf _filterText.Substring(0, 13) = "" Then
+            ElseIf _filterText.Length >= 14 AndAlso _filterText.Substring(0, 13) = "" Then
                 _filterText = CStr("" & _filterText.Substring(14) & "" & odgvrow.Cells("ItemKeyColumn").Value & "")
                 _summaryText = "" & _summaryText.Substring(8)
             End If

@@ -94,7 +94,7 @@ Public NotInheritable Class ReportOptionsForm2
         If tableselectrequest.Length < 10 Then
             tableselectrequest = ""
         Else
-            If tableselectrequest.Substring(0, 13) = "" Then
+            If tableselectrequest.Length >= 14 AndAlso tableselectrequest.Substring(0, 13) = "" Then
                 tableselectrequest = "" & tableselectrequest.Substring(14) & ""
             End If
         End If
