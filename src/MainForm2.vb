@@ -779,7 +779,7 @@ Public NotInheritable Class MainForm2
 
     Private Sub RecordGrid_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles RecordGrid.CellFormatting
 
-        If e.Value IsNot Nothing Then
+        If e.Value IsNot Nothing AndAlso e.RowIndex >= 0 Then
             Dim ds As DataGridViewRow = RecordGrid.Rows(e.RowIndex)
             ' A non-blank value in the cell tested first wins over a non-blank marker cell;
             ' otherwise the row is white. This runs for every formatted cell and sets the whole

@@ -7,7 +7,7 @@ Partial Public NotInheritable Class RecordGridControl
     End Sub
 
     Private Sub RecordGrid_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles RecordGrid.CellFormatting
-        If e.Value IsNot Nothing Then
+        If e.Value IsNot Nothing AndAlso e.RowIndex >= 0 Then
             Select Case e.ColumnIndex
                 ' Only the first column sets the row style, so it is applied once per row rather
                 ' than per cell.

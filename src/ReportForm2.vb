@@ -504,7 +504,7 @@ Public NotInheritable Class ReportForm2
   Private Sub SummaryGrid_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles SummaryGrid.CellFormatting
     ' Index 11 is DetailValueColumn in the designer order. The colour goes on the whole row and is
     ' never cleared here; it stays until the rows are rebuilt.
-    If e.ColumnIndex = 11 Then
+    If e.ColumnIndex = 11 AndAlso e.RowIndex >= 0 Then
       If Not IsDBNull(SummaryGrid.Rows(e.RowIndex).Cells(ResourceStrings.ect(2145765890)).Value) AndAlso SummaryGrid.Rows(e.RowIndex).Cells(ResourceStrings.ect(2145765890)).Value <> 1 Then
         SummaryGrid.Rows(e.RowIndex).DefaultCellStyle.BackColor = Color.FromName(ResourceStrings.ect(2145879328))
       End If
