@@ -46,7 +46,8 @@ Public NotInheritable Class ItemEditorForm
             Else
                 MsgBox("数据保存失败！", MsgBoxStyle.Information, AppInfo.AppTitle)
             End If
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
     End Sub
 
@@ -75,7 +76,7 @@ Public NotInheritable Class ItemEditorForm
     End Sub
 
     Private Sub ItemGrid_UserDeletingRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowCancelEventArgs) Handles ItemGrid.UserDeletingRow
-        Dim DataBoundRowView As DataRowView = CType(Me.ItemBindingSource.CurrencyManager.Current, DataRowView)
+        Dim DataBoundRowView As DataRowView = CType(e.Row.DataBoundItem, DataRowView)
         Dim sSQL As String
         sSQL = "SELECT CUSTOMERID FROM FPInvoices where CUSTOMERID = " & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & " and DateDeclared=#" & AppInfo.CurrentData.CurrentMonth & "/1/" & AppInfo.CurrentData.CurrentYear & "#" & "" & "" & CustomerIdLiteral(DataBoundRowView.Item("CUSTOMERID")) & ""
         Dim Table As DataTable = LedgerReports.QueryTable(sSQL)
@@ -100,9 +101,9 @@ Public NotInheritable Class ItemEditorForm
 
     Private Sub 客户查找_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FilterTextBox.TextChanged
         Try
-            ' Empty text gives '%%', which matches every row with a company. An invalid expression
-            ' is ignored by the empty Catch, and the previous filter stays.
-            Me.ItemBindingSource.Filter = "company like '%" & sender.Text & "%'"
+            ' Empty text gives '%%', which matches every row with a company. Quotes, brackets and
+            ' wildcards in the text are escaped, so it is matched as typed.
+            Me.ItemBindingSource.Filter = "company like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(sender.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
         Catch
         End Try
     End Sub
