@@ -169,7 +169,7 @@ Partial Module LedgerReports
 
                 For Each iColumn As DataColumn In dtE_E.Columns
 
-                    If drdTemplateItem(ResourceStrings.GetString(2145774356)).ToString.Substring(0, 1) = ResourceStrings.GetString(2145773853) And strAccTyp.Substring(0, 1) = 5 Then
+                    If Left(drdTemplateItem(ResourceStrings.GetString(2145774356)).ToString, 1) = ResourceStrings.GetString(2145773853) And strAccTyp.Substring(0, 1) = 5 Then
 
                         If iColumn.DataType = Type.GetType(ResourceStrings.GetString(2145760543)) And (iColumn.ColumnName <> ResourceStrings.GetString(2145702684) And iColumn.ColumnName <> ResourceStrings.GetString(2145702670)) Then
                             drdTemplateItem(iColumn.ColumnName) = 0
