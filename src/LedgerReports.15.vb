@@ -38,7 +38,9 @@ Partial Module LedgerReports
                     ' GetManifestResourceStream returns Nothing for an unknown name, which makes
                     ' Load throw. The name must include the assembly's default namespace and
                     ' folder path.
-                    XmlDoc.Load(System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(reportPath))
+                    Using resourceStream As System.IO.Stream = System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(reportPath)
+                        XmlDoc.Load(resourceStream)
+                    End Using
                     Dim bytes As Byte() = Encoding.UTF8.GetBytes(UpdateReportSettings(XmlDoc, options).OuterXml)
                     Dim ms As System.IO.MemoryStream = New System.IO.MemoryStream(bytes)
                     viewer.LocalReport.LoadReportDefinition(ms)
@@ -255,7 +257,9 @@ Partial Module LedgerReports
         Dim index As Integer
         '从程序集中获得路径的文件到XmlDocument中
         Dim x As XmlDocument = New XmlDocument
-        x.Load(System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(resourceName))
+        Using resourceStream As System.IO.Stream = System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(resourceName)
+            x.Load(resourceStream)
+        End Using
 
         Dim nsMgr As New XmlNamespaceManager(x.NameTable)
         nsMgr.AddNamespace("nsReport", "http://schemas.microsoft.com/sqlserver/reporting/2008/01/reportdefinition")

@@ -21,7 +21,9 @@ Partial Module LedgerReports
         Dim xmlDoc As New System.Xml.XmlDocument(), xnu As XmlNamespaceManager
         ' 报表位置 must name a manifest resource of this assembly; a missing name gives a null stream
         ' and Load throws.
-        xmlDoc.Load(System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(报表位置))
+        Using resourceStream As System.IO.Stream = System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(报表位置)
+            xmlDoc.Load(resourceStream)
+        End Using
         xnu = New XmlNamespaceManager(xmlDoc.NameTable)
         ' The template's elements must be in the namespace mapped to "ns", or the "ns:" lookups
         ' return Nothing.
@@ -193,7 +195,9 @@ Partial Module LedgerReports
 
     Public Function BuildGroupedReport(ByVal 报表位置 As String, ByVal 名称 As String, ByVal 窗体列 As DataGridView, ByVal 表头 As String, ByVal 列宽限制 As Boolean) As System.Xml.XmlDocument
         Dim xmlDoc As New System.Xml.XmlDocument(), xnu As XmlNamespaceManager
-        xmlDoc.Load(System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(报表位置))
+        Using resourceStream As System.IO.Stream = System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(报表位置)
+            xmlDoc.Load(resourceStream)
+        End Using
         xnu = New XmlNamespaceManager(xmlDoc.NameTable)
         xnu.AddNamespace("ns", "http://tempuri.org/DataSet.xsd")
         Dim xnd, xnl As XmlNode
