@@ -1,4 +1,4 @@
-' Name holders the components (PostingComponent, BillingComponent, MasterDetailComponent in _______.vb)
+' Name holders the components (PostingComponent, BillingComponent, MasterDetailComponent)
 ' name column, relation and filter texts by. As with ResourceStrings, a name holds its own text (the
 ' column a component reads as dj.JJ_JZR is the column "JJ_JZR"), except where the component's own code
 ' shows which column or relation of TempAccDataSet it means. The DefaultValues hold the values the

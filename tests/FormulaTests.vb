@@ -5,7 +5,7 @@ Imports GoodAccounting
 
 Public Class FormulaTests
 
-    ' As MainForm8.5 uses it: cell text with a leading "=", result read back through its text.
+    ' As MainForm8 uses it in its cell editing: cell text with a leading "=", result read back through its text.
     Private Shared Function Calc(ByVal formula As String) As Double
         Return Double.Parse(CStr(New FormulaEvaluator().Evaluate(formula)))
     End Function
