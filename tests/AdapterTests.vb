@@ -1,7 +1,7 @@
 Imports System.IO
 Imports garlatec
 
-' The table adapters and TableAdapterManager (issue 5), on an account set made by DataBaseInf.CreateAccountSet
+' The table adapters and TableAdapterManager, on an account set made by DataBaseInf.CreateAccountSet
 ' in a temporary file and opened through the program's connection string setting.
 Public Class AdapterTests
     Inherits AccountSetTest

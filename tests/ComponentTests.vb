@@ -2,7 +2,7 @@ Imports System.Collections
 Imports System.IO
 Imports garlatec
 
-' The components' jobs (issue 12) through the program's own classes, on an account set made by
+' The components' jobs through the program's own classes, on an account set made by
 ' DataBaseInf.CreateAccountSet.
 Public Class ComponentTests
     Inherits AccountSetTest

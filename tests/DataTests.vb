@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.IO.Compression
 Imports garlatec
 
-' The data paths the program rests on (issue 3), through its own callers, on an account set made by
+' The data paths the program rests on, through its own callers, on an account set made by
 ' DataBaseInf.CreateAccountSet in a temporary file and opened as the program opens it.
 Public Class DataTests
     Inherits AccountSetTest

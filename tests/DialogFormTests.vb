@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports garlatec
 
-' The data-entry and dialog forms (issue 9), each shown as its caller shows it, given input and run through its
+' The data-entry and dialog forms, each shown as its caller shows it, given input and run through its
 ' main handler, on an account set made by DataBaseInf.CreateAccountSet in a temporary file.
 Public Class DialogFormTests
     Inherits AccountSetTest

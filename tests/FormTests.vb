@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports System.Windows.Forms
 Imports garlatec
 
-' The shell forms and the forms written for the missing names (issue 9), each reached the way the program reaches
+' The shell forms and the forms written for the missing names, each reached the way the program reaches
 ' it (menu, tile or caller), on an account set made by DataBaseInf.CreateAccountSet in a temporary file.
 Public Class FormTests
     Inherits AccountSetTest
@@ -109,7 +109,7 @@ Public Class FormTests
         Assert.Equal(DialogResult.None, renewal.DialogResult)
     End Sub
 
-    ' InputDialog as AccountManagerForm's 新增 uses it: its empty name box is drawn wide enough to type in (issue 15),
+    ' InputDialog as AccountManagerForm's 新增 uses it: its empty name box is drawn wide enough to type in,
     ' the typed name becomes a new payment account; an empty name adds nothing.
     <Fact>
     Public Sub InputDialogAddsTheTypedAccountAndIgnoresAnEmptyName()
@@ -310,12 +310,12 @@ Public Class FormTests
         Assert.Same(main, garlatec.My.MyProject.Forms.HelpBrowserForm.Owner)
     End Sub
 
-    ' Issue 15: the screens that read the open ledger's state, with that state set as opening a set sets it.
+    ' The screens that read the open ledger's state, with that state set as opening a set sets it.
 
     ' 业务录入 › 付款登记 as the signed-in Administrator: AccountManagerForm opens without an error box, with its pages
     ' enabled and the Administrator selected; a payment account added by 新增账户 through InputDialog is saved when the form
     ' closes and is listed beside the Administrator when it opens again; closing it untouched leaves both accounts' levels
-    ' in UsysUser, so both are listed again at the next opening (issue 20).
+    ' in UsysUser, so both are listed again at the next opening.
     <Fact>
     Public Sub PaymentRegistrationSavesTheAddedAccount()
         Assert.Null(New DocumentForm().OpenAccountSet(_path)) ' signs in the set's administrator

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports garlatec
 
-' The ledger core (issue 6): the open ledger's periods and code structure (AppInfo.ProgramConfig), the
+' The ledger core: the open ledger's periods and code structure (AppInfo.ProgramConfig), the
 ' LedgerReports helpers the forms call, RowPainter's numbering and formatting and the managed INI file.
 <Collection("AccountSet")>
 Public Class LedgerTests

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Reflection
 Imports garlatec
 
-' The settings as the next start reads them back (issue 17).
+' The settings as the next start reads them back.
 Public Class SettingsTests
     Inherits AccountSetTest
 
