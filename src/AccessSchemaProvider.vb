@@ -114,8 +114,8 @@ Public NotInheritable Class AccessSchemaProvider
                 ' makes CStr throw, and then the whole method returns Nothing.
                 dr(ResourceStrings.ect(2145818773)) = IIf(CStr(drr(ResourceStrings.ect(2145818773))) = ResourceStrings.ect(2145804454), ResourceStrings.ect(2145804509), ResourceStrings.ect(2145774967))
                 ' The numeric type code is not copied. It is replaced by the readable name from
-                ' drw.
-                dr(ResourceStrings.ect(2145813983)) = drw(drr)
+                ' GetDataTypeName.
+                dr(ResourceStrings.ect(2145813983)) = GetDataTypeName(drr)
                 dr(ResourceStrings.ect(2145813948)) = drr(ResourceStrings.ect(2145813948))
                 dr(ResourceStrings.ect(2145813655)) = drr(ResourceStrings.ect(2145813655))
                 dr(ResourceStrings.ect(2145818801)) = ResourceStrings.ect(2145657668)
@@ -132,7 +132,7 @@ Public NotInheritable Class AccessSchemaProvider
     ''' </summary>
     ''' <param name="drr">DataRowView实例</param>
     ''' <returns>字符串</returns>
-    Private Function drw(ByVal drr As DataRowView) As String
+    Private Function GetDataTypeName(ByVal drr As DataRowView) As String
         Dim str As String
         ' The value is the column's numeric OLE DB type code. Any code not listed falls to Case
         ' Else and gets the same name as long text in Case 130.

@@ -51,7 +51,7 @@ Friend NotInheritable Class BalanceCache
             ' The account table is loaded first because the cell loaders below take it to set
             ' IsClosed, signs and captions. Loading it later would hand them the previous period's
             ' table, or Nothing on the first load.
-            AccountTable = LedgerReports.LoadPrinters()
+            AccountTable = LedgerReports.LoadAccountRecords()
             PriorCells = LoadCellTable(FiscalYear, FiscalPeriod, ScenarioId, False, AccountTable)
             ' Group cells are keyed by account code, the separator and a second column, and every
             ' record has IsClosed True, so the IsDefault roll-ups in the getters take all matching

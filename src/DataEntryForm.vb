@@ -105,7 +105,7 @@ Public NotInheritable Class DataEntryForm
 
         End If
 
-        recordTable = LedgerReports.LoadPrinters()
+        recordTable = LedgerReports.LoadAccountRecords()
         ' CurrentCode must be a key of recordTable. If it is not, setr is Nothing and the next
         ' line throws.
         setr = CType(recordTable(CurrentCode), StringJoiner.DataRecord)

@@ -31,7 +31,7 @@ Public NotInheritable Class DataSetReportWriter
         sw.WriteLine(ResourceStrings.ect(2145824650))
         ' These lines are written only when output goes to an external stream.
         If _externalStream Then
-            sw.WriteLine(ResourceStrings.ect(2145815016) & LedgerReports.lhp(ResourceStrings.ect(2145765865)) & ResourceStrings.ect(2145814810))
+            sw.WriteLine(ResourceStrings.ect(2145815016) & LedgerReports.GetExtractedFilePath(ResourceStrings.ect(2145765865)) & ResourceStrings.ect(2145814810))
         End If
         sw.WriteLine(ResourceStrings.ect(2145824719))
         sw.WriteLine(ResourceStrings.ect(2145824767))

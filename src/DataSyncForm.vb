@@ -154,7 +154,7 @@ Public NotInheritable Class DataSyncForm
         ' numMonth/numYear in the table filled below.
         Try
 
-            Dim SubjectPair As Hashtable = LedgerReports.LoadPrinters()
+            Dim SubjectPair As Hashtable = LedgerReports.LoadAccountRecords()
             Dim SubjectOwner83 As Hashtable = GetSubjectGroups()
             Dim SubjectAmount As Hashtable = GetAmountSubjects()
 

@@ -56,7 +56,7 @@ Public NotInheritable Class EntryManagerForm
         Me.CodeAdapter.Fill4(Me.AppData.GetTable07())
         Me.ItemAdapter.Fill26(Me.AppData.GetTable11())
         ' LookupCache is reused on every node click. Delete and Save load a fresh copy instead.
-        LookupCache = LedgerReports.LoadPrinters()
+        LookupCache = LedgerReports.LoadAccountRecords()
     End Sub
 
     Private Sub CatalogTree_AfterExpand(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles CatalogTree.AfterExpand
@@ -168,7 +168,7 @@ Public NotInheritable Class EntryManagerForm
         Dim ko科目计数 As Hashtable
         Dim str科目 As String = Me.TitleBox.Text.Trim
         Dim k As Boolean
-        ko科目计数 = LedgerReports.LoadPrinters()
+        ko科目计数 = LedgerReports.LoadAccountRecords()
         c_g_科目 = LedgerReports.ParseCode(str科目, ko科目计数)
         Try
             ' Exceptions route both refusals to the single message box in Catch.
@@ -195,7 +195,7 @@ Public NotInheritable Class EntryManagerForm
 
                     Dim zz1 As Integer = Me.EntryBinding.Find(ResourceStrings.GetString(2145774178), c_g_科目.Reference)
                     Me.EntryBinding.Position = zz1
-                    ko科目计数 = LedgerReports.LoadPrinters()
+                    ko科目计数 = LedgerReports.LoadAccountRecords()
                 End If
                 ' Runs whether the user answered Yes or No.
                 DeleteButton.Enabled = False
@@ -221,7 +221,7 @@ Public NotInheritable Class EntryManagerForm
     Private Sub 修改当前科目(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         Try
             Dim c_g_科目 As StringJoiner.DataRecord = Nothing
-            Dim 关联科目 As Hashtable = LedgerReports.LoadPrinters()
+            Dim 关联科目 As Hashtable = LedgerReports.LoadAccountRecords()
             Dim drv_ As DataRowView = EntryBinding.Current
 
             ' A blank name is rejected before c_g_科目 is set. The later uses of c_g_科目 rely on
@@ -275,7 +275,7 @@ Public NotInheritable Class EntryManagerForm
             CatalogTree.SelectedNode.Nodes.Add(ResourceStrings.GetString(2145853726) & c_g_科目.Code, ResourceStrings.GetString(2145854211) & 节点名编号(), ResourceStrings.GetString(2145853751))
 
             CatalogTree.SelectedNode.Collapse()
-            关联科目 = LedgerReports.LoadPrinters()
+            关联科目 = LedgerReports.LoadAccountRecords()
 
             SaveButton.Enabled = False
             MsgBox(ResourceStrings.GetString(2145854829), MsgBoxStyle.Exclamation, AppInfo.AppTitle)

@@ -11,7 +11,7 @@ Public Class ItemReportForm
     ''' This is loaded once per form and looked up by item code. The summary loads its own copy and
     ''' also looks up "ALL".
     ''' </summary>
-    Private 戶頭標號表 As Hashtable = LedgerReports.LoadPrinters()
+    Private 戶頭標號表 As Hashtable = LedgerReports.LoadAccountRecords()
     Dim 結餘表 As Boolean
     Public Property ShowAllRows As Boolean
         Get
@@ -318,7 +318,7 @@ Public Class ItemReportForm
             ' ToTable copies only the rows that pass the current RowFilter, so the summary covers
             ' just the items the list shows.
             Dim items As DataTable = itemView.ToTable()
-            Dim records As Hashtable = LedgerReports.LoadPrinters()
+            Dim records As Hashtable = LedgerReports.LoadAccountRecords()
             My.Forms.ProgressForm.Show(Me)
             ' The ALL statement is built only for its columns. Its rows are cleared at once, and
             ' the table then collects every listed item's rows.

@@ -36,7 +36,7 @@ Partial Module LedgerReports
             If label.IndexOf(ResourceStrings.GetString(2145772170)) >= 0 Then jggh.IsEnabled = False : jggh.Owner = ResourceStrings.GetString(2145762288) : Return jggh
 
             Dim njInfo As StringJoiner.DataRecord = Nothing
-            If dic Is Nothing Then dic = LoadPrinters()
+            If dic Is Nothing Then dic = LoadAccountRecords()
             If code.Length = 4 Then jggh.IsEnabled = False : jggh.Owner = ResourceStrings.GetString(2145762057) : Return jggh
 
             njInfo = ParseCode(code, dic)
@@ -313,7 +313,7 @@ Partial Module LedgerReports
 
         Dim gl As String = String.Empty
 
-        If hsdic Is Nothing Then hsdic = LoadPrinters()
+        If hsdic Is Nothing Then hsdic = LoadAccountRecords()
         If RowPainter.Accounts Is Nothing Then RowPainter.Accounts = LoadRateEntries()
 
         If e(ResourceStrings.GetString(2145774178)) Is Nothing Then

@@ -9,7 +9,7 @@ Partial Module LedgerReports
     Public Function BuildAccountStatement(ByVal 年 As Integer, ByVal 月 As Integer, ByVal 日 As Integer, ByVal 个人 As String, ByVal 薪酬项目 As String, ByVal 状态 As String, ByVal 本月累计 As Boolean) As DataTable
         Try
             Dim 可可 As StringJoiner.DataRecord
-            可可 = LoadPrinterRecord(个人)
+            可可 = LoadAccountRecord(个人)
             ' Looks up the level of 个人 from its code length, then takes the code length of the
             ' level one deeper.
             Dim m As Integer = CInt(AppInfo.CurrentData.SavedCounts.LengthOfLevel()(AppInfo.CurrentData.SavedCounts.LevelOfLength()(Len(个人)) + 1))

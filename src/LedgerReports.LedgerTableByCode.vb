@@ -4,7 +4,7 @@ Partial Module LedgerReports
 
     Public Function BuildLedgerTable(ByVal am As Integer, ByVal nm As Integer, ByVal ncurrency As Integer, ByVal strAccTyp As String, ByVal Subtotal As Boolean, ByVal overview As Boolean) As DataTable
         Try
-            Dim inpAcc As StringJoiner.DataRecord = LoadPrinterRecord(strAccTyp)
+            Dim inpAcc As StringJoiner.DataRecord = LoadAccountRecord(strAccTyp)
             Dim nextLength As Integer = CInt(AppInfo.CurrentData.SavedCounts.LengthOfLevel()(AppInfo.CurrentData.SavedCounts.LevelOfLength()(Len(strAccTyp)) + 1))
 
             Dim strSql As String

@@ -6,7 +6,7 @@ Partial Module LedgerReports
     ''' Reads every row into a table keyed by Code. Returns Nothing on any error, so callers can
     ''' tell a failure from an empty table.
     ''' </summary>
-    Function LoadPrinters() As Hashtable
+    Function LoadAccountRecords() As Hashtable
         Dim Ht As New Hashtable
         Try
             Dim dd_DB As DataTable = QueryTable(ResourceStrings.ect(2145699364))
@@ -48,7 +48,7 @@ Partial Module LedgerReports
                 ' row already loaded.
                 Ht.Add(表.Code, 表)
             Next
-            LoadPrinters = Ht
+            LoadAccountRecords = Ht
         Catch eee As Exception
             ' Shows a warning and returns Nothing rather than the partial table.
             MsgBox(eee.Message, vbExclamation, AppInfo.AppTitle) : Return Nothing

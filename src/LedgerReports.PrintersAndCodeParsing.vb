@@ -483,12 +483,12 @@ Partial Module LedgerReports
 
     End Sub
 
-    Function LoadPrinterRecord(ByVal reportURL As String) As StringJoiner.DataRecord
+    Function LoadAccountRecord(ByVal accountCode As String) As StringJoiner.DataRecord
 
         Dim _lm As New StringJoiner.DataRecord
 
         ' Single quotes are doubled so the code stays inside the SQL string literal.
-        Dim sql As String = ResourceStrings.GetString(2145698185) & Replace(reportURL, "'", "''") & ResourceStrings.GetString(2145761518)
+        Dim sql As String = ResourceStrings.GetString(2145698185) & Replace(accountCode, "'", "''") & ResourceStrings.GetString(2145761518)
 
         Dim dt As DataTable = QueryTable(sql)
 
@@ -514,14 +514,14 @@ Partial Module LedgerReports
                 .IsHidden = CBool(dt.Rows(0)(ResourceStrings.GetString(2145699467)))
 
                 .Caption = CStr(dt.Rows(0)(ResourceStrings.GetString(2145699461)))
-                .Code = reportURL
+                .Code = accountCode
 
                 .Tag = CStr(dt.Rows(0)(ResourceStrings.GetString(2145774702)))
 
             End With
         End If
 
-        LoadPrinterRecord = _lm
+        LoadAccountRecord = _lm
     End Function
 
     ''' <summary>
@@ -529,17 +529,17 @@ Partial Module LedgerReports
     ''' up, e.g. level lengths 1, 2, 3 give prefixes of 1, 3 and 6. Codes of other lengths are
     ''' rejected. Every prefix above the code's own level must exist in template.
     ''' </summary>
-    Function ParseCode(ByVal reportURL As String, ByVal template As Hashtable) As StringJoiner.DataRecord
+    Function ParseCode(ByVal accountCode As String, ByVal template As Hashtable) As StringJoiner.DataRecord
 
 
         Dim _lm As New StringJoiner.DataRecord
 
         With _lm
-            .Code = reportURL
+            .Code = accountCode
             .IsEnabled = True
         End With
 
-        Dim ReportQ As String = reportURL
+        Dim ReportQ As String = accountCode
 
         Dim currDigitSizeInt As Integer = 0
 
@@ -550,15 +550,15 @@ Partial Module LedgerReports
 
             ' Equal means the code ends at level j. Greater means level j is an ancestor that must
             ' exist. Less means the length falls between two level boundaries.
-            Select Case reportURL.Length
+            Select Case accountCode.Length
                 Case currDigitSizeInt
                     Try
 
-                        If template.ContainsKey(reportURL.Substring(0, currDigitSizeInt)) Then
+                        If template.ContainsKey(accountCode.Substring(0, currDigitSizeInt)) Then
 
-                            ReportQ &= ResourceStrings.GetString(2145772170) & CType(template.Item(reportURL.Substring(0, currDigitSizeInt)), StringJoiner.DataRecord).Label
+                            ReportQ &= ResourceStrings.GetString(2145772170) & CType(template.Item(accountCode.Substring(0, currDigitSizeInt)), StringJoiner.DataRecord).Label
 
-                            _lm = CType(template.Item(reportURL.Substring(0, currDigitSizeInt)), StringJoiner.DataRecord)
+                            _lm = CType(template.Item(accountCode.Substring(0, currDigitSizeInt)), StringJoiner.DataRecord)
 
                             With _lm
                                 .Note = ReportQ
@@ -567,7 +567,7 @@ Partial Module LedgerReports
                                 ' Key must take Amount before Amount is reset to 0.
                                 .Key = .Amount
                                 .Amount = 0
-                                .Owner = reportURL & ResourceStrings.GetString(2145699510)
+                                .Owner = accountCode & ResourceStrings.GetString(2145699510)
                             End With
 
                             Return _lm
@@ -577,10 +577,10 @@ Partial Module LedgerReports
                             ' _lm may already hold the parent record taken at the previous level.
                             ' In that case Reference becomes the parent's code and Memo the
                             ' parent's caption. At level 1 it is the fresh record, and Reference
-                            ' becomes reportURL.
+                            ' becomes accountCode.
                             _lm.Label = String.Empty
                             _lm.Reference = _lm.Code
-                            _lm.Code = reportURL
+                            _lm.Code = accountCode
                             _lm.IsVisible = False
                             _lm.Note = ReportQ & ResourceStrings.GetString(2145772170)
                             _lm.Level = j
@@ -589,7 +589,7 @@ Partial Module LedgerReports
                             ' The last LevelLength(j) characters are this level's own segment.
                             ' Convert.ToInt16 throws on non-digits or values above 32767, and the
                             ' Catch then returns Nothing.
-                            Dim m As String = reportURL.Substring(reportURL.Length - AppInfo.CurrentData.SavedCounts.SegmentLength(j), AppInfo.CurrentData.SavedCounts.SegmentLength(j))
+                            Dim m As String = accountCode.Substring(accountCode.Length - AppInfo.CurrentData.SavedCounts.SegmentLength(j), AppInfo.CurrentData.SavedCounts.SegmentLength(j))
 
                             ' A segment of all zeros, e.g. "00", disables the new code.
                             If Convert.ToInt16(m) = 0 Then
@@ -609,11 +609,11 @@ Partial Module LedgerReports
                 Case Is > currDigitSizeInt
 
                     Try
-                        If template.ContainsKey(reportURL.Substring(0, currDigitSizeInt)) Then
+                        If template.ContainsKey(accountCode.Substring(0, currDigitSizeInt)) Then
 
-                            ReportQ &= ResourceStrings.GetString(2145772170) & CType(template.Item(reportURL.Substring(0, currDigitSizeInt)), StringJoiner.DataRecord).Label
+                            ReportQ &= ResourceStrings.GetString(2145772170) & CType(template.Item(accountCode.Substring(0, currDigitSizeInt)), StringJoiner.DataRecord).Label
 
-                            _lm = CType(template.Item(reportURL.Substring(0, currDigitSizeInt)), StringJoiner.DataRecord)
+                            _lm = CType(template.Item(accountCode.Substring(0, currDigitSizeInt)), StringJoiner.DataRecord)
 
                             ' At the last level a code that is still longer exceeds the whole
                             ' structure. The loop then ends without returning here.
@@ -626,7 +626,7 @@ Partial Module LedgerReports
 
                         Else
                             _lm.IsEnabled = False
-                            _lm.Owner = (ResourceStrings.GetString(2145761145) & j & ResourceStrings.GetString(2145699552) & reportURL.Substring(0, currDigitSizeInt) & ResourceStrings.GetString(2145699347))
+                            _lm.Owner = (ResourceStrings.GetString(2145761145) & j & ResourceStrings.GetString(2145699552) & accountCode.Substring(0, currDigitSizeInt) & ResourceStrings.GetString(2145699347))
                             Return _lm
                         End If
 

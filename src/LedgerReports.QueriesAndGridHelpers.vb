@@ -9,7 +9,7 @@ Partial Module LedgerReports
     ''' 根据数据创建一个可用于显示在单元格的hashtable
     ''' </summary>
     Public Function BuildGroupedSummary(ByVal e As BindingSource) As Hashtable
-        Dim lh As Hashtable = LoadPrinters()
+        Dim lh As Hashtable = LoadAccountRecords()
         Dim t As String = String.Empty
         Dim res As New Hashtable
         Dim c1 As AppInfo.AmountRecord = Nothing

@@ -6,7 +6,7 @@ Partial Module LedgerReports
             Dim jjj, jjj2, sx As Decimal
             Dim ns As DataColumn
             Dim kmLvshu As StringJoiner.DataRecord
-            kmLvshu = LoadPrinterRecord(bumen)
+            kmLvshu = LoadAccountRecord(bumen)
             shunx2 = CInt(AppInfo.CurrentData.SavedCounts.LengthOfLevel()(AppInfo.CurrentData.SavedCounts.LevelOfLength()(Len(bumen)) + 1))
             ' Single quotes in bumen are doubled for the SQL literal.
             s = ResourceStrings.GetString(2145704651) & Convert.ToDateTime(nian & "-" & yue & "-" & "1").Date & ResourceStrings.GetString(2145704535) & Replace(bumen, "'", "''") & ResourceStrings.GetString(2145704121) & shunx2 & ResourceStrings.GetString(2145704130)

@@ -65,14 +65,14 @@ Partial Module LedgerReports
     ''' A command on an opened connection to the workbook at path; extendedProperties are the
     ''' connection's Extended Properties (e.g. the Excel version and header option).
     ''' </summary>
-    Public Function lhe(ByVal path As String, ByVal extendedProperties As String) As OleDbCommand
+    Public Function OpenWorkbookCommand(ByVal path As String, ByVal extendedProperties As String) As OleDbCommand
         Dim cn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & path & ";Extended Properties='" & extendedProperties & "'")
         cn.Open()
         Return cn.CreateCommand()
     End Function
 
     ''' <summary>Path of a file the ResourceInstaller extracts into its work folder.</summary>
-    Public Function lhp(ByVal fileName As String) As String
+    Public Function GetExtractedFilePath(ByVal fileName As String) As String
         Return System.IO.Path.Combine(System.IO.Path.GetTempPath() & ResourceStrings.GetString(2145772305), fileName)
     End Function
 

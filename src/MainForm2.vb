@@ -842,7 +842,7 @@ Public NotInheritable Class MainForm2
                 '获取文件的名字
                 Dim path As String = savefile.FileName '包含文件地址的
 
-                Dim ole As OleDb.OleDbCommand = LedgerReports.lhe(path, xd)
+                Dim ole As OleDb.OleDbCommand = LedgerReports.OpenWorkbookCommand(path, xd)
                 ' jject is the text between the last occurrence of the first marker and the last
                 ' occurrence of the second. The second must come after the first or Substring
                 ' throws.

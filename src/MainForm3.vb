@@ -17,7 +17,7 @@ Public NotInheritable Class MainForm3
 	''' Loaded once when the form is created and looked up by the hidden code cell of a row; the
 	''' multi-account export loads its own copy instead.
 	''' </summary>
-	Private dps As Hashtable = LedgerReports.LoadPrinters()
+	Private dps As Hashtable = LedgerReports.LoadAccountRecords()
 	''' <summary>
 	''' Picks the table builder in RefreshData and is passed to every statement build.
 	''' </summary>
@@ -366,7 +366,7 @@ Public NotInheritable Class MainForm3
 			' Copies the filtered rows in view order, so later filter changes do not affect the
 			' loop.
 			Dim source As DataTable = view.ToTable()
-			Dim records As Hashtable = LedgerReports.LoadPrinters()
+			Dim records As Hashtable = LedgerReports.LoadAccountRecords()
 			My.Forms.ProgressForm.Show(Me)
 			' A statement for a fixed key supplies the result's columns; its rows are then
 			' cleared.

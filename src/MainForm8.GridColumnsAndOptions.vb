@@ -146,13 +146,13 @@ Partial Public NotInheritable Class MainForm8
 
     ''' <summary>
     ''' Runs once the form has closed, so nothing on this window should touch the popup or
-    ''' RowPainter.bgf after it.
+    ''' RowPainter.LookupWindow after it.
     ''' </summary>
     Private Sub OnFormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Only this form's reference is dropped; nothing here calls Dispose on the popup.
         _lookupPopup = Nothing
-        ' RowPainter.bgf is cleared for every user of it, not just this window, so another open
+        ' RowPainter.LookupWindow is cleared for every user of it, not just this window, so another open
         ' slip window relies on setting it again.
-        RowPainter.bgf = Nothing
+        RowPainter.LookupWindow = Nothing
     End Sub
 End Class

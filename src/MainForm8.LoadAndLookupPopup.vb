@@ -308,7 +308,7 @@ Partial Class MainForm8
   ''' The same table is shared with RowPainter, so reloading it here replaces it for both.
   ''' </summary>
   Private Sub LoadLookupTable()
-    Me._cacheTable = LedgerReports.LoadPrinters()
+    Me._cacheTable = LedgerReports.LoadAccountRecords()
     RowPainter.CacheTable = Me._cacheTable
   End Sub
 

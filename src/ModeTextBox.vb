@@ -56,17 +56,17 @@ Public NotInheritable Class ModeTextBox
             Dim Type As TextMode = GetMode()
             Select Case Type
                 Case TextMode.普通文本千分位
-                    s = RowPainter.bgt(s)
+                    s = RowPainter.FormatAmount(s)
                 Case TextMode.汉字金额大写
-                    s = RowPainter.bgs(s)
+                    s = RowPainter.ToChineseCapitalAmount(s)
                 Case TextMode.日期
-                    s = RowPainter.bgs(s)
+                    s = RowPainter.ToChineseCapitalAmount(s)
                 Case TextMode.电话号码格式
-                    s = RowPainter.bgs(s)
+                    s = RowPainter.ToChineseCapitalAmount(s)
                 Case TextMode.身份证号码格式
-                    s = RowPainter.bgs(s)
+                    s = RowPainter.ToChineseCapitalAmount(s)
                 Case Else
-                    s = RowPainter.bgs(s)
+                    s = RowPainter.ToChineseCapitalAmount(s)
             End Select
             ' The formatter returns this marker on failure; the raw text is then drawn instead and
             ' the background is turned red until formatting succeeds again.

@@ -89,7 +89,7 @@ Public NotInheritable Class ReportExportForm
                 ' Only when the start month is after January are the prior months' rows in the
                 ' copy rewritten from the cached balances.
                 If 月数选择.Value > 1 Then
-                    Dim 科目映射表 As Hashtable = LedgerReports.LoadPrinters()
+                    Dim 科目映射表 As Hashtable = LedgerReports.LoadAccountRecords()
                     ' Loads months 1 through month−1 of the selected year. For example, month 4
                     ' loads 1..3.
                     Dim 上月结算 As Hashtable = BalanceCache.LoadCellIndex(CInt(年度选择.Value), 1, CInt(月数选择.Value - 1), False, 科目映射表)
@@ -210,7 +210,7 @@ Public NotInheritable Class ReportExportForm
     ''' LedgerReports, not through 数据库.
     ''' </summary>
     Private Sub 结转期末余额(ByVal 年度 As Integer, ByVal 月份 As Integer, ByVal 数据库 As String)
-        Dim 科目映射表 As Hashtable = LedgerReports.LoadPrinters()
+        Dim 科目映射表 As Hashtable = LedgerReports.LoadAccountRecords()
         Dim 辅码科目表 As Hashtable = 返回会计科目(年度, 月份)
         Dim 项目科目表 As Hashtable = 返回科目映射(年度, 月份)
         Dim 上期 As AppInfo.PreviousPeriod = New AppInfo.PreviousPeriod(年度)

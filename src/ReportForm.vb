@@ -82,7 +82,7 @@ Public NotInheritable Class ReportForm
     Private Sub RefreshButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
         Dim billing As BillingComponent
         Dim ledgerTable As DataTable = LedgerReports.QueryTable(ReportQuery)
-        Dim printers As Hashtable = LedgerReports.LoadPrinters()
+        Dim printers As Hashtable = LedgerReports.LoadAccountRecords()
         ' Each distinct bka with its Account, used as the billing account list.
         Dim accountSql As String = "SELECT DISTINCT bka, Account FROM (" & ReportQuery & ") AS q"
         Dim accountTable As DataTable = LedgerReports.QueryTable(accountSql)

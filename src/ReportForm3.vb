@@ -70,7 +70,7 @@ Partial Public NotInheritable Class ReportForm3
         '导出excel
         Me.Close()
         Dim acct_table As DataTable = LedgerReports.QueryTable("account")
-        Dim mArgs As Hashtable = LedgerReports.LoadPrinters()
+        Dim mArgs As Hashtable = LedgerReports.LoadAccountRecords()
         My.Forms.ProgressForm.Show(Me)
         Dim nd As DataTable = LedgerReports.BuildStatement(CType(mArgs(ResourceStrings.GetString(2145882867)), StringJoiner.DataRecord), _
                                    CType(Me.YearPicker.Value, Integer), 1, 12, ResourceStrings.GetString(2145882867), False, False)
@@ -1371,7 +1371,7 @@ Partial Public NotInheritable Class ReportForm3
             vb_page.SetDirectory(ba_data.DataDirectory)
             ' The printer map is loaded again for each row. A code missing from the map makes
             ' CType yield Nothing for BuildStatement.
-            Dim dtp_map As Hashtable = LedgerReports.LoadPrinters()
+            Dim dtp_map As Hashtable = LedgerReports.LoadAccountRecords()
             ' Uses the run's first and last month from ba_data.
             Dim tbl_table As DataTable = LedgerReports.BuildStatement(CType(dtp_map(sub_row(ResourceStrings.GetString(2145774178))), StringJoiner.DataRecord), _
                                                      ba_data.SequenceNumber, ba_data.Generation, ba_data.Attempts, CStr(sub_row(ResourceStrings.GetString(2145774178))), False, True)

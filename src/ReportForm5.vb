@@ -543,7 +543,7 @@ Public NotInheritable Class ReportForm5
         Dim ce As BindingSource
         Try
             view = DirectCast(Me.RecordGrid.DataSource, DataView)
-            LedgerReports.LoadPrinters()
+            LedgerReports.LoadAccountRecords()
             My.Forms.ProgressForm.Show(Me)
             ' The first row's detail is fetched only for its schema, then its rows are cleared.
             allRows = LoadDetail(0L)

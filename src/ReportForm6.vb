@@ -531,7 +531,7 @@ Partial Public NotInheritable Class ReportForm6
         Dim source As BindingSource
         Try
             view = CType(Me.reportGrid.DataSource, DataView)
-            LedgerReports.LoadPrinters()
+            LedgerReports.LoadAccountRecords()
             My.Forms.ProgressForm.Show(Me)
             ' Called only to get the detail column layout; its rows are cleared. With no summary
             ' rows LoadDetail returns Nothing, and the next line raises an error that the Catch

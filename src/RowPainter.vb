@@ -50,11 +50,11 @@ Public NotInheritable Class RowPainter
     Public Shared NameEntries As Hashtable
     Public Shared UnitEntries As Hashtable
     ''' <summary>The lookup window of the open entry form, if any.</summary>
-    Public Shared bgf As Object
+    Public Shared LookupWindow As Object
     ''' <summary>Separator between month and year in a period text given to Convert.ToDateTime.</summary>
     Public Shared ReadOnly 年月分隔符 As String = "/"
     ''' <summary>Cell style of the summed columns in a grid's totals row (SummaryPanel): right-aligned amounts.</summary>
-    Public Shared ReadOnly bgl As New DataGridViewCellStyle With {.Format = "N2", .Alignment = DataGridViewContentAlignment.MiddleRight}
+    Public Shared ReadOnly TotalsCellStyle As New DataGridViewCellStyle With {.Format = "N2", .Alignment = DataGridViewContentAlignment.MiddleRight}
 
     ''' <summary>
     ''' The next number in a numbered column: one more than the highest value of field in table
@@ -106,7 +106,7 @@ Public NotInheritable Class RowPainter
     ''' when it is disabled, else its caption.
     ''' </summary>
     Public Shared Function GetCategory(ByVal code As String) As String
-        Dim records As Hashtable = If(CacheTable, LedgerReports.LoadPrinters())
+        Dim records As Hashtable = If(CacheTable, LedgerReports.LoadAccountRecords())
         If records Is Nothing OrElse String.IsNullOrEmpty(code) OrElse Not records.ContainsKey(code) Then Return String.Empty
         For Each other As String In records.Keys
             If other.Length > code.Length AndAlso other.StartsWith(code, StringComparison.Ordinal) Then Return ResourceStrings.GetString(2145760006)
@@ -117,7 +117,7 @@ Public NotInheritable Class RowPainter
     End Function
 
     ''' <summary>A number with thousands separators and two decimals; other text gives the failure marker.</summary>
-    Public Shared Function bgt(ByVal text As String) As String
+    Public Shared Function FormatAmount(ByVal text As String) As String
         Dim d As Decimal
         If Not Decimal.TryParse(text, d) Then Return ResourceStrings.ect(2145773093)
         Return d.ToString("#,##0.00")
@@ -127,7 +127,7 @@ Public NotInheritable Class RowPainter
     ''' An amount in Chinese capital numerals (123.45 gives 壹佰贰拾叁元肆角伍分); other text gives
     ''' the failure marker.
     ''' </summary>
-    Public Shared Function bgs(ByVal text As String) As String
+    Public Shared Function ToChineseCapitalAmount(ByVal text As String) As String
         Dim d As Decimal
         If Not Decimal.TryParse(text, d) Then Return ResourceStrings.ect(2145773093)
         Const digits As String = "零壹贰叁肆伍陆柒捌玖"

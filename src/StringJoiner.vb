@@ -1,5 +1,5 @@
 ''' <summary>
-''' The account record (DataRecord) that LedgerReports.LoadPrinters keys by code, and the joined
+''' The account record (DataRecord) that LedgerReports.LoadAccountRecords keys by code, and the joined
 ''' text of the account-code structure.
 ''' </summary>
 Public NotInheritable Class StringJoiner

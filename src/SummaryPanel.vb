@@ -267,7 +267,7 @@ Public NotInheritable Class SummaryPanel
     Private Sub SyncColumns()
         Try
             For Each column As DataGridViewColumn In summaryGrid.Columns
-                If sourceGrid.GetSearchTerms() IsNot Nothing AndAlso sourceGrid.GetSearchTerms().Contains(column.DataPropertyName) Then column.DefaultCellStyle = RowPainter.bgl
+                If sourceGrid.GetSearchTerms() IsNot Nothing AndAlso sourceGrid.GetSearchTerms().Contains(column.DataPropertyName) Then column.DefaultCellStyle = RowPainter.TotalsCellStyle
                 ' Summary and source columns are paired by index, so both grids must keep the same
                 ' column order and count.
                 If column.Index < sourceGrid.Columns.Count Then

@@ -4,7 +4,7 @@ Option Explicit On
 Partial Public NotInheritable Class TempAccDataSet
     Inherits Global.System.Data.DataSet
     
-    Partial Public NotInheritable Class TempaccTable35
+    Partial Public NotInheritable Class USysUsersDataTable
         Inherits Global.System.Data.TypedTableBase(Of USysUsersRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -77,7 +77,7 @@ Partial Public NotInheritable Class TempAccDataSet
     
     Private _addressTable As USysUserMenuDataTable
     
-    Private _table35 As TempaccTable35
+    Private _table35 As USysUsersDataTable
     
     Private _settingTable As ProductsDataTable
     
@@ -241,7 +241,7 @@ Partial Public NotInheritable Class TempAccDataSet
                 Me.Tables.Add(New USysUserMenuDataTable(ds.Tables(ResourceStrings.GetString(2145516009))))
             End If
             If (Not (ds.Tables(ResourceStrings.GetString(2145517505))) Is Nothing) Then
-                Me.Tables.Add(New TempaccTable35(ds.Tables(ResourceStrings.GetString(2145517505))))
+                Me.Tables.Add(New USysUsersDataTable(ds.Tables(ResourceStrings.GetString(2145517505))))
             End If
             If (Not (ds.Tables(ResourceStrings.GetString(2145886193))) Is Nothing) Then
                 Me.Tables.Add(New ProductsDataTable(ds.Tables(ResourceStrings.GetString(2145886193))))
@@ -411,7 +411,7 @@ Partial Public NotInheritable Class TempAccDataSet
         Return Me._addressTable
     End Function
     
-    Public Function GetTable35() As TempaccTable35
+    Public Function GetTable35() As USysUsersDataTable
         Return Me._table35
     End Function
     
@@ -599,7 +599,7 @@ Partial Public NotInheritable Class TempAccDataSet
                 Me.Tables.Add(New USysUserMenuDataTable(ds.Tables(ResourceStrings.GetString(2145516009))))
             End If
             If (Not (ds.Tables(ResourceStrings.GetString(2145517505))) Is Nothing) Then
-                Me.Tables.Add(New TempaccTable35(ds.Tables(ResourceStrings.GetString(2145517505))))
+                Me.Tables.Add(New USysUsersDataTable(ds.Tables(ResourceStrings.GetString(2145517505))))
             End If
             If (Not (ds.Tables(ResourceStrings.GetString(2145886193))) Is Nothing) Then
                 Me.Tables.Add(New ProductsDataTable(ds.Tables(ResourceStrings.GetString(2145886193))))

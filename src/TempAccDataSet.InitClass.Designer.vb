@@ -211,7 +211,7 @@ Partial Public NotInheritable Class TempAccDataSet
                 Me._addressTable.InitVars
             End If
         End If
-        Me._table35 = CType(Me.Tables.Item(ResourceStrings.GetString(2145517505)),TempaccTable35)
+        Me._table35 = CType(Me.Tables.Item(ResourceStrings.GetString(2145517505)),USysUsersDataTable)
         If initTable Then
             If (Not (Me._table35) Is Nothing) Then
                 Me._table35.InitializeColumns
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class TempAccDataSet
         Me.Tables.Add(Me._contactTable)
         Me._addressTable = New USysUserMenuDataTable()
         Me.Tables.Add(Me._addressTable)
-        Me._table35 = New TempaccTable35()
+        Me._table35 = New USysUsersDataTable()
         Me.Tables.Add(Me._table35)
         Me._settingTable = New ProductsDataTable()
         Me.Tables.Add(Me._settingTable)

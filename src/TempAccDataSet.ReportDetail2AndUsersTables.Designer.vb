@@ -368,7 +368,7 @@ Partial Public NotInheritable Class TempAccDataSet
     '''</summary>
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public NotInheritable Class TempaccTable35
+    Partial Public NotInheritable Class USysUsersDataTable
         Inherits Global.System.Data.TypedTableBase(Of USysUsersRow)
         
         Private _idColumn As Global.System.Data.DataColumn
@@ -557,7 +557,7 @@ Partial Public NotInheritable Class TempAccDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As TempaccTable35 = CType(MyBase.Clone,TempaccTable35)
+            Dim cln As USysUsersDataTable = CType(MyBase.Clone,USysUsersDataTable)
             cln.InitializeColumns
             Return cln
         End Function
@@ -565,7 +565,7 @@ Partial Public NotInheritable Class TempAccDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "15.0.0.0")>  _
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New TempaccTable35()
+            Return New USysUsersDataTable()
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

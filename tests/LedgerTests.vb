@@ -150,10 +150,10 @@ Public Class LedgerTests
 
     <Fact>
     Public Sub CapitalAmountWritesZerosAndWholeAmounts()
-        Assert.Equal("壹佰贰拾叁元肆角伍分", RowPainter.bgs("123.45"))
-        Assert.Equal("壹元零伍分", RowPainter.bgs("1.05"))
-        Assert.Equal("壹万元整", RowPainter.bgs("10000"))
-        Assert.Equal(ResourceStrings.ect(2145773093), RowPainter.bgs("abc"))
+        Assert.Equal("壹佰贰拾叁元肆角伍分", RowPainter.ToChineseCapitalAmount("123.45"))
+        Assert.Equal("壹元零伍分", RowPainter.ToChineseCapitalAmount("1.05"))
+        Assert.Equal("壹万元整", RowPainter.ToChineseCapitalAmount("10000"))
+        Assert.Equal(ResourceStrings.ect(2145773093), RowPainter.ToChineseCapitalAmount("abc"))
     End Sub
 
     <Fact>
