@@ -103,7 +103,7 @@ Public NotInheritable Class ItemEditorForm
         Try
             ' Empty text gives '%%', which matches every row with a company. Quotes, brackets and
             ' wildcards in the text are escaped, so it is matched as typed.
-            Me.ItemBindingSource.Filter = "company like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(sender.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
+            Me.ItemBindingSource.Filter = "company like '%" & LedgerReports.LikeText(sender.Text) & "%'"
         Catch
         End Try
     End Sub

@@ -384,10 +384,10 @@ Public Class ItemReportForm
             If Char.IsNumber(sender.Text) Then
                 ' Quotes are doubled so the text stays a literal: a'b becomes 'a''b'. A numeric
                 ' first character searches 單號. Only filter syntax errors are caught.
-                CType(ItemBindings.DataSource, DataView).RowFilter = "單號  like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(sender.Text, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
+                CType(ItemBindings.DataSource, DataView).RowFilter = "單號  like '%" & LedgerReports.LikeText(sender.Text) & "%'"
             Else
                 Dim c = LedgerReports.ToSearchCode(sender.單號)
-                CType(ItemBindings.DataSource, DataView).RowFilter = "戶頭  like '%" & Replace(System.Text.RegularExpressions.Regex.Replace(c, "[\[\]*%]", "[$0]"), "'", "''") & "%'"
+                CType(ItemBindings.DataSource, DataView).RowFilter = "戶頭  like '%" & LedgerReports.LikeText(c) & "%'"
             End If
         Catch ex As EvaluateException
 

@@ -4,6 +4,14 @@ Imports System.Data.OleDb
 
 Partial Module LedgerReports
 
+    ''' <summary>
+    ''' Text typed into a search box as a literal inside a filter's LIKE pattern: brackets and
+    ''' wildcards are bracketed and quotes doubled, so the text is matched as typed.
+    ''' </summary>
+    Public Function LikeText(ByVal text As String) As String
+        Return RegularExpressions.Regex.Replace(text, "[\[\]*%]", "[$0]").Replace("'", "''")
+    End Function
+
     ' First GB2312 code of each pinyin initial; the level-1 characters are ordered by their reading.
     Private ReadOnly InitialCodes As Integer() = {45217, 45253, 45761, 46318, 46826, 47010, 47297, 47614, 48119, 49062, 49324, 49896, 50371, 50614, 50622, 50906, 51387, 51446, 52218, 52698, 52980, 53689, 54481, 55290}
     Private Const InitialLetters As String = "ABCDEFGHJKLMNOPQRSTWXYZ"

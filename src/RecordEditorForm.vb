@@ -76,7 +76,7 @@ Public Class RecordEditorForm
     Private Sub SearchBox_TextChanged(sender As Object, e As System.EventArgs) Handles SearchBox.TextChanged
         Try
             ' Quotes, brackets and wildcards in the text are escaped, so it is matched as typed.
-            RecordBinding.Filter = "科目码 like '" & System.Text.RegularExpressions.Regex.Replace(sender.Text, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'"
+            RecordBinding.Filter = "科目码 like '" & LedgerReports.LikeText(sender.Text) & "%'"
         Catch
         End Try
     End Sub

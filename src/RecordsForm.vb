@@ -54,7 +54,7 @@ Public NotInheritable Class RecordsForm
     Private Sub 快速搜索(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBox.TextChanged
         Try
             ' Quotes, brackets and wildcards in the text are escaped, so it is matched as typed.
-            RecordsBindingSource.Filter = "客户名称 like '%" & SqlText(System.Text.RegularExpressions.Regex.Replace(sender.Text, "[\[\]*%]", "[$0]")) & "%'"
+            RecordsBindingSource.Filter = "客户名称 like '%" & LedgerReports.LikeText(sender.Text) & "%'"
         Catch
         End Try
     End Sub

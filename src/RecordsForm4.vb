@@ -51,20 +51,6 @@ Public NotInheritable Class RecordsForm4
         Return Replace(Convert.ToString(value), "'", "''")
     End Function
 
-    Private Shared Function LikeText(value As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In value
-            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
-                sb.Append("[").Append(c).Append("]")
-            ElseIf c = "'"c Then
-                sb.Append("''")
-            Else
-                sb.Append(c)
-            End If
-        Next
-        Return sb.ToString()
-    End Function
-
     Private Sub BindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles BindingSource.CurrentChanged
         If Me.BindingSource.Position >= 0 Then
             Dim D_R As DataRowView = Me.BindingSource.CurrencyManager.Current
@@ -104,7 +90,7 @@ Public NotInheritable Class RecordsForm4
     Private Sub SearchBox_TextChanged(sender As Object, e As EventArgs) Handles SearchBox.TextChanged
         Try
             ' Substring match on Code only; typing 12 keeps A120 and 312.
-            Me.BindingSource.Filter = "[Code] like '%" & LikeText(Convert.ToString(sender.Text)) & "%'"
+            Me.BindingSource.Filter = "[Code] like '%" & LedgerReports.LikeText(Convert.ToString(sender.Text)) & "%'"
         Catch
         End Try
     End Sub

@@ -503,10 +503,10 @@ Public NotInheritable Class ReportForm5
             If Char.IsNumber(CChar(sender.Text)) Then
                 ' Single quotes are doubled for the RowFilter literal, so 10' becomes LIKE
                 ' '10''%'.
-                DirectCast(Me.RecordGrid.DataSource, DataView).RowFilter = "账户编号 like '" & System.Text.RegularExpressions.Regex.Replace(CStr(sender.Text), "[\[\]*%]", "[$0]").Replace("'", "''") & "%'  "
+                DirectCast(Me.RecordGrid.DataSource, DataView).RowFilter = "账户编号 like '" & LedgerReports.LikeText(CStr(sender.Text)) & "%'  "
             Else
                 Dim content As String = LedgerReports.ToSearchCode(CStr(sender.Text))
-                DirectCast(Me.RecordGrid.DataSource, DataView).RowFilter = "账户名称 like '%" & System.Text.RegularExpressions.Regex.Replace(content, "[\[\]*%]", "[$0]").Replace("'", "''") & "%'  "
+                DirectCast(Me.RecordGrid.DataSource, DataView).RowFilter = "账户名称 like '%" & LedgerReports.LikeText(content) & "%'  "
             End If
         Catch ex As EvaluateException
         End Try
