@@ -183,7 +183,6 @@ Public NotInheritable Class PageSetupForm
                 ' FileMode.Create replaces any existing file of that name.
                 Using fs As New System.IO.FileStream(file, IO.FileMode.Create)
                     fs.Write(bytes, 0, bytes.Length)
-                    fs.Close()
                 End Using
             End If
         Catch ex As Exception
