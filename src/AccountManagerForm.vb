@@ -41,7 +41,7 @@ Public Class AccountManagerForm
                 Me.AccountsSource.Position = Me.AccountsSource.Count - 1 '新行成为当前行（Mono 的 AddNew 不移动位置）
                 Dim Txsl2 As DataRowView = CType(Me.AccountsSource.Current, DataRowView)
                 Txsl2("columnName") = My.Forms.InputDialog.ToolStripTextBox1.Text '同时写入名称
-                Txsl2("columnPassword") = "FFO" '写入基本账户的账号
+                Txsl2("columnPassword") = HashUtilities.Md5Hex("FFO" & "#") '写入基本账户的账号
                 If Paylop = True Then
                     Txsl2("columnUserLevel") = 14 '写入账户标记支付账户lop=14，与账户列表的筛选相同
                 Else
@@ -66,7 +66,7 @@ Public Class AccountManagerForm
     Private Sub ActivateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActivateButton.Click
         If AppInfo.CurrentData.UserName = "Administrator" Then
             Dim Txsl2 As DataRowView = CType(Me.AccountsSource.Current, DataRowView)
-            Txsl2("columnPassword") = "FFO"
+            Txsl2("columnPassword") = HashUtilities.Md5Hex("FFO" & "#")
             MsgBox("FFO是支付账户基本账号，不能删除！", MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         Else
             MsgBox("只有系统管理员才能登记支付账户！", MsgBoxStyle.Exclamation, AppInfo.AppTitle)

@@ -299,7 +299,7 @@ Public Class DialogFormTests
     End Sub
 
     ' AccountManagerForm (修改密码): the Administrator's password changes only when the old one matches and the new one is
-    ' typed twice alike.
+    ' typed twice alike; after 设置密码 the default password is the old one again.
     <Fact>
     Public Sub AccountManagerChangesThePasswordOnlyWhenTheOldOneMatches()
         AppInfo.CurrentData.UserName = "Administrator"
@@ -318,6 +318,13 @@ Public Class DialogFormTests
             Assert.Equal(HashUtilities.Md5Hex("FFO#"), CStr(form.Database.GetTable33().Rows(0)("columnPassword")))
             Assert.Equal({"密码已经修改！"}, Answering(Sub() form.ChangePasswordButton.PerformClick()))
             Assert.Equal(HashUtilities.Md5Hex("abc#"), CStr(form.Database.GetTable33().Rows(0)("columnPassword")))
+            form.MainTabs.SelectedIndex = 0
+            Answering(Sub() form.ActivateButton.PerformClick())
+            form.MainTabs.SelectedIndex = 2
+            Assert.Equal("FFO", form.OldPasswordBox.Text)
+            form.NewPasswordBox.Text = "abc"
+            form.ConfirmPasswordBox.Text = "abc"
+            Assert.Equal({"密码已经修改！"}, Answering(Sub() form.ChangePasswordButton.PerformClick()))
         End Using
     End Sub
 
