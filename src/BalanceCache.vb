@@ -322,8 +322,8 @@ Friend NotInheritable Class BalanceCache
                     For i = first To last
                         Dim prefix As String = CStr(i)
                         ' IsDefault accounts are summed from the group cells in AllCells, and the
-                        ' others from PriorCells.
-                        If CType(AccountTable(i), StringJoiner.DataRecord).IsDefault Then
+                        ' others, and numbers with no account, from PriorCells.
+                        If AccountTable.ContainsKey(CStr(i)) AndAlso CType(AccountTable(CStr(i)), StringJoiner.DataRecord).IsDefault Then
                             Dim rows As Dictionary(Of String, AppInfo.MetricsRecord)
                             ' Prefix match: code 1001 takes key 1001, key 100101 and any other key
                             ' starting with those digits, but only records with IsClosed set.
@@ -439,7 +439,7 @@ Friend NotInheritable Class BalanceCache
                     Dim i As Int64
                     For i = first To last
                         Dim prefix As String = CStr(i)
-                        If CType(AccountTable(i), StringJoiner.DataRecord).IsDefault Then
+                        If AccountTable.ContainsKey(CStr(i)) AndAlso CType(AccountTable(CStr(i)), StringJoiner.DataRecord).IsDefault Then
                             Dim rows As Dictionary(Of String, AppInfo.MetricsRecord)
                             rows = (From entry As DictionaryEntry In AllCells Where CStr(entry.Key).StartsWith(prefix) And CType(entry.Value, AppInfo.MetricsRecord).IsClosed).ToDictionary(Function(item) CStr(item.Key), Function(item) CType(item.Value, AppInfo.MetricsRecord))
                             For Each pair As KeyValuePair(Of String, AppInfo.MetricsRecord) In rows
@@ -545,7 +545,7 @@ Friend NotInheritable Class BalanceCache
                     Dim i As Int64
                     For i = first To last
                         Dim prefix As String = CStr(i)
-                        If CType(AccountTable(i), StringJoiner.DataRecord).IsDefault Then
+                        If AccountTable.ContainsKey(CStr(i)) AndAlso CType(AccountTable(CStr(i)), StringJoiner.DataRecord).IsDefault Then
                             Dim rows As Dictionary(Of String, AppInfo.MetricsRecord)
                             rows = (From entry As DictionaryEntry In AllCells Where CStr(entry.Key).StartsWith(prefix) And CType(entry.Value, AppInfo.MetricsRecord).IsClosed).ToDictionary(Function(item) CStr(item.Key), Function(item) CType(item.Value, AppInfo.MetricsRecord))
                             For Each pair As KeyValuePair(Of String, AppInfo.MetricsRecord) In rows
@@ -651,7 +651,7 @@ Friend NotInheritable Class BalanceCache
                     Dim i As Int64
                     For i = first To last
                         Dim prefix As String = CStr(i)
-                        If CType(AccountTable(i), StringJoiner.DataRecord).IsDefault Then
+                        If AccountTable.ContainsKey(CStr(i)) AndAlso CType(AccountTable(CStr(i)), StringJoiner.DataRecord).IsDefault Then
                             Dim rows As Dictionary(Of String, AppInfo.MetricsRecord)
                             rows = (From entry As DictionaryEntry In AllCells Where CStr(entry.Key).StartsWith(prefix) And CType(entry.Value, AppInfo.MetricsRecord).IsClosed).ToDictionary(Function(item) CStr(item.Key), Function(item) CType(item.Value, AppInfo.MetricsRecord))
                             For Each pair As KeyValuePair(Of String, AppInfo.MetricsRecord) In rows

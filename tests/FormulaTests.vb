@@ -58,6 +58,31 @@ Public Class FormulaTests
     End Sub
 
     <Fact>
+    Public Sub ModeZeroRangeRollUpsFindTheirAccounts()
+        ' 1001 rolls up from PriorCells, 1003 (IsDefault) from AllCells; 1002 is no account. The range
+        ' is taken when the separator is in the code and its bounds are split at "-".
+        Dim savedAccounts As Hashtable = BalanceCache.AccountTable
+        Dim savedPrior As Hashtable = BalanceCache.PriorCells
+        Dim savedAll As Hashtable = BalanceCache.AllCells
+        Try
+            BalanceCache.AccountTable = New Hashtable From {{"1001", New StringJoiner.DataRecord With {.Code = "1001"}},
+                                                            {"1003", New StringJoiner.DataRecord With {.Code = "1003", .IsDefault = True}}}
+            BalanceCache.PriorCells = New Hashtable From {{"1001", New AppInfo.MetricsRecord With {.GrossValue = 10D, .Balance = 20D, .High = 30D, .Low = 40D, .IsClosed = True}}}
+            BalanceCache.AllCells = New Hashtable From {{"100301", New AppInfo.MetricsRecord With {.GrossValue = 1D, .Balance = 2D, .High = 3D, .Low = 4D, .IsClosed = True}}}
+            Dim range As String = "(""1001-1003-" & ResourceStrings.ect(2145772170) & """,0)"
+            Dim evaluator As New FormulaEvaluator()
+            Assert.Equal(11.0, Double.Parse(CStr(evaluator.Evaluate(ResourceStrings.ect(2145812044) & range))))
+            Assert.Equal(22.0, Double.Parse(CStr(evaluator.Evaluate(ResourceStrings.ect(2145812090) & range))))
+            Assert.Equal(33.0, Double.Parse(CStr(evaluator.Evaluate(ResourceStrings.ect(2145812080) & range))))
+            Assert.Equal(44.0, Double.Parse(CStr(evaluator.Evaluate(ResourceStrings.ect(2145812078) & range))))
+        Finally
+            BalanceCache.AccountTable = savedAccounts
+            BalanceCache.PriorCells = savedPrior
+            BalanceCache.AllCells = savedAll
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub IfEvaluatesOnlyTheChosenBranch()
         ' The other branch names nothing known and would throw if it were evaluated.
         Dim iff As String = ResourceStrings.ect(2145806698)
