@@ -462,8 +462,8 @@ Public NotInheritable Class PostingComponent
 
             ' This loop has no Exit For, so every marked row is filled. All credit-side markers
             ' get 累计利润 and all debit-side markers get 本月利润. Any marker whose total is 0 is
-            ' deleted.
-            For ii As Integer = 0 To Me.BindingSource分录.Count - 1
+            ' deleted. The rows are walked from the last, so a deletion shifts none still to be read.
+            For ii As Integer = Me.BindingSource分录.Count - 1 To 0 Step -1
                 Dim 借方行 As DataRowView = Me.BindingSource分录.Item(ii)
                 ' The IsDBNull test must come first: AndAlso skips the comparison, which would
                 ' fail on DBNull. The value 999999999 only marks rows added in the Else branch so

@@ -119,6 +119,34 @@ Public Class ComponentTests
         Assert.Equal(300D, lines(1)("发生额_贷"))
     End Sub
 
+    ' Detailed transfer: a marker whose total is 0 is deleted, and the marker after it still gets its total.
+    <Fact>
+    Public Sub DetailedPostingFillsTheMarkerAfterADeletedOne()
+        AppInfo.CurrentData = New AppInfo.ProgramConfig With {.CurrentYear = 2024, .CurrentMonth = 2, .UserName = "clerk", .Endpoint = "4103"}
+        Dim accounts As New DataTable()
+        accounts.Columns.Add("账户")
+        accounts.Columns.Add("摘要内容")
+        accounts.Columns.Add("明暗标志", GetType(Integer))
+        accounts.Columns.Add("借贷标志")
+        accounts.Rows.Add("6001", "sales", 0, 摘要行_.左借右贷)
+        accounts.Rows.Add("4103", "year profit", 1, 摘要行_.左借右贷)
+        accounts.Rows.Add("4104", "month profit", 1, "")
+        Dim open As New Hashtable
+        For Each code As String In {"6001", "4103", "4104"}
+            open.Add(code, New StringJoiner.DataRecord With {.IsLocked = True})
+        Next
+        Dim balances As New Hashtable From {{"6001", New AppInfo.PriceRecord With {.ClosePrice = 200, .HighPrice = 500}}}
+        Dim posting As New PostingComponent()
+        posting.ApplyColumnDefaults()
+
+        Dim shown As List(Of String) = ModalAnswers.Answering(Sub() posting.FillPostingRowsDetailed(balances, accounts, open))
+
+        Assert.Empty(shown)
+        Dim lines As DataRow() = posting.DataSet.GetTable27().Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted).ToArray()
+        Assert.Equal({"6001", "4104"}, lines.Select(Function(r) CStr(r("账户"))).ToArray())
+        Assert.Equal(300D, lines(1)("发生额_借"))
+    End Sub
+
     ' Internal transfer voucher: one line per cost row and one per receivable row, dated the month's last day.
     ' A receivable's open item fully received (total less receipts 0) adds no credit row.
     <Fact>
