@@ -119,7 +119,7 @@ Public NotInheritable Class DataSetComponent
         Me.GetAccountsAdapter.SetTableAdapter10(Nothing)
         Me.GetAccountsAdapter.SetTableAdapter11(Me.GetProductsAdapter)
         Me.GetAccountsAdapter.SetTableAdapter39(Nothing)
-        Me.GetAccountsAdapter.SetTableAdapter12(Nothing)
+        Me.GetAccountsAdapter.SetTableAdapter12(Me.GetTagsAdapter)
         Me.GetAccountsAdapter.SetTableAdapter13(Nothing)
         Me.GetAccountsAdapter.SetTableAdapter37(Me.GetCategoriesAdapter)
         Me.GetAccountsAdapter.SetTableAdapter14(Nothing)

@@ -225,4 +225,15 @@ Public Class ComponentTests
         Assert.Equal({"1001", "1002"}, copy.GetChildRows(ResourceStrings.GetString(2145774275)).Select(Function(r) CStr(r("账户"))).ToArray())
     End Sub
 
+    ' DataSetComponent loads and recodes table 12, so ConnectAccounts writes its rows back like the other tables'.
+    <Fact>
+    Public Sub DataSetComponentSavesTable12()
+        Dim tool As New DataSetComponent()
+        tool.GetDataSet.GetTable12().Rows.Add()
+        tool.ConnectAccounts()
+
+        Dim reread As New DataSetComponent()
+        Assert.Equal(1, reread.GetTagsAdapter.FillAccounts(reread.GetDataSet.GetTable12()))
+    End Sub
+
 End Class
