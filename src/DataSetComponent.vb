@@ -247,32 +247,31 @@ Public NotInheritable Class DataSetComponent
         Next
 
 
-        ' A code that is not a key in registConfig looks up as Nothing, so it is not carried over
-        ' unchanged.
+        ' A value that is not a key in registConfig is left unchanged.
         For Each dr As DataRow In GetDataSet.GetTable02.Rows
-            dr("部门") = registConfig(dr("部门"))
+            If registConfig.ContainsKey(dr("部门")) Then dr("部门") = registConfig(dr("部门"))
         Next
         For Each dr As DataRow In GetDataSet.GetTable04.Rows
-            dr("任务名称") = registConfig(dr("任务名称"))
+            If registConfig.ContainsKey(dr("任务名称")) Then dr("任务名称") = registConfig(dr("任务名称"))
         Next
         For Each dr As DataRow In GetDataSet.GetTable05.Rows
-            dr("部门") = registConfig(dr("部门"))
+            If registConfig.ContainsKey(dr("部门")) Then dr("部门") = registConfig(dr("部门"))
         Next
         For Each dr As DataRow In GetDataSet.GetTable06.Rows
-            dr("部门") = registConfig(dr("部门"))
+            If registConfig.ContainsKey(dr("部门")) Then dr("部门") = registConfig(dr("部门"))
         Next
 
         For Each dr As DataRow In GetDataSet.GetTable37.Rows
-            dr("部门核算") = registConfig(dr("部门核算"))
-            dr("员工编号") = registConfig(dr("员工编号"))
+            If registConfig.ContainsKey(dr("部门核算")) Then dr("部门核算") = registConfig(dr("部门核算"))
+            If registConfig.ContainsKey(dr("员工编号")) Then dr("员工编号") = registConfig(dr("员工编号"))
         Next
 
         For Each dr As DataRow In GetDataSet.GetTable27.Rows
-            dr("部门编号") = registConfig(dr("部门编号"))
+            If registConfig.ContainsKey(dr("部门编号")) Then dr("部门编号") = registConfig(dr("部门编号"))
         Next
 
         For Each dr As DataRow In GetDataSet.GetTable12.Rows
-            dr("b科目代码") = registConfig(dr("b科目代码"))
+            If registConfig.ContainsKey(dr("b科目代码")) Then dr("b科目代码") = registConfig(dr("b科目代码"))
         Next
         For Each dr As DataRow In GetDataSet.GetTable23.Rows
             ' The four fields are joined with "@" and split back apart by position. A field that
