@@ -28,6 +28,7 @@ Partial Module LedgerReports
         ' The template's elements must be in the namespace mapped to "ns", or the "ns:" lookups
         ' return Nothing.
         xnu.AddNamespace("ns", "http://tempuri.org/DataSet.xsd")
+        xnu.AddNamespace("rd", "http://schemas.microsoft.com/SQLServer/reporting/reportdesigner")
         Dim xnd, xnl As XmlNode
         Dim xnoNamequeshi As XmlNode = xmlDoc.SelectSingleNode(String.Format("//rd:ReportParameter[@Name='{0}']/rd:DefaultValue", "Caption"), xnu)
         If 表头 <> String.Empty Then xnoNamequeshi.InnerText = 表头
@@ -200,6 +201,7 @@ Partial Module LedgerReports
         End Using
         xnu = New XmlNamespaceManager(xmlDoc.NameTable)
         xnu.AddNamespace("ns", "http://tempuri.org/DataSet.xsd")
+        xnu.AddNamespace("rd", "http://schemas.microsoft.com/SQLServer/reporting/reportdesigner")
         Dim xnd, xnl As XmlNode
         Dim xnoNamequeshi As XmlNode = xmlDoc.SelectSingleNode(String.Format("//rd:ReportParameter[@Name='{0}']/rd:DefaultValue", "Caption"), xnu)
         If 表头 <> String.Empty Then xnoNamequeshi.InnerText = 表头
