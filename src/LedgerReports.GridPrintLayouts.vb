@@ -64,7 +64,7 @@ Partial Module LedgerReports
                 ' textboxes get ASCII identifiers whatever characters the property name has. The
                 ' textbox names below use the same hash with their own prefixes.
                 xnoValue2.Attributes("Name").Value = "ske" & HashUtilities.Md5Hex(colum.DataPropertyName)
-                Dim Bool的 As Boolean
+                Dim Bool的 As Boolean = False
                 ' The field is appended only when no existing field's first child has this text,
                 ' so a repeated property name adds no second field.
                 For Each po As XmlNode In xno.ParentNode.ChildNodes
@@ -233,7 +233,7 @@ Partial Module LedgerReports
                 xnoValue2 = xno.CloneNode(True)
                 xnoValue2.SelectSingleNode("rd:SqlTypeName", xnu).InnerText = colum.DataPropertyName
                 xnoValue2.Attributes("Name").Value = "ske" & HashUtilities.Md5Hex(colum.DataPropertyName)
-                Dim Bool的 As Boolean
+                Dim Bool的 As Boolean = False
                 For Each po As XmlNode In xno.ParentNode.ChildNodes
 
                     If po.FirstChild.InnerText = "ske" & HashUtilities.Md5Hex(colum.DataPropertyName) Then
