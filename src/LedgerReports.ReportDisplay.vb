@@ -139,17 +139,13 @@ Partial Module LedgerReports
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Function AppendParameterNode(ByVal XmlDoc As XmlDocument, ByVal title As String) As XmlDocument
-        Dim header As String = "<Page>"
-        header &= "<LeftMargin>0.24in</LeftMargin>"
-        header &= "<CommandType>Text</CommandType>"
+        Dim header As String = "<LeftMargin>0.24in</LeftMargin>"
         header &= "<RightMargin>0.31in</RightMargin>"
         header &= "<TopMargin>0.24in</TopMargin>"
         header &= "<BottomMargin>0.24in</BottomMargin>"
         header &= "<Columns>1</Columns>"
         header &= "<ColumnSpacing>0.1in</ColumnSpacing>"
-        header &= "<Width>8.4in</Width>"
         header &= "<Style />"
-        header &= "</Page"
         ' The prefix is a local alias. The URI must equal the template's default namespace (the
         ' 2008/01 schema), or every select returns Nothing.
         Dim nsMgr As New XmlNamespaceManager(XmlDoc.NameTable)
@@ -164,11 +160,19 @@ Partial Module LedgerReports
         If pageNode Is Nothing Then
             '把自定义的"<Page>..</Page>添加到节点的尾部
             Dim TitleElement As XmlElement = XmlDoc.CreateElement("Page", namesp)
-            TitleElement.InnerText = header & "<ReportParameters>" & title
+            TitleElement.InnerXml = header & title
             XmlDoc.SelectSingleNode("/nsReport:Report/nsReport:ReportSections/nsReport:ReportSection", nsMgr). _
                   AppendChild(TitleElement)
         Else
-            pageNode.InnerText = header & "<ReportParameters>" & title
+            ' Each element of the markup takes the place of the Page child of the same name, so
+            ' the template's page size, header and footer stay.
+            Dim TitleElement As XmlElement = XmlDoc.CreateElement("Page", namesp)
+            TitleElement.InnerXml = header & title
+            Do While TitleElement.HasChildNodes
+                Dim oldNode As XmlNode = pageNode(TitleElement.FirstChild.LocalName, namesp)
+                If oldNode IsNot Nothing Then pageNode.RemoveChild(oldNode)
+                pageNode.AppendChild(TitleElement.FirstChild)
+            Loop
         End If
 
         Return XmlDoc

@@ -248,4 +248,23 @@ Public Class ReportTests
         End Try
     End Sub
 
+    ' A report file shown from disk keeps its own page size and gets the display's margins as elements.
+    <Fact>
+    Public Sub ReportFileKeepsItsPageSizeAndGetsTheMargins()
+        Dim template As String = Path.Combine(NewFolder(), "page.rdlc")
+        File.WriteAllText(template, "<Report xmlns=""http://schemas.microsoft.com/sqlserver/reporting/2008/01/reportdefinition""><ReportSections><ReportSection><Body /><Width>6in</Width><Page><PageHeight>11in</PageHeight><LeftMargin>1in</LeftMargin></Page></ReportSection></ReportSections></Report>")
+        Dim host As New ReportForm4
+        Try
+            Assert.Empty(OnAccountSet(Sub() LedgerReports.ShowReport(host.ReportViewer1, LedgerReports.ReportSource.physical, template, "SELECT 1", "DataSet1", New ReportParameter() {}, "page", False, False, New AppInfo.DisplayOptions)))
+            Dim definition As New System.Xml.XmlDocument
+            definition.LoadXml(host.ReportViewer1.LocalReport.Definition)
+            Dim page As System.Xml.XmlNode = definition.GetElementsByTagName("Page")(0)
+            Assert.Equal("11in", page("PageHeight").InnerText)
+            Assert.Equal("0.24in", page("LeftMargin").InnerText)
+            Assert.Equal(1, definition.GetElementsByTagName("LeftMargin").Count)
+        Finally
+            host.Dispose()
+        End Try
+    End Sub
+
 End Class
