@@ -223,9 +223,9 @@ Partial Module LedgerReports
         End If
 
         '页眉
-        Dim headerNode As XmlNode = XmlDoc.SelectSingleNode("/nsReport:Report/nsReport:ReportSections/nsReport:ReportSection/nsReport:Page", nsMgr)
-        ' Setting InnerText replaces every child of Page, including the margin and size nodes set
-        ' above.
+        Dim headerNode As XmlNode = XmlDoc.SelectSingleNode("/nsReport:Report/nsReport:ReportSections/nsReport:ReportSection/nsReport:Page/nsReport:PageHeader//nsReport:Value", nsMgr)
+        ' The title goes into the first value of the page header, so the margin and size nodes set
+        ' above stay.
         If pa.ShowLegend Then
             headerNode.InnerText = pa.Title
         End If
