@@ -263,7 +263,7 @@ Public NotInheritable Class RecordsForm3
                         nyq = CInt(Me.periodHost.Text.Substring(5, 1))
                         controlDateStart = (nyq - 1) * 3 + 1
                         controlDateEnd = controlDateStart + 2
-                        BalanceCache.SetPeriod(New AppInfo.DateParts(Convert.ToDateTime(CStr(controlDateEnd) & "-1-1" & Me.periodHost.Text.Substring(0, 4)).Year, controlDateStart, controlDateEnd))
+                        BalanceCache.SetPeriod(New AppInfo.DateParts(Convert.ToDateTime(Me.periodHost.Text.Substring(0, 4) & "-" & CStr(controlDateEnd) & "-1").Year, controlDateStart, controlDateEnd))
 
                     Case Else ' 默认属性
                         Dim controlDateSer As Date = Convert.ToDateTime(Me.periodHost.Text)

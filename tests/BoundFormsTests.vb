@@ -82,4 +82,28 @@ Public Class BoundFormsTests
         Assert.Equal("VOUHNO", form.MasterBindingSource.Sort)
         Assert.Equal(ResourceStrings.GetString(2145661888), form.DetailBindingSource.DataMember)
     End Sub
+
+    ' 报表 (RecordsForm3): 按报表时间筛选 on a quarter report sets that quarter's year and months as the period.
+    <Fact>
+    Public Sub ReportsFormFiltersAQuarterReportByItsQuarter()
+        AppInfo.CurrentData.StartYear = 2013
+        AppInfo.CurrentData.CurrentYear = 2024
+        AppInfo.CurrentData.CurrentMonth = 5
+        Dim saved As Integer() = {BalanceCache.FiscalYear, BalanceCache.FiscalPeriod, BalanceCache.ScenarioId}
+        Dim form As New RecordsForm3()
+        Dim report As DataRow = form.DataSet.GetTable22().NewRow()
+        report("报表类型") = 2
+        form.DataSet.GetTable22().Rows.Add(report)
+        GetType(RecordsForm3).GetMethod("CreatePeriodPicker", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {2})
+        form.FilterButton.Text = "查看全部"
+        Try
+            Answering(Sub() form.FilterButton.PerformClick())
+            Assert.Equal({2024, 4, 6}, {BalanceCache.FiscalYear, BalanceCache.FiscalPeriod, BalanceCache.ScenarioId})
+        Finally
+            BalanceCache.FiscalYear = saved(0)
+            BalanceCache.FiscalPeriod = saved(1)
+            BalanceCache.ScenarioId = saved(2)
+        End Try
+    End Sub
+
 End Class
