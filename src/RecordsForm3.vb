@@ -190,6 +190,7 @@ Public NotInheritable Class RecordsForm3
         ' and the rows stay pending.
         Me.Validate()
         Me.RecordBindingSource.EndEdit()
+        Me.DetailBindingSource.EndEdit()
         Me.AdapterManager.UpdateAll(Me.DataSet)
         Me.DataSet.AcceptChanges()
     End Sub

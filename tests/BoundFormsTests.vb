@@ -106,4 +106,15 @@ Public Class BoundFormsTests
         End Try
     End Sub
 
+    ' 报表 (RecordsForm3): 保存 writes a detail row still being edited in the grid.
+    <Fact>
+    Public Sub ReportsFormSavesADetailRowStillBeingEdited()
+        Dim form As New RecordsForm3()
+        form.RecordBindingSource.AddNew()
+        form.RecordBindingSource.EndEdit()
+        Dim detail As DataRowView = CType(form.DetailBindingSource.AddNew(), DataRowView)
+        detail("Ordering") = 1
+        Answering(Sub() form.SaveButton.PerformClick())
+        Assert.Equal(1, form.DataSet.GetTable23().Rows.Count)
+    End Sub
 End Class
