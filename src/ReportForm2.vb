@@ -96,7 +96,7 @@ Public NotInheritable Class ReportForm2
           ' text column. The grid therefore never shows a minus sign for this pair.
           Case Is < 0
             row(ResourceStrings.ect(2145846636)) = row(ResourceStrings.ect(2145846636)) * -1
-            row(ResourceStrings.ect(2145846653)) = IIf(IsDBNull(row(ResourceStrings.ect(2145846653))), row(ResourceStrings.ect(2145846636)) * -1, row(ResourceStrings.ect(2145846653)) * -1)
+            row(ResourceStrings.ect(2145846653)) = If(IsDBNull(row(ResourceStrings.ect(2145846653))), row(ResourceStrings.ect(2145846636)) * -1, row(ResourceStrings.ect(2145846653)) * -1)
             row(ResourceStrings.ect(2145840542)) = ResourceStrings.ect(2145773866)
           Case 0
             row(ResourceStrings.ect(2145840542)) = ResourceStrings.ect(2145702713)
