@@ -128,9 +128,21 @@ Public NotInheritable Class ReportOptionsForm2
     Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim index As Integer
         Try
+            ' Each page is saved in rcu before it is removed, so a later Add can restore it. This
+            ' runs before the fills, so the toggle handlers find their pages if a fill fails.
+            For Each tabpage As TabPage In Me.MainTabs.TabPages.Cast(Of TabPage)().ToList()
+                rcu(index) = tabpage
+                index += 1
+                Me.MainTabs.TabPages.Remove(tabpage)
+            Next
+            ' The second options page stays detached until ShowOptionsBox is checked.
+            If Me.OptionTabs.TabPages.Count > 1 Then
+                beforercu(0) = Me.OptionTabs.TabPages(1)
+                Me.OptionTabs.TabPages.Remove(beforercu(0))
+            End If
             ' The connection string of each adapter is set before its Fill. All fills share one
-            ' Try, so the first failure skips the remaining fills and the year, month and tab
-            ' setup below it, and the message is shown.
+            ' Try, so the first failure skips the remaining fills and the year and month setup
+            ' below it, and the message is shown.
             Me.AccountAdapter.GetConnection().ConnectionString = SettingsHelper.GetSettings().accConnectionString
             Me.AccountAdapter.FillTable(Me.AccDataSet.GetTable37())
 
@@ -174,9 +186,8 @@ Public NotInheritable Class ReportOptionsForm2
             ' This raises StartMonthPicker_ValueChanged, which lifts the end month to at least the
             ' start month.
             Me.StartMonthPicker.Value = AppInfo.CurrentData.CurrentMonth
-            ' The toggle handlers index rcu and beforercu, which are filled only further down.
-            ' These lines raise no events only because every box is already unchecked in the
-            ' designer.
+            ' The toggle handlers index rcu and beforercu, which are filled above. These lines
+            ' raise no events because every box is already unchecked in the designer.
             Me.ShowDetailsBox.Checked = False
             Me.ShowOptionsBox.Checked = False
             Me.TabToggle1Box.Checked = False
@@ -188,18 +199,6 @@ Public NotInheritable Class ReportOptionsForm2
             Me.TabToggle7Box.Checked = False
             Me.TabToggle8Box.Checked = False
             Me.TabToggle9Box.Checked = False
-
-            ' Each page is saved in rcu before it is removed, so a later Add can restore it.
-            For Each tabpage As TabPage In Me.MainTabs.TabPages
-                rcu(index) = tabpage
-                index += 1
-                Me.MainTabs.TabPages.Remove(tabpage)
-            Next
-            ' The second options page stays detached until ShowOptionsBox is checked.
-            If Me.OptionTabs.TabPages.Count > 1 Then
-                beforercu(0) = Me.OptionTabs.TabPages(1)
-                Me.OptionTabs.TabPages.Remove(beforercu(0))
-            End If
         Catch myerror As Exception
             MsgBox(myerror.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
         End Try

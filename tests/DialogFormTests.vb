@@ -399,4 +399,16 @@ Public Class DialogFormTests
         End Using
     End Sub
 
+    ' ReportOptionsForm2 (report options): when the fills fail at load (the account set cannot be reached), the
+    ' message is shown, and each category box ticked afterwards still shows just its own page.
+    <Fact>
+    Public Sub ReportOptionsShowATickedCategoryPageAfterAFailedLoad()
+        SettingsHelper.GetSettings().accConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Path.Combine(_path & "-missing", "set.hjz") & ";Persist Security Info=False;"
+        Using form As New ReportOptionsForm2()
+            Assert.Single(Answering(Sub() form.Show()))
+            form.TabToggle1Box.CheckState = CheckState.Checked
+            form.TabToggle9Box.CheckState = CheckState.Checked
+            Assert.Equal({form.FirstTab, form.NinthTab}, form.MainTabs.TabPages.Cast(Of TabPage)())
+        End Using
+    End Sub
 End Class
