@@ -369,7 +369,7 @@ Partial Public NotInheritable Class ReportForm3
             ' text removed, then the year and .xls. Example: for 2018 the name ends in 2018.xls.
             Dim dtdt As String = IO.Path.Combine(IO.Path.GetDirectoryName(AppInfo.CurrentData.Patch), ba_data.SettingsVersion.Replace(ResourceStrings.GetString(2145772313), String.Empty) & ba_data.SequenceNumber & ".xls")
             ' FileShare.None keeps the file locked against any other open until ts_fs.Close after
-            ' the last sheet.
+            ' the last sheet, or in the Catch when the run fails.
             Me.ts_fs = System.IO.File.Open(dtdt, IO.FileMode.OpenOrCreate, IO.FileAccess.Write, IO.FileShare.None)
             Me.TaskProgress.PerformStep()
             Log("正在获取科目数据", True)
@@ -485,6 +485,7 @@ Partial Public NotInheritable Class ReportForm3
             Me.m_base.Close()
 
         Catch ex As Exception
+            If Me.ts_fs IsNot Nothing Then Me.ts_fs.Close()
             Log("导出excel出错:" & ex.Message, True)
         End Try
 

@@ -281,4 +281,33 @@ Public Class ReportTests
         Assert.Equal("月报", page("PageHeader")("ReportItems")("Textbox")("Value").InnerText)
     End Sub
 
+    ' ReportForm3, one workbook: a run that fails after the workbook file was opened (here once the period,
+    ' already loaded, is set) leaves the file free again.
+    <Fact>
+    Public Sub SingleWorkbookExportReleasesTheFileWhenTheRunFails()
+        Dim folder As String = NewFolder()
+        Dim saved As Integer() = {BalanceCache.FiscalYear, BalanceCache.FiscalPeriod, BalanceCache.ScenarioId}
+        Try
+            OnAccountSet(
+                Sub()
+                    AppInfo.CurrentData.Patch = Path.Combine(folder, "set.hjz")
+                    AppInfo.CurrentData.CompanyName = "公司甲"
+                    BalanceCache.FiscalYear = Today.Year
+                    BalanceCache.FiscalPeriod = Today.Month
+                    BalanceCache.ScenarioId = Today.Month
+                    Using form As New ReportForm3()
+                        form.Show()
+                        form.ModeCombo.SelectedIndex = 1
+                        form.RunButton.PerformClick()
+                        Assert.Contains("导出excel出错", form.LogBox.Text)
+                        File.Open(Directory.GetFiles(folder, "*.xls").Single(), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
+                    End Using
+                End Sub)
+        Finally
+            BalanceCache.FiscalYear = saved(0)
+            BalanceCache.FiscalPeriod = saved(1)
+            BalanceCache.ScenarioId = saved(2)
+        End Try
+    End Sub
+
 End Class
