@@ -143,9 +143,13 @@ Public NotInheritable Class ReportForm
 
         Catch ex As System.IO.FileNotFoundException
             ' A FileNotFoundException is treated as missing report components. The installer path
-            ' is relative, so it resolves against the working directory.
+            ' is taken from the program's folder, and an installer that fails to start is reported.
             If MsgBox("Report components are missing. Install them now and retry after checking setup?", MsgBoxStyle.YesNo, AppInfo.AppTitle) = MsgBoxResult.Yes Then
-                System.Diagnostics.Process.Start("Program Files\MicrosoftSQLServer2008ReportDesigner.msi")
+                Try
+                    System.Diagnostics.Process.Start(System.IO.Path.Combine(Application.StartupPath, "Program Files\MicrosoftSQLServer2008ReportDesigner.msi"))
+                Catch startError As Exception
+                    MsgBox(startError.Message, MsgBoxStyle.Exclamation, AppInfo.AppTitle)
+                End Try
             End If
         Catch ex As Exception
             ' Any other failure is only shown as a message and is not rethrown.
