@@ -370,7 +370,7 @@ Partial Public NotInheritable Class ReportForm3
             Dim dtdt As String = IO.Path.Combine(IO.Path.GetDirectoryName(AppInfo.CurrentData.Patch), ba_data.SettingsVersion.Replace(ResourceStrings.GetString(2145772313), String.Empty) & ba_data.SequenceNumber & ".xls")
             ' FileShare.None keeps the file locked against any other open until ts_fs.Close after
             ' the last sheet, or in the Catch when the run fails.
-            Me.ts_fs = System.IO.File.Open(dtdt, IO.FileMode.OpenOrCreate, IO.FileAccess.Write, IO.FileShare.None)
+            Me.ts_fs = System.IO.File.Open(dtdt, IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.None)
             Me.TaskProgress.PerformStep()
             Log("正在获取科目数据", True)
             Dim bal_table As DataTable = m_base.GetRecent()

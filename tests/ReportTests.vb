@@ -282,7 +282,8 @@ Public Class ReportTests
     End Sub
 
     ' ReportForm3, one workbook: a run that fails after the workbook file was opened (here once the period,
-    ' already loaded, is set) leaves the file free again.
+    ' already loaded, is set) leaves the file free again; the file was started anew, without an earlier
+    ' workbook's bytes.
     <Fact>
     Public Sub SingleWorkbookExportReleasesTheFileWhenTheRunFails()
         Dim folder As String = NewFolder()
@@ -295,12 +296,15 @@ Public Class ReportTests
                     BalanceCache.FiscalYear = Today.Year
                     BalanceCache.FiscalPeriod = Today.Month
                     BalanceCache.ScenarioId = Today.Month
+                    Dim workbook As String = Path.Combine(folder, "公司甲" & Today.Year & ".xls")
+                    File.WriteAllText(workbook, New String("x"c, 100000))
                     Using form As New ReportForm3()
                         form.Show()
                         form.ModeCombo.SelectedIndex = 1
                         form.RunButton.PerformClick()
                         Assert.Contains("导出excel出错", form.LogBox.Text)
-                        File.Open(Directory.GetFiles(folder, "*.xls").Single(), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
+                        File.Open(workbook, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Dispose()
+                        Assert.DoesNotContain("x", File.ReadAllText(workbook))
                     End Using
                 End Sub)
         Finally
