@@ -303,8 +303,7 @@ Public NotInheritable Class MainForm3
 
 	Private Sub MainRefreshButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainRefreshButton.Click
 		' Binds a new view, so any filter set before is dropped.
-		Dim dt As DataTable = LedgerReports.BuildLedgerTable(GetYear(), GetMonth(), GetPeriod(), GetIsExtended())
-		BindingSource.DataSource = dt.DefaultView
+		RefreshData()
 	End Sub
 
 	Private Sub MainExportSecondItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainExportSecondItem.Click

@@ -230,6 +230,24 @@ Public Class DialogFormTests
         End Try
     End Sub
 
+    ' MainForm3 (余额表): the refresh button rebuilds the list as the window first built it, with the search column
+    ' that the name search filters on.
+    <Fact>
+    Public Sub LedgerRefreshRebuildsTheListWithItsSearchColumn()
+        Dim ledger As MainForm3 = Nothing
+        Answering(Sub() ledger = New MainForm3())
+        Using ledger
+            ledger.SetYear(2020) : ledger.SetMonth(1) : ledger.SetPeriod(1)
+            ledger.SetIsExtended(True)
+            ledger.IsSimulation = True
+            Dim columns = Function() CType(ledger.BindingSource.DataSource, DataView).Table.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray()
+            Assert.Empty(Answering(Sub() ledger.RefreshData()))
+            Dim first As String() = columns()
+            Assert.Empty(Answering(Sub() ledger.MainRefreshButton.PerformClick()))
+            Assert.Equal(first, columns())
+        End Using
+    End Sub
+
     ' DataSyncForm (一键建月份): it starts at the current period, and a pass that fails reports the error and leaves the
     ' current period where it was.
     <Fact>
