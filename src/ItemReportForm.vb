@@ -284,10 +284,7 @@ Public Class ItemReportForm
 
     End Sub
     Private Sub 清新顯現(sender As Object, e As EventArgs) Handles RefreshButton.Click
-        ' This always builds with BuildLedgerTable, whatever IsDetailed says, and adds no 己出
-        ' column.
-        Dim newdata As DataTable = LedgerReports.BuildLedgerTable(ReportYear, ReportMonth, WarehouseId, ShowAllRows)
-        ItemBindings.DataSource = newdata.DefaultView
+        LoadItems()
 
 
     End Sub

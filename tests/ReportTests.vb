@@ -77,6 +77,23 @@ Public Class ReportTests
         Assert.Contains(window, opened)
     End Sub
 
+    ' ItemReportForm (現金銀行): the refresh button rebuilds the list as LoadItems does, with the 己出 column that the
+    ' note column is bound to.
+    <Fact>
+    Public Sub ItemReportRefreshKeepsTheNoteColumn()
+        Dim columns As String() = Nothing
+        OnAccountSet(Sub()
+                         Using form As New ItemReportForm()
+                             form.ReportYear = 2020 : form.ReportMonth = 1 : form.WarehouseId = 1
+                             form.IsDetailed = True
+                             form.ShowAllRows = True
+                             form.RefreshButton.PerformClick()
+                             columns = CType(form.ItemBindings.DataSource, DataView).Table.Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray()
+                         End Using
+                     End Sub)
+        Assert.Contains("己出", columns)
+    End Sub
+
     <Fact>
     Public Sub ItemReportWritesEachItemRowWithTwoDecimals()
         Dim items As New DataTable
