@@ -141,7 +141,7 @@ Public NotInheritable Class PeriodSelectionForm
             ' first case wins.
             Case CInt(AppInfo.CurrentData.CurrentYear)
                 monthUpDown.Minimum = 1
-                monthUpDown.Maximum = AppInfo.CurrentData.CurrentMonth - 1
+                monthUpDown.Maximum = Math.Max(CDec(AppInfo.CurrentData.CurrentMonth - 1), monthUpDown.Minimum)
             Case Else
                 monthUpDown.Minimum = 1
                 monthUpDown.Maximum = 12

@@ -74,6 +74,21 @@ Public Class DialogFormTests
         End Using
     End Sub
 
+    ' PeriodSelectionForm (关期) in January: moving the year to the current year leaves no month 0 to choose.
+    <Fact>
+    Public Sub PeriodSelectionInJanuaryOffersNoMonthZero()
+        With AppInfo.CurrentData
+            .StartYear = 2019 : .StartMonth = 3
+            .CurrentYear = 2020 : .CurrentMonth = 1
+        End With
+        Using form As New PeriodSelectionForm()
+            form.Show()
+            Assert.Equal({2019D, 12D}, {form.yearUpDown.Value, form.monthUpDown.Value})
+            form.yearUpDown.Value = 2020D
+            Assert.Equal({1D, 1D}, {form.monthUpDown.Minimum, form.monthUpDown.Value})
+        End Using
+    End Sub
+
     ' ImportForm (排单): the settlement date may not precede the book's start nor pass today, and the intermediate file
     ' must exist; each refusal is shown and nothing is read.
     <Fact>
