@@ -108,8 +108,8 @@ Partial Class MainForm8
           Me.SearchTextBox.Visible = False
         Else
           ' The key comes from the second ";"-separated segment of the whole criterion. The four
-          ' select commands are replaced only when parts(2) is longer than one character.
-          If parts(2).Length > 1 Then
+          ' select commands are replaced only when there is a parts(2) longer than one character.
+          If parts.Length > 2 AndAlso parts(2).Length > 1 Then
             Dim keys As String() = _criteria.Split(New Char() {";"c})
             Dim headerSql As String = ResourceStrings.GetText(2145897301) & keys(1) & ResourceStrings.GetText(2145896660)
             Me.ExportOptionsHolder.GetSelectCommand().CommandText = headerSql
@@ -124,8 +124,9 @@ Partial Class MainForm8
           Me.ImportWorkerHolder.Fill18(ValidationHelperHolder.GetTable28())
           Me.SettingsStoreHolder.FillTable(ValidationHelperHolder.GetTable38())
           Me.Navigator.Fill17(ValidationHelperHolder.GetTable40())
-          ' This moves to the row whose column named parts(0) holds parts(1).
-          Me.ItemsSource.Position = Me.ItemsSource.Find(parts(0), parts(1))
+          ' This moves to the row whose column named parts(0) holds parts(1); a criterion with no
+          ' "=" has no parts(1) and keeps the position.
+          If parts.Length > 1 Then Me.ItemsSource.Position = Me.ItemsSource.Find(parts(0), parts(1))
         End If
       End If
     Else
