@@ -9,7 +9,7 @@ Partial Public NotInheritable Class MainForm8
     Friend WithEvents DetailGrid As EntryGrid
     Friend WithEvents HistoryGrid As EntryGrid
 
-    Private Sub CommitRows()
+    Private Sub CommitRows(ByVal sender As Object, ByVal e As EventArgs)
         If My.Forms.DataGridForm.GridView.RowCount > 1 Then
             ItemsSource.EndEdit()
             For Each row As DataGridViewRow In My.Forms.DataGridForm.GridView.Rows

@@ -391,8 +391,7 @@ Partial Public NotInheritable Class MainForm8
     Private Sub ShowDetailsForm(ByVal sender As Object, ByVal e As System.EventArgs)
         My.Forms.RecordsForm5.Show(Me)
         My.Forms.RecordsForm5.MainSplitContainer.Panel1Collapsed = False
-        AddHandler My.Forms.RecordsForm5.MasterGridView.DoubleClick, Sub(s As Object, args As EventArgs)
-                                                                            CommitRows()
-                                                                        End Sub
+        RemoveHandler My.Forms.RecordsForm5.MasterGridView.DoubleClick, AddressOf CommitRows
+        AddHandler My.Forms.RecordsForm5.MasterGridView.DoubleClick, AddressOf CommitRows
     End Sub
 End Class
