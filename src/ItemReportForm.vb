@@ -383,7 +383,7 @@ Public Class ItemReportForm
                 ' first character searches 單號. Only filter syntax errors are caught.
                 CType(ItemBindings.DataSource, DataView).RowFilter = "單號  like '%" & LedgerReports.LikeText(sender.Text) & "%'"
             Else
-                Dim c = LedgerReports.ToSearchCode(sender.單號)
+                Dim c = LedgerReports.ToSearchCode(sender.Text)
                 CType(ItemBindings.DataSource, DataView).RowFilter = "戶頭  like '%" & LedgerReports.LikeText(c) & "%'"
             End If
         Catch ex As EvaluateException

@@ -94,6 +94,22 @@ Public Class ReportTests
         Assert.Contains("己出", columns)
     End Sub
 
+    ' ItemReportForm (現金銀行): a search that starts with a letter takes the search code of the typed text.
+    <Fact>
+    Public Sub ItemReportSearchTakesALetter()
+        Dim failure As Exception = Nothing
+        OnAccountSet(Sub()
+                         Using form As New ItemReportForm()
+                             form.ReportYear = 2020 : form.ReportMonth = 1 : form.WarehouseId = 1
+                             form.IsDetailed = True
+                             form.ShowAllRows = True
+                             form.LoadItems()
+                             failure = Record.Exception(Sub() form.SearchTextBox.Text = "a")
+                         End Using
+                     End Sub)
+        Assert.Null(failure)
+    End Sub
+
     <Fact>
     Public Sub ItemReportWritesEachItemRowWithTwoDecimals()
         Dim items As New DataTable
