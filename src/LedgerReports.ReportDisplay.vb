@@ -155,19 +155,17 @@ Partial Module LedgerReports
 
         Dim pageNode As XmlNode = XmlDoc.SelectSingleNode("/nsReport:Report/nsReport:ReportSections/nsReport:ReportSection/nsReport:Page", nsMgr)
 
+        Dim TitleElement As XmlElement = XmlDoc.CreateElement("Page", namesp)
+        TitleElement.InnerXml = header & title
         ' When the section has no Page element, a new one is created in the report namespace and
         ' appended at the end of the ReportSection.
         If pageNode Is Nothing Then
             '把自定义的"<Page>..</Page>添加到节点的尾部
-            Dim TitleElement As XmlElement = XmlDoc.CreateElement("Page", namesp)
-            TitleElement.InnerXml = header & title
             XmlDoc.SelectSingleNode("/nsReport:Report/nsReport:ReportSections/nsReport:ReportSection", nsMgr). _
                   AppendChild(TitleElement)
         Else
             ' Each element of the markup takes the place of the Page child of the same name, so
             ' the template's page size, header and footer stay.
-            Dim TitleElement As XmlElement = XmlDoc.CreateElement("Page", namesp)
-            TitleElement.InnerXml = header & title
             Do While TitleElement.HasChildNodes
                 Dim oldNode As XmlNode = pageNode(TitleElement.FirstChild.LocalName, namesp)
                 If oldNode IsNot Nothing Then pageNode.RemoveChild(oldNode)
