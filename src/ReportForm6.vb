@@ -241,7 +241,7 @@ Partial Public NotInheritable Class ReportForm6
                 Select Case row("实体名")
                     Case Is < 0
                         row("实体名") = row("实体名") * -1
-                        row("数量") = IIf(IsDBNull(row("数量")), row("实体名") * -1, row("数量") * -1)
+                        row("数量") = If(IsDBNull(row("数量")), row("实体名") * -1, row("数量") * -1)
                         row("<s53>") = "<s54>"
                     Case 0
                         row("<s53>") = "<s55>"
