@@ -476,9 +476,9 @@ Partial Public NotInheritable Class ReportForm6
             LedgerReports.ConfigureReportViewer(Me.detailGrid, My.Forms.ReportForm4.ReportViewer1, "<s122>", source, "<s123>", parameters, True, False, LedgerReports.ReportSource.订货单加数量, True)
             My.Forms.ReportForm4.Show(Me)
         Catch ex As LocalProcessingException
-            ' Shows the message two InnerException levels below a LocalProcessingException, not
-            ' its own.
-            MsgBox(ex.InnerException.InnerException.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
+            ' Shows the message two InnerException levels below a LocalProcessingException, or
+            ' the deepest one there is when it is not nested that far.
+            MsgBox(If(ex.InnerException?.InnerException, If(ex.InnerException, ex)).Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
