@@ -485,8 +485,8 @@ Partial Public NotInheritable Class ReportForm6
     End Sub
 
     Private Sub SearchTextBox_TextChanged(ByVal 发件人 As Object, ByVal 事件参数 As System.EventArgs) Handles searchTextBox.TextChanged
-        ' An EvaluateException from incomplete filter text is swallowed, so typing goes on without
-        ' a message. Other exceptions are not caught here.
+        ' An EvaluateException or SyntaxErrorException from incomplete filter text is swallowed, so
+        ' typing goes on without a message. Other exceptions are not caught here.
         Try
             ' Only the first character decides the filter form. A leading number character uses
             ' the raw text; Char.IsNumber also accepts characters such as "²". Anything else goes
@@ -497,7 +497,7 @@ Partial Public NotInheritable Class ReportForm6
                 Dim filterText As String = LedgerReports.ToSearchCode(发件人.Text)
                 CType(Me.reportGrid.DataSource, DataView).RowFilter = "<s126>" & filterText & "<s125>"
             End If
-        Catch ex As EvaluateException
+        Catch ex As InvalidExpressionException
         End Try
     End Sub
 

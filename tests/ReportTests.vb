@@ -110,6 +110,20 @@ Public Class ReportTests
         Assert.Null(failure)
     End Sub
 
+    ' ReportForm6 (销售流水账单): a search text that makes no filter expression yet, a digit and a quote, is let be
+    ' while typing goes on. The grid is bound to a DataView as RefreshReport binds it.
+    <Fact>
+    Public Sub SalesJournalSearchLetsAnUnfinishedFilterBe()
+        Dim failure As Exception = Nothing
+        OnAccountSet(Sub()
+                         Using form As New ReportForm6()
+                             form.reportGrid.DataSource = New DataTable().DefaultView
+                             failure = Record.Exception(Sub() form.searchTextBox.Text = "1'")
+                         End Using
+                     End Sub)
+        Assert.Null(failure)
+    End Sub
+
     <Fact>
     Public Sub ItemReportWritesEachItemRowWithTwoDecimals()
         Dim items As New DataTable
