@@ -552,7 +552,7 @@ Partial Public NotInheritable Class ReportForm6
                     ' The group text is the hidden key cells joined with no separator, in a fixed
                     ' order.
                     detailRow("<s128>") = gridRow.Cells("openingValueColumn").Value & "" & gridRow.Cells("openingQuantityColumn").Value & "" &
-                        gridRow.Cells("closingQuantityColumn").Value & "" & gridRow.Cells("closingQuantityColumn").Value & "" &
+                        gridRow.Cells("closingQuantityColumn").Value & "" & gridRow.Cells("closingValueColumn").Value & "" &
                         gridRow.Cells("receivedValueColumn").Value & "" & gridRow.Cells("issuedValueColumn").Value & "" &
                         gridRow.Cells("batchCodeColumn").Value & "" & gridRow.Cells("itemCodeColumn").Value & ""
                     ' Must follow LoadDetail(i), so that _sortCaption belongs to this summary row.
