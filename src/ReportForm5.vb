@@ -232,7 +232,7 @@ Public NotInheritable Class ReportForm5
                         ' The paired 币种编号 value is negated too, so both columns keep the same sign
                         ' convention.
                         row("交易编号") = row("交易编号") * -1
-                        row("币种编号") = IIf(IsDBNull(row("币种编号")), row("交易编号") * -1, row("币种编号") * -1)
+                        row("币种编号") = If(IsDBNull(row("币种编号")), row("交易编号") * -1, row("币种编号") * -1)
                         row("OpeningDirection") = ""
                     Case 0
                         row("OpeningDirection") = ""
