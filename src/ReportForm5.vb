@@ -532,7 +532,8 @@ Public NotInheritable Class ReportForm5
     End Sub
 
     ''' <summary>
-    ''' Collects the detail of every summary row into one table and prints it.
+    ''' Collects the detail of every summary row into one table and prints it; a row whose detail
+    ''' fails to load is left out.
     ''' </summary>
     Private Sub ExportMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportMenuItem.Click
         Dim gridRow As DataGridViewRow
@@ -557,12 +558,12 @@ Public NotInheritable Class ReportForm5
                 ' LoadDetail also sets _summaryText for row i, so it must run before the name
                 ' below is built.
                 detail = LoadDetail(i)
-                detail.Columns.Add("GroupKey", GetType(String))
-                For Each dr As DataRow In detail.Rows
-                    dr("GroupKey") = gridRow.Cells("TotalColumn").Value & "" & gridRow.Cells("QuantityColumn").Value & "" & gridRow.Cells("TaxColumn").Value & "" & gridRow.Cells("TaxColumn").Value & "" & gridRow.Cells("CountColumn").Value & "" & gridRow.Cells("NetColumn").Value & "" & gridRow.Cells("AmountColumn").Value & "" & gridRow.Cells("ItemKeyColumn").Value & ""
-                    dr("CHR_PROJECT_NAME") = gridRow.Cells("ItemNameColumn").Value & "" & _summaryText
-                Next
                 If detail IsNot Nothing Then
+                    detail.Columns.Add("GroupKey", GetType(String))
+                    For Each dr As DataRow In detail.Rows
+                        dr("GroupKey") = gridRow.Cells("TotalColumn").Value & "" & gridRow.Cells("QuantityColumn").Value & "" & gridRow.Cells("TaxColumn").Value & "" & gridRow.Cells("TaxColumn").Value & "" & gridRow.Cells("CountColumn").Value & "" & gridRow.Cells("NetColumn").Value & "" & gridRow.Cells("AmountColumn").Value & "" & gridRow.Cells("ItemKeyColumn").Value & ""
+                        dr("CHR_PROJECT_NAME") = gridRow.Cells("ItemNameColumn").Value & "" & _summaryText
+                    Next
                     detail.AsEnumerable().CopyToDataTable(allRows, LoadOption.PreserveChanges)
                 End If
                 My.Forms.ProgressForm.ProgressBar.PerformStep()
