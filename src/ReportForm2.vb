@@ -489,13 +489,14 @@ Public NotInheritable Class ReportForm2
 
   Private Sub FilterBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FilterBox.TextChanged
     Try
-      ' The first character decides the branch. Numeric input goes into the filter as typed, and
-      ' other input passes through LedgerReports.lgu first.
+      ' The first character decides the branch. Numeric input is taken as typed, and other input
+      ' passes through LedgerReports.ToSearchCode first; LedgerReports.LikeText escapes quotes,
+      ' brackets and wildcards in either, so the text is matched as typed.
       If Char.IsNumber(CChar(CallByName(sender, ResourceStrings.ect(2145666086), CallType.Get))) Then
-        CType(ResultGrid.DataSource, DataView).RowFilter = ResourceStrings.ect(2145837200) & CallByName(sender, ResourceStrings.ect(2145666086), CallType.Get) & ResourceStrings.ect(2145897479)
+        CType(ResultGrid.DataSource, DataView).RowFilter = ResourceStrings.ect(2145837200) & LedgerReports.LikeText(CStr(CallByName(sender, ResourceStrings.ect(2145666086), CallType.Get))) & ResourceStrings.ect(2145897479)
       Else
         Dim filterText As String = LedgerReports.ToSearchCode(CStr(CallByName(sender, ResourceStrings.ect(2145698038), CallType.Get)))
-        CType(ResultGrid.DataSource, DataView).RowFilter = ResourceStrings.ect(2145897532) & filterText & ResourceStrings.ect(2145897479)
+        CType(ResultGrid.DataSource, DataView).RowFilter = ResourceStrings.ect(2145897532) & LedgerReports.LikeText(filterText) & ResourceStrings.ect(2145897479)
       End If
     Catch ex As EvaluateException
     End Try
