@@ -30,7 +30,7 @@ Partial Public NotInheritable Class ReportDialog
             Dim where3 As String = String.Empty
             ' The update below runs whether or not this block does.
             If Not name Is String.Empty Then
-                where2 = " and name='" + CType(ht("custkey"), AppInfo.AmountRecord).Comment + ")"
+                where2 = " and name='" + CType(ht("custkey"), AppInfo.AmountRecord).Comment + "'"
 
                 where3 = "客户：" + CType(ht("custkey"), AppInfo.AmountRecord).Comment + ")"
                 where.ShowRowErrors(where2, ht)
