@@ -205,14 +205,14 @@ Partial Class ReportDialog
         '
         'SourceComboBox
         '
-        Me.SourceComboBox.DataSource = Me.LookupDataSet
-        Me.SourceComboBox.DisplayMember = "table.name"
+        Me.SourceComboBox.DataSource = Me.SourceTable
+        Me.SourceComboBox.DisplayMember = "name"
         Me.SourceComboBox.FormattingEnabled = True
         Me.SourceComboBox.Location = New System.Drawing.Point(107, 16)
         Me.SourceComboBox.Name = "cboCust"
         Me.SourceComboBox.Size = New System.Drawing.Size(92, 20)
         Me.SourceComboBox.TabIndex = 34
-        Me.SourceComboBox.ValueMember = "table.value"
+        Me.SourceComboBox.ValueMember = "value"
         '
         'LookupDataSet
         '

@@ -432,6 +432,18 @@ Public Class DialogFormTests
         End Using
     End Sub
 
+    ' ReportDialog (客户明细账打印): it opens with its three customer choices, 全部客户 (value 0) selected.
+    <Fact>
+    Public Sub ReportDialogOpensWithItsCustomerChoices()
+        AppInfo.CurrentData.CurrentYear = 2020 : AppInfo.CurrentData.CurrentMonth = 3
+        Using form As New ReportDialog()
+            Assert.Empty(Answering(Sub() form.Show()))
+            Dim box As ComboBox = form.SourceComboBox
+            Assert.Equal({"全部客户", "固定客户", "临时客户"}, box.Items.Cast(Of Object)().Select(Function(i) box.GetItemText(i)))
+            Assert.Equal(0, box.SelectedValue)
+        End Using
+    End Sub
+
     ' ReportOptionsForm2 (report options): when the fills fail at load (the account set cannot be reached), the
     ' message is shown, and each category box ticked afterwards still shows just its own page.
     <Fact>
