@@ -444,6 +444,20 @@ Public Class DialogFormTests
         End Using
     End Sub
 
+    ' ReportDialog: 选项确定's background update cannot run (the 背底 condition carries no table name, the clearing
+    ' update names no table); for either choice the error is shown and the dialog stays open.
+    <Fact>
+    Public Sub ReportDialogShowsAFailedBackgroundUpdate()
+        AppInfo.CurrentData.CurrentYear = 2020 : AppInfo.CurrentData.CurrentMonth = 3
+        Using form As New ReportDialog()
+            form.Show()
+            Assert.Single(Answering(Sub() form.OkButton.PerformClick()))
+            form.AlternateRadioButton.Checked = True
+            Assert.Single(Answering(Sub() form.OkButton.PerformClick()))
+            Assert.True(form.Visible)
+        End Using
+    End Sub
+
     ' ReportOptionsForm2 (report options): when the fills fail at load (the account set cannot be reached), the
     ' message is shown, and each category box ticked afterwards still shows just its own page.
     <Fact>
