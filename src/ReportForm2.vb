@@ -463,8 +463,9 @@ Public NotInheritable Class ReportForm2
       LedgerReports.ConfigureReportViewer(ResultGrid, My.Forms.ReportForm4.ReportViewer1, ResourceStrings.ect(2145865234), source, ResourceStrings.ect(2145885884), parameters, True, False, LedgerReports.ReportSource.新单, True)
       My.Forms.ReportForm4.Show(Me)
     Catch ex As LocalProcessingException
-      ' The message shown is taken from the exception two levels inside LocalProcessingException.
-      MsgBox(ex.InnerException.InnerException.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
+      ' The message shown is taken from the exception two levels inside LocalProcessingException,
+      ' or from the deepest one there is when it has fewer levels.
+      MsgBox(If(ex.InnerException?.InnerException, If(ex.InnerException, ex)).Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
     Catch ex As Exception
       MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
     End Try
@@ -481,7 +482,7 @@ Public NotInheritable Class ReportForm2
       LedgerReports.ConfigureReportViewer(SummaryGrid, My.Forms.ReportForm4.ReportViewer1, ResourceStrings.ect(2145865234), source, ResourceStrings.ect(2145885884), parameters, True, False, LedgerReports.ReportSource.新单, True)
       My.Forms.ReportForm4.Show(Me)
     Catch ex As LocalProcessingException
-      MsgBox(ex.InnerException.InnerException.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
+      MsgBox(If(ex.InnerException?.InnerException, If(ex.InnerException, ex)).Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
     Catch ex As Exception
       MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
     End Try

@@ -489,7 +489,7 @@ Public NotInheritable Class ReportForm5
             LedgerReports.ConfigureReportViewer(Me.ResultPanel.ResultsGrid, My.Forms.ReportForm4.ReportViewer1, "sjy", ce, "销售记录明细表", rpc, True, False, LedgerReports.ReportSource.订货单加数量, True)
             My.Forms.ReportForm4.Show(Me)
         Catch ex As LocalProcessingException
-            MsgBox(ex.InnerException.InnerException.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
+            MsgBox(If(ex.InnerException?.InnerException, If(ex.InnerException, ex)).Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, AppInfo.AppTitle)
         End Try
