@@ -292,9 +292,9 @@ Partial Module LedgerReports
         Dim check_width As Boolean = True
 
         For Each column As DataGridViewColumn In dc.Columns
-            ' Only the first grid row is inspected. A grid with no rows, or with Nothing in that
-            ' cell, throws here.
-            If column.Visible AndAlso Not dc.Rows(0).Cells(column.Index).Value.ToString.Contains("=CHAR") Then
+            ' Only the first grid row is inspected. A grid with no rows, or an empty first cell,
+            ' keeps the column.
+            If column.Visible AndAlso Not (dc.Rows.Count > 0 AndAlso Convert.ToString(dc.Rows(0).Cells(column.Index).Value).Contains("=CHAR")) Then
                 Dim ApplicaitonField_bb_new As XmlNode = ApplicaitonField_bb.CloneNode(True)
                 ApplicaitonField_bb_new.SelectSingleNode("nsReport:Value", nsMgr).InnerText = column.DataPropertyName
                 ' The same "F_" plus hash name is used in the detail cell expression, so the two
