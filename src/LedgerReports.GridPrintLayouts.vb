@@ -499,11 +499,10 @@ Partial Module LedgerReports
 
                 mm.Items.Add(newPrint)
 
-                ' The new button gets a click handler only when the viewer already sits on a form.
+                ' The new button gets a click handler only when the viewer already sits on a form;
+                ' it clicks the viewer's own print button.
                 If 报表.ParentForm IsNot Nothing Then
-                    Dim formHandler As New ParentFormHandler
-                    formHandler.Form = 报表.ParentForm
-                    AddHandler newPrint.Click, New EventHandler(AddressOf formHandler.OnClick)
+                    AddHandler newPrint.Click, Pprint_Click_Action
                     AddHandler My.Forms.MainForm7.打印PToolStripMenuItem.Click, Pprint_Click_Action
                 End If
                 ''恢复PRINT

@@ -117,8 +117,8 @@ Partial Module LedgerReports
 
                 ' Both handlers are attached only when the viewer sits on a form.
                 If Not viewer.ParentForm Is Nothing Then
-                    ' Clicking the added button disposes the hosting form.
-                    AddHandler miExportToText.Click, AddressOf viewer.ParentForm.Dispose
+                    ' Clicking the added button clicks the viewer's own print button.
+                    AddHandler miExportToText.Click, ReportViewer1_Items_Click
                     ' AddHandler runs on every call with customizeToolbar set, so handlers pile up
                     ' on the main menu item, one per call.
                     AddHandler My.Forms.MainForm7.打印PToolStripMenuItem.Click, AddressOf printButton.PerformClick

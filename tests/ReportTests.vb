@@ -295,6 +295,33 @@ Public Class ReportTests
         End Try
     End Sub
 
+    ' The print button added to the preview's toolbar clicks the viewer's own print button and leaves the
+    ' preview open, both in a report from a file and in one built for a grid.
+    <Fact>
+    Public Sub AddedPrintButtonPrintsAndKeepsThePreview()
+        Dim template As String = Path.Combine(NewFolder(), "page.rdlc")
+        File.WriteAllText(template, "<Report xmlns=""http://schemas.microsoft.com/sqlserver/reporting/2008/01/reportdefinition""><ReportSections><ReportSection><Body /><Page /></ReportSection></ReportSections></Report>")
+        Dim parameters As New ReportParameterCollection
+        parameters.Add(New ReportParameter("Caption", "月报", False))
+        Dim shows As Action(Of ReportViewer)() = {
+            Sub(v) OnAccountSet(Sub() LedgerReports.ShowReport(v, LedgerReports.ReportSource.physical, template, "SELECT 1", "DataSet1", New ReportParameter() {}, "page", True, False, New AppInfo.DisplayOptions)),
+            Sub(v) LedgerReports.ConfigureReportViewer(New DataGridView, v, "Reports/月报.rdlc", New BindingSource, "DataSet1", parameters, True, False, LedgerReports.ReportSource.Url, False)}
+        For Each show As Action(Of ReportViewer) In shows
+            Dim host As New ReportForm4
+            Try
+                show(host.ReportViewer1)
+                Dim toolbar As ToolStrip = CType(host.ReportViewer1.Controls(0).Controls(0).Controls(2).Controls(1).Controls(0), ToolStrip)
+                Dim printed As Integer = 0
+                AddHandler toolbar.Items(12).Click, Sub() printed += 1
+                toolbar.Items(toolbar.Items.Count - 1).PerformClick()
+                Assert.False(host.IsDisposed)
+                Assert.Equal(1, printed)
+            Finally
+                host.Dispose()
+            End Try
+        Next
+    End Sub
+
     ' A report file shown from disk keeps its own page size and gets the display's margins as elements.
     <Fact>
     Public Sub ReportFileKeepsItsPageSizeAndGetsTheMargins()
