@@ -235,11 +235,11 @@ Partial Module LedgerReports
         ' For example, Spacing 0.2 gives "0.45%".
         itemsNode2.ChildNodes(8).ChildNodes(0).InnerText = CStr(0.25 + pa.Spacing) & "%"
 
-        Dim widthNode As XmlNode = sectionNode.SelectSingleNode(String.Format("nsReport:{0}/nsReport:Width", "Body"), nsMgr)
+        Dim widthNode As XmlNode = sectionNode.SelectSingleNode("nsReport:Width", nsMgr)
         ' For example, Opacity 0.5 and Spacing 0.2 give "6.8407%".
         widthNode.InnerText = CStr(pa.Opacity + pa.Spacing + 6.1407) & "%"
 
-        Dim footerNode As XmlNode = sectionNode.SelectSingleNode("nsReport:PageFooter/nsReport:ReportItems/nsReport:Textbox57", nsMgr)
+        Dim footerNode As XmlNode = sectionNode.SelectSingleNode("nsReport:Page/nsReport:PageFooter/nsReport:ReportItems/nsReport:*[@Name='Textbox57']/nsReport:Width", nsMgr)
         footerNode.InnerText = CStr(pa.Opacity + pa.Spacing + 6.1407) & "%"
 
         Return XmlDoc

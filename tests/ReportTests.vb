@@ -341,18 +341,24 @@ Public Class ReportTests
         End Try
     End Sub
 
-    ' With the legend on, the title goes into the page header and the page keeps the margins just set.
+    ' With the legend on, the title goes into the page header and the page keeps the margins just set; the
+    ' body's width goes to the section's Width and to the Width of the footer's Textbox57.
     <Fact>
     Public Sub DisplaySettingsPutTheTitleInThePageHeaderAndKeepTheMargins()
         Dim item As String = "<Textbox><Top /><Paragraphs><A /><B /><C><Value /></C></Paragraphs></Textbox>"
         Dim template As New System.Xml.XmlDocument
-        template.LoadXml("<Report xmlns=""http://schemas.microsoft.com/sqlserver/reporting/2008/01/reportdefinition""><ReportSections><ReportSection><Body><ReportItems>" & String.Concat(Enumerable.Repeat(item, 9)) & "</ReportItems><Width /></Body>" &
-                         "<Page><LeftMargin /><RightMargin /><TopMargin /><BottomMargin /><PageWidth /><PageHeight /><PageHeader><ReportItems><Textbox><Value /></Textbox></ReportItems></PageHeader></Page>" &
-                         "<PageFooter><ReportItems><Textbox57 /></ReportItems></PageFooter></ReportSection></ReportSections></Report>")
+        template.LoadXml("<Report xmlns=""http://schemas.microsoft.com/sqlserver/reporting/2008/01/reportdefinition""><ReportSections><ReportSection><Body><ReportItems>" & String.Concat(Enumerable.Repeat(item, 9)) & "</ReportItems></Body><Width />" &
+                         "<Page><LeftMargin /><RightMargin /><TopMargin /><BottomMargin /><PageWidth /><PageHeight /><PageHeader><ReportItems><Textbox><Value /></Textbox></ReportItems></PageHeader>" &
+                         "<PageFooter><ReportItems><Textbox Name=""Textbox57""><Value>=Globals!PageNumber</Value><Width /></Textbox></ReportItems></PageFooter></Page></ReportSection></ReportSections></Report>")
         Dim result As System.Xml.XmlDocument = LedgerReports.UpdateReportSettings(template, New AppInfo.DisplayOptions With {.ScaleX = 2, .ShowLegend = True, .Title = "月报"})
         Dim page As System.Xml.XmlNode = result.GetElementsByTagName("Page")(0)
         Assert.Equal("2%", page("LeftMargin").InnerText)
         Assert.Equal("月报", page("PageHeader")("ReportItems")("Textbox")("Value").InnerText)
+        Dim width As String = CStr(6.1407) & "%"
+        Assert.Equal(width, page.ParentNode("Width").InnerText)
+        Dim footer As System.Xml.XmlNode = page("PageFooter")("ReportItems")("Textbox")
+        Assert.Equal("=Globals!PageNumber", footer("Value").InnerText)
+        Assert.Equal(width, footer("Width").InnerText)
     End Sub
 
     ' ReportForm3, one workbook: a run that fails after the workbook file was opened (here once the period,
