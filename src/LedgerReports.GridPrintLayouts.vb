@@ -123,11 +123,10 @@ Partial Module LedgerReports
 
                 If colum.DataPropertyName = "id" Then
                     ' The id column shows a running distinct count, which numbers the rows. Every
-                    ' other column shows blank for a null value and otherwise its value converted
-                    ' with CInt.
+                    ' other column shows blank for a null value and otherwise its value.
                     xnoFormat.SelectSingleNode("ns:Value", xnu).InnerText = String.Format("=RunningValue(Fields!{0}.Value, Countdistinct, Nothing)", "ske" & HashUtilities.Md5Hex(colum.DataPropertyName))
                 Else
-                    xnoFormat.SelectSingleNode("ns:Value", xnu).InnerText = String.Format("=iif(IsNothing(Fields!{0}.Value),"""",CInt(Fields!{0}.Value))", "ske" & HashUtilities.Md5Hex(colum.DataPropertyName))
+                    xnoFormat.SelectSingleNode("ns:Value", xnu).InnerText = String.Format("=iif(IsNothing(Fields!{0}.Value),"""",Fields!{0}.Value)", "ske" & HashUtilities.Md5Hex(colum.DataPropertyName))
                 End If
                 ' This is the grid's own format. Numeric and date columns overwrite it below;
                 ' other types keep it.
