@@ -291,7 +291,7 @@ Partial Module LedgerReports
                 If colum.DataPropertyName = "id" Then
                     xnoFormat.SelectSingleNode("ns:Value", xnu).InnerText = String.Format("=RunningValue(Fields!{0}.Value, Countdistinct, Nothing)", "ske" & HashUtilities.Md5Hex(colum.DataPropertyName))
                 Else
-                    xnoFormat.SelectSingleNode("ns:Value", xnu).InnerText = String.Format("=iif(IsNothing(Fields!{0}.Value),"""",CInt(Fields!{0}.Value))", "ske" & HashUtilities.Md5Hex(colum.DataPropertyName))
+                    xnoFormat.SelectSingleNode("ns:Value", xnu).InnerText = String.Format("=iif(IsNothing(Fields!{0}.Value),"""",Fields!{0}.Value)", "ske" & HashUtilities.Md5Hex(colum.DataPropertyName))
                 End If
                 xnoFormat.SelectSingleNode("ns:Style/ns:Format", xnu).InnerText = colum.DefaultCellStyle.Format
                 Select Case colum.ValueType
