@@ -181,13 +181,13 @@ Partial Module LedgerReports
         xnImage.InnerText = Convert.ToString(合并值 - 162) & "pt"
         Dim xnoBody As XmlNode
         Dim xnoTablix As XmlNode
-        ' Body and tablix sizes are written only when 列宽限制 is set; otherwise the template's sizes
-        ' stay.
+        ' Body and tablix widths (the Width beside Body and the tablix's Width, in points like the
+        ' column widths) are written only when 列宽限制 is set; otherwise the template's sizes stay.
         If 列宽限制 Then
-            xnoBody = xmlDoc.SelectSingleNode("//rd:Body", xnu)
-            xnoBody.InnerText = 总宽度 + 0 & "mm"
-            xnoTablix = xmlDoc.SelectSingleNode("//ns:Tablix", xnu)
-            xnoTablix.InnerText = 总宽度 - 0 & "mm"
+            xnoBody = xmlDoc.SelectSingleNode("//rd:Body/../rd:Width", xnu)
+            xnoBody.InnerText = 总宽度 + 0 & "pt"
+            xnoTablix = xmlDoc.SelectSingleNode("//ns:Tablix/ns:Width", xnu)
+            xnoTablix.InnerText = 总宽度 - 0 & "pt"
         End If
 
         Return xmlDoc
