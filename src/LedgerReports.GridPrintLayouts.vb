@@ -354,11 +354,11 @@ Partial Module LedgerReports
         Dim xnoBody As XmlNode
         Dim xnoTablix As XmlNode
         If 列宽限制 Then
-            xnoBody = xmlDoc.SelectSingleNode("//rd:Body", xnu)
-            xnoBody.InnerText = 总宽度 + 0 & "mm"
-            xnoTablix = xmlDoc.SelectSingleNode("//ns:Tablix", xnu)
+            xnoBody = xmlDoc.SelectSingleNode("//rd:Body/../rd:Width", xnu)
+            xnoBody.InnerText = 总宽度 + 0 & "pt"
+            xnoTablix = xmlDoc.SelectSingleNode("//ns:Tablix/ns:Width", xnu)
 
-            xnoTablix.InnerText = 总宽度 - 0 & "mm"
+            xnoTablix.InnerText = 总宽度 - 0 & "pt"
         End If
         Return xmlDoc
     End Function
