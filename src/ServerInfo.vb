@@ -6,36 +6,44 @@ Public NotInheritable Class ServerInfo
     End Sub
 
     Private _label As String
-    Public Function Label() As String
-        Return _label
-    End Function
-    Public Sub Label(ByVal value As String)
-        _label = value
-    End Sub
+    Public Property Label() As String
+        Get
+            Return _label
+        End Get
+        Set(ByVal value As String)
+            _label = value
+        End Set
+    End Property
 
     Private _host As String
-    Public Function Host() As String
-        Return _host
-    End Function
-    Public Sub Host(ByVal value As String)
-        _host = value
-    End Sub
+    Public Property Host() As String
+        Get
+            Return _host
+        End Get
+        Set(ByVal value As String)
+            _host = value
+        End Set
+    End Property
 
     Private _path As String
-    Public Function Path() As String
-        Return _path
-    End Function
-    Public Sub Path(ByVal value As String)
-        _path = value
-    End Sub
+    Public Property Path() As String
+        Get
+            Return _path
+        End Get
+        Set(ByVal value As String)
+            _path = value
+        End Set
+    End Property
 
     Private _query As String
-    Public Function Query() As String
-        Return _query
-    End Function
-    Public Sub Query(ByVal value As String)
-        _query = value
-    End Sub
+    Public Property Query() As String
+        Get
+            Return _query
+        End Get
+        Set(ByVal value As String)
+            _query = value
+        End Set
+    End Property
 
     ''' <summary>
     ''' Builds the text description with entries in a fixed order: label, host, path, query.

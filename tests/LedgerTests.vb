@@ -172,6 +172,17 @@ Public Class LedgerTests
     End Sub
 
     <Fact>
+    Public Sub ServerInfoLoadsItsHostPathAndQueryFromTheIniFile()
+        File.WriteAllText(_path, "[InEx]" & vbCrLf & "Host=db.local" & vbCrLf & "Path=/books" & vbCrLf & "Query=readonly" & vbCrLf)
+        Dim info As New ServerInfo()
+        Assert.True(info.LoadSettings(_path))
+        Dim text As String = info.DBConnectionString()
+        Assert.Contains("db.local", text)
+        Assert.Contains("/books", text)
+        Assert.Contains("readonly", text)
+    End Sub
+
+    <Fact>
     Public Sub SettingsAreNotWrittenWithoutTheFile()
         Assert.False(New TestSettings With {.Host = "x"}.SaveData(_path))
         Assert.False(File.Exists(_path))
