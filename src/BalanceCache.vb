@@ -74,8 +74,8 @@ Friend NotInheritable Class BalanceCache
         evaluator.RegisterFunction(ResourceStrings.ect(2145812055), 1, Integer.MaxValue, New FunctionDelegate(AddressOf GetOpen))
         evaluator.RegisterFunction(ResourceStrings.ect(2145812044), 2, Integer.MaxValue, New FunctionDelegate(AddressOf GetGrossValue))
         evaluator.RegisterFunction(ResourceStrings.ect(2145812090), 2, Integer.MaxValue, New FunctionDelegate(AddressOf GetBalance))
-        evaluator.RegisterFunction(ResourceStrings.ect(2145812080), 1, Integer.MaxValue, New FunctionDelegate(AddressOf GetHigh))
-        evaluator.RegisterFunction(ResourceStrings.ect(2145812078), 1, Integer.MaxValue, New FunctionDelegate(AddressOf GetLow))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812080), 2, Integer.MaxValue, New FunctionDelegate(AddressOf GetHigh))
+        evaluator.RegisterFunction(ResourceStrings.ect(2145812078), 2, Integer.MaxValue, New FunctionDelegate(AddressOf GetLow))
         evaluator.RegisterFunction(ResourceStrings.ect(2145812068), 3, Integer.MaxValue, New FunctionDelegate(AddressOf GetUnitRate))
     End Sub
 

@@ -98,6 +98,9 @@ Public Class FormulaTests
         Assert.Throws(Of FormatException)(Sub() Calc("=nofunction(1)"))
         ' NOT takes exactly one argument.
         Assert.Throws(Of FormatException)(Sub() Calc("=" & ResourceStrings.ect(2145806716) & "(1,2)"))
+        ' The high and low balance functions need their mode after the account code.
+        Assert.Throws(Of FormatException)(Sub() Calc("=" & ResourceStrings.ect(2145812080) & "(""1001"")"))
+        Assert.Throws(Of FormatException)(Sub() Calc("=" & ResourceStrings.ect(2145812078) & "(""1001"")"))
     End Sub
 
     <Fact>
