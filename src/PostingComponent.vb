@@ -287,8 +287,10 @@ Public NotInheritable Class PostingComponent
             Next
 
         Catch ex As Exception
-            ' Errors are only shown here and not rethrown. Rows added before the failure stay in
-            ' the data set.
+            ' Errors are only shown here and not rethrown. The voucher of this call is dropped: a line
+            ' still being added is cancelled and the header's delete takes its lines with it.
+            Me.BindingSource分录.CancelEdit()
+            CType(Me.MainBindingSource.Current, DataRowView).Delete()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, AppInfo.AppTitle)
         End Try
 
@@ -487,8 +489,10 @@ Public NotInheritable Class PostingComponent
             Next
 
         Catch ex As Exception
-            ' Errors are only shown here and not rethrown. Rows added before the failure stay in
-            ' the data set.
+            ' Errors are only shown here and not rethrown. The voucher of this call is dropped: a line
+            ' still being added is cancelled and the header's delete takes its lines with it.
+            Me.BindingSource分录.CancelEdit()
+            CType(Me.MainBindingSource.Current, DataRowView).Delete()
             MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, AppInfo.AppTitle)
         End Try
 

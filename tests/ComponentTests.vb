@@ -147,6 +147,42 @@ Public Class ComponentTests
         Assert.Equal(300D, lines(1)("发生额_借"))
     End Sub
 
+    ' A transfer that fails part-way (an account with no 明暗标志, or a period that makes no date) drops the voucher it
+    ' was building, so neither its header nor its lines are left for SaveAll; so does the detailed transfer.
+    <Fact>
+    Public Sub FailedPostingLeavesNoPartialVoucher()
+        Dim accounts As New DataTable()
+        accounts.Columns.Add("账户")
+        accounts.Columns.Add("摘要内容")
+        accounts.Columns.Add("明暗标志", GetType(Integer))
+        accounts.Columns.Add("借贷标志")
+        accounts.Rows.Add("6001", "sales", 0, 摘要行_.左借右贷)
+        accounts.Rows.Add("6002", "fees", 0, 摘要行_.左借右贷)
+        accounts.Rows.Add("4103", "profit", DBNull.Value, 摘要行_.左借右贷)
+        Dim open As New Hashtable
+        For Each code As String In {"6001", "6002", "4103"}
+            open.Add(code, New StringJoiner.DataRecord With {.IsLocked = True})
+        Next
+        Dim balances As New Hashtable From {{"6001", New AppInfo.PriceRecord With {.ClosePrice = 500, .HighPrice = 200}},
+                                            {"6002", New AppInfo.PriceRecord With {.ClosePrice = 100, .HighPrice = 50}}}
+        For Each month As Integer In {2, 0}
+            For Each detailed As Boolean In {False, True}
+                AppInfo.CurrentData = New AppInfo.ProgramConfig With {.CurrentYear = 2024, .CurrentMonth = month, .UserName = "clerk", .Endpoint = "4103"}
+                Dim posting As New PostingComponent()
+                posting.ApplyColumnDefaults()
+                Dim shown As List(Of String) = ModalAnswers.Answering(Sub()
+                                                                          If detailed Then posting.FillPostingRowsDetailed(balances, accounts, open) Else posting.FillPostingRows(balances, accounts, open)
+                                                                      End Sub)
+                Assert.Single(shown)
+                ' As SaveAll does before it writes.
+                posting.MainBindingSource.EndEdit()
+                posting.BindingSource分录.EndEdit()
+                Assert.Empty(posting.DataSet.GetTable26().Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted))
+                Assert.Empty(posting.DataSet.GetTable27().Rows.Cast(Of DataRow)().Where(Function(r) r.RowState <> DataRowState.Deleted))
+            Next
+        Next
+    End Sub
+
     ' Internal transfer voucher: one line per cost row and one per receivable row, dated the month's last day.
     ' A receivable's open item fully received (total less receipts 0) adds no credit row.
     <Fact>
