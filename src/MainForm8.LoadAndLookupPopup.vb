@@ -245,6 +245,8 @@ Partial Class MainForm8
     Me.ItemsSource.EndEdit()
   End Sub
 
+  Private _lookupHandlersAdded As Boolean
+
   Private Sub OpenLookupPopup(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
     Try
       Dim fhdr As DataGridViewRow = EntryGrid.Rows(e.RowIndex)
@@ -288,9 +290,13 @@ Partial Class MainForm8
             If flsfl.IsNew Then
               flsfl.EndEdit()
             End If
-            AddHandler My.Forms.MainForm7.FormClosed, Sub(closedSender, closedArgs) LoadLookupTable()
-            AddHandler _lookupPopup.RecordGrid.MouseDoubleClick, AddressOf ApplyLookupSelection
-            AddHandler _lookupPopup.RecordGrid.KeyDown, AddressOf ApplyLookupOnEnter
+            ' The handlers are attached on the first entry only, so one click applies the selection once.
+            If Not _lookupHandlersAdded Then
+              AddHandler My.Forms.MainForm7.FormClosed, Sub(closedSender, closedArgs) LoadLookupTable()
+              AddHandler _lookupPopup.RecordGrid.MouseDoubleClick, AddressOf ApplyLookupSelection
+              AddHandler _lookupPopup.RecordGrid.KeyDown, AddressOf ApplyLookupOnEnter
+              _lookupHandlersAdded = True
+            End If
           Case Else
             EntryGrid.SetDropDownShown(False)
             _lookupPopup.Visible = False
@@ -358,7 +364,10 @@ Partial Class MainForm8
 
   Private Sub AttachEditingHandlers(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs)
     Dim tbx As DataGridViewTextBoxEditingControl = CType(e.Control, DataGridViewTextBoxEditingControl)
+    ' The grid reuses its editing control, so each handler is removed before it is attached again.
+    RemoveHandler tbx.TextChanged, AddressOf FilterLookupByText
     AddHandler tbx.TextChanged, AddressOf FilterLookupByText
+    RemoveHandler tbx.KeyDown, AddressOf FocusLookupGrid
     AddHandler tbx.KeyDown, AddressOf FocusLookupGrid
   End Sub
 
