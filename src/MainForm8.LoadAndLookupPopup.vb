@@ -325,6 +325,8 @@ Partial Class MainForm8
   ''' steps, and the two must stay in step.
   ''' </summary>
   Private Sub ApplyLookupSelection(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    ' A list that the filter has emptied has no row to pick.
+    If _lookupPopup.RecordGrid.CurrentRow Is Nothing Then Return
     Dim Dv As DataRowView = CType(ChildSource.Current, DataRowView)
     Dv.Item(ResourceStrings.GetText(2145774178)) = _lookupPopup.RecordGrid.CurrentRow.Cells(0).Value
     Dim int数量差e As Decimal
@@ -343,8 +345,8 @@ Partial Class MainForm8
   End Sub
 
   Private Sub ApplyLookupOnEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-    ' KeyData includes modifiers, so only a plain Enter applies the selection.
-    If e.KeyData = Keys.Enter Then
+    ' KeyData includes modifiers, so only a plain Enter applies the selection, and only to a row.
+    If e.KeyData = Keys.Enter AndAlso _lookupPopup.RecordGrid.CurrentRow IsNot Nothing Then
       Dim Dv As DataRowView = CType(ChildSource.Current, DataRowView)
       Dv.Item(ResourceStrings.GetText(2145774178)) = _lookupPopup.RecordGrid.CurrentRow.Cells(0).Value
 
