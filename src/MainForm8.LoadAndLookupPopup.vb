@@ -376,14 +376,15 @@ Partial Class MainForm8
   Private Sub FilterLookupByText(ByVal sender As Object, ByVal e As System.EventArgs)
     Try
       ' Only column 1 drives the lookup filter. Numeric text uses one filter pattern, and any
-      ' other text is escaped before it is put into the filter.
+      ' other text passes through LedgerReports.ToSearchCode first; LedgerReports.LikeText escapes
+      ' quotes, brackets and wildcards in either, so the text is matched as typed.
       If EntryGrid.CurrentCell.ColumnIndex = 1 Then
         Dim rb As Boolean = Char.IsNumber(sender.text)
         If rb Then
-          _lookupPopup.ItemBindingSource.Filter = ResourceStrings.GetText(2145897501) & sender.text & ResourceStrings.GetText(2145897479)
+          _lookupPopup.ItemBindingSource.Filter = ResourceStrings.GetText(2145897501) & LedgerReports.LikeText(sender.text) & ResourceStrings.GetText(2145897479)
         Else
           Dim escapedText = LedgerReports.ToSearchCode(sender.text)
-          _lookupPopup.ItemBindingSource.Filter = ResourceStrings.GetText(2145897532) & escapedText & ResourceStrings.GetText(2145897479)
+          _lookupPopup.ItemBindingSource.Filter = ResourceStrings.GetText(2145897532) & LedgerReports.LikeText(escapedText) & ResourceStrings.GetText(2145897479)
         End If
       End If
     Catch Ex As EvaluateException
