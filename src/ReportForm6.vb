@@ -489,13 +489,14 @@ Partial Public NotInheritable Class ReportForm6
         ' typing goes on without a message. Other exceptions are not caught here.
         Try
             ' Only the first character decides the filter form. A leading number character uses
-            ' the raw text; Char.IsNumber also accepts characters such as "²". Anything else goes
-            ' through CleanText first.
+            ' the text as typed; Char.IsNumber also accepts characters such as "²". Anything else
+            ' goes through LedgerReports.ToSearchCode first. LedgerReports.LikeText escapes
+            ' quotes, brackets and wildcards in either, so the text is matched as typed.
             If Char.IsNumber(CChar(发件人.Text)) Then
-                CType(Me.reportGrid.DataSource, DataView).RowFilter = "<s124>" & 发件人.Text & "<s125>"
+                CType(Me.reportGrid.DataSource, DataView).RowFilter = "<s124>" & LedgerReports.LikeText(发件人.Text) & "<s125>"
             Else
                 Dim filterText As String = LedgerReports.ToSearchCode(发件人.Text)
-                CType(Me.reportGrid.DataSource, DataView).RowFilter = "<s126>" & filterText & "<s125>"
+                CType(Me.reportGrid.DataSource, DataView).RowFilter = "<s126>" & LedgerReports.LikeText(filterText) & "<s125>"
             End If
         Catch ex As InvalidExpressionException
         End Try
