@@ -548,18 +548,19 @@ Partial Public NotInheritable Class ReportForm6
                 ' Each call also rebinds detailGrid, opens the detail pane and overwrites
                 ' _sortCaption, so the loop leaves the last row's detail on screen.
                 rowTable = LoadDetail(i)
-                rowTable.Columns.Add("<s128>", GetType(String))
-                For Each detailRow As DataRow In rowTable.Rows
-                    ' The group text is the hidden key cells joined with no separator, in a fixed
-                    ' order.
-                    detailRow("<s128>") = gridRow.Cells("openingValueColumn").Value & "" & gridRow.Cells("openingQuantityColumn").Value & "" &
-                        gridRow.Cells("closingQuantityColumn").Value & "" & gridRow.Cells("closingValueColumn").Value & "" &
-                        gridRow.Cells("receivedValueColumn").Value & "" & gridRow.Cells("issuedValueColumn").Value & "" &
-                        gridRow.Cells("batchCodeColumn").Value & "" & gridRow.Cells("itemCodeColumn").Value & ""
-                    ' Must follow LoadDetail(i), so that _sortCaption belongs to this summary row.
-                    detailRow("流水ID") = gridRow.Cells("itemNameColumn").Value & "<s112>" & _sortCaption
-                Next
+                ' A row whose detail fails to load is left out.
                 If rowTable IsNot Nothing Then
+                    rowTable.Columns.Add("<s128>", GetType(String))
+                    For Each detailRow As DataRow In rowTable.Rows
+                        ' The group text is the hidden key cells joined with no separator, in a fixed
+                        ' order.
+                        detailRow("<s128>") = gridRow.Cells("openingValueColumn").Value & "" & gridRow.Cells("openingQuantityColumn").Value & "" &
+                            gridRow.Cells("closingQuantityColumn").Value & "" & gridRow.Cells("closingValueColumn").Value & "" &
+                            gridRow.Cells("receivedValueColumn").Value & "" & gridRow.Cells("issuedValueColumn").Value & "" &
+                            gridRow.Cells("batchCodeColumn").Value & "" & gridRow.Cells("itemCodeColumn").Value & ""
+                        ' Must follow LoadDetail(i), so that _sortCaption belongs to this summary row.
+                        detailRow("流水ID") = gridRow.Cells("itemNameColumn").Value & "<s112>" & _sortCaption
+                    Next
                     rowTable.AsEnumerable().CopyToDataTable(combined, LoadOption.PreserveChanges)
                 End If
                 My.Forms.ProgressForm.ProgressBar.PerformStep()
