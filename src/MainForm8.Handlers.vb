@@ -61,6 +61,8 @@ Partial Public NotInheritable Class MainForm8
         If TypeOf e.Control Is DataGridViewComboBoxEditingControl Then
             Dim combo As ComboBox = CType(e.Control, ComboBox)
             If combo IsNot Nothing Then
+                ' The grid reuses its editing control, so the handler is removed before it is attached again.
+                RemoveHandler combo.SelectionChangeCommitted, AddressOf ComboSelectionChanged
                 AddHandler combo.SelectionChangeCommitted, AddressOf ComboSelectionChanged
             End If
         End If
