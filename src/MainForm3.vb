@@ -447,13 +447,14 @@ Public NotInheritable Class MainForm3
 
 	Private Sub SearchTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchTextBox.TextChanged
 		Try
-			' Only the first character decides the branch: a digit filters on the raw text,
-			' anything else on its lgu form.
+			' Only the first character decides the branch: a digit filters on the text as typed,
+			' anything else on its lgu form; LedgerReports.LikeText escapes quotes, brackets and
+			' wildcards in either.
 			If Char.IsNumber(CChar(CallByName(sender, ResourceStrings.ect(2145666086), CallType.Get))) Then
-				CType(BindingSource.DataSource, DataView).RowFilter = CStr(ResourceStrings.ect(2145897501) & CallByName(sender, ResourceStrings.ect(2145666086), CallType.Get) & ResourceStrings.ect(2145897479))
+				CType(BindingSource.DataSource, DataView).RowFilter = CStr(ResourceStrings.ect(2145897501) & LedgerReports.LikeText(CStr(CallByName(sender, ResourceStrings.ect(2145666086), CallType.Get))) & ResourceStrings.ect(2145897479))
 			Else
 				Dim pattern As String = LedgerReports.ToSearchCode(CStr(CallByName(sender, ResourceStrings.ect(2145698038), CallType.Get)))
-				CType(BindingSource.DataSource, DataView).RowFilter = ResourceStrings.ect(2145897532) & pattern & ResourceStrings.ect(2145897479)
+				CType(BindingSource.DataSource, DataView).RowFilter = ResourceStrings.ect(2145897532) & LedgerReports.LikeText(pattern) & ResourceStrings.ect(2145897479)
 			End If
 		Catch ex As EvaluateException
 		End Try
